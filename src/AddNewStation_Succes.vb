@@ -34,7 +34,7 @@ Public Class AddNewStation_Succes
         AddFavorites.Close()
         MainForm.Button20.PerformClick()
         Themes.Close()
-        ViewStations.Close()
+        ViewStationsBosnia.Close()
         EditViewStations.Close()
 
     End Sub

@@ -25,7 +25,7 @@ Partial Public Class FileDoesNotExist
         AddFavorites.Close()
         MainForm.Button20.PerformClick()
         Themes.Close()
-        ViewStations.Close()
+        ViewStationsBosnia.Close()
         EditViewStations.Close()
     End Sub
     ''' <summary>

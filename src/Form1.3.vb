@@ -14,6 +14,8 @@ Partial Public Class Form1
     ''' shell then changes the system master volume, not a volume inside this app.
     ''' </summary>
     Private Const WM_APPCOMMAND As Integer = &H319
+    <System.Runtime.InteropServices.DllImport("user32.dll")> Private Shared Function SendMessageW(ByVal hWnd As IntPtr, ByVal Msg As Integer, ByVal wParam As IntPtr, ByVal lParam As IntPtr) As IntPtr
+    End Function
 
     ''' <summary>
     ''' The frequency labels follow a fixed scale, 87.5 MHz plus TrackBar1.Value tenths. For
@@ -418,15 +420,15 @@ Partial Public Class Form1
     End Sub
 
     Private Sub RadioStaniceToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        ViewStations.Show()
+        ViewStationsBosnia.Show()
     End Sub
 
     Private Sub PrikažiRadioStaniceToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        ViewStations.Show()
+        ViewStationsBosnia.Show()
     End Sub
 
     Private Sub ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        ViewStations.Show()
+        ViewStationsBosnia.Show()
     End Sub
 
     ''' <summary>

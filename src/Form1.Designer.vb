@@ -1,5 +1,18 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class Form1
     Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
 
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.  
@@ -1316,4 +1329,130 @@ Partial Class Form1
 
     End Sub
 
+    Friend WithEvents ToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem4 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem5 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem6 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem7 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem8 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem9 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem10 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem11 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem67 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem68 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem69 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem70 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem71 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem72 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem73 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem74 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem75 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SlušanjeUPozadiniToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MINIModToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents IzadjiIzProgramaToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
+    Friend WithEvents ProgramToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RadioStaniceToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BobarRadioToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RadioMarijaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RadioBAToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RadioBrčkoToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Radio8ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HrvatskaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RadioDalmacijaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HRTRadioSljemeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RadioDalmacijaToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem31 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AntenaZagrebToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem32 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem33 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem35 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem36 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem37 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SlušanjeUPozadiniToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MiniModToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents IzadjiIzProgramaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PodešavanjaToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PomoćToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FajlToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents IzadjiToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PodešavanjaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PretragaStanicaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AžuriranjaProgramaToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TemaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CyanToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PlavaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ZelenaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BelaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DarkToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LjubičastaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PomoćToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents Button7 As System.Windows.Forms.Button
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents Button4 As System.Windows.Forms.Button
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents Button8 As System.Windows.Forms.Button
+    Friend WithEvents Button9 As System.Windows.Forms.Button
+    Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem12 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem13 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem14 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem15 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem16 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem17 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem18 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem19 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem20 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem21 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem22 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem23 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem24 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem25 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem26 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem27 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem34 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem38 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem39 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem40 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem41 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem42 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem43 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem44 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem45 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem46 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem47 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem48 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem49 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem50 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem51 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem52 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem53 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem54 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem55 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem56 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem57 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem58 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem59 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem60 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem61 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem62 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem63 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem64 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem65 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem66 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem29 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem30 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents IzadjiIzProgramaToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+    Friend WithEvents Button13 As System.Windows.Forms.Button
 End Class

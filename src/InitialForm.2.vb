@@ -4,6 +4,14 @@ Partial Public Class InitialForm
     Friend WithEvents RichTextBox1 As System.Windows.Forms.RichTextBox
     Friend WithEvents ProgressBar1 As System.Windows.Forms.ProgressBar
 
+    Private Sub InitialForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        ' Button1 checks the configuration that this box holds, read as the other windows read it.
+        Dim ConfigFile As String = My.Application.Info.DirectoryPath & "\Configuration.dll"
+        If IO.File.Exists(ConfigFile) Then
+            RichTextBox1.Text = IO.File.ReadAllText(ConfigFile)
+        End If
+    End Sub
+
     Private Sub Timer2_Tick(sender As Object, e As EventArgs) Handles Timer2.Tick
         ProgressBar1.Increment(3)
         If ProgressBar1.Value = ProgressBar1.Maximum Then

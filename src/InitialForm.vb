@@ -58,10 +58,10 @@ Partial Public Class InitialForm
         Favorites.FormBorderStyle = FormBorderStyle.Sizable
 
 
-        ViewStations.FormBorderStyle = FormBorderStyle.None
-        ViewStations.Show()
-        ViewStations.Close()
-        ViewStations.FormBorderStyle = FormBorderStyle.Sizable
+        ViewStationsBosnia.FormBorderStyle = FormBorderStyle.None
+        ViewStationsBosnia.Show()
+        ViewStationsBosnia.Close()
+        ViewStationsBosnia.FormBorderStyle = FormBorderStyle.Sizable
 
         EditViewStations.FormBorderStyle = FormBorderStyle.None
         EditViewStations.Show()

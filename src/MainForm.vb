@@ -322,13 +322,13 @@ Partial Public Class MainForm
         Me.Close()
     End Sub
     Private Sub RadioStaniceToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        ViewStations.Show()
+        ViewStationsBosnia.Show()
     End Sub
     Private Sub PrikažiRadioStaniceToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        ViewStations.Show()
+        ViewStationsBosnia.Show()
     End Sub
     Private Sub ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        ViewStations.Show()
+        ViewStationsBosnia.Show()
     End Sub
     Private Sub MINIModToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Me.ShowInTaskbar = False
@@ -444,7 +444,7 @@ Partial Public Class MainForm
         End If
     End Sub
     Private Sub RadioStationsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioStationsToolStripMenuItem.Click
-        ViewStations.Show()
+        ViewStationsBosnia.Show()
     End Sub
     Private Sub FavoritiToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FavoritiToolStripMenuItem1.Click
         Favorites.Show()
@@ -455,16 +455,16 @@ Partial Public Class MainForm
         NotifyIcon1.ContextMenuStrip = ContextMenuStrip1
     End Sub
     Private Sub RadioStationsToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioStationsToolStripMenuItem1.Click
-        ViewStations.Show()
+        ViewStationsBosnia.Show()
     End Sub
     Private Sub FavoritesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FavoritesToolStripMenuItem.Click
         Favorites.Show()
     End Sub
     Private Sub Button21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button21.Click
-        ViewStations.Show()
+        ViewStationsBosnia.Show()
     End Sub
     Private Sub RadioStationsToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioStationsToolStripMenuItem2.Click
-        ViewStations.Show()
+        ViewStationsBosnia.Show()
     End Sub
     Private Sub FavoritesToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FavoritesToolStripMenuItem1.Click
         Favorites.Show()

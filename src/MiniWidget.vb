@@ -30,7 +30,7 @@ Public Class MiniWidget
     Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
         ' Show on a default instance brings up the same form each time. After that form is closed,
         ' the next access creates a new one.
-        ViewStations.Show()
+        ViewStationsBosnia.Show()
     End Sub
 
     Private Sub Button8_Click(sender As System.Object, e As System.EventArgs) Handles Button8.Click

@@ -28,7 +28,7 @@ Public Class Settings_Succes
         ' Refreshes the main window.
         MainForm.Button20.PerformClick()
         Themes.Close()
-        ViewStations.Close()
+        ViewStationsBosnia.Close()
         EditViewStations.Close()
         SelectLanguage.Close()
 

@@ -1,0 +1,3 @@
+Public Class AddFavorites
+    Inherits System.Windows.Forms.Form
+End Class

@@ -1,0 +1,3 @@
+Public Class Radio19
+    Inherits System.Windows.Forms.Form
+End Class

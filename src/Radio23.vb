@@ -1,0 +1,3 @@
+Public Class Radio23
+    Inherits System.Windows.Forms.Form
+End Class

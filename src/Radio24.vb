@@ -1,0 +1,3 @@
+Public Class Radio24
+    Inherits System.Windows.Forms.Form
+End Class

@@ -1,0 +1,3 @@
+Public Class Radio29
+    Inherits System.Windows.Forms.Form
+End Class

@@ -1,0 +1,3 @@
+Public Class Radio30
+    Inherits System.Windows.Forms.Form
+End Class

@@ -1,0 +1,3 @@
+Public Class Radio34
+    Inherits System.Windows.Forms.Form
+End Class

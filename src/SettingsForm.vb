@@ -1,0 +1,3 @@
+Public Class SettingsForm
+    Inherits System.Windows.Forms.Form
+End Class

@@ -1,0 +1,3 @@
+Public Class TabControl
+    Inherits System.Windows.Forms.Form
+End Class
