@@ -96,7 +96,7 @@ Partial Public Class InitialForm
             ' necessarily the folder that holds the executable. When the file is missing the Else
             ' branch is empty: no message is shown, the labels keep their old text and no stream
             ' starts.
-            If File.Exists("Radio Stations\RadioStream1.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream1.msf") = True Then
                 Dim RadioStream As New RichTextBox
                 ' ReadAllText loads the whole file in one call. The RichTextBox here only splits
                 ' that text into Lines, so Lines(n) is line n+1 of the file. For example, Lines(8)
@@ -134,7 +134,7 @@ Partial Public Class InitialForm
         ' the station number, so go by the file name, not the variable, to tell which station a
         ' block serves.
         If RichTextBox1.Lines(0) = "AutoStartStation == 2" Then
-            If File.Exists("Radio Stations\RadioStream2.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream2.msf") = True Then
                 Dim RadioStream1 As New RichTextBox
                 RadioStream1.Text = File.ReadAllText("Radio Stations\RadioStream2.msf")
 
@@ -158,7 +158,7 @@ Partial Public Class InitialForm
         End If
 
         If RichTextBox1.Lines(0) = "AutoStartStation == 3" Then
-            If File.Exists("Radio Stations\RadioStream3.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream3.msf") = True Then
                 Dim RadioStream2 As New RichTextBox
                 RadioStream2.Text = File.ReadAllText("Radio Stations\RadioStream3.msf")
 
@@ -181,7 +181,7 @@ Partial Public Class InitialForm
 
         ' Station 4 reads RadioStream4.msf into the local RadioStream3.
         If RichTextBox1.Lines(0) = "AutoStartStation == 4" Then
-            If File.Exists("Radio Stations\RadioStream4.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream4.msf") = True Then
                 Dim RadioStream3 As New RichTextBox
                 RadioStream3.Text = File.ReadAllText("Radio Stations\RadioStream4.msf")
 
@@ -205,7 +205,7 @@ Partial Public Class InitialForm
         ' Station 5 reads RadioStream5.msf into RadioStream4. The labels are filled in the same
         ' index order as station 1.
         If RichTextBox1.Lines(0) = "AutoStartStation == 5" Then
-            If File.Exists("Radio Stations\RadioStream5.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream5.msf") = True Then
                 Dim RadioStream4 As New RichTextBox
                 RadioStream4.Text = File.ReadAllText("Radio Stations\RadioStream5.msf")
 
@@ -228,7 +228,7 @@ Partial Public Class InitialForm
 
         ' Station 6 reads RadioStream6.msf into RadioStream5.
         If RichTextBox1.Lines(0) = "AutoStartStation == 6" Then
-            If File.Exists("Radio Stations\RadioStream6.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream6.msf") = True Then
                 Dim RadioStream5 As New RichTextBox
                 RadioStream5.Text = File.ReadAllText("Radio Stations\RadioStream6.msf")
 
@@ -251,7 +251,7 @@ Partial Public Class InitialForm
 
         ' Station 7 reads RadioStream7.msf into RadioStream6.
         If RichTextBox1.Lines(0) = "AutoStartStation == 7" Then
-            If File.Exists("Radio Stations\RadioStream7.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream7.msf") = True Then
                 Dim RadioStream6 As New RichTextBox
                 RadioStream6.Text = File.ReadAllText("Radio Stations\RadioStream7.msf")
 
@@ -274,7 +274,7 @@ Partial Public Class InitialForm
 
         ' Station 8 reads RadioStream8.msf into RadioStream7.
         If RichTextBox1.Lines(0) = "AutoStartStation == 8" Then
-            If File.Exists("Radio Stations\RadioStream8.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream8.msf") = True Then
                 Dim RadioStream7 As New RichTextBox
                 RadioStream7.Text = File.ReadAllText("Radio Stations\RadioStream8.msf")
 
@@ -298,7 +298,7 @@ Partial Public Class InitialForm
         ' Station 9 reads RadioStream9.msf into RadioStream8. This is the last single-digit
         ' setting.
         If RichTextBox1.Lines(0) = "AutoStartStation == 9" Then
-            If File.Exists("Radio Stations\RadioStream9.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream9.msf") = True Then
                 Dim RadioStream8 As New RichTextBox
                 RadioStream8.Text = File.ReadAllText("Radio Stations\RadioStream9.msf")
 
@@ -320,7 +320,7 @@ Partial Public Class InitialForm
         End If
 
         If RichTextBox1.Lines(0) = "AutoStartStation == 10" Then
-            If File.Exists("Radio Stations\RadioStream10.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream10.msf") = True Then
                 Dim RadioStream9 As New RichTextBox
                 RadioStream9.Text = File.ReadAllText("Radio Stations\RadioStream10.msf")
 
@@ -345,7 +345,7 @@ Partial Public Class InitialForm
         If RichTextBox1.Lines(0) = "AutoStartStation == 11" Then
             ' Station 11 reads RadioStream11.msf into RadioStream10. A missing file leaves
             ' MainForm unchanged, as in every block.
-            If File.Exists("Radio Stations\RadioStream11.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream11.msf") = True Then
                 Dim RadioStream10 As New RichTextBox
                 RadioStream10.Text = File.ReadAllText("Radio Stations\RadioStream11.msf")
 
@@ -368,7 +368,7 @@ Partial Public Class InitialForm
 
         ' Station 12 reads RadioStream12.msf into RadioStream11.
         If RichTextBox1.Lines(0) = "AutoStartStation == 12" Then
-            If File.Exists("Radio Stations\RadioStream12.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream12.msf") = True Then
                 Dim RadioStream11 As New RichTextBox
                 RadioStream11.Text = File.ReadAllText("Radio Stations\RadioStream12.msf")
 
@@ -391,7 +391,7 @@ Partial Public Class InitialForm
 
         ' Station 13 reads RadioStream13.msf into RadioStream12.
         If RichTextBox1.Lines(0) = "AutoStartStation == 13" Then
-            If File.Exists("Radio Stations\RadioStream13.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream13.msf") = True Then
                 Dim RadioStream12 As New RichTextBox
                 RadioStream12.Text = File.ReadAllText("Radio Stations\RadioStream13.msf")
 
@@ -414,7 +414,7 @@ Partial Public Class InitialForm
 
         ' Station 14 reads RadioStream14.msf into RadioStream13.
         If RichTextBox1.Lines(0) = "AutoStartStation == 14" Then
-            If File.Exists("Radio Stations\RadioStream14.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream14.msf") = True Then
                 Dim RadioStream13 As New RichTextBox
                 RadioStream13.Text = File.ReadAllText("Radio Stations\RadioStream14.msf")
 
@@ -437,7 +437,7 @@ Partial Public Class InitialForm
 
         ' Station 15 reads RadioStream15.msf into RadioStream14.
         If RichTextBox1.Lines(0) = "AutoStartStation == 15" Then
-            If File.Exists("Radio Stations\RadioStream15.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream15.msf") = True Then
                 Dim RadioStream14 As New RichTextBox
                 RadioStream14.Text = File.ReadAllText("Radio Stations\RadioStream15.msf")
 
@@ -460,7 +460,7 @@ Partial Public Class InitialForm
 
         ' Station 16 reads RadioStream16.msf into RadioStream15.
         If RichTextBox1.Lines(0) = "AutoStartStation == 16" Then
-            If File.Exists("Radio Stations\RadioStream16.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream16.msf") = True Then
                 Dim RadioStream15 As New RichTextBox
                 RadioStream15.Text = File.ReadAllText("Radio Stations\RadioStream16.msf")
 
@@ -483,7 +483,7 @@ Partial Public Class InitialForm
 
         ' Station 17 reads RadioStream17.msf into RadioStream16.
         If RichTextBox1.Lines(0) = "AutoStartStation == 17" Then
-            If File.Exists("Radio Stations\RadioStream17.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream17.msf") = True Then
                 Dim RadioStream16 As New RichTextBox
                 RadioStream16.Text = File.ReadAllText("Radio Stations\RadioStream17.msf")
 
@@ -506,7 +506,7 @@ Partial Public Class InitialForm
 
         ' Station 18 reads RadioStream18.msf into RadioStream17.
         If RichTextBox1.Lines(0) = "AutoStartStation == 18" Then
-            If File.Exists("Radio Stations\RadioStream18.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream18.msf") = True Then
                 Dim RadioStream17 As New RichTextBox
                 RadioStream17.Text = File.ReadAllText("Radio Stations\RadioStream18.msf")
 
@@ -529,7 +529,7 @@ Partial Public Class InitialForm
 
         ' Station 19 reads RadioStream19.msf into RadioStream18.
         If RichTextBox1.Lines(0) = "AutoStartStation == 19" Then
-            If File.Exists("Radio Stations\RadioStream19.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream19.msf") = True Then
                 Dim RadioStream18 As New RichTextBox
                 RadioStream18.Text = File.ReadAllText("Radio Stations\RadioStream19.msf")
 
@@ -552,7 +552,7 @@ Partial Public Class InitialForm
 
         ' Station 20 reads RadioStream20.msf into RadioStream19.
         If RichTextBox1.Lines(0) = "AutoStartStation == 20" Then
-            If File.Exists("Radio Stations\RadioStream20.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream20.msf") = True Then
                 Dim RadioStream19 As New RichTextBox
                 RadioStream19.Text = File.ReadAllText("Radio Stations\RadioStream20.msf")
 
@@ -575,7 +575,7 @@ Partial Public Class InitialForm
 
         ' Station 21 reads RadioStream21.msf into RadioStream20.
         If RichTextBox1.Lines(0) = "AutoStartStation == 21" Then
-            If File.Exists("Radio Stations\RadioStream21.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream21.msf") = True Then
                 Dim RadioStream20 As New RichTextBox
                 RadioStream20.Text = File.ReadAllText("Radio Stations\RadioStream21.msf")
 
@@ -598,7 +598,7 @@ Partial Public Class InitialForm
 
         ' Station 22 reads RadioStream22.msf into RadioStream21.
         If RichTextBox1.Lines(0) = "AutoStartStation == 22" Then
-            If File.Exists("Radio Stations\RadioStream22.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream22.msf") = True Then
                 Dim RadioStream21 As New RichTextBox
                 RadioStream21.Text = File.ReadAllText("Radio Stations\RadioStream22.msf")
 
@@ -621,7 +621,7 @@ Partial Public Class InitialForm
 
         ' Station 23 reads RadioStream23.msf into RadioStream22.
         If RichTextBox1.Lines(0) = "AutoStartStation == 23" Then
-            If File.Exists("Radio Stations\RadioStream23.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream23.msf") = True Then
                 Dim RadioStream22 As New RichTextBox
                 RadioStream22.Text = File.ReadAllText("Radio Stations\RadioStream23.msf")
 
@@ -644,7 +644,7 @@ Partial Public Class InitialForm
 
         ' Station 24 reads RadioStream24.msf into RadioStream23.
         If RichTextBox1.Lines(0) = "AutoStartStation == 24" Then
-            If File.Exists("Radio Stations\RadioStream24.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream24.msf") = True Then
                 Dim RadioStream23 As New RichTextBox
                 RadioStream23.Text = File.ReadAllText("Radio Stations\RadioStream24.msf")
 
@@ -667,7 +667,7 @@ Partial Public Class InitialForm
 
         ' Station 25 reads RadioStream25.msf into RadioStream24.
         If RichTextBox1.Lines(0) = "AutoStartStation == 25" Then
-            If File.Exists("Radio Stations\RadioStream25.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream25.msf") = True Then
                 Dim RadioStream24 As New RichTextBox
                 RadioStream24.Text = File.ReadAllText("Radio Stations\RadioStream25.msf")
 
@@ -690,7 +690,7 @@ Partial Public Class InitialForm
 
         ' Station 26 reads RadioStream26.msf into RadioStream25.
         If RichTextBox1.Lines(0) = "AutoStartStation == 26" Then
-            If File.Exists("Radio Stations\RadioStream26.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream26.msf") = True Then
                 Dim RadioStream25 As New RichTextBox
                 RadioStream25.Text = File.ReadAllText("Radio Stations\RadioStream26.msf")
 
@@ -713,7 +713,7 @@ Partial Public Class InitialForm
 
         ' Station 27 reads RadioStream27.msf into RadioStream26.
         If RichTextBox1.Lines(0) = "AutoStartStation == 27" Then
-            If File.Exists("Radio Stations\RadioStream27.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream27.msf") = True Then
                 Dim RadioStream26 As New RichTextBox
                 RadioStream26.Text = File.ReadAllText("Radio Stations\RadioStream27.msf")
 
@@ -736,7 +736,7 @@ Partial Public Class InitialForm
 
         ' Station 28 reads RadioStream28.msf into RadioStream27.
         If RichTextBox1.Lines(0) = "AutoStartStation == 28" Then
-            If File.Exists("Radio Stations\RadioStream28.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream28.msf") = True Then
                 Dim RadioStream27 As New RichTextBox
                 RadioStream27.Text = File.ReadAllText("Radio Stations\RadioStream28.msf")
 
@@ -759,7 +759,7 @@ Partial Public Class InitialForm
 
         ' Station 29 reads RadioStream29.msf into RadioStream28.
         If RichTextBox1.Lines(0) = "AutoStartStation == 29" Then
-            If File.Exists("Radio Stations\RadioStream29.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream29.msf") = True Then
                 Dim RadioStream28 As New RichTextBox
                 RadioStream28.Text = File.ReadAllText("Radio Stations\RadioStream29.msf")
 
@@ -782,7 +782,7 @@ Partial Public Class InitialForm
 
         ' Station 30 reads RadioStream30.msf into RadioStream29.
         If RichTextBox1.Lines(0) = "AutoStartStation == 30" Then
-            If File.Exists("Radio Stations\RadioStream30.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream30.msf") = True Then
                 Dim RadioStream29 As New RichTextBox
                 RadioStream29.Text = File.ReadAllText("Radio Stations\RadioStream30.msf")
 
@@ -805,7 +805,7 @@ Partial Public Class InitialForm
 
         ' Station 31 reads RadioStream31.msf into RadioStream30.
         If RichTextBox1.Lines(0) = "AutoStartStation == 31" Then
-            If File.Exists("Radio Stations\RadioStream31.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream31.msf") = True Then
                 Dim RadioStream30 As New RichTextBox
                 RadioStream30.Text = File.ReadAllText("Radio Stations\RadioStream31.msf")
 
@@ -828,7 +828,7 @@ Partial Public Class InitialForm
 
         ' Station 32 reads RadioStream32.msf into RadioStream31.
         If RichTextBox1.Lines(0) = "AutoStartStation == 32" Then
-            If File.Exists("Radio Stations\RadioStream32.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream32.msf") = True Then
                 Dim RadioStream31 As New RichTextBox
                 RadioStream31.Text = File.ReadAllText("Radio Stations\RadioStream32.msf")
 
@@ -851,7 +851,7 @@ Partial Public Class InitialForm
 
         ' Station 33 reads RadioStream33.msf into RadioStream32.
         If RichTextBox1.Lines(0) = "AutoStartStation == 33" Then
-            If File.Exists("Radio Stations\RadioStream33.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream33.msf") = True Then
                 Dim RadioStream32 As New RichTextBox
                 RadioStream32.Text = File.ReadAllText("Radio Stations\RadioStream33.msf")
 
@@ -874,7 +874,7 @@ Partial Public Class InitialForm
 
         ' Station 34 reads RadioStream34.msf into RadioStream33.
         If RichTextBox1.Lines(0) = "AutoStartStation == 34" Then
-            If File.Exists("Radio Stations\RadioStream34.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream34.msf") = True Then
                 Dim RadioStream33 As New RichTextBox
                 RadioStream33.Text = File.ReadAllText("Radio Stations\RadioStream34.msf")
 
@@ -897,7 +897,7 @@ Partial Public Class InitialForm
 
         ' Station 35 reads RadioStream35.msf into RadioStream34.
         If RichTextBox1.Lines(0) = "AutoStartStation == 35" Then
-            If File.Exists("Radio Stations\RadioStream35.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream35.msf") = True Then
                 Dim RadioStream34 As New RichTextBox
                 RadioStream34.Text = File.ReadAllText("Radio Stations\RadioStream35.msf")
 
@@ -920,7 +920,7 @@ Partial Public Class InitialForm
 
         ' Station 36 reads RadioStream36.msf into RadioStream35.
         If RichTextBox1.Lines(0) = "AutoStartStation == 36" Then
-            If File.Exists("Radio Stations\RadioStream36.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream36.msf") = True Then
                 Dim RadioStream35 As New RichTextBox
                 RadioStream35.Text = File.ReadAllText("Radio Stations\RadioStream36.msf")
 
@@ -943,7 +943,7 @@ Partial Public Class InitialForm
 
         ' Station 37 reads RadioStream37.msf into RadioStream36.
         If RichTextBox1.Lines(0) = "AutoStartStation == 37" Then
-            If File.Exists("Radio Stations\RadioStream37.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream37.msf") = True Then
                 Dim RadioStream36 As New RichTextBox
                 RadioStream36.Text = File.ReadAllText("Radio Stations\RadioStream37.msf")
 
@@ -966,7 +966,7 @@ Partial Public Class InitialForm
 
         ' Station 38 reads RadioStream38.msf into RadioStream37.
         If RichTextBox1.Lines(0) = "AutoStartStation == 38" Then
-            If File.Exists("Radio Stations\RadioStream38.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream38.msf") = True Then
                 Dim RadioStream37 As New RichTextBox
                 RadioStream37.Text = File.ReadAllText("Radio Stations\RadioStream38.msf")
 
@@ -989,7 +989,7 @@ Partial Public Class InitialForm
 
         ' Station 39 reads RadioStream39.msf into RadioStream38.
         If RichTextBox1.Lines(0) = "AutoStartStation == 39" Then
-            If File.Exists("Radio Stations\RadioStream39.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream39.msf") = True Then
                 Dim RadioStream38 As New RichTextBox
                 RadioStream38.Text = File.ReadAllText("Radio Stations\RadioStream39.msf")
 
@@ -1012,7 +1012,7 @@ Partial Public Class InitialForm
 
         ' Station 40 reads RadioStream40.msf into RadioStream39.
         If RichTextBox1.Lines(0) = "AutoStartStation == 40" Then
-            If File.Exists("Radio Stations\RadioStream40.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream40.msf") = True Then
                 Dim RadioStream39 As New RichTextBox
                 RadioStream39.Text = File.ReadAllText("Radio Stations\RadioStream40.msf")
 
@@ -1035,7 +1035,7 @@ Partial Public Class InitialForm
 
         ' Station 41 reads RadioStream41.msf into RadioStream40.
         If RichTextBox1.Lines(0) = "AutoStartStation == 41" Then
-            If File.Exists("Radio Stations\RadioStream41.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream41.msf") = True Then
                 Dim RadioStream40 As New RichTextBox
                 RadioStream40.Text = File.ReadAllText("Radio Stations\RadioStream41.msf")
 
@@ -1058,7 +1058,7 @@ Partial Public Class InitialForm
 
         ' Station 42 reads RadioStream42.msf into RadioStream41.
         If RichTextBox1.Lines(0) = "AutoStartStation == 42" Then
-            If File.Exists("Radio Stations\RadioStream42.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream42.msf") = True Then
                 Dim RadioStream41 As New RichTextBox
                 RadioStream41.Text = File.ReadAllText("Radio Stations\RadioStream42.msf")
 
@@ -1081,7 +1081,7 @@ Partial Public Class InitialForm
 
         ' Station 43 reads RadioStream43.msf into RadioStream42.
         If RichTextBox1.Lines(0) = "AutoStartStation == 43" Then
-            If File.Exists("Radio Stations\RadioStream43.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream43.msf") = True Then
                 Dim RadioStream42 As New RichTextBox
                 RadioStream42.Text = File.ReadAllText("Radio Stations\RadioStream43.msf")
 
@@ -1104,7 +1104,7 @@ Partial Public Class InitialForm
 
         ' Station 44 reads RadioStream44.msf into RadioStream43.
         If RichTextBox1.Lines(0) = "AutoStartStation == 44" Then
-            If File.Exists("Radio Stations\RadioStream44.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream44.msf") = True Then
                 Dim RadioStream43 As New RichTextBox
                 RadioStream43.Text = File.ReadAllText("Radio Stations\RadioStream44.msf")
 
@@ -1127,7 +1127,7 @@ Partial Public Class InitialForm
 
         ' Station 45 reads RadioStream45.msf into RadioStream44.
         If RichTextBox1.Lines(0) = "AutoStartStation == 45" Then
-            If File.Exists("Radio Stations\RadioStream45.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream45.msf") = True Then
                 Dim RadioStream44 As New RichTextBox
                 RadioStream44.Text = File.ReadAllText("Radio Stations\RadioStream45.msf")
 
@@ -1150,7 +1150,7 @@ Partial Public Class InitialForm
 
         ' Station 46 reads RadioStream46.msf into RadioStream45.
         If RichTextBox1.Lines(0) = "AutoStartStation == 46" Then
-            If File.Exists("Radio Stations\RadioStream46.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream46.msf") = True Then
                 Dim RadioStream45 As New RichTextBox
                 RadioStream45.Text = File.ReadAllText("Radio Stations\RadioStream46.msf")
 
@@ -1173,7 +1173,7 @@ Partial Public Class InitialForm
 
         ' Station 47 reads RadioStream47.msf into RadioStream46.
         If RichTextBox1.Lines(0) = "AutoStartStation == 47" Then
-            If File.Exists("Radio Stations\RadioStream47.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream47.msf") = True Then
                 Dim RadioStream46 As New RichTextBox
                 RadioStream46.Text = File.ReadAllText("Radio Stations\RadioStream47.msf")
 
@@ -1196,7 +1196,7 @@ Partial Public Class InitialForm
 
         ' Station 48 reads RadioStream48.msf into RadioStream47.
         If RichTextBox1.Lines(0) = "AutoStartStation == 48" Then
-            If File.Exists("Radio Stations\RadioStream48.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream48.msf") = True Then
                 Dim RadioStream47 As New RichTextBox
                 RadioStream47.Text = File.ReadAllText("Radio Stations\RadioStream48.msf")
 
@@ -1219,7 +1219,7 @@ Partial Public Class InitialForm
 
         ' Station 49 reads RadioStream49.msf into RadioStream48.
         If RichTextBox1.Lines(0) = "AutoStartStation == 49" Then
-            If File.Exists("Radio Stations\RadioStream49.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream49.msf") = True Then
                 Dim RadioStream48 As New RichTextBox
                 RadioStream48.Text = File.ReadAllText("Radio Stations\RadioStream49.msf")
 
@@ -1242,7 +1242,7 @@ Partial Public Class InitialForm
 
         ' Station 50 reads RadioStream50.msf into RadioStream49.
         If RichTextBox1.Lines(0) = "AutoStartStation == 50" Then
-            If File.Exists("Radio Stations\RadioStream50.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream50.msf") = True Then
                 Dim RadioStream49 As New RichTextBox
                 RadioStream49.Text = File.ReadAllText("Radio Stations\RadioStream50.msf")
 
@@ -1265,7 +1265,7 @@ Partial Public Class InitialForm
 
         ' Station 51 reads RadioStream51.msf into RadioStream50.
         If RichTextBox1.Lines(0) = "AutoStartStation == 51" Then
-            If File.Exists("Radio Stations\RadioStream51.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream51.msf") = True Then
                 Dim RadioStream50 As New RichTextBox
                 RadioStream50.Text = File.ReadAllText("Radio Stations\RadioStream51.msf")
 
@@ -1288,7 +1288,7 @@ Partial Public Class InitialForm
 
         ' Station 52 reads RadioStream52.msf into RadioStream51.
         If RichTextBox1.Lines(0) = "AutoStartStation == 52" Then
-            If File.Exists("Radio Stations\RadioStream52.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream52.msf") = True Then
                 Dim RadioStream51 As New RichTextBox
                 RadioStream51.Text = File.ReadAllText("Radio Stations\RadioStream52.msf")
 
@@ -1311,7 +1311,7 @@ Partial Public Class InitialForm
 
         ' Station 53 reads RadioStream53.msf into RadioStream52.
         If RichTextBox1.Lines(0) = "AutoStartStation == 53" Then
-            If File.Exists("Radio Stations\RadioStream53.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream53.msf") = True Then
                 Dim RadioStream52 As New RichTextBox
                 RadioStream52.Text = File.ReadAllText("Radio Stations\RadioStream53.msf")
 
@@ -1334,7 +1334,7 @@ Partial Public Class InitialForm
 
         ' Station 54 reads RadioStream54.msf into RadioStream53.
         If RichTextBox1.Lines(0) = "AutoStartStation == 54" Then
-            If File.Exists("Radio Stations\RadioStream54.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream54.msf") = True Then
                 Dim RadioStream53 As New RichTextBox
                 RadioStream53.Text = File.ReadAllText("Radio Stations\RadioStream54.msf")
 
@@ -1357,7 +1357,7 @@ Partial Public Class InitialForm
 
         ' Station 55 reads RadioStream55.msf into RadioStream54.
         If RichTextBox1.Lines(0) = "AutoStartStation == 55" Then
-            If File.Exists("Radio Stations\RadioStream55.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream55.msf") = True Then
                 Dim RadioStream54 As New RichTextBox
                 RadioStream54.Text = File.ReadAllText("Radio Stations\RadioStream55.msf")
 
@@ -1380,7 +1380,7 @@ Partial Public Class InitialForm
 
         ' Station 56 reads RadioStream56.msf into RadioStream55.
         If RichTextBox1.Lines(0) = "AutoStartStation == 56" Then
-            If File.Exists("Radio Stations\RadioStream56.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream56.msf") = True Then
                 Dim RadioStream55 As New RichTextBox
                 RadioStream55.Text = File.ReadAllText("Radio Stations\RadioStream56.msf")
 
@@ -1403,7 +1403,7 @@ Partial Public Class InitialForm
 
         ' Station 57 reads RadioStream57.msf into RadioStream56.
         If RichTextBox1.Lines(0) = "AutoStartStation == 57" Then
-            If File.Exists("Radio Stations\RadioStream57.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream57.msf") = True Then
                 Dim RadioStream56 As New RichTextBox
                 RadioStream56.Text = File.ReadAllText("Radio Stations\RadioStream57.msf")
 
@@ -1426,7 +1426,7 @@ Partial Public Class InitialForm
 
         ' Station 58 reads RadioStream58.msf into RadioStream57.
         If RichTextBox1.Lines(0) = "AutoStartStation == 58" Then
-            If File.Exists("Radio Stations\RadioStream58.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream58.msf") = True Then
                 Dim RadioStream57 As New RichTextBox
                 RadioStream57.Text = File.ReadAllText("Radio Stations\RadioStream58.msf")
 
@@ -1449,7 +1449,7 @@ Partial Public Class InitialForm
 
         ' Station 59 reads RadioStream59.msf into RadioStream58.
         If RichTextBox1.Lines(0) = "AutoStartStation == 59" Then
-            If File.Exists("Radio Stations\RadioStream59.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream59.msf") = True Then
                 Dim RadioStream58 As New RichTextBox
                 RadioStream58.Text = File.ReadAllText("Radio Stations\RadioStream59.msf")
 
@@ -1472,7 +1472,7 @@ Partial Public Class InitialForm
 
         ' Station 60 reads RadioStream60.msf into RadioStream59.
         If RichTextBox1.Lines(0) = "AutoStartStation == 60" Then
-            If File.Exists("Radio Stations\RadioStream60.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream60.msf") = True Then
                 Dim RadioStream59 As New RichTextBox
                 RadioStream59.Text = File.ReadAllText("Radio Stations\RadioStream60.msf")
 
@@ -1495,7 +1495,7 @@ Partial Public Class InitialForm
 
         ' Station 61 reads RadioStream61.msf into RadioStream60.
         If RichTextBox1.Lines(0) = "AutoStartStation == 61" Then
-            If File.Exists("Radio Stations\RadioStream61.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream61.msf") = True Then
                 Dim RadioStream60 As New RichTextBox
                 RadioStream60.Text = File.ReadAllText("Radio Stations\RadioStream61.msf")
 
@@ -1518,7 +1518,7 @@ Partial Public Class InitialForm
 
         ' Station 62 reads RadioStream62.msf into RadioStream61.
         If RichTextBox1.Lines(0) = "AutoStartStation == 62" Then
-            If File.Exists("Radio Stations\RadioStream62.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream62.msf") = True Then
                 Dim RadioStream61 As New RichTextBox
                 RadioStream61.Text = File.ReadAllText("Radio Stations\RadioStream62.msf")
 
@@ -1541,7 +1541,7 @@ Partial Public Class InitialForm
 
         ' Station 63 reads RadioStream63.msf into RadioStream62.
         If RichTextBox1.Lines(0) = "AutoStartStation == 63" Then
-            If File.Exists("Radio Stations\RadioStream63.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream63.msf") = True Then
                 Dim RadioStream62 As New RichTextBox
                 RadioStream62.Text = File.ReadAllText("Radio Stations\RadioStream63.msf")
 
@@ -1564,7 +1564,7 @@ Partial Public Class InitialForm
 
         ' Station 64 reads RadioStream64.msf into RadioStream63.
         If RichTextBox1.Lines(0) = "AutoStartStation == 64" Then
-            If File.Exists("Radio Stations\RadioStream64.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream64.msf") = True Then
                 Dim RadioStream63 As New RichTextBox
                 RadioStream63.Text = File.ReadAllText("Radio Stations\RadioStream64.msf")
 
@@ -1587,7 +1587,7 @@ Partial Public Class InitialForm
 
         ' Station 65 reads RadioStream65.msf into RadioStream64.
         If RichTextBox1.Lines(0) = "AutoStartStation == 65" Then
-            If File.Exists("Radio Stations\RadioStream65.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream65.msf") = True Then
                 Dim RadioStream64 As New RichTextBox
                 RadioStream64.Text = File.ReadAllText("Radio Stations\RadioStream65.msf")
 
@@ -1610,7 +1610,7 @@ Partial Public Class InitialForm
 
         ' Station 66 reads RadioStream66.msf into RadioStream65.
         If RichTextBox1.Lines(0) = "AutoStartStation == 66" Then
-            If File.Exists("Radio Stations\RadioStream66.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream66.msf") = True Then
                 Dim RadioStream65 As New RichTextBox
                 RadioStream65.Text = File.ReadAllText("Radio Stations\RadioStream66.msf")
 
@@ -1633,7 +1633,7 @@ Partial Public Class InitialForm
 
         ' Station 67 reads RadioStream67.msf into RadioStream66.
         If RichTextBox1.Lines(0) = "AutoStartStation == 67" Then
-            If File.Exists("Radio Stations\RadioStream67.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream67.msf") = True Then
                 Dim RadioStream66 As New RichTextBox
                 RadioStream66.Text = File.ReadAllText("Radio Stations\RadioStream67.msf")
 
@@ -1656,7 +1656,7 @@ Partial Public Class InitialForm
 
         ' Station 68 reads RadioStream68.msf into RadioStream67.
         If RichTextBox1.Lines(0) = "AutoStartStation == 68" Then
-            If File.Exists("Radio Stations\RadioStream68.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream68.msf") = True Then
                 Dim RadioStream67 As New RichTextBox
                 RadioStream67.Text = File.ReadAllText("Radio Stations\RadioStream68.msf")
 
@@ -1679,7 +1679,7 @@ Partial Public Class InitialForm
 
         ' Station 69 reads RadioStream69.msf into RadioStream68.
         If RichTextBox1.Lines(0) = "AutoStartStation == 69" Then
-            If File.Exists("Radio Stations\RadioStream69.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream69.msf") = True Then
                 Dim RadioStream68 As New RichTextBox
                 RadioStream68.Text = File.ReadAllText("Radio Stations\RadioStream69.msf")
 
@@ -1702,7 +1702,7 @@ Partial Public Class InitialForm
 
         ' Station 70 reads RadioStream70.msf into RadioStream69.
         If RichTextBox1.Lines(0) = "AutoStartStation == 70" Then
-            If File.Exists("Radio Stations\RadioStream70.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream70.msf") = True Then
                 Dim RadioStream69 As New RichTextBox
                 RadioStream69.Text = File.ReadAllText("Radio Stations\RadioStream70.msf")
 
@@ -1725,7 +1725,7 @@ Partial Public Class InitialForm
 
         ' Station 71 reads RadioStream71.msf into RadioStream70.
         If RichTextBox1.Lines(0) = "AutoStartStation == 71" Then
-            If File.Exists("Radio Stations\RadioStream71.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream71.msf") = True Then
                 Dim RadioStream70 As New RichTextBox
                 RadioStream70.Text = File.ReadAllText("Radio Stations\RadioStream71.msf")
 
@@ -1748,7 +1748,7 @@ Partial Public Class InitialForm
 
         ' Station 72 reads RadioStream72.msf into RadioStream71.
         If RichTextBox1.Lines(0) = "AutoStartStation == 72" Then
-            If File.Exists("Radio Stations\RadioStream72.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream72.msf") = True Then
                 Dim RadioStream71 As New RichTextBox
                 RadioStream71.Text = File.ReadAllText("Radio Stations\RadioStream72.msf")
 
@@ -1771,7 +1771,7 @@ Partial Public Class InitialForm
 
         ' Station 73 reads RadioStream73.msf into RadioStream72.
         If RichTextBox1.Lines(0) = "AutoStartStation == 73" Then
-            If File.Exists("Radio Stations\RadioStream73.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream73.msf") = True Then
                 Dim RadioStream72 As New RichTextBox
                 RadioStream72.Text = File.ReadAllText("Radio Stations\RadioStream73.msf")
 
@@ -1794,7 +1794,7 @@ Partial Public Class InitialForm
 
         ' Station 74 reads RadioStream74.msf into RadioStream73.
         If RichTextBox1.Lines(0) = "AutoStartStation == 74" Then
-            If File.Exists("Radio Stations\RadioStream74.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream74.msf") = True Then
                 Dim RadioStream73 As New RichTextBox
                 RadioStream73.Text = File.ReadAllText("Radio Stations\RadioStream74.msf")
 
@@ -1817,7 +1817,7 @@ Partial Public Class InitialForm
 
         ' Station 75 reads RadioStream75.msf into RadioStream74.
         If RichTextBox1.Lines(0) = "AutoStartStation == 75" Then
-            If File.Exists("Radio Stations\RadioStream75.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream75.msf") = True Then
                 Dim RadioStream74 As New RichTextBox
                 RadioStream74.Text = File.ReadAllText("Radio Stations\RadioStream75.msf")
 
@@ -1840,7 +1840,7 @@ Partial Public Class InitialForm
 
         ' Station 76 reads RadioStream76.msf into RadioStream75.
         If RichTextBox1.Lines(0) = "AutoStartStation == 76" Then
-            If File.Exists("Radio Stations\RadioStream76.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream76.msf") = True Then
                 Dim RadioStream75 As New RichTextBox
                 RadioStream75.Text = File.ReadAllText("Radio Stations\RadioStream76.msf")
 
@@ -1863,7 +1863,7 @@ Partial Public Class InitialForm
 
         ' Station 77 reads RadioStream77.msf into RadioStream76.
         If RichTextBox1.Lines(0) = "AutoStartStation == 77" Then
-            If File.Exists("Radio Stations\RadioStream77.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream77.msf") = True Then
                 Dim RadioStream76 As New RichTextBox
                 RadioStream76.Text = File.ReadAllText("Radio Stations\RadioStream77.msf")
 
@@ -1886,7 +1886,7 @@ Partial Public Class InitialForm
 
         ' Station 78 reads RadioStream78.msf into RadioStream77.
         If RichTextBox1.Lines(0) = "AutoStartStation == 78" Then
-            If File.Exists("Radio Stations\RadioStream78.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream78.msf") = True Then
                 Dim RadioStream77 As New RichTextBox
                 RadioStream77.Text = File.ReadAllText("Radio Stations\RadioStream78.msf")
 
@@ -1909,7 +1909,7 @@ Partial Public Class InitialForm
 
         ' Station 79 reads RadioStream79.msf into RadioStream78.
         If RichTextBox1.Lines(0) = "AutoStartStation == 79" Then
-            If File.Exists("Radio Stations\RadioStream79.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream79.msf") = True Then
                 Dim RadioStream78 As New RichTextBox
                 RadioStream78.Text = File.ReadAllText("Radio Stations\RadioStream79.msf")
 
@@ -1932,7 +1932,7 @@ Partial Public Class InitialForm
 
         ' Station 80 reads RadioStream80.msf into RadioStream79.
         If RichTextBox1.Lines(0) = "AutoStartStation == 80" Then
-            If File.Exists("Radio Stations\RadioStream80.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream80.msf") = True Then
                 Dim RadioStream79 As New RichTextBox
                 RadioStream79.Text = File.ReadAllText("Radio Stations\RadioStream80.msf")
 
@@ -1955,7 +1955,7 @@ Partial Public Class InitialForm
 
         ' Station 81 reads RadioStream81.msf into RadioStream80.
         If RichTextBox1.Lines(0) = "AutoStartStation == 81" Then
-            If File.Exists("Radio Stations\RadioStream81.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream81.msf") = True Then
                 Dim RadioStream80 As New RichTextBox
                 RadioStream80.Text = File.ReadAllText("Radio Stations\RadioStream81.msf")
 
@@ -1978,7 +1978,7 @@ Partial Public Class InitialForm
 
         ' Station 82 reads RadioStream82.msf into RadioStream81.
         If RichTextBox1.Lines(0) = "AutoStartStation == 82" Then
-            If File.Exists("Radio Stations\RadioStream82.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream82.msf") = True Then
                 Dim RadioStream81 As New RichTextBox
                 RadioStream81.Text = File.ReadAllText("Radio Stations\RadioStream82.msf")
 
@@ -2001,7 +2001,7 @@ Partial Public Class InitialForm
 
         ' Station 83 reads RadioStream83.msf into RadioStream82.
         If RichTextBox1.Lines(0) = "AutoStartStation == 83" Then
-            If File.Exists("Radio Stations\RadioStream83.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream83.msf") = True Then
                 Dim RadioStream82 As New RichTextBox
                 RadioStream82.Text = File.ReadAllText("Radio Stations\RadioStream83.msf")
 
@@ -2024,7 +2024,7 @@ Partial Public Class InitialForm
 
         ' Station 84 reads RadioStream84.msf into RadioStream83.
         If RichTextBox1.Lines(0) = "AutoStartStation == 84" Then
-            If File.Exists("Radio Stations\RadioStream84.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream84.msf") = True Then
                 Dim RadioStream83 As New RichTextBox
                 RadioStream83.Text = File.ReadAllText("Radio Stations\RadioStream84.msf")
 
@@ -2047,7 +2047,7 @@ Partial Public Class InitialForm
 
         ' Station 85 reads RadioStream85.msf into RadioStream84.
         If RichTextBox1.Lines(0) = "AutoStartStation == 85" Then
-            If File.Exists("Radio Stations\RadioStream85.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream85.msf") = True Then
                 Dim RadioStream84 As New RichTextBox
                 RadioStream84.Text = File.ReadAllText("Radio Stations\RadioStream85.msf")
 
@@ -2070,7 +2070,7 @@ Partial Public Class InitialForm
 
         ' Station 86 reads RadioStream86.msf into RadioStream85.
         If RichTextBox1.Lines(0) = "AutoStartStation == 86" Then
-            If File.Exists("Radio Stations\RadioStream86.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream86.msf") = True Then
                 Dim RadioStream85 As New RichTextBox
                 RadioStream85.Text = File.ReadAllText("Radio Stations\RadioStream86.msf")
 
@@ -2093,7 +2093,7 @@ Partial Public Class InitialForm
 
         ' Station 87 reads RadioStream87.msf into RadioStream86.
         If RichTextBox1.Lines(0) = "AutoStartStation == 87" Then
-            If File.Exists("Radio Stations\RadioStream87.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream87.msf") = True Then
                 Dim RadioStream86 As New RichTextBox
                 RadioStream86.Text = File.ReadAllText("Radio Stations\RadioStream87.msf")
 
@@ -2116,7 +2116,7 @@ Partial Public Class InitialForm
 
         ' Station 88 reads RadioStream88.msf into RadioStream87.
         If RichTextBox1.Lines(0) = "AutoStartStation == 88" Then
-            If File.Exists("Radio Stations\RadioStream88.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream88.msf") = True Then
                 Dim RadioStream87 As New RichTextBox
                 RadioStream87.Text = File.ReadAllText("Radio Stations\RadioStream88.msf")
 
@@ -2139,7 +2139,7 @@ Partial Public Class InitialForm
 
         ' Station 89 reads RadioStream89.msf into RadioStream88.
         If RichTextBox1.Lines(0) = "AutoStartStation == 89" Then
-            If File.Exists("Radio Stations\RadioStream89.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream89.msf") = True Then
                 Dim RadioStream88 As New RichTextBox
                 RadioStream88.Text = File.ReadAllText("Radio Stations\RadioStream89.msf")
 
@@ -2162,7 +2162,7 @@ Partial Public Class InitialForm
 
         ' Station 90 reads RadioStream90.msf into RadioStream89.
         If RichTextBox1.Lines(0) = "AutoStartStation == 90" Then
-            If File.Exists("Radio Stations\RadioStream90.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream90.msf") = True Then
                 Dim RadioStream89 As New RichTextBox
                 RadioStream89.Text = File.ReadAllText("Radio Stations\RadioStream90.msf")
 
@@ -2185,7 +2185,7 @@ Partial Public Class InitialForm
 
         ' Station 91 reads RadioStream91.msf into RadioStream90.
         If RichTextBox1.Lines(0) = "AutoStartStation == 91" Then
-            If File.Exists("Radio Stations\RadioStream91.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream91.msf") = True Then
                 Dim RadioStream90 As New RichTextBox
                 RadioStream90.Text = File.ReadAllText("Radio Stations\RadioStream91.msf")
 
@@ -2208,7 +2208,7 @@ Partial Public Class InitialForm
 
         ' Station 92 reads RadioStream92.msf into RadioStream91.
         If RichTextBox1.Lines(0) = "AutoStartStation == 92" Then
-            If File.Exists("Radio Stations\RadioStream92.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream92.msf") = True Then
                 Dim RadioStream91 As New RichTextBox
                 RadioStream91.Text = File.ReadAllText("Radio Stations\RadioStream92.msf")
 
@@ -2231,7 +2231,7 @@ Partial Public Class InitialForm
 
         ' Station 93 reads RadioStream93.msf into RadioStream92.
         If RichTextBox1.Lines(0) = "AutoStartStation == 93" Then
-            If File.Exists("Radio Stations\RadioStream93.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream93.msf") = True Then
                 Dim RadioStream92 As New RichTextBox
                 RadioStream92.Text = File.ReadAllText("Radio Stations\RadioStream93.msf")
 
@@ -2254,7 +2254,7 @@ Partial Public Class InitialForm
 
         ' Station 94 reads RadioStream94.msf into RadioStream93.
         If RichTextBox1.Lines(0) = "AutoStartStation == 94" Then
-            If File.Exists("Radio Stations\RadioStream94.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream94.msf") = True Then
                 Dim RadioStream93 As New RichTextBox
                 RadioStream93.Text = File.ReadAllText("Radio Stations\RadioStream94.msf")
 
@@ -2277,7 +2277,7 @@ Partial Public Class InitialForm
 
         ' Station 95 reads RadioStream95.msf into RadioStream94.
         If RichTextBox1.Lines(0) = "AutoStartStation == 95" Then
-            If File.Exists("Radio Stations\RadioStream95.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream95.msf") = True Then
                 Dim RadioStream94 As New RichTextBox
                 RadioStream94.Text = File.ReadAllText("Radio Stations\RadioStream95.msf")
 
@@ -2300,7 +2300,7 @@ Partial Public Class InitialForm
 
         ' Station 96 reads RadioStream96.msf into RadioStream95.
         If RichTextBox1.Lines(0) = "AutoStartStation == 96" Then
-            If File.Exists("Radio Stations\RadioStream96.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream96.msf") = True Then
                 Dim RadioStream95 As New RichTextBox
                 RadioStream95.Text = File.ReadAllText("Radio Stations\RadioStream96.msf")
 
@@ -2323,7 +2323,7 @@ Partial Public Class InitialForm
 
         ' Station 97 reads RadioStream97.msf into RadioStream96.
         If RichTextBox1.Lines(0) = "AutoStartStation == 97" Then
-            If File.Exists("Radio Stations\RadioStream97.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream97.msf") = True Then
                 Dim RadioStream96 As New RichTextBox
                 RadioStream96.Text = File.ReadAllText("Radio Stations\RadioStream97.msf")
 
@@ -2346,7 +2346,7 @@ Partial Public Class InitialForm
 
         ' Station 98 reads RadioStream98.msf into RadioStream97.
         If RichTextBox1.Lines(0) = "AutoStartStation == 98" Then
-            If File.Exists("Radio Stations\RadioStream98.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream98.msf") = True Then
                 Dim RadioStream97 As New RichTextBox
                 RadioStream97.Text = File.ReadAllText("Radio Stations\RadioStream98.msf")
 
@@ -2370,7 +2370,7 @@ Partial Public Class InitialForm
         ' Station 99 reads RadioStream99.msf into RadioStream98. This is the last two-digit
         ' setting.
         If RichTextBox1.Lines(0) = "AutoStartStation == 99" Then
-            If File.Exists("Radio Stations\RadioStream99.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream99.msf") = True Then
                 Dim RadioStream98 As New RichTextBox
                 RadioStream98.Text = File.ReadAllText("Radio Stations\RadioStream99.msf")
 
@@ -2392,7 +2392,7 @@ Partial Public Class InitialForm
         End If
 
         If RichTextBox1.Lines(0) = "AutoStartStation == 100" Then
-            If File.Exists("Radio Stations\RadioStream100.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream100.msf") = True Then
                 Dim RadioStream99 As New RichTextBox
                 RadioStream99.Text = File.ReadAllText("Radio Stations\RadioStream100.msf")
 
@@ -2415,7 +2415,7 @@ Partial Public Class InitialForm
 
         ' Station 101 reads RadioStream101.msf into RadioStream100.
         If RichTextBox1.Lines(0) = "AutoStartStation == 101" Then
-            If File.Exists("Radio Stations\RadioStream101.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream101.msf") = True Then
                 Dim RadioStream100 As New RichTextBox
                 RadioStream100.Text = File.ReadAllText("Radio Stations\RadioStream101.msf")
 
@@ -2438,7 +2438,7 @@ Partial Public Class InitialForm
 
         ' Station 102 reads RadioStream102.msf into RadioStream101.
         If RichTextBox1.Lines(0) = "AutoStartStation == 102" Then
-            If File.Exists("Radio Stations\RadioStream102.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream102.msf") = True Then
                 Dim RadioStream101 As New RichTextBox
                 RadioStream101.Text = File.ReadAllText("Radio Stations\RadioStream102.msf")
 
@@ -2461,7 +2461,7 @@ Partial Public Class InitialForm
 
         ' Station 103 reads RadioStream103.msf into RadioStream102.
         If RichTextBox1.Lines(0) = "AutoStartStation == 103" Then
-            If File.Exists("Radio Stations\RadioStream103.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream103.msf") = True Then
                 Dim RadioStream102 As New RichTextBox
                 RadioStream102.Text = File.ReadAllText("Radio Stations\RadioStream103.msf")
 
@@ -2484,7 +2484,7 @@ Partial Public Class InitialForm
 
         ' Station 104 reads RadioStream104.msf into RadioStream103.
         If RichTextBox1.Lines(0) = "AutoStartStation == 104" Then
-            If File.Exists("Radio Stations\RadioStream104.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream104.msf") = True Then
                 Dim RadioStream103 As New RichTextBox
                 RadioStream103.Text = File.ReadAllText("Radio Stations\RadioStream104.msf")
 
@@ -2507,7 +2507,7 @@ Partial Public Class InitialForm
 
         ' Station 105 reads RadioStream105.msf into RadioStream104.
         If RichTextBox1.Lines(0) = "AutoStartStation == 105" Then
-            If File.Exists("Radio Stations\RadioStream105.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream105.msf") = True Then
                 Dim RadioStream104 As New RichTextBox
                 RadioStream104.Text = File.ReadAllText("Radio Stations\RadioStream105.msf")
 
@@ -2530,7 +2530,7 @@ Partial Public Class InitialForm
 
         ' Station 106 reads RadioStream106.msf into RadioStream105.
         If RichTextBox1.Lines(0) = "AutoStartStation == 106" Then
-            If File.Exists("Radio Stations\RadioStream106.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream106.msf") = True Then
                 Dim RadioStream105 As New RichTextBox
                 RadioStream105.Text = File.ReadAllText("Radio Stations\RadioStream106.msf")
 
@@ -2553,7 +2553,7 @@ Partial Public Class InitialForm
 
         ' Station 107 reads RadioStream107.msf into RadioStream106.
         If RichTextBox1.Lines(0) = "AutoStartStation == 107" Then
-            If File.Exists("Radio Stations\RadioStream107.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream107.msf") = True Then
                 Dim RadioStream106 As New RichTextBox
                 RadioStream106.Text = File.ReadAllText("Radio Stations\RadioStream107.msf")
 
@@ -2576,7 +2576,7 @@ Partial Public Class InitialForm
 
         ' Station 108 reads RadioStream108.msf into RadioStream107.
         If RichTextBox1.Lines(0) = "AutoStartStation == 108" Then
-            If File.Exists("Radio Stations\RadioStream108.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream108.msf") = True Then
                 Dim RadioStream107 As New RichTextBox
                 RadioStream107.Text = File.ReadAllText("Radio Stations\RadioStream108.msf")
 
@@ -2599,7 +2599,7 @@ Partial Public Class InitialForm
 
         ' Station 109 reads RadioStream109.msf into RadioStream108.
         If RichTextBox1.Lines(0) = "AutoStartStation == 109" Then
-            If File.Exists("Radio Stations\RadioStream109.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream109.msf") = True Then
                 Dim RadioStream108 As New RichTextBox
                 RadioStream108.Text = File.ReadAllText("Radio Stations\RadioStream109.msf")
 
@@ -2622,7 +2622,7 @@ Partial Public Class InitialForm
 
         ' Station 110 reads RadioStream110.msf into RadioStream109.
         If RichTextBox1.Lines(0) = "AutoStartStation == 110" Then
-            If File.Exists("Radio Stations\RadioStream110.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream110.msf") = True Then
                 Dim RadioStream109 As New RichTextBox
                 RadioStream109.Text = File.ReadAllText("Radio Stations\RadioStream110.msf")
 
@@ -2645,7 +2645,7 @@ Partial Public Class InitialForm
 
         ' Station 111 reads RadioStream111.msf into RadioStream110.
         If RichTextBox1.Lines(0) = "AutoStartStation == 111" Then
-            If File.Exists("Radio Stations\RadioStream111.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream111.msf") = True Then
                 Dim RadioStream110 As New RichTextBox
                 RadioStream110.Text = File.ReadAllText("Radio Stations\RadioStream111.msf")
 
@@ -2668,7 +2668,7 @@ Partial Public Class InitialForm
 
         ' Station 112 reads RadioStream112.msf into RadioStream111.
         If RichTextBox1.Lines(0) = "AutoStartStation == 112" Then
-            If File.Exists("Radio Stations\RadioStream112.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream112.msf") = True Then
                 Dim RadioStream111 As New RichTextBox
                 RadioStream111.Text = File.ReadAllText("Radio Stations\RadioStream112.msf")
 
@@ -2691,7 +2691,7 @@ Partial Public Class InitialForm
 
         ' Station 113 reads RadioStream113.msf into RadioStream112.
         If RichTextBox1.Lines(0) = "AutoStartStation == 113" Then
-            If File.Exists("Radio Stations\RadioStream113.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream113.msf") = True Then
                 Dim RadioStream112 As New RichTextBox
                 RadioStream112.Text = File.ReadAllText("Radio Stations\RadioStream113.msf")
 
@@ -2714,7 +2714,7 @@ Partial Public Class InitialForm
 
         ' Station 114 reads RadioStream114.msf into RadioStream113.
         If RichTextBox1.Lines(0) = "AutoStartStation == 114" Then
-            If File.Exists("Radio Stations\RadioStream114.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream114.msf") = True Then
                 Dim RadioStream113 As New RichTextBox
                 RadioStream113.Text = File.ReadAllText("Radio Stations\RadioStream114.msf")
 
@@ -2737,7 +2737,7 @@ Partial Public Class InitialForm
 
         ' Station 115 reads RadioStream115.msf into RadioStream114.
         If RichTextBox1.Lines(0) = "AutoStartStation == 115" Then
-            If File.Exists("Radio Stations\RadioStream115.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream115.msf") = True Then
                 Dim RadioStream114 As New RichTextBox
                 RadioStream114.Text = File.ReadAllText("Radio Stations\RadioStream115.msf")
 
@@ -2760,7 +2760,7 @@ Partial Public Class InitialForm
 
         ' Station 116 reads RadioStream116.msf into RadioStream115.
         If RichTextBox1.Lines(0) = "AutoStartStation == 116" Then
-            If File.Exists("Radio Stations\RadioStream116.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream116.msf") = True Then
                 Dim RadioStream115 As New RichTextBox
                 RadioStream115.Text = File.ReadAllText("Radio Stations\RadioStream116.msf")
 
@@ -2783,7 +2783,7 @@ Partial Public Class InitialForm
 
         ' Station 117 reads RadioStream117.msf into RadioStream116.
         If RichTextBox1.Lines(0) = "AutoStartStation == 117" Then
-            If File.Exists("Radio Stations\RadioStream117.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream117.msf") = True Then
                 Dim RadioStream116 As New RichTextBox
                 RadioStream116.Text = File.ReadAllText("Radio Stations\RadioStream117.msf")
 
@@ -2806,7 +2806,7 @@ Partial Public Class InitialForm
 
         ' Station 118 reads RadioStream118.msf into RadioStream117.
         If RichTextBox1.Lines(0) = "AutoStartStation == 118" Then
-            If File.Exists("Radio Stations\RadioStream118.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream118.msf") = True Then
                 Dim RadioStream117 As New RichTextBox
                 RadioStream117.Text = File.ReadAllText("Radio Stations\RadioStream118.msf")
 
@@ -2829,7 +2829,7 @@ Partial Public Class InitialForm
 
         ' Station 119 reads RadioStream119.msf into RadioStream118.
         If RichTextBox1.Lines(0) = "AutoStartStation == 119" Then
-            If File.Exists("Radio Stations\RadioStream119.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream119.msf") = True Then
                 Dim RadioStream118 As New RichTextBox
                 RadioStream118.Text = File.ReadAllText("Radio Stations\RadioStream119.msf")
 
@@ -2852,7 +2852,7 @@ Partial Public Class InitialForm
 
         ' Station 120 reads RadioStream120.msf into RadioStream119.
         If RichTextBox1.Lines(0) = "AutoStartStation == 120" Then
-            If File.Exists("Radio Stations\RadioStream120.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream120.msf") = True Then
                 Dim RadioStream119 As New RichTextBox
                 RadioStream119.Text = File.ReadAllText("Radio Stations\RadioStream120.msf")
 
@@ -2875,7 +2875,7 @@ Partial Public Class InitialForm
 
         ' Station 121 reads RadioStream121.msf into RadioStream120.
         If RichTextBox1.Lines(0) = "AutoStartStation == 121" Then
-            If File.Exists("Radio Stations\RadioStream121.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream121.msf") = True Then
                 Dim RadioStream120 As New RichTextBox
                 RadioStream120.Text = File.ReadAllText("Radio Stations\RadioStream121.msf")
 
@@ -2898,7 +2898,7 @@ Partial Public Class InitialForm
 
         ' Station 122 reads RadioStream122.msf into RadioStream121.
         If RichTextBox1.Lines(0) = "AutoStartStation == 122" Then
-            If File.Exists("Radio Stations\RadioStream122.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream122.msf") = True Then
                 Dim RadioStream121 As New RichTextBox
                 RadioStream121.Text = File.ReadAllText("Radio Stations\RadioStream122.msf")
 
@@ -2921,7 +2921,7 @@ Partial Public Class InitialForm
 
         ' Station 123 reads RadioStream123.msf into RadioStream122.
         If RichTextBox1.Lines(0) = "AutoStartStation == 123" Then
-            If File.Exists("Radio Stations\RadioStream123.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream123.msf") = True Then
                 Dim RadioStream122 As New RichTextBox
                 RadioStream122.Text = File.ReadAllText("Radio Stations\RadioStream123.msf")
 
@@ -2944,7 +2944,7 @@ Partial Public Class InitialForm
 
         ' Station 124 reads RadioStream124.msf into RadioStream123.
         If RichTextBox1.Lines(0) = "AutoStartStation == 124" Then
-            If File.Exists("Radio Stations\RadioStream124.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream124.msf") = True Then
                 Dim RadioStream123 As New RichTextBox
                 RadioStream123.Text = File.ReadAllText("Radio Stations\RadioStream124.msf")
 
@@ -2967,7 +2967,7 @@ Partial Public Class InitialForm
 
         ' Station 125 reads RadioStream125.msf into RadioStream124.
         If RichTextBox1.Lines(0) = "AutoStartStation == 125" Then
-            If File.Exists("Radio Stations\RadioStream125.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream125.msf") = True Then
                 Dim RadioStream124 As New RichTextBox
                 RadioStream124.Text = File.ReadAllText("Radio Stations\RadioStream125.msf")
 
@@ -2990,7 +2990,7 @@ Partial Public Class InitialForm
 
         ' Station 126 reads RadioStream126.msf into RadioStream125.
         If RichTextBox1.Lines(0) = "AutoStartStation == 126" Then
-            If File.Exists("Radio Stations\RadioStream126.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream126.msf") = True Then
                 Dim RadioStream125 As New RichTextBox
                 RadioStream125.Text = File.ReadAllText("Radio Stations\RadioStream126.msf")
 
@@ -3013,7 +3013,7 @@ Partial Public Class InitialForm
 
         ' Station 127 reads RadioStream127.msf into RadioStream126.
         If RichTextBox1.Lines(0) = "AutoStartStation == 127" Then
-            If File.Exists("Radio Stations\RadioStream127.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream127.msf") = True Then
                 Dim RadioStream126 As New RichTextBox
                 RadioStream126.Text = File.ReadAllText("Radio Stations\RadioStream127.msf")
 
@@ -3036,7 +3036,7 @@ Partial Public Class InitialForm
 
         ' Station 128 reads RadioStream128.msf into RadioStream127.
         If RichTextBox1.Lines(0) = "AutoStartStation == 128" Then
-            If File.Exists("Radio Stations\RadioStream128.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream128.msf") = True Then
                 Dim RadioStream127 As New RichTextBox
                 RadioStream127.Text = File.ReadAllText("Radio Stations\RadioStream128.msf")
 
@@ -3059,7 +3059,7 @@ Partial Public Class InitialForm
 
         ' Station 129 reads RadioStream129.msf into RadioStream128.
         If RichTextBox1.Lines(0) = "AutoStartStation == 129" Then
-            If File.Exists("Radio Stations\RadioStream129.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream129.msf") = True Then
                 Dim RadioStream128 As New RichTextBox
                 RadioStream128.Text = File.ReadAllText("Radio Stations\RadioStream129.msf")
 
@@ -3082,7 +3082,7 @@ Partial Public Class InitialForm
 
         ' Station 130 reads RadioStream130.msf into RadioStream129.
         If RichTextBox1.Lines(0) = "AutoStartStation == 130" Then
-            If File.Exists("Radio Stations\RadioStream130.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream130.msf") = True Then
                 Dim RadioStream129 As New RichTextBox
                 RadioStream129.Text = File.ReadAllText("Radio Stations\RadioStream130.msf")
 
@@ -3105,7 +3105,7 @@ Partial Public Class InitialForm
 
         ' Station 131 reads RadioStream131.msf into RadioStream130.
         If RichTextBox1.Lines(0) = "AutoStartStation == 131" Then
-            If File.Exists("Radio Stations\RadioStream131.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream131.msf") = True Then
                 Dim RadioStream130 As New RichTextBox
                 RadioStream130.Text = File.ReadAllText("Radio Stations\RadioStream131.msf")
 
@@ -3128,7 +3128,7 @@ Partial Public Class InitialForm
 
         ' Station 132 reads RadioStream132.msf into RadioStream131.
         If RichTextBox1.Lines(0) = "AutoStartStation == 132" Then
-            If File.Exists("Radio Stations\RadioStream132.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream132.msf") = True Then
                 Dim RadioStream131 As New RichTextBox
                 RadioStream131.Text = File.ReadAllText("Radio Stations\RadioStream132.msf")
 
@@ -3151,7 +3151,7 @@ Partial Public Class InitialForm
 
         ' Station 133 reads RadioStream133.msf into RadioStream132.
         If RichTextBox1.Lines(0) = "AutoStartStation == 133" Then
-            If File.Exists("Radio Stations\RadioStream133.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream133.msf") = True Then
                 Dim RadioStream132 As New RichTextBox
                 RadioStream132.Text = File.ReadAllText("Radio Stations\RadioStream133.msf")
 
@@ -3174,7 +3174,7 @@ Partial Public Class InitialForm
 
         ' Station 134 reads RadioStream134.msf into RadioStream133.
         If RichTextBox1.Lines(0) = "AutoStartStation == 134" Then
-            If File.Exists("Radio Stations\RadioStream134.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream134.msf") = True Then
                 Dim RadioStream133 As New RichTextBox
                 RadioStream133.Text = File.ReadAllText("Radio Stations\RadioStream134.msf")
 
@@ -3197,7 +3197,7 @@ Partial Public Class InitialForm
 
         ' Station 135 reads RadioStream135.msf into RadioStream134.
         If RichTextBox1.Lines(0) = "AutoStartStation == 135" Then
-            If File.Exists("Radio Stations\RadioStream135.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream135.msf") = True Then
                 Dim RadioStream134 As New RichTextBox
                 RadioStream134.Text = File.ReadAllText("Radio Stations\RadioStream135.msf")
 
@@ -3220,7 +3220,7 @@ Partial Public Class InitialForm
 
         ' Station 136 reads RadioStream136.msf into RadioStream135.
         If RichTextBox1.Lines(0) = "AutoStartStation == 136" Then
-            If File.Exists("Radio Stations\RadioStream136.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream136.msf") = True Then
                 Dim RadioStream135 As New RichTextBox
                 RadioStream135.Text = File.ReadAllText("Radio Stations\RadioStream136.msf")
 
@@ -3243,7 +3243,7 @@ Partial Public Class InitialForm
 
         ' Station 137 reads RadioStream137.msf into RadioStream136.
         If RichTextBox1.Lines(0) = "AutoStartStation == 137" Then
-            If File.Exists("Radio Stations\RadioStream137.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream137.msf") = True Then
                 Dim RadioStream136 As New RichTextBox
                 RadioStream136.Text = File.ReadAllText("Radio Stations\RadioStream137.msf")
 
@@ -3265,7 +3265,7 @@ Partial Public Class InitialForm
         End If
 
         If RichTextBox1.Lines(0) = "AutoStartStation == 138" Then
-            If File.Exists("Radio Stations\RadioStream138.msf") = True Then
+            If File.Exists("Radio Stations/RadioStream138.msf") = True Then
                 Dim RadioStream137 As New RichTextBox
                 RadioStream137.Text = File.ReadAllText("Radio Stations\RadioStream138.msf")
 

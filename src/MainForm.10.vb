@@ -27,7 +27,7 @@ Partial Public Class MainForm
             ' not the executable's folder. If that directory differs, the file is not found
             ' and the click does nothing, with no message. File.Exists returns False rather
             ' than throwing for a path it cannot check.
-            If File.Exists("Radio Stations\RadioStream1.msf") Then
+            If File.Exists("Radio Stations/RadioStream1.msf") Then
 
                 ' The whole file is read as text, and a UTF-8 byte order mark at its start is
                 ' not kept in the string. If the file cannot be opened after the Exists check,
@@ -69,7 +69,7 @@ Partial Public Class MainForm
         ' It loads "Radio Stations\RadioStream2.msf" with the same nine-line layout as entry
         ' 1.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 2" Then
-            If File.Exists("Radio Stations\RadioStream2.msf") Then
+            If File.Exists("Radio Stations/RadioStream2.msf") Then
 
                 Dim realfile2 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream2.msf", System.Text.Encoding.UTF8)
                 Dim tx2 As RichTextBox = New RichTextBox()
@@ -93,7 +93,7 @@ Partial Public Class MainForm
         ' Entry 3 maps to RadioStream3.msf in the relative "Radio Stations" folder. If that
         ' file is absent nothing changes, since no other block tests this text.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 3" Then
-            If File.Exists("Radio Stations\RadioStream3.msf") Then
+            If File.Exists("Radio Stations/RadioStream3.msf") Then
 
                 Dim realfile3 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream3.msf", System.Text.Encoding.UTF8)
                 Dim tx3 As RichTextBox = New RichTextBox()
@@ -117,7 +117,7 @@ Partial Public Class MainForm
         ' Entry 4: same steps as entry 1 against RadioStream4.msf. That file needs at least
         ' nine lines, with the ninth holding the address given to decoder.WebBrowser1.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 4" Then
-            If File.Exists("Radio Stations\RadioStream4.msf") Then
+            If File.Exists("Radio Stations/RadioStream4.msf") Then
 
                 Dim realfile4 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream4.msf", System.Text.Encoding.UTF8)
                 Dim tx4 As RichTextBox = New RichTextBox()
@@ -141,7 +141,7 @@ Partial Public Class MainForm
         ' Entry 5: "FavoriteStation9 == 5" must match exactly, spacing included, before
         ' RadioStream5.msf is read. This test runs on every click, whatever matched before it.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 5" Then
-            If File.Exists("Radio Stations\RadioStream5.msf") Then
+            If File.Exists("Radio Stations/RadioStream5.msf") Then
 
                 Dim realfile5 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream5.msf", System.Text.Encoding.UTF8)
                 Dim tx5 As RichTextBox = New RichTextBox()
@@ -165,7 +165,7 @@ Partial Public Class MainForm
         ' Entry 6: only the exact text "FavoriteStation9 == 6" reaches here. It loads "Radio
         ' Stations\RadioStream6.msf" with the same nine-line layout as entry 1.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 6" Then
-            If File.Exists("Radio Stations\RadioStream6.msf") Then
+            If File.Exists("Radio Stations/RadioStream6.msf") Then
 
                 Dim realfile6 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream6.msf", System.Text.Encoding.UTF8)
                 Dim tx6 As RichTextBox = New RichTextBox()
@@ -189,7 +189,7 @@ Partial Public Class MainForm
         ' Entry 7 maps to RadioStream7.msf in the relative "Radio Stations" folder. If that
         ' file is absent nothing changes, since no other block tests this text.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 7" Then
-            If File.Exists("Radio Stations\RadioStream7.msf") Then
+            If File.Exists("Radio Stations/RadioStream7.msf") Then
 
                 Dim realfile7 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream7.msf", System.Text.Encoding.UTF8)
                 Dim tx7 As RichTextBox = New RichTextBox()
@@ -213,7 +213,7 @@ Partial Public Class MainForm
         ' Entry 8: same steps as entry 1 against RadioStream8.msf. That file needs at least
         ' nine lines, with the ninth holding the address given to decoder.WebBrowser1.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 8" Then
-            If File.Exists("Radio Stations\RadioStream8.msf") Then
+            If File.Exists("Radio Stations/RadioStream8.msf") Then
 
                 Dim realfile8 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream8.msf", System.Text.Encoding.UTF8)
                 Dim tx8 As RichTextBox = New RichTextBox()
@@ -237,7 +237,7 @@ Partial Public Class MainForm
         ' Entry 9: "FavoriteStation9 == 9" must match exactly, spacing included, before
         ' RadioStream9.msf is read. This test runs on every click, whatever matched before it.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 9" Then
-            If File.Exists("Radio Stations\RadioStream9.msf") Then
+            If File.Exists("Radio Stations/RadioStream9.msf") Then
 
                 Dim realfile9 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream9.msf", System.Text.Encoding.UTF8)
                 Dim tx9 As RichTextBox = New RichTextBox()
@@ -261,7 +261,7 @@ Partial Public Class MainForm
         ' Entry 10: the comparison is whole-string, so "FavoriteStation9 == 10" is not matched
         ' by entry 1's test. This block and entry 1 never both load a file on one click.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 10" Then
-            If File.Exists("Radio Stations\RadioStream10.msf") Then
+            If File.Exists("Radio Stations/RadioStream10.msf") Then
 
                 Dim realfile10 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream10.msf", System.Text.Encoding.UTF8)
                 Dim tx10 As RichTextBox = New RichTextBox()
@@ -285,7 +285,7 @@ Partial Public Class MainForm
         ' Entry 11 maps to RadioStream11.msf in the relative "Radio Stations" folder. If that
         ' file is absent nothing changes, since no other block tests this text.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 11" Then
-            If File.Exists("Radio Stations\RadioStream11.msf") Then
+            If File.Exists("Radio Stations/RadioStream11.msf") Then
 
                 Dim realfile11 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream11.msf", System.Text.Encoding.UTF8)
                 Dim tx11 As RichTextBox = New RichTextBox()
@@ -309,7 +309,7 @@ Partial Public Class MainForm
         ' Entry 12: same steps as entry 1 against RadioStream12.msf. That file needs at least
         ' nine lines, with the ninth holding the address given to decoder.WebBrowser1.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 12" Then
-            If File.Exists("Radio Stations\RadioStream12.msf") Then
+            If File.Exists("Radio Stations/RadioStream12.msf") Then
 
                 Dim realfile12 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream12.msf", System.Text.Encoding.UTF8)
                 Dim tx12 As RichTextBox = New RichTextBox()
@@ -334,7 +334,7 @@ Partial Public Class MainForm
         ' RadioStream13.msf is read. This test runs on every click, whatever matched before
         ' it.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 13" Then
-            If File.Exists("Radio Stations\RadioStream13.msf") Then
+            If File.Exists("Radio Stations/RadioStream13.msf") Then
 
                 Dim realfile13 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream13.msf", System.Text.Encoding.UTF8)
                 Dim tx13 As RichTextBox = New RichTextBox()
@@ -358,7 +358,7 @@ Partial Public Class MainForm
         ' Entry 14: only the exact text "FavoriteStation9 == 14" reaches here. It loads "Radio
         ' Stations\RadioStream14.msf" with the same nine-line layout as entry 1.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 14" Then
-            If File.Exists("Radio Stations\RadioStream14.msf") Then
+            If File.Exists("Radio Stations/RadioStream14.msf") Then
 
                 Dim realfile14 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream14.msf", System.Text.Encoding.UTF8)
                 Dim tx14 As RichTextBox = New RichTextBox()
@@ -382,7 +382,7 @@ Partial Public Class MainForm
         ' Entry 15 maps to RadioStream15.msf in the relative "Radio Stations" folder. If that
         ' file is absent nothing changes, since no other block tests this text.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 15" Then
-            If File.Exists("Radio Stations\RadioStream15.msf") Then
+            If File.Exists("Radio Stations/RadioStream15.msf") Then
 
                 Dim realfile15 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream15.msf", System.Text.Encoding.UTF8)
                 Dim tx15 As RichTextBox = New RichTextBox()
@@ -406,7 +406,7 @@ Partial Public Class MainForm
         ' Entry 16: same steps as entry 1 against RadioStream16.msf. That file needs at least
         ' nine lines, with the ninth holding the address given to decoder.WebBrowser1.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 16" Then
-            If File.Exists("Radio Stations\RadioStream16.msf") Then
+            If File.Exists("Radio Stations/RadioStream16.msf") Then
 
                 Dim realfile16 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream16.msf", System.Text.Encoding.UTF8)
                 Dim tx16 As RichTextBox = New RichTextBox()
@@ -431,7 +431,7 @@ Partial Public Class MainForm
         ' RadioStream17.msf is read. This test runs on every click, whatever matched before
         ' it.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 17" Then
-            If File.Exists("Radio Stations\RadioStream17.msf") Then
+            If File.Exists("Radio Stations/RadioStream17.msf") Then
 
                 Dim realfile17 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream17.msf", System.Text.Encoding.UTF8)
                 Dim tx17 As RichTextBox = New RichTextBox()
@@ -455,7 +455,7 @@ Partial Public Class MainForm
         ' Entry 18: only the exact text "FavoriteStation9 == 18" reaches here. It loads "Radio
         ' Stations\RadioStream18.msf" with the same nine-line layout as entry 1.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 18" Then
-            If File.Exists("Radio Stations\RadioStream18.msf") Then
+            If File.Exists("Radio Stations/RadioStream18.msf") Then
 
                 Dim realfile18 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream18.msf", System.Text.Encoding.UTF8)
                 Dim tx18 As RichTextBox = New RichTextBox()
@@ -479,7 +479,7 @@ Partial Public Class MainForm
         ' Entry 19 maps to RadioStream19.msf in the relative "Radio Stations" folder. If that
         ' file is absent nothing changes, since no other block tests this text.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 19" Then
-            If File.Exists("Radio Stations\RadioStream19.msf") Then
+            If File.Exists("Radio Stations/RadioStream19.msf") Then
 
                 Dim realfile19 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream19.msf", System.Text.Encoding.UTF8)
                 Dim tx19 As RichTextBox = New RichTextBox()
@@ -503,7 +503,7 @@ Partial Public Class MainForm
         ' Entry 20: same steps as entry 1 against RadioStream20.msf. That file needs at least
         ' nine lines, with the ninth holding the address given to decoder.WebBrowser1.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 20" Then
-            If File.Exists("Radio Stations\RadioStream20.msf") Then
+            If File.Exists("Radio Stations/RadioStream20.msf") Then
 
                 Dim realfile20 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream20.msf", System.Text.Encoding.UTF8)
                 Dim tx20 As RichTextBox = New RichTextBox()
@@ -528,7 +528,7 @@ Partial Public Class MainForm
         ' RadioStream21.msf is read. This test runs on every click, whatever matched before
         ' it.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 21" Then
-            If File.Exists("Radio Stations\RadioStream21.msf") Then
+            If File.Exists("Radio Stations/RadioStream21.msf") Then
 
                 Dim realfile21 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream21.msf", System.Text.Encoding.UTF8)
                 Dim tx21 As RichTextBox = New RichTextBox()
@@ -552,7 +552,7 @@ Partial Public Class MainForm
         ' Entry 22: only the exact text "FavoriteStation9 == 22" reaches here. It loads "Radio
         ' Stations\RadioStream22.msf" with the same nine-line layout as entry 1.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 22" Then
-            If File.Exists("Radio Stations\RadioStream22.msf") Then
+            If File.Exists("Radio Stations/RadioStream22.msf") Then
 
                 Dim realfile22 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream22.msf", System.Text.Encoding.UTF8)
                 Dim tx22 As RichTextBox = New RichTextBox()
@@ -576,7 +576,7 @@ Partial Public Class MainForm
         ' Entry 23 maps to RadioStream23.msf in the relative "Radio Stations" folder. If that
         ' file is absent nothing changes, since no other block tests this text.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 23" Then
-            If File.Exists("Radio Stations\RadioStream23.msf") Then
+            If File.Exists("Radio Stations/RadioStream23.msf") Then
 
                 Dim realfile23 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream23.msf", System.Text.Encoding.UTF8)
                 Dim tx23 As RichTextBox = New RichTextBox()
@@ -600,7 +600,7 @@ Partial Public Class MainForm
         ' Entry 24: same steps as entry 1 against RadioStream24.msf. That file needs at least
         ' nine lines, with the ninth holding the address given to decoder.WebBrowser1.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 24" Then
-            If File.Exists("Radio Stations\RadioStream24.msf") Then
+            If File.Exists("Radio Stations/RadioStream24.msf") Then
 
                 Dim realfile24 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream24.msf", System.Text.Encoding.UTF8)
                 Dim tx24 As RichTextBox = New RichTextBox()
@@ -625,7 +625,7 @@ Partial Public Class MainForm
         ' RadioStream25.msf is read. This test runs on every click, whatever matched before
         ' it.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 25" Then
-            If File.Exists("Radio Stations\RadioStream25.msf") Then
+            If File.Exists("Radio Stations/RadioStream25.msf") Then
 
                 Dim realfile25 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream25.msf", System.Text.Encoding.UTF8)
                 Dim tx25 As RichTextBox = New RichTextBox()
@@ -649,7 +649,7 @@ Partial Public Class MainForm
         ' Entry 26: only the exact text "FavoriteStation9 == 26" reaches here. It loads "Radio
         ' Stations\RadioStream26.msf" with the same nine-line layout as entry 1.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 26" Then
-            If File.Exists("Radio Stations\RadioStream26.msf") Then
+            If File.Exists("Radio Stations/RadioStream26.msf") Then
 
                 Dim realfile26 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream26.msf", System.Text.Encoding.UTF8)
                 Dim tx26 As RichTextBox = New RichTextBox()
@@ -673,7 +673,7 @@ Partial Public Class MainForm
         ' Entry 27 maps to RadioStream27.msf in the relative "Radio Stations" folder. If that
         ' file is absent nothing changes, since no other block tests this text.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 27" Then
-            If File.Exists("Radio Stations\RadioStream27.msf") Then
+            If File.Exists("Radio Stations/RadioStream27.msf") Then
 
                 Dim realfile27 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream27.msf", System.Text.Encoding.UTF8)
                 Dim tx27 As RichTextBox = New RichTextBox()
@@ -697,7 +697,7 @@ Partial Public Class MainForm
         ' Entry 28: same steps as entry 1 against RadioStream28.msf. That file needs at least
         ' nine lines, with the ninth holding the address given to decoder.WebBrowser1.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 28" Then
-            If File.Exists("Radio Stations\RadioStream28.msf") Then
+            If File.Exists("Radio Stations/RadioStream28.msf") Then
 
                 Dim realfile28 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream28.msf", System.Text.Encoding.UTF8)
                 Dim tx28 As RichTextBox = New RichTextBox()
@@ -722,7 +722,7 @@ Partial Public Class MainForm
         ' RadioStream29.msf is read. This test runs on every click, whatever matched before
         ' it.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 29" Then
-            If File.Exists("Radio Stations\RadioStream29.msf") Then
+            If File.Exists("Radio Stations/RadioStream29.msf") Then
 
                 Dim realfile29 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream29.msf", System.Text.Encoding.UTF8)
                 Dim tx29 As RichTextBox = New RichTextBox()
@@ -746,7 +746,7 @@ Partial Public Class MainForm
         ' Entry 30: only the exact text "FavoriteStation9 == 30" reaches here. It loads "Radio
         ' Stations\RadioStream30.msf" with the same nine-line layout as entry 1.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 30" Then
-            If File.Exists("Radio Stations\RadioStream30.msf") Then
+            If File.Exists("Radio Stations/RadioStream30.msf") Then
 
                 Dim realfile30 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream30.msf", System.Text.Encoding.UTF8)
                 Dim tx30 As RichTextBox = New RichTextBox()
@@ -770,7 +770,7 @@ Partial Public Class MainForm
         ' Entry 31 maps to RadioStream31.msf in the relative "Radio Stations" folder. If that
         ' file is absent nothing changes, since no other block tests this text.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 31" Then
-            If File.Exists("Radio Stations\RadioStream31.msf") Then
+            If File.Exists("Radio Stations/RadioStream31.msf") Then
 
                 Dim realfile31 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream31.msf", System.Text.Encoding.UTF8)
                 Dim tx31 As RichTextBox = New RichTextBox()
@@ -794,7 +794,7 @@ Partial Public Class MainForm
         ' Entry 32: same steps as entry 1 against RadioStream32.msf. That file needs at least
         ' nine lines, with the ninth holding the address given to decoder.WebBrowser1.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 32" Then
-            If File.Exists("Radio Stations\RadioStream32.msf") Then
+            If File.Exists("Radio Stations/RadioStream32.msf") Then
 
                 Dim realfile32 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream32.msf", System.Text.Encoding.UTF8)
                 Dim tx32 As RichTextBox = New RichTextBox()
@@ -819,7 +819,7 @@ Partial Public Class MainForm
         ' RadioStream33.msf is read. This test runs on every click, whatever matched before
         ' it.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 33" Then
-            If File.Exists("Radio Stations\RadioStream33.msf") Then
+            If File.Exists("Radio Stations/RadioStream33.msf") Then
 
                 Dim realfile33 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream33.msf", System.Text.Encoding.UTF8)
                 Dim tx33 As RichTextBox = New RichTextBox()
@@ -843,7 +843,7 @@ Partial Public Class MainForm
         ' Entry 34: only the exact text "FavoriteStation9 == 34" reaches here. It loads "Radio
         ' Stations\RadioStream34.msf" with the same nine-line layout as entry 1.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 34" Then
-            If File.Exists("Radio Stations\RadioStream34.msf") Then
+            If File.Exists("Radio Stations/RadioStream34.msf") Then
 
                 Dim realfile34 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream34.msf", System.Text.Encoding.UTF8)
                 Dim tx34 As RichTextBox = New RichTextBox()
@@ -867,7 +867,7 @@ Partial Public Class MainForm
         ' Entry 35 maps to RadioStream35.msf in the relative "Radio Stations" folder. If that
         ' file is absent nothing changes, since no other block tests this text.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 35" Then
-            If File.Exists("Radio Stations\RadioStream35.msf") Then
+            If File.Exists("Radio Stations/RadioStream35.msf") Then
 
                 Dim realfile35 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream35.msf", System.Text.Encoding.UTF8)
                 Dim tx35 As RichTextBox = New RichTextBox()
@@ -891,7 +891,7 @@ Partial Public Class MainForm
         ' Entry 36: same steps as entry 1 against RadioStream36.msf. That file needs at least
         ' nine lines, with the ninth holding the address given to decoder.WebBrowser1.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 36" Then
-            If File.Exists("Radio Stations\RadioStream36.msf") Then
+            If File.Exists("Radio Stations/RadioStream36.msf") Then
 
                 Dim realfile36 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream36.msf", System.Text.Encoding.UTF8)
                 Dim tx36 As RichTextBox = New RichTextBox()
@@ -916,7 +916,7 @@ Partial Public Class MainForm
         ' RadioStream37.msf is read. This test runs on every click, whatever matched before
         ' it.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 37" Then
-            If File.Exists("Radio Stations\RadioStream37.msf") Then
+            If File.Exists("Radio Stations/RadioStream37.msf") Then
 
                 Dim realfile37 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream37.msf", System.Text.Encoding.UTF8)
                 Dim tx37 As RichTextBox = New RichTextBox()
@@ -940,7 +940,7 @@ Partial Public Class MainForm
         ' Entry 38: only the exact text "FavoriteStation9 == 38" reaches here. It loads "Radio
         ' Stations\RadioStream38.msf" with the same nine-line layout as entry 1.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 38" Then
-            If File.Exists("Radio Stations\RadioStream38.msf") Then
+            If File.Exists("Radio Stations/RadioStream38.msf") Then
 
                 Dim realfile38 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream38.msf", System.Text.Encoding.UTF8)
                 Dim tx38 As RichTextBox = New RichTextBox()
@@ -964,7 +964,7 @@ Partial Public Class MainForm
         ' Entry 39 maps to RadioStream39.msf in the relative "Radio Stations" folder. If that
         ' file is absent nothing changes, since no other block tests this text.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 39" Then
-            If File.Exists("Radio Stations\RadioStream39.msf") Then
+            If File.Exists("Radio Stations/RadioStream39.msf") Then
 
                 Dim realfile39 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream39.msf", System.Text.Encoding.UTF8)
                 Dim tx39 As RichTextBox = New RichTextBox()
@@ -988,7 +988,7 @@ Partial Public Class MainForm
         ' Entry 40: same steps as entry 1 against RadioStream40.msf. That file needs at least
         ' nine lines, with the ninth holding the address given to decoder.WebBrowser1.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 40" Then
-            If File.Exists("Radio Stations\RadioStream40.msf") Then
+            If File.Exists("Radio Stations/RadioStream40.msf") Then
 
                 Dim realfile40 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream40.msf", System.Text.Encoding.UTF8)
                 Dim tx40 As RichTextBox = New RichTextBox()
@@ -1013,7 +1013,7 @@ Partial Public Class MainForm
         ' RadioStream41.msf is read. This test runs on every click, whatever matched before
         ' it.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 41" Then
-            If File.Exists("Radio Stations\RadioStream41.msf") Then
+            If File.Exists("Radio Stations/RadioStream41.msf") Then
 
                 Dim realfile41 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream41.msf", System.Text.Encoding.UTF8)
                 Dim tx41 As RichTextBox = New RichTextBox()
@@ -1037,7 +1037,7 @@ Partial Public Class MainForm
         ' Entry 42: only the exact text "FavoriteStation9 == 42" reaches here. It loads "Radio
         ' Stations\RadioStream42.msf" with the same nine-line layout as entry 1.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 42" Then
-            If File.Exists("Radio Stations\RadioStream42.msf") Then
+            If File.Exists("Radio Stations/RadioStream42.msf") Then
 
                 Dim realfile42 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream42.msf", System.Text.Encoding.UTF8)
                 Dim tx42 As RichTextBox = New RichTextBox()
@@ -1061,7 +1061,7 @@ Partial Public Class MainForm
         ' Entry 43 maps to RadioStream43.msf in the relative "Radio Stations" folder. If that
         ' file is absent nothing changes, since no other block tests this text.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 43" Then
-            If File.Exists("Radio Stations\RadioStream43.msf") Then
+            If File.Exists("Radio Stations/RadioStream43.msf") Then
 
                 Dim realfile43 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream43.msf", System.Text.Encoding.UTF8)
                 Dim tx43 As RichTextBox = New RichTextBox()
@@ -1085,7 +1085,7 @@ Partial Public Class MainForm
         ' Entry 44: same steps as entry 1 against RadioStream44.msf. That file needs at least
         ' nine lines, with the ninth holding the address given to decoder.WebBrowser1.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 44" Then
-            If File.Exists("Radio Stations\RadioStream44.msf") Then
+            If File.Exists("Radio Stations/RadioStream44.msf") Then
 
                 Dim realfile44 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream44.msf", System.Text.Encoding.UTF8)
                 Dim tx44 As RichTextBox = New RichTextBox()
@@ -1110,7 +1110,7 @@ Partial Public Class MainForm
         ' RadioStream45.msf is read. This test runs on every click, whatever matched before
         ' it.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 45" Then
-            If File.Exists("Radio Stations\RadioStream45.msf") Then
+            If File.Exists("Radio Stations/RadioStream45.msf") Then
 
                 Dim realfile45 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream45.msf", System.Text.Encoding.UTF8)
                 Dim tx45 As RichTextBox = New RichTextBox()
@@ -1134,7 +1134,7 @@ Partial Public Class MainForm
         ' Entry 46: only the exact text "FavoriteStation9 == 46" reaches here. It loads "Radio
         ' Stations\RadioStream46.msf" with the same nine-line layout as entry 1.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 46" Then
-            If File.Exists("Radio Stations\RadioStream46.msf") Then
+            If File.Exists("Radio Stations/RadioStream46.msf") Then
 
                 Dim realfile46 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream46.msf", System.Text.Encoding.UTF8)
                 Dim tx46 As RichTextBox = New RichTextBox()
@@ -1158,7 +1158,7 @@ Partial Public Class MainForm
         ' Entry 47 maps to RadioStream47.msf in the relative "Radio Stations" folder. If that
         ' file is absent nothing changes, since no other block tests this text.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 47" Then
-            If File.Exists("Radio Stations\RadioStream47.msf") Then
+            If File.Exists("Radio Stations/RadioStream47.msf") Then
 
                 Dim realfile47 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream47.msf", System.Text.Encoding.UTF8)
                 Dim tx47 As RichTextBox = New RichTextBox()
@@ -1182,7 +1182,7 @@ Partial Public Class MainForm
         ' Entry 48: same steps as entry 1 against RadioStream48.msf. That file needs at least
         ' nine lines, with the ninth holding the address given to decoder.WebBrowser1.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 48" Then
-            If File.Exists("Radio Stations\RadioStream48.msf") Then
+            If File.Exists("Radio Stations/RadioStream48.msf") Then
 
                 Dim realfile48 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream48.msf", System.Text.Encoding.UTF8)
                 Dim tx48 As RichTextBox = New RichTextBox()
@@ -1207,7 +1207,7 @@ Partial Public Class MainForm
         ' RadioStream49.msf is read. This test runs on every click, whatever matched before
         ' it.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 49" Then
-            If File.Exists("Radio Stations\RadioStream49.msf") Then
+            If File.Exists("Radio Stations/RadioStream49.msf") Then
 
                 Dim realfile49 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream49.msf", System.Text.Encoding.UTF8)
                 Dim tx49 As RichTextBox = New RichTextBox()
@@ -1231,7 +1231,7 @@ Partial Public Class MainForm
         ' Entry 50: only the exact text "FavoriteStation9 == 50" reaches here. It loads "Radio
         ' Stations\RadioStream50.msf" with the same nine-line layout as entry 1.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 50" Then
-            If File.Exists("Radio Stations\RadioStream50.msf") Then
+            If File.Exists("Radio Stations/RadioStream50.msf") Then
 
                 Dim realfile50 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream50.msf", System.Text.Encoding.UTF8)
                 Dim tx50 As RichTextBox = New RichTextBox()
@@ -1255,7 +1255,7 @@ Partial Public Class MainForm
         ' Entry 51 maps to RadioStream51.msf in the relative "Radio Stations" folder. If that
         ' file is absent nothing changes, since no other block tests this text.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 51" Then
-            If File.Exists("Radio Stations\RadioStream51.msf") Then
+            If File.Exists("Radio Stations/RadioStream51.msf") Then
 
                 Dim realfile51 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream51.msf", System.Text.Encoding.UTF8)
                 Dim tx51 As RichTextBox = New RichTextBox()
@@ -1279,7 +1279,7 @@ Partial Public Class MainForm
         ' Entry 52: same steps as entry 1 against RadioStream52.msf. That file needs at least
         ' nine lines, with the ninth holding the address given to decoder.WebBrowser1.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 52" Then
-            If File.Exists("Radio Stations\RadioStream52.msf") Then
+            If File.Exists("Radio Stations/RadioStream52.msf") Then
 
                 Dim realfile52 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream52.msf", System.Text.Encoding.UTF8)
                 Dim tx52 As RichTextBox = New RichTextBox()
@@ -1304,7 +1304,7 @@ Partial Public Class MainForm
         ' RadioStream53.msf is read. This test runs on every click, whatever matched before
         ' it.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 53" Then
-            If File.Exists("Radio Stations\RadioStream53.msf") Then
+            If File.Exists("Radio Stations/RadioStream53.msf") Then
 
                 Dim realfile53 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream53.msf", System.Text.Encoding.UTF8)
                 Dim tx53 As RichTextBox = New RichTextBox()
@@ -1328,7 +1328,7 @@ Partial Public Class MainForm
         ' Entry 54: only the exact text "FavoriteStation9 == 54" reaches here. It loads "Radio
         ' Stations\RadioStream54.msf" with the same nine-line layout as entry 1.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 54" Then
-            If File.Exists("Radio Stations\RadioStream54.msf") Then
+            If File.Exists("Radio Stations/RadioStream54.msf") Then
 
                 Dim realfile54 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream54.msf", System.Text.Encoding.UTF8)
                 Dim tx54 As RichTextBox = New RichTextBox()
@@ -1352,7 +1352,7 @@ Partial Public Class MainForm
         ' Entry 55 maps to RadioStream55.msf in the relative "Radio Stations" folder. If that
         ' file is absent nothing changes, since no other block tests this text.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 55" Then
-            If File.Exists("Radio Stations\RadioStream55.msf") Then
+            If File.Exists("Radio Stations/RadioStream55.msf") Then
 
                 Dim realfile55 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream55.msf", System.Text.Encoding.UTF8)
                 Dim tx55 As RichTextBox = New RichTextBox()
@@ -1376,7 +1376,7 @@ Partial Public Class MainForm
         ' Entry 56: same steps as entry 1 against RadioStream56.msf. That file needs at least
         ' nine lines, with the ninth holding the address given to decoder.WebBrowser1.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 56" Then
-            If File.Exists("Radio Stations\RadioStream56.msf") Then
+            If File.Exists("Radio Stations/RadioStream56.msf") Then
 
                 Dim realfile56 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream56.msf", System.Text.Encoding.UTF8)
                 Dim tx56 As RichTextBox = New RichTextBox()
@@ -1401,7 +1401,7 @@ Partial Public Class MainForm
         ' RadioStream57.msf is read. This test runs on every click, whatever matched before
         ' it.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 57" Then
-            If File.Exists("Radio Stations\RadioStream57.msf") Then
+            If File.Exists("Radio Stations/RadioStream57.msf") Then
 
                 Dim realfile57 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream57.msf", System.Text.Encoding.UTF8)
                 Dim tx57 As RichTextBox = New RichTextBox()
@@ -1425,7 +1425,7 @@ Partial Public Class MainForm
         ' Entry 58: only the exact text "FavoriteStation9 == 58" reaches here. It loads "Radio
         ' Stations\RadioStream58.msf" with the same nine-line layout as entry 1.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 58" Then
-            If File.Exists("Radio Stations\RadioStream58.msf") Then
+            If File.Exists("Radio Stations/RadioStream58.msf") Then
 
                 Dim realfile58 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream58.msf", System.Text.Encoding.UTF8)
                 Dim tx58 As RichTextBox = New RichTextBox()
@@ -1449,7 +1449,7 @@ Partial Public Class MainForm
         ' Entry 59 maps to RadioStream59.msf in the relative "Radio Stations" folder. If that
         ' file is absent nothing changes, since no other block tests this text.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 59" Then
-            If File.Exists("Radio Stations\RadioStream59.msf") Then
+            If File.Exists("Radio Stations/RadioStream59.msf") Then
 
                 Dim realfile59 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream59.msf", System.Text.Encoding.UTF8)
                 Dim tx59 As RichTextBox = New RichTextBox()
@@ -1473,7 +1473,7 @@ Partial Public Class MainForm
         ' Entry 60: same steps as entry 1 against RadioStream60.msf. That file needs at least
         ' nine lines, with the ninth holding the address given to decoder.WebBrowser1.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 60" Then
-            If File.Exists("Radio Stations\RadioStream60.msf") Then
+            If File.Exists("Radio Stations/RadioStream60.msf") Then
 
                 Dim realfile60 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream60.msf", System.Text.Encoding.UTF8)
                 Dim tx60 As RichTextBox = New RichTextBox()
@@ -1498,7 +1498,7 @@ Partial Public Class MainForm
         ' RadioStream61.msf is read. This test runs on every click, whatever matched before
         ' it.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 61" Then
-            If File.Exists("Radio Stations\RadioStream61.msf") Then
+            If File.Exists("Radio Stations/RadioStream61.msf") Then
 
                 Dim realfile61 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream61.msf", System.Text.Encoding.UTF8)
                 Dim tx61 As RichTextBox = New RichTextBox()
@@ -1522,7 +1522,7 @@ Partial Public Class MainForm
         ' Entry 62: only the exact text "FavoriteStation9 == 62" reaches here. It loads "Radio
         ' Stations\RadioStream62.msf" with the same nine-line layout as entry 1.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 62" Then
-            If File.Exists("Radio Stations\RadioStream62.msf") Then
+            If File.Exists("Radio Stations/RadioStream62.msf") Then
 
                 Dim realfile62 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream62.msf", System.Text.Encoding.UTF8)
                 Dim tx62 As RichTextBox = New RichTextBox()
@@ -1546,7 +1546,7 @@ Partial Public Class MainForm
         ' Entry 63 maps to RadioStream63.msf in the relative "Radio Stations" folder. If that
         ' file is absent nothing changes, since no other block tests this text.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 63" Then
-            If File.Exists("Radio Stations\RadioStream63.msf") Then
+            If File.Exists("Radio Stations/RadioStream63.msf") Then
 
                 Dim realfile63 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream63.msf", System.Text.Encoding.UTF8)
                 Dim tx63 As RichTextBox = New RichTextBox()
@@ -1570,7 +1570,7 @@ Partial Public Class MainForm
         ' Entry 64: same steps as entry 1 against RadioStream64.msf. That file needs at least
         ' nine lines, with the ninth holding the address given to decoder.WebBrowser1.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 64" Then
-            If File.Exists("Radio Stations\RadioStream64.msf") Then
+            If File.Exists("Radio Stations/RadioStream64.msf") Then
 
                 Dim realfile64 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream64.msf", System.Text.Encoding.UTF8)
                 Dim tx64 As RichTextBox = New RichTextBox()
@@ -1595,7 +1595,7 @@ Partial Public Class MainForm
         ' RadioStream65.msf is read. This test runs on every click, whatever matched before
         ' it.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 65" Then
-            If File.Exists("Radio Stations\RadioStream65.msf") Then
+            If File.Exists("Radio Stations/RadioStream65.msf") Then
 
                 Dim realfile65 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream65.msf", System.Text.Encoding.UTF8)
                 Dim tx65 As RichTextBox = New RichTextBox()
@@ -1619,7 +1619,7 @@ Partial Public Class MainForm
         ' Entry 66: only the exact text "FavoriteStation9 == 66" reaches here. It loads "Radio
         ' Stations\RadioStream66.msf" with the same nine-line layout as entry 1.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 66" Then
-            If File.Exists("Radio Stations\RadioStream66.msf") Then
+            If File.Exists("Radio Stations/RadioStream66.msf") Then
 
                 Dim realfile66 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream66.msf", System.Text.Encoding.UTF8)
                 Dim tx66 As RichTextBox = New RichTextBox()
@@ -1643,7 +1643,7 @@ Partial Public Class MainForm
         ' Entry 67 maps to RadioStream67.msf in the relative "Radio Stations" folder. If that
         ' file is absent nothing changes, since no other block tests this text.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 67" Then
-            If File.Exists("Radio Stations\RadioStream67.msf") Then
+            If File.Exists("Radio Stations/RadioStream67.msf") Then
 
                 Dim realfile67 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream67.msf", System.Text.Encoding.UTF8)
                 Dim tx67 As RichTextBox = New RichTextBox()
@@ -1667,7 +1667,7 @@ Partial Public Class MainForm
         ' Entry 68: same steps as entry 1 against RadioStream68.msf. That file needs at least
         ' nine lines, with the ninth holding the address given to decoder.WebBrowser1.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 68" Then
-            If File.Exists("Radio Stations\RadioStream68.msf") Then
+            If File.Exists("Radio Stations/RadioStream68.msf") Then
 
                 Dim realfile68 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream68.msf", System.Text.Encoding.UTF8)
                 Dim tx68 As RichTextBox = New RichTextBox()
@@ -1692,7 +1692,7 @@ Partial Public Class MainForm
         ' RadioStream69.msf is read. This test runs on every click, whatever matched before
         ' it.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 69" Then
-            If File.Exists("Radio Stations\RadioStream69.msf") Then
+            If File.Exists("Radio Stations/RadioStream69.msf") Then
 
                 Dim realfile69 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream69.msf", System.Text.Encoding.UTF8)
                 Dim tx69 As RichTextBox = New RichTextBox()
@@ -1716,7 +1716,7 @@ Partial Public Class MainForm
         ' Entry 70: only the exact text "FavoriteStation9 == 70" reaches here. It loads "Radio
         ' Stations\RadioStream70.msf" with the same nine-line layout as entry 1.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 70" Then
-            If File.Exists("Radio Stations\RadioStream70.msf") Then
+            If File.Exists("Radio Stations/RadioStream70.msf") Then
 
                 Dim realfile70 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream70.msf", System.Text.Encoding.UTF8)
                 Dim tx70 As RichTextBox = New RichTextBox()
@@ -1740,7 +1740,7 @@ Partial Public Class MainForm
         ' Entry 71 maps to RadioStream71.msf in the relative "Radio Stations" folder. If that
         ' file is absent nothing changes, since no other block tests this text.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 71" Then
-            If File.Exists("Radio Stations\RadioStream71.msf") Then
+            If File.Exists("Radio Stations/RadioStream71.msf") Then
 
                 Dim realfile71 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream71.msf", System.Text.Encoding.UTF8)
                 Dim tx71 As RichTextBox = New RichTextBox()
@@ -1764,7 +1764,7 @@ Partial Public Class MainForm
         ' Entry 72: same steps as entry 1 against RadioStream72.msf. That file needs at least
         ' nine lines, with the ninth holding the address given to decoder.WebBrowser1.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 72" Then
-            If File.Exists("Radio Stations\RadioStream72.msf") Then
+            If File.Exists("Radio Stations/RadioStream72.msf") Then
 
                 Dim realfile72 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream72.msf", System.Text.Encoding.UTF8)
                 Dim tx72 As RichTextBox = New RichTextBox()
@@ -1789,7 +1789,7 @@ Partial Public Class MainForm
         ' RadioStream73.msf is read. This test runs on every click, whatever matched before
         ' it.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 73" Then
-            If File.Exists("Radio Stations\RadioStream73.msf") Then
+            If File.Exists("Radio Stations/RadioStream73.msf") Then
 
                 Dim realfile73 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream73.msf", System.Text.Encoding.UTF8)
                 Dim tx73 As RichTextBox = New RichTextBox()
@@ -1813,7 +1813,7 @@ Partial Public Class MainForm
         ' Entry 74: only the exact text "FavoriteStation9 == 74" reaches here. It loads "Radio
         ' Stations\RadioStream74.msf" with the same nine-line layout as entry 1.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 74" Then
-            If File.Exists("Radio Stations\RadioStream74.msf") Then
+            If File.Exists("Radio Stations/RadioStream74.msf") Then
 
                 Dim realfile74 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream74.msf", System.Text.Encoding.UTF8)
                 Dim tx74 As RichTextBox = New RichTextBox()
@@ -1837,7 +1837,7 @@ Partial Public Class MainForm
         ' Entry 75 maps to RadioStream75.msf in the relative "Radio Stations" folder. If that
         ' file is absent nothing changes, since no other block tests this text.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 75" Then
-            If File.Exists("Radio Stations\RadioStream75.msf") Then
+            If File.Exists("Radio Stations/RadioStream75.msf") Then
 
                 Dim realfile75 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream75.msf", System.Text.Encoding.UTF8)
                 Dim tx75 As RichTextBox = New RichTextBox()
@@ -1861,7 +1861,7 @@ Partial Public Class MainForm
         ' Entry 76: same steps as entry 1 against RadioStream76.msf. That file needs at least
         ' nine lines, with the ninth holding the address given to decoder.WebBrowser1.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 76" Then
-            If File.Exists("Radio Stations\RadioStream76.msf") Then
+            If File.Exists("Radio Stations/RadioStream76.msf") Then
 
                 Dim realfile76 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream76.msf", System.Text.Encoding.UTF8)
                 Dim tx76 As RichTextBox = New RichTextBox()
@@ -1886,7 +1886,7 @@ Partial Public Class MainForm
         ' RadioStream77.msf is read. This test runs on every click, whatever matched before
         ' it.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 77" Then
-            If File.Exists("Radio Stations\RadioStream77.msf") Then
+            If File.Exists("Radio Stations/RadioStream77.msf") Then
 
                 Dim realfile77 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream77.msf", System.Text.Encoding.UTF8)
                 Dim tx77 As RichTextBox = New RichTextBox()
@@ -1910,7 +1910,7 @@ Partial Public Class MainForm
         ' Entry 78: only the exact text "FavoriteStation9 == 78" reaches here. It loads "Radio
         ' Stations\RadioStream78.msf" with the same nine-line layout as entry 1.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 78" Then
-            If File.Exists("Radio Stations\RadioStream78.msf") Then
+            If File.Exists("Radio Stations/RadioStream78.msf") Then
 
                 Dim realfile78 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream78.msf", System.Text.Encoding.UTF8)
                 Dim tx78 As RichTextBox = New RichTextBox()
@@ -1934,7 +1934,7 @@ Partial Public Class MainForm
         ' Entry 79 maps to RadioStream79.msf in the relative "Radio Stations" folder. If that
         ' file is absent nothing changes, since no other block tests this text.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 79" Then
-            If File.Exists("Radio Stations\RadioStream79.msf") Then
+            If File.Exists("Radio Stations/RadioStream79.msf") Then
 
                 Dim realfile79 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream79.msf", System.Text.Encoding.UTF8)
                 Dim tx79 As RichTextBox = New RichTextBox()
@@ -1958,7 +1958,7 @@ Partial Public Class MainForm
         ' Entry 80: same steps as entry 1 against RadioStream80.msf. That file needs at least
         ' nine lines, with the ninth holding the address given to decoder.WebBrowser1.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 80" Then
-            If File.Exists("Radio Stations\RadioStream80.msf") Then
+            If File.Exists("Radio Stations/RadioStream80.msf") Then
 
                 Dim realfile80 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream80.msf", System.Text.Encoding.UTF8)
                 Dim tx80 As RichTextBox = New RichTextBox()
@@ -1983,7 +1983,7 @@ Partial Public Class MainForm
         ' RadioStream81.msf is read. This test runs on every click, whatever matched before
         ' it.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 81" Then
-            If File.Exists("Radio Stations\RadioStream81.msf") Then
+            If File.Exists("Radio Stations/RadioStream81.msf") Then
 
                 Dim realfile81 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream81.msf", System.Text.Encoding.UTF8)
                 Dim tx81 As RichTextBox = New RichTextBox()
@@ -2007,7 +2007,7 @@ Partial Public Class MainForm
         ' Entry 82: only the exact text "FavoriteStation9 == 82" reaches here. It loads "Radio
         ' Stations\RadioStream82.msf" with the same nine-line layout as entry 1.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 82" Then
-            If File.Exists("Radio Stations\RadioStream82.msf") Then
+            If File.Exists("Radio Stations/RadioStream82.msf") Then
 
                 Dim realfile82 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream82.msf", System.Text.Encoding.UTF8)
                 Dim tx82 As RichTextBox = New RichTextBox()
@@ -2031,7 +2031,7 @@ Partial Public Class MainForm
         ' Entry 83 maps to RadioStream83.msf in the relative "Radio Stations" folder. If that
         ' file is absent nothing changes, since no other block tests this text.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 83" Then
-            If File.Exists("Radio Stations\RadioStream83.msf") Then
+            If File.Exists("Radio Stations/RadioStream83.msf") Then
 
                 Dim realfile83 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream83.msf", System.Text.Encoding.UTF8)
                 Dim tx83 As RichTextBox = New RichTextBox()
@@ -2055,7 +2055,7 @@ Partial Public Class MainForm
         ' Entry 84: same steps as entry 1 against RadioStream84.msf. That file needs at least
         ' nine lines, with the ninth holding the address given to decoder.WebBrowser1.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 84" Then
-            If File.Exists("Radio Stations\RadioStream84.msf") Then
+            If File.Exists("Radio Stations/RadioStream84.msf") Then
 
                 Dim realfile84 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream84.msf", System.Text.Encoding.UTF8)
                 Dim tx84 As RichTextBox = New RichTextBox()
@@ -2080,7 +2080,7 @@ Partial Public Class MainForm
         ' RadioStream85.msf is read. This test runs on every click, whatever matched before
         ' it.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 85" Then
-            If File.Exists("Radio Stations\RadioStream85.msf") Then
+            If File.Exists("Radio Stations/RadioStream85.msf") Then
 
                 Dim realfile85 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream85.msf", System.Text.Encoding.UTF8)
                 Dim tx85 As RichTextBox = New RichTextBox()
@@ -2104,7 +2104,7 @@ Partial Public Class MainForm
         ' Entry 86: only the exact text "FavoriteStation9 == 86" reaches here. It loads "Radio
         ' Stations\RadioStream86.msf" with the same nine-line layout as entry 1.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 86" Then
-            If File.Exists("Radio Stations\RadioStream86.msf") Then
+            If File.Exists("Radio Stations/RadioStream86.msf") Then
 
                 Dim realfile86 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream86.msf", System.Text.Encoding.UTF8)
                 Dim tx86 As RichTextBox = New RichTextBox()
@@ -2128,7 +2128,7 @@ Partial Public Class MainForm
         ' Entry 87 maps to RadioStream87.msf in the relative "Radio Stations" folder. If that
         ' file is absent nothing changes, since no other block tests this text.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 87" Then
-            If File.Exists("Radio Stations\RadioStream87.msf") Then
+            If File.Exists("Radio Stations/RadioStream87.msf") Then
 
                 Dim realfile87 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream87.msf", System.Text.Encoding.UTF8)
                 Dim tx87 As RichTextBox = New RichTextBox()
@@ -2152,7 +2152,7 @@ Partial Public Class MainForm
         ' Entry 88: same steps as entry 1 against RadioStream88.msf. That file needs at least
         ' nine lines, with the ninth holding the address given to decoder.WebBrowser1.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 88" Then
-            If File.Exists("Radio Stations\RadioStream88.msf") Then
+            If File.Exists("Radio Stations/RadioStream88.msf") Then
 
                 Dim realfile88 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream88.msf", System.Text.Encoding.UTF8)
                 Dim tx88 As RichTextBox = New RichTextBox()
@@ -2177,7 +2177,7 @@ Partial Public Class MainForm
         ' RadioStream89.msf is read. This test runs on every click, whatever matched before
         ' it.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 89" Then
-            If File.Exists("Radio Stations\RadioStream89.msf") Then
+            If File.Exists("Radio Stations/RadioStream89.msf") Then
 
                 Dim realfile89 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream89.msf", System.Text.Encoding.UTF8)
                 Dim tx89 As RichTextBox = New RichTextBox()
@@ -2201,7 +2201,7 @@ Partial Public Class MainForm
         ' Entry 90: only the exact text "FavoriteStation9 == 90" reaches here. It loads "Radio
         ' Stations\RadioStream90.msf" with the same nine-line layout as entry 1.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 90" Then
-            If File.Exists("Radio Stations\RadioStream90.msf") Then
+            If File.Exists("Radio Stations/RadioStream90.msf") Then
 
                 Dim realfile90 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream90.msf", System.Text.Encoding.UTF8)
                 Dim tx90 As RichTextBox = New RichTextBox()
@@ -2225,7 +2225,7 @@ Partial Public Class MainForm
         ' Entry 91 maps to RadioStream91.msf in the relative "Radio Stations" folder. If that
         ' file is absent nothing changes, since no other block tests this text.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 91" Then
-            If File.Exists("Radio Stations\RadioStream91.msf") Then
+            If File.Exists("Radio Stations/RadioStream91.msf") Then
 
                 Dim realfile91 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream91.msf", System.Text.Encoding.UTF8)
                 Dim tx91 As RichTextBox = New RichTextBox()
@@ -2249,7 +2249,7 @@ Partial Public Class MainForm
         ' Entry 92: same steps as entry 1 against RadioStream92.msf. That file needs at least
         ' nine lines, with the ninth holding the address given to decoder.WebBrowser1.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 92" Then
-            If File.Exists("Radio Stations\RadioStream92.msf") Then
+            If File.Exists("Radio Stations/RadioStream92.msf") Then
 
                 Dim realfile92 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream92.msf", System.Text.Encoding.UTF8)
                 Dim tx92 As RichTextBox = New RichTextBox()
@@ -2274,7 +2274,7 @@ Partial Public Class MainForm
         ' RadioStream93.msf is read. This test runs on every click, whatever matched before
         ' it.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 93" Then
-            If File.Exists("Radio Stations\RadioStream93.msf") Then
+            If File.Exists("Radio Stations/RadioStream93.msf") Then
 
                 Dim realfile93 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream93.msf", System.Text.Encoding.UTF8)
                 Dim tx93 As RichTextBox = New RichTextBox()
@@ -2298,7 +2298,7 @@ Partial Public Class MainForm
         ' Entry 94: only the exact text "FavoriteStation9 == 94" reaches here. It loads "Radio
         ' Stations\RadioStream94.msf" with the same nine-line layout as entry 1.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 94" Then
-            If File.Exists("Radio Stations\RadioStream94.msf") Then
+            If File.Exists("Radio Stations/RadioStream94.msf") Then
 
                 Dim realfile94 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream94.msf", System.Text.Encoding.UTF8)
                 Dim tx94 As RichTextBox = New RichTextBox()
@@ -2322,7 +2322,7 @@ Partial Public Class MainForm
         ' Entry 95 maps to RadioStream95.msf in the relative "Radio Stations" folder. If that
         ' file is absent nothing changes, since no other block tests this text.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 95" Then
-            If File.Exists("Radio Stations\RadioStream95.msf") Then
+            If File.Exists("Radio Stations/RadioStream95.msf") Then
 
                 Dim realfile95 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream95.msf", System.Text.Encoding.UTF8)
                 Dim tx95 As RichTextBox = New RichTextBox()
@@ -2346,7 +2346,7 @@ Partial Public Class MainForm
         ' Entry 96: same steps as entry 1 against RadioStream96.msf. That file needs at least
         ' nine lines, with the ninth holding the address given to decoder.WebBrowser1.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 96" Then
-            If File.Exists("Radio Stations\RadioStream96.msf") Then
+            If File.Exists("Radio Stations/RadioStream96.msf") Then
 
                 Dim realfile96 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream96.msf", System.Text.Encoding.UTF8)
                 Dim tx96 As RichTextBox = New RichTextBox()
@@ -2371,7 +2371,7 @@ Partial Public Class MainForm
         ' RadioStream97.msf is read. This test runs on every click, whatever matched before
         ' it.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 97" Then
-            If File.Exists("Radio Stations\RadioStream97.msf") Then
+            If File.Exists("Radio Stations/RadioStream97.msf") Then
 
                 Dim realfile97 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream97.msf", System.Text.Encoding.UTF8)
                 Dim tx97 As RichTextBox = New RichTextBox()
@@ -2395,7 +2395,7 @@ Partial Public Class MainForm
         ' Entry 98: only the exact text "FavoriteStation9 == 98" reaches here. It loads "Radio
         ' Stations\RadioStream98.msf" with the same nine-line layout as entry 1.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 98" Then
-            If File.Exists("Radio Stations\RadioStream98.msf") Then
+            If File.Exists("Radio Stations/RadioStream98.msf") Then
 
                 Dim realfile98 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream98.msf", System.Text.Encoding.UTF8)
                 Dim tx98 As RichTextBox = New RichTextBox()
@@ -2419,7 +2419,7 @@ Partial Public Class MainForm
         ' Entry 99 maps to RadioStream99.msf in the relative "Radio Stations" folder. If that
         ' file is absent nothing changes, since no other block tests this text.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 99" Then
-            If File.Exists("Radio Stations\RadioStream99.msf") Then
+            If File.Exists("Radio Stations/RadioStream99.msf") Then
 
                 Dim realfile99 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream99.msf", System.Text.Encoding.UTF8)
                 Dim tx99 As RichTextBox = New RichTextBox()
@@ -2443,7 +2443,7 @@ Partial Public Class MainForm
         ' Entry 100: the whole-string comparison keeps "== 100" apart from "== 10" and "== 1".
         ' It loads RadioStream100.msf with the same layout as entry 1.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 100" Then
-            If File.Exists("Radio Stations\RadioStream100.msf") Then
+            If File.Exists("Radio Stations/RadioStream100.msf") Then
 
                 Dim realfile100 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream100.msf", System.Text.Encoding.UTF8)
                 Dim tx100 As RichTextBox = New RichTextBox()
@@ -2468,7 +2468,7 @@ Partial Public Class MainForm
         ' RadioStream101.msf is read. This test runs on every click, whatever matched before
         ' it.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 101" Then
-            If File.Exists("Radio Stations\RadioStream101.msf") Then
+            If File.Exists("Radio Stations/RadioStream101.msf") Then
 
                 Dim realfile101 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream101.msf", System.Text.Encoding.UTF8)
                 Dim tx101 As RichTextBox = New RichTextBox()
@@ -2492,7 +2492,7 @@ Partial Public Class MainForm
         ' Entry 102: only the exact text "FavoriteStation9 == 102" reaches here. It loads
         ' "Radio Stations\RadioStream102.msf" with the same nine-line layout as entry 1.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 102" Then
-            If File.Exists("Radio Stations\RadioStream102.msf") Then
+            If File.Exists("Radio Stations/RadioStream102.msf") Then
 
                 Dim realfile102 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream102.msf", System.Text.Encoding.UTF8)
                 Dim tx102 As RichTextBox = New RichTextBox()
@@ -2516,7 +2516,7 @@ Partial Public Class MainForm
         ' Entry 103 maps to RadioStream103.msf in the relative "Radio Stations" folder. If
         ' that file is absent nothing changes, since no other block tests this text.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 103" Then
-            If File.Exists("Radio Stations\RadioStream103.msf") Then
+            If File.Exists("Radio Stations/RadioStream103.msf") Then
 
                 Dim realfile103 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream103.msf", System.Text.Encoding.UTF8)
                 Dim tx103 As RichTextBox = New RichTextBox()
@@ -2540,7 +2540,7 @@ Partial Public Class MainForm
         ' Entry 104: same steps as entry 1 against RadioStream104.msf. That file needs at
         ' least nine lines, with the ninth holding the address given to decoder.WebBrowser1.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 104" Then
-            If File.Exists("Radio Stations\RadioStream104.msf") Then
+            If File.Exists("Radio Stations/RadioStream104.msf") Then
 
                 Dim realfile104 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream104.msf", System.Text.Encoding.UTF8)
                 Dim tx104 As RichTextBox = New RichTextBox()
@@ -2565,7 +2565,7 @@ Partial Public Class MainForm
         ' RadioStream105.msf is read. This test runs on every click, whatever matched before
         ' it.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 105" Then
-            If File.Exists("Radio Stations\RadioStream105.msf") Then
+            If File.Exists("Radio Stations/RadioStream105.msf") Then
 
                 Dim realfile105 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream105.msf", System.Text.Encoding.UTF8)
                 Dim tx105 As RichTextBox = New RichTextBox()
@@ -2589,7 +2589,7 @@ Partial Public Class MainForm
         ' Entry 106: only the exact text "FavoriteStation9 == 106" reaches here. It loads
         ' "Radio Stations\RadioStream106.msf" with the same nine-line layout as entry 1.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 106" Then
-            If File.Exists("Radio Stations\RadioStream106.msf") Then
+            If File.Exists("Radio Stations/RadioStream106.msf") Then
 
                 Dim realfile106 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream106.msf", System.Text.Encoding.UTF8)
                 Dim tx106 As RichTextBox = New RichTextBox()
@@ -2613,7 +2613,7 @@ Partial Public Class MainForm
         ' Entry 107 maps to RadioStream107.msf in the relative "Radio Stations" folder. If
         ' that file is absent nothing changes, since no other block tests this text.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 107" Then
-            If File.Exists("Radio Stations\RadioStream107.msf") Then
+            If File.Exists("Radio Stations/RadioStream107.msf") Then
 
                 Dim realfile107 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream107.msf", System.Text.Encoding.UTF8)
                 Dim tx107 As RichTextBox = New RichTextBox()
@@ -2637,7 +2637,7 @@ Partial Public Class MainForm
         ' Entry 108: same steps as entry 1 against RadioStream108.msf. That file needs at
         ' least nine lines, with the ninth holding the address given to decoder.WebBrowser1.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 108" Then
-            If File.Exists("Radio Stations\RadioStream108.msf") Then
+            If File.Exists("Radio Stations/RadioStream108.msf") Then
 
                 Dim realfile108 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream108.msf", System.Text.Encoding.UTF8)
                 Dim tx108 As RichTextBox = New RichTextBox()
@@ -2662,7 +2662,7 @@ Partial Public Class MainForm
         ' RadioStream109.msf is read. This test runs on every click, whatever matched before
         ' it.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 109" Then
-            If File.Exists("Radio Stations\RadioStream109.msf") Then
+            If File.Exists("Radio Stations/RadioStream109.msf") Then
 
                 Dim realfile109 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream109.msf", System.Text.Encoding.UTF8)
                 Dim tx109 As RichTextBox = New RichTextBox()
@@ -2686,7 +2686,7 @@ Partial Public Class MainForm
         ' Entry 110: only the exact text "FavoriteStation9 == 110" reaches here. It loads
         ' "Radio Stations\RadioStream110.msf" with the same nine-line layout as entry 1.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 110" Then
-            If File.Exists("Radio Stations\RadioStream110.msf") Then
+            If File.Exists("Radio Stations/RadioStream110.msf") Then
 
                 Dim realfile110 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream110.msf", System.Text.Encoding.UTF8)
                 Dim tx110 As RichTextBox = New RichTextBox()
@@ -2710,7 +2710,7 @@ Partial Public Class MainForm
         ' Entry 111 maps to RadioStream111.msf in the relative "Radio Stations" folder. If
         ' that file is absent nothing changes, since no other block tests this text.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 111" Then
-            If File.Exists("Radio Stations\RadioStream111.msf") Then
+            If File.Exists("Radio Stations/RadioStream111.msf") Then
 
                 Dim realfile111 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream111.msf", System.Text.Encoding.UTF8)
                 Dim tx111 As RichTextBox = New RichTextBox()
@@ -2734,7 +2734,7 @@ Partial Public Class MainForm
         ' Entry 112: same steps as entry 1 against RadioStream112.msf. That file needs at
         ' least nine lines, with the ninth holding the address given to decoder.WebBrowser1.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 112" Then
-            If File.Exists("Radio Stations\RadioStream112.msf") Then
+            If File.Exists("Radio Stations/RadioStream112.msf") Then
 
                 Dim realfile112 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream112.msf", System.Text.Encoding.UTF8)
                 Dim tx112 As RichTextBox = New RichTextBox()
@@ -2759,7 +2759,7 @@ Partial Public Class MainForm
         ' RadioStream113.msf is read. This test runs on every click, whatever matched before
         ' it.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 113" Then
-            If File.Exists("Radio Stations\RadioStream113.msf") Then
+            If File.Exists("Radio Stations/RadioStream113.msf") Then
 
                 Dim realfile113 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream113.msf", System.Text.Encoding.UTF8)
                 Dim tx113 As RichTextBox = New RichTextBox()
@@ -2783,7 +2783,7 @@ Partial Public Class MainForm
         ' Entry 114: only the exact text "FavoriteStation9 == 114" reaches here. It loads
         ' "Radio Stations\RadioStream114.msf" with the same nine-line layout as entry 1.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 114" Then
-            If File.Exists("Radio Stations\RadioStream114.msf") Then
+            If File.Exists("Radio Stations/RadioStream114.msf") Then
 
                 Dim realfile114 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream114.msf", System.Text.Encoding.UTF8)
                 Dim tx114 As RichTextBox = New RichTextBox()
@@ -2807,7 +2807,7 @@ Partial Public Class MainForm
         ' Entry 115 maps to RadioStream115.msf in the relative "Radio Stations" folder. If
         ' that file is absent nothing changes, since no other block tests this text.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 115" Then
-            If File.Exists("Radio Stations\RadioStream115.msf") Then
+            If File.Exists("Radio Stations/RadioStream115.msf") Then
 
                 Dim realfile115 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream115.msf", System.Text.Encoding.UTF8)
                 Dim tx115 As RichTextBox = New RichTextBox()
@@ -2831,7 +2831,7 @@ Partial Public Class MainForm
         ' Entry 116: same steps as entry 1 against RadioStream116.msf. That file needs at
         ' least nine lines, with the ninth holding the address given to decoder.WebBrowser1.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 116" Then
-            If File.Exists("Radio Stations\RadioStream116.msf") Then
+            If File.Exists("Radio Stations/RadioStream116.msf") Then
 
                 Dim realfile116 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream116.msf", System.Text.Encoding.UTF8)
                 Dim tx116 As RichTextBox = New RichTextBox()
@@ -2856,7 +2856,7 @@ Partial Public Class MainForm
         ' RadioStream117.msf is read. This test runs on every click, whatever matched before
         ' it.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 117" Then
-            If File.Exists("Radio Stations\RadioStream117.msf") Then
+            If File.Exists("Radio Stations/RadioStream117.msf") Then
 
                 Dim realfile117 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream117.msf", System.Text.Encoding.UTF8)
                 Dim tx117 As RichTextBox = New RichTextBox()
@@ -2880,7 +2880,7 @@ Partial Public Class MainForm
         ' Entry 118: only the exact text "FavoriteStation9 == 118" reaches here. It loads
         ' "Radio Stations\RadioStream118.msf" with the same nine-line layout as entry 1.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 118" Then
-            If File.Exists("Radio Stations\RadioStream118.msf") Then
+            If File.Exists("Radio Stations/RadioStream118.msf") Then
 
                 Dim realfile118 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream118.msf", System.Text.Encoding.UTF8)
                 Dim tx118 As RichTextBox = New RichTextBox()
@@ -2904,7 +2904,7 @@ Partial Public Class MainForm
         ' Entry 119 maps to RadioStream119.msf in the relative "Radio Stations" folder. If
         ' that file is absent nothing changes, since no other block tests this text.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 119" Then
-            If File.Exists("Radio Stations\RadioStream119.msf") Then
+            If File.Exists("Radio Stations/RadioStream119.msf") Then
 
                 Dim realfile119 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream119.msf", System.Text.Encoding.UTF8)
                 Dim tx119 As RichTextBox = New RichTextBox()
@@ -2928,7 +2928,7 @@ Partial Public Class MainForm
         ' Entry 120: same steps as entry 1 against RadioStream120.msf. That file needs at
         ' least nine lines, with the ninth holding the address given to decoder.WebBrowser1.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 120" Then
-            If File.Exists("Radio Stations\RadioStream120.msf") Then
+            If File.Exists("Radio Stations/RadioStream120.msf") Then
 
                 Dim realfile120 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream120.msf", System.Text.Encoding.UTF8)
                 Dim tx120 As RichTextBox = New RichTextBox()
@@ -2953,7 +2953,7 @@ Partial Public Class MainForm
         ' RadioStream121.msf is read. This test runs on every click, whatever matched before
         ' it.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 121" Then
-            If File.Exists("Radio Stations\RadioStream121.msf") Then
+            If File.Exists("Radio Stations/RadioStream121.msf") Then
 
                 Dim realfile121 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream121.msf", System.Text.Encoding.UTF8)
                 Dim tx121 As RichTextBox = New RichTextBox()
@@ -2977,7 +2977,7 @@ Partial Public Class MainForm
         ' Entry 122: only the exact text "FavoriteStation9 == 122" reaches here. It loads
         ' "Radio Stations\RadioStream122.msf" with the same nine-line layout as entry 1.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 122" Then
-            If File.Exists("Radio Stations\RadioStream122.msf") Then
+            If File.Exists("Radio Stations/RadioStream122.msf") Then
 
                 Dim realfile122 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream122.msf", System.Text.Encoding.UTF8)
                 Dim tx122 As RichTextBox = New RichTextBox()
@@ -3001,7 +3001,7 @@ Partial Public Class MainForm
         ' Entry 123 maps to RadioStream123.msf in the relative "Radio Stations" folder. If
         ' that file is absent nothing changes, since no other block tests this text.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 123" Then
-            If File.Exists("Radio Stations\RadioStream123.msf") Then
+            If File.Exists("Radio Stations/RadioStream123.msf") Then
 
                 Dim realfile123 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream123.msf", System.Text.Encoding.UTF8)
                 Dim tx123 As RichTextBox = New RichTextBox()
@@ -3025,7 +3025,7 @@ Partial Public Class MainForm
         ' Entry 124: same steps as entry 1 against RadioStream124.msf. That file needs at
         ' least nine lines, with the ninth holding the address given to decoder.WebBrowser1.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 124" Then
-            If File.Exists("Radio Stations\RadioStream124.msf") Then
+            If File.Exists("Radio Stations/RadioStream124.msf") Then
 
                 Dim realfile124 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream124.msf", System.Text.Encoding.UTF8)
                 Dim tx124 As RichTextBox = New RichTextBox()
@@ -3050,7 +3050,7 @@ Partial Public Class MainForm
         ' RadioStream125.msf is read. This test runs on every click, whatever matched before
         ' it.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 125" Then
-            If File.Exists("Radio Stations\RadioStream125.msf") Then
+            If File.Exists("Radio Stations/RadioStream125.msf") Then
 
                 Dim realfile125 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream125.msf", System.Text.Encoding.UTF8)
                 Dim tx125 As RichTextBox = New RichTextBox()
@@ -3074,7 +3074,7 @@ Partial Public Class MainForm
         ' Entry 126: only the exact text "FavoriteStation9 == 126" reaches here. It loads
         ' "Radio Stations\RadioStream126.msf" with the same nine-line layout as entry 1.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 126" Then
-            If File.Exists("Radio Stations\RadioStream126.msf") Then
+            If File.Exists("Radio Stations/RadioStream126.msf") Then
 
                 Dim realfile126 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream126.msf", System.Text.Encoding.UTF8)
                 Dim tx126 As RichTextBox = New RichTextBox()
@@ -3098,7 +3098,7 @@ Partial Public Class MainForm
         ' Entry 127 maps to RadioStream127.msf in the relative "Radio Stations" folder. If
         ' that file is absent nothing changes, since no other block tests this text.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 127" Then
-            If File.Exists("Radio Stations\RadioStream127.msf") Then
+            If File.Exists("Radio Stations/RadioStream127.msf") Then
 
                 Dim realfile127 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream127.msf", System.Text.Encoding.UTF8)
                 Dim tx127 As RichTextBox = New RichTextBox()
@@ -3122,7 +3122,7 @@ Partial Public Class MainForm
         ' Entry 128: same steps as entry 1 against RadioStream128.msf. That file needs at
         ' least nine lines, with the ninth holding the address given to decoder.WebBrowser1.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 128" Then
-            If File.Exists("Radio Stations\RadioStream128.msf") Then
+            If File.Exists("Radio Stations/RadioStream128.msf") Then
 
                 Dim realfile128 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream128.msf", System.Text.Encoding.UTF8)
                 Dim tx128 As RichTextBox = New RichTextBox()
@@ -3147,7 +3147,7 @@ Partial Public Class MainForm
         ' RadioStream129.msf is read. This test runs on every click, whatever matched before
         ' it.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 129" Then
-            If File.Exists("Radio Stations\RadioStream129.msf") Then
+            If File.Exists("Radio Stations/RadioStream129.msf") Then
 
                 Dim realfile129 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream129.msf", System.Text.Encoding.UTF8)
                 Dim tx129 As RichTextBox = New RichTextBox()
@@ -3171,7 +3171,7 @@ Partial Public Class MainForm
         ' Entry 130: only the exact text "FavoriteStation9 == 130" reaches here. It loads
         ' "Radio Stations\RadioStream130.msf" with the same nine-line layout as entry 1.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 130" Then
-            If File.Exists("Radio Stations\RadioStream130.msf") Then
+            If File.Exists("Radio Stations/RadioStream130.msf") Then
 
                 Dim realfile130 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream130.msf", System.Text.Encoding.UTF8)
                 Dim tx130 As RichTextBox = New RichTextBox()
@@ -3195,7 +3195,7 @@ Partial Public Class MainForm
         ' Entry 131 maps to RadioStream131.msf in the relative "Radio Stations" folder. If
         ' that file is absent nothing changes, since no other block tests this text.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 131" Then
-            If File.Exists("Radio Stations\RadioStream131.msf") Then
+            If File.Exists("Radio Stations/RadioStream131.msf") Then
 
                 Dim realfile131 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream131.msf", System.Text.Encoding.UTF8)
                 Dim tx131 As RichTextBox = New RichTextBox()
@@ -3219,7 +3219,7 @@ Partial Public Class MainForm
         ' Entry 132: same steps as entry 1 against RadioStream132.msf. That file needs at
         ' least nine lines, with the ninth holding the address given to decoder.WebBrowser1.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 132" Then
-            If File.Exists("Radio Stations\RadioStream132.msf") Then
+            If File.Exists("Radio Stations/RadioStream132.msf") Then
 
                 Dim realfile132 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream132.msf", System.Text.Encoding.UTF8)
                 Dim tx132 As RichTextBox = New RichTextBox()
@@ -3244,7 +3244,7 @@ Partial Public Class MainForm
         ' RadioStream133.msf is read. This test runs on every click, whatever matched before
         ' it.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 133" Then
-            If File.Exists("Radio Stations\RadioStream133.msf") Then
+            If File.Exists("Radio Stations/RadioStream133.msf") Then
 
                 Dim realfile133 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream133.msf", System.Text.Encoding.UTF8)
                 Dim tx133 As RichTextBox = New RichTextBox()
@@ -3268,7 +3268,7 @@ Partial Public Class MainForm
         ' Entry 134: only the exact text "FavoriteStation9 == 134" reaches here. It loads
         ' "Radio Stations\RadioStream134.msf" with the same nine-line layout as entry 1.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 134" Then
-            If File.Exists("Radio Stations\RadioStream134.msf") Then
+            If File.Exists("Radio Stations/RadioStream134.msf") Then
 
                 Dim realfile134 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream134.msf", System.Text.Encoding.UTF8)
                 Dim tx134 As RichTextBox = New RichTextBox()
@@ -3292,7 +3292,7 @@ Partial Public Class MainForm
         ' Entry 135 maps to RadioStream135.msf in the relative "Radio Stations" folder. If
         ' that file is absent nothing changes, since no other block tests this text.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 135" Then
-            If File.Exists("Radio Stations\RadioStream135.msf") Then
+            If File.Exists("Radio Stations/RadioStream135.msf") Then
 
                 Dim realfile135 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream135.msf", System.Text.Encoding.UTF8)
                 Dim tx135 As RichTextBox = New RichTextBox()
@@ -3316,7 +3316,7 @@ Partial Public Class MainForm
         ' Entry 136: same steps as entry 1 against RadioStream136.msf. That file needs at
         ' least nine lines, with the ninth holding the address given to decoder.WebBrowser1.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 136" Then
-            If File.Exists("Radio Stations\RadioStream136.msf") Then
+            If File.Exists("Radio Stations/RadioStream136.msf") Then
 
                 Dim realfile136 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream136.msf", System.Text.Encoding.UTF8)
                 Dim tx136 As RichTextBox = New RichTextBox()
@@ -3341,7 +3341,7 @@ Partial Public Class MainForm
         ' RadioStream137.msf is read. This test runs on every click, whatever matched before
         ' it.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 137" Then
-            If File.Exists("Radio Stations\RadioStream137.msf") Then
+            If File.Exists("Radio Stations/RadioStream137.msf") Then
 
                 Dim realfile137 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream137.msf", System.Text.Encoding.UTF8)
                 Dim tx137 As RichTextBox = New RichTextBox()
@@ -3365,7 +3365,7 @@ Partial Public Class MainForm
         ' Entry 138 is the last one. Text naming 0, a number above 138, or any other wording
         ' matches no block, so the click changes nothing beyond what Button20's handler did.
         If RichTextBox1.Lines(10).ToString = "FavoriteStation9 == 138" Then
-            If File.Exists("Radio Stations\RadioStream138.msf") Then
+            If File.Exists("Radio Stations/RadioStream138.msf") Then
 
                 Dim realfile138 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream138.msf", System.Text.Encoding.UTF8)
                 Dim tx138 As RichTextBox = New RichTextBox()

@@ -25,7 +25,7 @@ Partial Public Class MainForm
             ' relative, so it resolves against the process's current directory, which need not be
             ' the program's folder. File.Exists also returns False when the path cannot be
             ' accessed.
-            If System.IO.File.Exists("Radio Stations\RadioStream1.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream1.msf") = True Then
                 ' The whole file is read at once as UTF-8. This call can still throw if the file
                 ' is removed or locked between the check above and this read.
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream1.msf", System.Text.Encoding.UTF8)
@@ -65,7 +65,7 @@ Partial Public Class MainForm
             ' Only the exact text "FavoriteStation1 == 2" reaches this file, RadioStream2.msf, and
             ' the two numbers must stay equal. Each block keeps its own file and lines locals
             ' inside its If. Layout and failure cases follow station 1.
-            If System.IO.File.Exists("Radio Stations\RadioStream2.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream2.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream2.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -90,7 +90,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 3" Then
             ' Plays RadioStream3.msf when the third line reads exactly "FavoriteStation1 == 3";
             ' keep both numbers in step. A missing file changes nothing on screen.
-            If System.IO.File.Exists("Radio Stations\RadioStream3.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream3.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream3.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -115,7 +115,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 4" Then
             ' Selected by "FavoriteStation1 == 4" only, with no padding or leading zero. Reads
             ' RadioStream4.msf, which needs nine lines like the file for station 1.
-            If System.IO.File.Exists("Radio Stations\RadioStream4.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream4.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream4.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -140,7 +140,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 5" Then
             ' Only the exact text "FavoriteStation1 == 5" reaches this file, RadioStream5.msf, and
             ' the two numbers must stay equal. Layout and failure cases follow station 1.
-            If System.IO.File.Exists("Radio Stations\RadioStream5.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream5.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream5.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -165,7 +165,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 6" Then
             ' Plays RadioStream6.msf when the third line reads exactly "FavoriteStation1 == 6";
             ' keep both numbers in step. A missing file changes nothing on screen.
-            If System.IO.File.Exists("Radio Stations\RadioStream6.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream6.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream6.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -190,7 +190,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 7" Then
             ' Selected by "FavoriteStation1 == 7" only, with no padding or leading zero. Reads
             ' RadioStream7.msf, which needs nine lines like the file for station 1.
-            If System.IO.File.Exists("Radio Stations\RadioStream7.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream7.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream7.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -214,7 +214,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 8" Then
             ' Only the exact text "FavoriteStation1 == 8" reaches this file, RadioStream8.msf, and
             ' the two numbers must stay equal. Layout and failure cases follow station 1.
-            If System.IO.File.Exists("Radio Stations\RadioStream8.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream8.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream8.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -239,7 +239,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 9" Then
             ' Plays RadioStream9.msf when the third line reads exactly "FavoriteStation1 == 9";
             ' keep both numbers in step. A missing file changes nothing on screen.
-            If System.IO.File.Exists("Radio Stations\RadioStream9.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream9.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream9.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -265,7 +265,7 @@ Partial Public Class MainForm
             ' Selected by "FavoriteStation1 == 10" only; "FavoriteStation1 == 010" and
             ' "FavoriteStation1 == 1" do not reach it. Reads RadioStream10.msf, which needs nine
             ' lines like the file for station 1.
-            If System.IO.File.Exists("Radio Stations\RadioStream10.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream10.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream10.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -289,7 +289,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 11" Then
             ' Only the exact text "FavoriteStation1 == 11" reaches this file, RadioStream11.msf,
             ' and the two numbers must stay equal. Layout and failure cases follow station 1.
-            If System.IO.File.Exists("Radio Stations\RadioStream11.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream11.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream11.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -313,7 +313,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 12" Then
             ' Plays RadioStream12.msf when the third line reads exactly "FavoriteStation1 == 12";
             ' keep both numbers in step. A missing file changes nothing on screen.
-            If System.IO.File.Exists("Radio Stations\RadioStream12.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream12.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream12.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -337,7 +337,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 13" Then
             ' Selected by "FavoriteStation1 == 13" only, with no padding or leading zero. Reads
             ' RadioStream13.msf, which needs nine lines like the file for station 1.
-            If System.IO.File.Exists("Radio Stations\RadioStream13.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream13.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream13.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -361,7 +361,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 14" Then
             ' Only the exact text "FavoriteStation1 == 14" reaches this file, RadioStream14.msf,
             ' and the two numbers must stay equal. Layout and failure cases follow station 1.
-            If System.IO.File.Exists("Radio Stations\RadioStream14.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream14.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream14.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -385,7 +385,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 15" Then
             ' Plays RadioStream15.msf when the third line reads exactly "FavoriteStation1 == 15";
             ' keep both numbers in step. A missing file changes nothing on screen.
-            If System.IO.File.Exists("Radio Stations\RadioStream15.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream15.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream15.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -409,7 +409,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 16" Then
             ' Selected by "FavoriteStation1 == 16" only, with no padding or leading zero. Reads
             ' RadioStream16.msf, which needs nine lines like the file for station 1.
-            If System.IO.File.Exists("Radio Stations\RadioStream16.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream16.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream16.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -433,7 +433,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 17" Then
             ' Only the exact text "FavoriteStation1 == 17" reaches this file, RadioStream17.msf,
             ' and the two numbers must stay equal. Layout and failure cases follow station 1.
-            If System.IO.File.Exists("Radio Stations\RadioStream17.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream17.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream17.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -457,7 +457,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 18" Then
             ' Plays RadioStream18.msf when the third line reads exactly "FavoriteStation1 == 18";
             ' keep both numbers in step. A missing file changes nothing on screen.
-            If System.IO.File.Exists("Radio Stations\RadioStream18.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream18.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream18.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -481,7 +481,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 19" Then
             ' Selected by "FavoriteStation1 == 19" only, with no padding or leading zero. Reads
             ' RadioStream19.msf, which needs nine lines like the file for station 1.
-            If System.IO.File.Exists("Radio Stations\RadioStream19.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream19.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream19.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -505,7 +505,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 20" Then
             ' Only the exact text "FavoriteStation1 == 20" reaches this file, RadioStream20.msf,
             ' and the two numbers must stay equal. Layout and failure cases follow station 1.
-            If System.IO.File.Exists("Radio Stations\RadioStream20.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream20.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream20.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -529,7 +529,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 21" Then
             ' Plays RadioStream21.msf when the third line reads exactly "FavoriteStation1 == 21";
             ' keep both numbers in step. A missing file changes nothing on screen.
-            If System.IO.File.Exists("Radio Stations\RadioStream21.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream21.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream21.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -553,7 +553,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 22" Then
             ' Selected by "FavoriteStation1 == 22" only, with no padding or leading zero. Reads
             ' RadioStream22.msf, which needs nine lines like the file for station 1.
-            If System.IO.File.Exists("Radio Stations\RadioStream22.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream22.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream22.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -577,7 +577,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 23" Then
             ' Only the exact text "FavoriteStation1 == 23" reaches this file, RadioStream23.msf,
             ' and the two numbers must stay equal. Layout and failure cases follow station 1.
-            If System.IO.File.Exists("Radio Stations\RadioStream23.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream23.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream23.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -601,7 +601,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 24" Then
             ' Plays RadioStream24.msf when the third line reads exactly "FavoriteStation1 == 24";
             ' keep both numbers in step. A missing file changes nothing on screen.
-            If System.IO.File.Exists("Radio Stations\RadioStream24.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream24.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream24.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -625,7 +625,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 25" Then
             ' Selected by "FavoriteStation1 == 25" only, with no padding or leading zero. Reads
             ' RadioStream25.msf, which needs nine lines like the file for station 1.
-            If System.IO.File.Exists("Radio Stations\RadioStream25.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream25.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream25.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -649,7 +649,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 26" Then
             ' Only the exact text "FavoriteStation1 == 26" reaches this file, RadioStream26.msf,
             ' and the two numbers must stay equal. Layout and failure cases follow station 1.
-            If System.IO.File.Exists("Radio Stations\RadioStream26.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream26.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream26.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -673,7 +673,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 27" Then
             ' Plays RadioStream27.msf when the third line reads exactly "FavoriteStation1 == 27";
             ' keep both numbers in step. A missing file changes nothing on screen.
-            If System.IO.File.Exists("Radio Stations\RadioStream27.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream27.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream27.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -697,7 +697,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 28" Then
             ' Selected by "FavoriteStation1 == 28" only, with no padding or leading zero. Reads
             ' RadioStream28.msf, which needs nine lines like the file for station 1.
-            If System.IO.File.Exists("Radio Stations\RadioStream28.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream28.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream28.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -721,7 +721,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 29" Then
             ' Only the exact text "FavoriteStation1 == 29" reaches this file, RadioStream29.msf,
             ' and the two numbers must stay equal. Layout and failure cases follow station 1.
-            If System.IO.File.Exists("Radio Stations\RadioStream29.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream29.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream29.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -745,7 +745,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 30" Then
             ' Plays RadioStream30.msf when the third line reads exactly "FavoriteStation1 == 30";
             ' keep both numbers in step. A missing file changes nothing on screen.
-            If System.IO.File.Exists("Radio Stations\RadioStream30.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream30.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream30.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -769,7 +769,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 31" Then
             ' Selected by "FavoriteStation1 == 31" only, with no padding or leading zero. Reads
             ' RadioStream31.msf, which needs nine lines like the file for station 1.
-            If System.IO.File.Exists("Radio Stations\RadioStream31.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream31.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream31.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -793,7 +793,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 32" Then
             ' Only the exact text "FavoriteStation1 == 32" reaches this file, RadioStream32.msf,
             ' and the two numbers must stay equal. Layout and failure cases follow station 1.
-            If System.IO.File.Exists("Radio Stations\RadioStream32.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream32.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream32.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -817,7 +817,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 33" Then
             ' Plays RadioStream33.msf when the third line reads exactly "FavoriteStation1 == 33";
             ' keep both numbers in step. A missing file changes nothing on screen.
-            If System.IO.File.Exists("Radio Stations\RadioStream33.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream33.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream33.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -841,7 +841,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 34" Then
             ' Selected by "FavoriteStation1 == 34" only, with no padding or leading zero. Reads
             ' RadioStream34.msf, which needs nine lines like the file for station 1.
-            If System.IO.File.Exists("Radio Stations\RadioStream34.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream34.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream34.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -865,7 +865,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 35" Then
             ' Only the exact text "FavoriteStation1 == 35" reaches this file, RadioStream35.msf,
             ' and the two numbers must stay equal. Layout and failure cases follow station 1.
-            If System.IO.File.Exists("Radio Stations\RadioStream35.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream35.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream35.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -889,7 +889,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 36" Then
             ' Plays RadioStream36.msf when the third line reads exactly "FavoriteStation1 == 36";
             ' keep both numbers in step. A missing file changes nothing on screen.
-            If System.IO.File.Exists("Radio Stations\RadioStream36.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream36.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream36.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -913,7 +913,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 37" Then
             ' Selected by "FavoriteStation1 == 37" only, with no padding or leading zero. Reads
             ' RadioStream37.msf, which needs nine lines like the file for station 1.
-            If System.IO.File.Exists("Radio Stations\RadioStream37.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream37.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream37.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -937,7 +937,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 38" Then
             ' Only the exact text "FavoriteStation1 == 38" reaches this file, RadioStream38.msf,
             ' and the two numbers must stay equal. Layout and failure cases follow station 1.
-            If System.IO.File.Exists("Radio Stations\RadioStream38.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream38.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream38.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -961,7 +961,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 39" Then
             ' Plays RadioStream39.msf when the third line reads exactly "FavoriteStation1 == 39";
             ' keep both numbers in step. A missing file changes nothing on screen.
-            If System.IO.File.Exists("Radio Stations\RadioStream39.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream39.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream39.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -985,7 +985,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 40" Then
             ' Selected by "FavoriteStation1 == 40" only, with no padding or leading zero. Reads
             ' RadioStream40.msf, which needs nine lines like the file for station 1.
-            If System.IO.File.Exists("Radio Stations\RadioStream40.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream40.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream40.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -1009,7 +1009,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 41" Then
             ' Only the exact text "FavoriteStation1 == 41" reaches this file, RadioStream41.msf,
             ' and the two numbers must stay equal. Layout and failure cases follow station 1.
-            If System.IO.File.Exists("Radio Stations\RadioStream41.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream41.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream41.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -1033,7 +1033,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 42" Then
             ' Plays RadioStream42.msf when the third line reads exactly "FavoriteStation1 == 42";
             ' keep both numbers in step. A missing file changes nothing on screen.
-            If System.IO.File.Exists("Radio Stations\RadioStream42.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream42.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream42.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -1057,7 +1057,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 43" Then
             ' Selected by "FavoriteStation1 == 43" only, with no padding or leading zero. Reads
             ' RadioStream43.msf, which needs nine lines like the file for station 1.
-            If System.IO.File.Exists("Radio Stations\RadioStream43.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream43.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream43.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -1081,7 +1081,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 44" Then
             ' Only the exact text "FavoriteStation1 == 44" reaches this file, RadioStream44.msf,
             ' and the two numbers must stay equal. Layout and failure cases follow station 1.
-            If System.IO.File.Exists("Radio Stations\RadioStream44.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream44.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream44.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -1105,7 +1105,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 45" Then
             ' Plays RadioStream45.msf when the third line reads exactly "FavoriteStation1 == 45";
             ' keep both numbers in step. A missing file changes nothing on screen.
-            If System.IO.File.Exists("Radio Stations\RadioStream45.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream45.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream45.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -1129,7 +1129,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 46" Then
             ' Selected by "FavoriteStation1 == 46" only, with no padding or leading zero. Reads
             ' RadioStream46.msf, which needs nine lines like the file for station 1.
-            If System.IO.File.Exists("Radio Stations\RadioStream46.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream46.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream46.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -1153,7 +1153,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 47" Then
             ' Only the exact text "FavoriteStation1 == 47" reaches this file, RadioStream47.msf,
             ' and the two numbers must stay equal. Layout and failure cases follow station 1.
-            If System.IO.File.Exists("Radio Stations\RadioStream47.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream47.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream47.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -1177,7 +1177,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 48" Then
             ' Plays RadioStream48.msf when the third line reads exactly "FavoriteStation1 == 48";
             ' keep both numbers in step. A missing file changes nothing on screen.
-            If System.IO.File.Exists("Radio Stations\RadioStream48.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream48.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream48.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -1201,7 +1201,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 49" Then
             ' Selected by "FavoriteStation1 == 49" only, with no padding or leading zero. Reads
             ' RadioStream49.msf, which needs nine lines like the file for station 1.
-            If System.IO.File.Exists("Radio Stations\RadioStream49.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream49.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream49.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -1225,7 +1225,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 50" Then
             ' Only the exact text "FavoriteStation1 == 50" reaches this file, RadioStream50.msf,
             ' and the two numbers must stay equal. Layout and failure cases follow station 1.
-            If System.IO.File.Exists("Radio Stations\RadioStream50.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream50.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream50.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -1249,7 +1249,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 51" Then
             ' Plays RadioStream51.msf when the third line reads exactly "FavoriteStation1 == 51";
             ' keep both numbers in step. A missing file changes nothing on screen.
-            If System.IO.File.Exists("Radio Stations\RadioStream51.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream51.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream51.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -1273,7 +1273,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 52" Then
             ' Selected by "FavoriteStation1 == 52" only, with no padding or leading zero. Reads
             ' RadioStream52.msf, which needs nine lines like the file for station 1.
-            If System.IO.File.Exists("Radio Stations\RadioStream52.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream52.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream52.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -1297,7 +1297,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 53" Then
             ' Only the exact text "FavoriteStation1 == 53" reaches this file, RadioStream53.msf,
             ' and the two numbers must stay equal. Layout and failure cases follow station 1.
-            If System.IO.File.Exists("Radio Stations\RadioStream53.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream53.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream53.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -1321,7 +1321,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 54" Then
             ' Plays RadioStream54.msf when the third line reads exactly "FavoriteStation1 == 54";
             ' keep both numbers in step. A missing file changes nothing on screen.
-            If System.IO.File.Exists("Radio Stations\RadioStream54.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream54.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream54.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -1345,7 +1345,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 55" Then
             ' Selected by "FavoriteStation1 == 55" only, with no padding or leading zero. Reads
             ' RadioStream55.msf, which needs nine lines like the file for station 1.
-            If System.IO.File.Exists("Radio Stations\RadioStream55.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream55.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream55.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -1369,7 +1369,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 56" Then
             ' Only the exact text "FavoriteStation1 == 56" reaches this file, RadioStream56.msf,
             ' and the two numbers must stay equal. Layout and failure cases follow station 1.
-            If System.IO.File.Exists("Radio Stations\RadioStream56.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream56.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream56.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -1393,7 +1393,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 57" Then
             ' Plays RadioStream57.msf when the third line reads exactly "FavoriteStation1 == 57";
             ' keep both numbers in step. A missing file changes nothing on screen.
-            If System.IO.File.Exists("Radio Stations\RadioStream57.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream57.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream57.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -1417,7 +1417,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 58" Then
             ' Selected by "FavoriteStation1 == 58" only, with no padding or leading zero. Reads
             ' RadioStream58.msf, which needs nine lines like the file for station 1.
-            If System.IO.File.Exists("Radio Stations\RadioStream58.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream58.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream58.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -1441,7 +1441,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 59" Then
             ' Only the exact text "FavoriteStation1 == 59" reaches this file, RadioStream59.msf,
             ' and the two numbers must stay equal. Layout and failure cases follow station 1.
-            If System.IO.File.Exists("Radio Stations\RadioStream59.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream59.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream59.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -1465,7 +1465,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 60" Then
             ' Plays RadioStream60.msf when the third line reads exactly "FavoriteStation1 == 60";
             ' keep both numbers in step. A missing file changes nothing on screen.
-            If System.IO.File.Exists("Radio Stations\RadioStream60.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream60.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream60.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -1489,7 +1489,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 61" Then
             ' Selected by "FavoriteStation1 == 61" only, with no padding or leading zero. Reads
             ' RadioStream61.msf, which needs nine lines like the file for station 1.
-            If System.IO.File.Exists("Radio Stations\RadioStream61.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream61.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream61.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -1513,7 +1513,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 62" Then
             ' Only the exact text "FavoriteStation1 == 62" reaches this file, RadioStream62.msf,
             ' and the two numbers must stay equal. Layout and failure cases follow station 1.
-            If System.IO.File.Exists("Radio Stations\RadioStream62.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream62.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream62.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -1537,7 +1537,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 63" Then
             ' Plays RadioStream63.msf when the third line reads exactly "FavoriteStation1 == 63";
             ' keep both numbers in step. A missing file changes nothing on screen.
-            If System.IO.File.Exists("Radio Stations\RadioStream63.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream63.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream63.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -1561,7 +1561,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 64" Then
             ' Selected by "FavoriteStation1 == 64" only, with no padding or leading zero. Reads
             ' RadioStream64.msf, which needs nine lines like the file for station 1.
-            If System.IO.File.Exists("Radio Stations\RadioStream64.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream64.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream64.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -1585,7 +1585,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 65" Then
             ' Only the exact text "FavoriteStation1 == 65" reaches this file, RadioStream65.msf,
             ' and the two numbers must stay equal. Layout and failure cases follow station 1.
-            If System.IO.File.Exists("Radio Stations\RadioStream65.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream65.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream65.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -1609,7 +1609,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 66" Then
             ' Plays RadioStream66.msf when the third line reads exactly "FavoriteStation1 == 66";
             ' keep both numbers in step. A missing file changes nothing on screen.
-            If System.IO.File.Exists("Radio Stations\RadioStream66.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream66.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream66.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -1633,7 +1633,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 67" Then
             ' Selected by "FavoriteStation1 == 67" only, with no padding or leading zero. Reads
             ' RadioStream67.msf, which needs nine lines like the file for station 1.
-            If System.IO.File.Exists("Radio Stations\RadioStream67.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream67.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream67.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -1657,7 +1657,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 68" Then
             ' Only the exact text "FavoriteStation1 == 68" reaches this file, RadioStream68.msf,
             ' and the two numbers must stay equal. Layout and failure cases follow station 1.
-            If System.IO.File.Exists("Radio Stations\RadioStream68.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream68.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream68.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -1681,7 +1681,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 69" Then
             ' Plays RadioStream69.msf when the third line reads exactly "FavoriteStation1 == 69";
             ' keep both numbers in step. A missing file changes nothing on screen.
-            If System.IO.File.Exists("Radio Stations\RadioStream69.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream69.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream69.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -1705,7 +1705,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 70" Then
             ' Selected by "FavoriteStation1 == 70" only, with no padding or leading zero. Reads
             ' RadioStream70.msf, which needs nine lines like the file for station 1.
-            If System.IO.File.Exists("Radio Stations\RadioStream70.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream70.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream70.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -1729,7 +1729,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 71" Then
             ' Only the exact text "FavoriteStation1 == 71" reaches this file, RadioStream71.msf,
             ' and the two numbers must stay equal. Layout and failure cases follow station 1.
-            If System.IO.File.Exists("Radio Stations\RadioStream71.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream71.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream71.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -1753,7 +1753,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 72" Then
             ' Plays RadioStream72.msf when the third line reads exactly "FavoriteStation1 == 72";
             ' keep both numbers in step. A missing file changes nothing on screen.
-            If System.IO.File.Exists("Radio Stations\RadioStream72.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream72.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream72.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -1778,7 +1778,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 73" Then
             ' Selected by "FavoriteStation1 == 73" only, with no padding or leading zero. Reads
             ' RadioStream73.msf, which needs nine lines like the file for station 1.
-            If System.IO.File.Exists("Radio Stations\RadioStream73.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream73.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream73.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -1803,7 +1803,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 74" Then
             ' Only the exact text "FavoriteStation1 == 74" reaches this file, RadioStream74.msf,
             ' and the two numbers must stay equal. Layout and failure cases follow station 1.
-            If System.IO.File.Exists("Radio Stations\RadioStream74.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream74.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream74.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -1828,7 +1828,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 75" Then
             ' Plays RadioStream75.msf when the third line reads exactly "FavoriteStation1 == 75";
             ' keep both numbers in step. A missing file changes nothing on screen.
-            If System.IO.File.Exists("Radio Stations\RadioStream75.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream75.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream75.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -1853,7 +1853,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 76" Then
             ' Selected by "FavoriteStation1 == 76" only, with no padding or leading zero. Reads
             ' RadioStream76.msf, which needs nine lines like the file for station 1.
-            If System.IO.File.Exists("Radio Stations\RadioStream76.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream76.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream76.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -1878,7 +1878,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 77" Then
             ' Only the exact text "FavoriteStation1 == 77" reaches this file, RadioStream77.msf,
             ' and the two numbers must stay equal. Layout and failure cases follow station 1.
-            If System.IO.File.Exists("Radio Stations\RadioStream77.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream77.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream77.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -1903,7 +1903,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 78" Then
             ' Plays RadioStream78.msf when the third line reads exactly "FavoriteStation1 == 78";
             ' keep both numbers in step. A missing file changes nothing on screen.
-            If System.IO.File.Exists("Radio Stations\RadioStream78.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream78.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream78.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -1928,7 +1928,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 79" Then
             ' Selected by "FavoriteStation1 == 79" only, with no padding or leading zero. Reads
             ' RadioStream79.msf, which needs nine lines like the file for station 1.
-            If System.IO.File.Exists("Radio Stations\RadioStream79.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream79.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream79.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -1953,7 +1953,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 80" Then
             ' Only the exact text "FavoriteStation1 == 80" reaches this file, RadioStream80.msf,
             ' and the two numbers must stay equal. Layout and failure cases follow station 1.
-            If System.IO.File.Exists("Radio Stations\RadioStream80.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream80.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream80.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -1978,7 +1978,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 81" Then
             ' Plays RadioStream81.msf when the third line reads exactly "FavoriteStation1 == 81";
             ' keep both numbers in step. A missing file changes nothing on screen.
-            If System.IO.File.Exists("Radio Stations\RadioStream81.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream81.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream81.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -2003,7 +2003,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 82" Then
             ' Selected by "FavoriteStation1 == 82" only, with no padding or leading zero. Reads
             ' RadioStream82.msf, which needs nine lines like the file for station 1.
-            If System.IO.File.Exists("Radio Stations\RadioStream82.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream82.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream82.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -2028,7 +2028,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 83" Then
             ' Only the exact text "FavoriteStation1 == 83" reaches this file, RadioStream83.msf,
             ' and the two numbers must stay equal. Layout and failure cases follow station 1.
-            If System.IO.File.Exists("Radio Stations\RadioStream83.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream83.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream83.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -2053,7 +2053,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 84" Then
             ' Plays RadioStream84.msf when the third line reads exactly "FavoriteStation1 == 84";
             ' keep both numbers in step. A missing file changes nothing on screen.
-            If System.IO.File.Exists("Radio Stations\RadioStream84.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream84.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream84.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -2078,7 +2078,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 85" Then
             ' Selected by "FavoriteStation1 == 85" only, with no padding or leading zero. Reads
             ' RadioStream85.msf, which needs nine lines like the file for station 1.
-            If System.IO.File.Exists("Radio Stations\RadioStream85.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream85.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream85.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -2103,7 +2103,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 86" Then
             ' Only the exact text "FavoriteStation1 == 86" reaches this file, RadioStream86.msf,
             ' and the two numbers must stay equal. Layout and failure cases follow station 1.
-            If System.IO.File.Exists("Radio Stations\RadioStream86.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream86.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream86.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -2128,7 +2128,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 87" Then
             ' Plays RadioStream87.msf when the third line reads exactly "FavoriteStation1 == 87";
             ' keep both numbers in step. A missing file changes nothing on screen.
-            If System.IO.File.Exists("Radio Stations\RadioStream87.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream87.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream87.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -2153,7 +2153,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 88" Then
             ' Selected by "FavoriteStation1 == 88" only, with no padding or leading zero. Reads
             ' RadioStream88.msf, which needs nine lines like the file for station 1.
-            If System.IO.File.Exists("Radio Stations\RadioStream88.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream88.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream88.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -2178,7 +2178,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 89" Then
             ' Only the exact text "FavoriteStation1 == 89" reaches this file, RadioStream89.msf,
             ' and the two numbers must stay equal. Layout and failure cases follow station 1.
-            If System.IO.File.Exists("Radio Stations\RadioStream89.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream89.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream89.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -2203,7 +2203,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 90" Then
             ' Plays RadioStream90.msf when the third line reads exactly "FavoriteStation1 == 90";
             ' keep both numbers in step. A missing file changes nothing on screen.
-            If System.IO.File.Exists("Radio Stations\RadioStream90.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream90.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream90.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -2228,7 +2228,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 91" Then
             ' Selected by "FavoriteStation1 == 91" only, with no padding or leading zero. Reads
             ' RadioStream91.msf, which needs nine lines like the file for station 1.
-            If System.IO.File.Exists("Radio Stations\RadioStream91.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream91.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream91.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -2253,7 +2253,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 92" Then
             ' Only the exact text "FavoriteStation1 == 92" reaches this file, RadioStream92.msf,
             ' and the two numbers must stay equal. Layout and failure cases follow station 1.
-            If System.IO.File.Exists("Radio Stations\RadioStream92.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream92.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream92.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -2278,7 +2278,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 93" Then
             ' Plays RadioStream93.msf when the third line reads exactly "FavoriteStation1 == 93";
             ' keep both numbers in step. A missing file changes nothing on screen.
-            If System.IO.File.Exists("Radio Stations\RadioStream93.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream93.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream93.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -2303,7 +2303,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 94" Then
             ' Selected by "FavoriteStation1 == 94" only, with no padding or leading zero. Reads
             ' RadioStream94.msf, which needs nine lines like the file for station 1.
-            If System.IO.File.Exists("Radio Stations\RadioStream94.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream94.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream94.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -2328,7 +2328,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 95" Then
             ' Only the exact text "FavoriteStation1 == 95" reaches this file, RadioStream95.msf,
             ' and the two numbers must stay equal. Layout and failure cases follow station 1.
-            If System.IO.File.Exists("Radio Stations\RadioStream95.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream95.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream95.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -2353,7 +2353,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 96" Then
             ' Plays RadioStream96.msf when the third line reads exactly "FavoriteStation1 == 96";
             ' keep both numbers in step. A missing file changes nothing on screen.
-            If System.IO.File.Exists("Radio Stations\RadioStream96.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream96.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream96.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -2378,7 +2378,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 97" Then
             ' Selected by "FavoriteStation1 == 97" only, with no padding or leading zero. Reads
             ' RadioStream97.msf, which needs nine lines like the file for station 1.
-            If System.IO.File.Exists("Radio Stations\RadioStream97.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream97.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream97.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -2403,7 +2403,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 98" Then
             ' Only the exact text "FavoriteStation1 == 98" reaches this file, RadioStream98.msf,
             ' and the two numbers must stay equal. Layout and failure cases follow station 1.
-            If System.IO.File.Exists("Radio Stations\RadioStream98.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream98.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream98.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -2428,7 +2428,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 99" Then
             ' Plays RadioStream99.msf when the third line reads exactly "FavoriteStation1 == 99";
             ' keep both numbers in step. A missing file changes nothing on screen.
-            If System.IO.File.Exists("Radio Stations\RadioStream99.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream99.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream99.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -2454,7 +2454,7 @@ Partial Public Class MainForm
             ' Needs all three digits, "FavoriteStation1 == 100"; the text "FavoriteStation1 == 10"
             ' selects station 10 instead. Reads RadioStream100.msf, which needs nine lines like
             ' the file for station 1.
-            If System.IO.File.Exists("Radio Stations\RadioStream100.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream100.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream100.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -2479,7 +2479,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 101" Then
             ' Only the exact text "FavoriteStation1 == 101" reaches this file, RadioStream101.msf,
             ' and the two numbers must stay equal. Layout and failure cases follow station 1.
-            If System.IO.File.Exists("Radio Stations\RadioStream101.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream101.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream101.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -2504,7 +2504,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 102" Then
             ' Plays RadioStream102.msf when the third line reads exactly "FavoriteStation1 ==
             ' 102"; keep both numbers in step. A missing file changes nothing on screen.
-            If System.IO.File.Exists("Radio Stations\RadioStream102.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream102.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream102.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -2529,7 +2529,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 103" Then
             ' Selected by "FavoriteStation1 == 103" only, with no padding or leading zero. Reads
             ' RadioStream103.msf, which needs nine lines like the file for station 1.
-            If System.IO.File.Exists("Radio Stations\RadioStream103.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream103.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream103.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -2554,7 +2554,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 104" Then
             ' Only the exact text "FavoriteStation1 == 104" reaches this file, RadioStream104.msf,
             ' and the two numbers must stay equal. Layout and failure cases follow station 1.
-            If System.IO.File.Exists("Radio Stations\RadioStream104.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream104.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream104.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -2579,7 +2579,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 105" Then
             ' Plays RadioStream105.msf when the third line reads exactly "FavoriteStation1 ==
             ' 105"; keep both numbers in step. A missing file changes nothing on screen.
-            If System.IO.File.Exists("Radio Stations\RadioStream105.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream105.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream105.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -2604,7 +2604,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 106" Then
             ' Selected by "FavoriteStation1 == 106" only, with no padding or leading zero. Reads
             ' RadioStream106.msf, which needs nine lines like the file for station 1.
-            If System.IO.File.Exists("Radio Stations\RadioStream106.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream106.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream106.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -2629,7 +2629,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 107" Then
             ' Only the exact text "FavoriteStation1 == 107" reaches this file, RadioStream107.msf,
             ' and the two numbers must stay equal. Layout and failure cases follow station 1.
-            If System.IO.File.Exists("Radio Stations\RadioStream107.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream107.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream107.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -2654,7 +2654,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 108" Then
             ' Plays RadioStream108.msf when the third line reads exactly "FavoriteStation1 ==
             ' 108"; keep both numbers in step. A missing file changes nothing on screen.
-            If System.IO.File.Exists("Radio Stations\RadioStream108.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream108.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream108.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -2679,7 +2679,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 109" Then
             ' Selected by "FavoriteStation1 == 109" only, with no padding or leading zero. Reads
             ' RadioStream109.msf, which needs nine lines like the file for station 1.
-            If System.IO.File.Exists("Radio Stations\RadioStream109.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream109.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream109.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -2704,7 +2704,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 110" Then
             ' Only the exact text "FavoriteStation1 == 110" reaches this file, RadioStream110.msf,
             ' and the two numbers must stay equal. Layout and failure cases follow station 1.
-            If System.IO.File.Exists("Radio Stations\RadioStream110.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream110.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream110.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -2729,7 +2729,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 111" Then
             ' Plays RadioStream111.msf when the third line reads exactly "FavoriteStation1 ==
             ' 111"; keep both numbers in step. A missing file changes nothing on screen.
-            If System.IO.File.Exists("Radio Stations\RadioStream111.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream111.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream111.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -2754,7 +2754,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 112" Then
             ' Selected by "FavoriteStation1 == 112" only, with no padding or leading zero. Reads
             ' RadioStream112.msf, which needs nine lines like the file for station 1.
-            If System.IO.File.Exists("Radio Stations\RadioStream112.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream112.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream112.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -2779,7 +2779,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 113" Then
             ' Only the exact text "FavoriteStation1 == 113" reaches this file, RadioStream113.msf,
             ' and the two numbers must stay equal. Layout and failure cases follow station 1.
-            If System.IO.File.Exists("Radio Stations\RadioStream113.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream113.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream113.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -2804,7 +2804,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 114" Then
             ' Plays RadioStream114.msf when the third line reads exactly "FavoriteStation1 ==
             ' 114"; keep both numbers in step. A missing file changes nothing on screen.
-            If System.IO.File.Exists("Radio Stations\RadioStream114.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream114.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream114.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -2829,7 +2829,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 115" Then
             ' Selected by "FavoriteStation1 == 115" only, with no padding or leading zero. Reads
             ' RadioStream115.msf, which needs nine lines like the file for station 1.
-            If System.IO.File.Exists("Radio Stations\RadioStream115.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream115.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream115.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -2854,7 +2854,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 116" Then
             ' Only the exact text "FavoriteStation1 == 116" reaches this file, RadioStream116.msf,
             ' and the two numbers must stay equal. Layout and failure cases follow station 1.
-            If System.IO.File.Exists("Radio Stations\RadioStream116.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream116.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream116.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -2879,7 +2879,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 117" Then
             ' Plays RadioStream117.msf when the third line reads exactly "FavoriteStation1 ==
             ' 117"; keep both numbers in step. A missing file changes nothing on screen.
-            If System.IO.File.Exists("Radio Stations\RadioStream117.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream117.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream117.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -2904,7 +2904,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 118" Then
             ' Selected by "FavoriteStation1 == 118" only, with no padding or leading zero. Reads
             ' RadioStream118.msf, which needs nine lines like the file for station 1.
-            If System.IO.File.Exists("Radio Stations\RadioStream118.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream118.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream118.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -2929,7 +2929,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 119" Then
             ' Only the exact text "FavoriteStation1 == 119" reaches this file, RadioStream119.msf,
             ' and the two numbers must stay equal. Layout and failure cases follow station 1.
-            If System.IO.File.Exists("Radio Stations\RadioStream119.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream119.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream119.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -2954,7 +2954,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 120" Then
             ' Plays RadioStream120.msf when the third line reads exactly "FavoriteStation1 ==
             ' 120"; keep both numbers in step. A missing file changes nothing on screen.
-            If System.IO.File.Exists("Radio Stations\RadioStream120.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream120.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream120.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -2979,7 +2979,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 121" Then
             ' Selected by "FavoriteStation1 == 121" only, with no padding or leading zero. Reads
             ' RadioStream121.msf, which needs nine lines like the file for station 1.
-            If System.IO.File.Exists("Radio Stations\RadioStream121.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream121.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream121.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -3004,7 +3004,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 122" Then
             ' Only the exact text "FavoriteStation1 == 122" reaches this file, RadioStream122.msf,
             ' and the two numbers must stay equal. Layout and failure cases follow station 1.
-            If System.IO.File.Exists("Radio Stations\RadioStream122.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream122.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream122.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -3029,7 +3029,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 123" Then
             ' Plays RadioStream123.msf when the third line reads exactly "FavoriteStation1 ==
             ' 123"; keep both numbers in step. A missing file changes nothing on screen.
-            If System.IO.File.Exists("Radio Stations\RadioStream123.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream123.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream123.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -3054,7 +3054,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 124" Then
             ' Selected by "FavoriteStation1 == 124" only, with no padding or leading zero. Reads
             ' RadioStream124.msf, which needs nine lines like the file for station 1.
-            If System.IO.File.Exists("Radio Stations\RadioStream124.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream124.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream124.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -3079,7 +3079,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 125" Then
             ' Only the exact text "FavoriteStation1 == 125" reaches this file, RadioStream125.msf,
             ' and the two numbers must stay equal. Layout and failure cases follow station 1.
-            If System.IO.File.Exists("Radio Stations\RadioStream125.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream125.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream125.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -3104,7 +3104,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 126" Then
             ' Plays RadioStream126.msf when the third line reads exactly "FavoriteStation1 ==
             ' 126"; keep both numbers in step. A missing file changes nothing on screen.
-            If System.IO.File.Exists("Radio Stations\RadioStream126.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream126.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream126.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -3129,7 +3129,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 127" Then
             ' Selected by "FavoriteStation1 == 127" only, with no padding or leading zero. Reads
             ' RadioStream127.msf, which needs nine lines like the file for station 1.
-            If System.IO.File.Exists("Radio Stations\RadioStream127.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream127.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream127.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -3154,7 +3154,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 128" Then
             ' Only the exact text "FavoriteStation1 == 128" reaches this file, RadioStream128.msf,
             ' and the two numbers must stay equal. Layout and failure cases follow station 1.
-            If System.IO.File.Exists("Radio Stations\RadioStream128.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream128.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream128.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -3179,7 +3179,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 129" Then
             ' Plays RadioStream129.msf when the third line reads exactly "FavoriteStation1 ==
             ' 129"; keep both numbers in step. A missing file changes nothing on screen.
-            If System.IO.File.Exists("Radio Stations\RadioStream129.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream129.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream129.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -3204,7 +3204,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 130" Then
             ' Selected by "FavoriteStation1 == 130" only, with no padding or leading zero. Reads
             ' RadioStream130.msf, which needs nine lines like the file for station 1.
-            If System.IO.File.Exists("Radio Stations\RadioStream130.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream130.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream130.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -3229,7 +3229,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 131" Then
             ' Only the exact text "FavoriteStation1 == 131" reaches this file, RadioStream131.msf,
             ' and the two numbers must stay equal. Layout and failure cases follow station 1.
-            If System.IO.File.Exists("Radio Stations\RadioStream131.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream131.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream131.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -3254,7 +3254,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 132" Then
             ' Plays RadioStream132.msf when the third line reads exactly "FavoriteStation1 ==
             ' 132"; keep both numbers in step. A missing file changes nothing on screen.
-            If System.IO.File.Exists("Radio Stations\RadioStream132.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream132.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream132.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -3279,7 +3279,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 133" Then
             ' Selected by "FavoriteStation1 == 133" only, with no padding or leading zero. Reads
             ' RadioStream133.msf, which needs nine lines like the file for station 1.
-            If System.IO.File.Exists("Radio Stations\RadioStream133.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream133.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream133.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -3304,7 +3304,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 134" Then
             ' Only the exact text "FavoriteStation1 == 134" reaches this file, RadioStream134.msf,
             ' and the two numbers must stay equal. Layout and failure cases follow station 1.
-            If System.IO.File.Exists("Radio Stations\RadioStream134.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream134.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream134.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -3329,7 +3329,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 135" Then
             ' Plays RadioStream135.msf when the third line reads exactly "FavoriteStation1 ==
             ' 135"; keep both numbers in step. A missing file changes nothing on screen.
-            If System.IO.File.Exists("Radio Stations\RadioStream135.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream135.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream135.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -3354,7 +3354,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 136" Then
             ' Selected by "FavoriteStation1 == 136" only, with no padding or leading zero. Reads
             ' RadioStream136.msf, which needs nine lines like the file for station 1.
-            If System.IO.File.Exists("Radio Stations\RadioStream136.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream136.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream136.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -3379,7 +3379,7 @@ Partial Public Class MainForm
         If RichTextBox1.Lines(2).ToString = "FavoriteStation1 == 137" Then
             ' Only the exact text "FavoriteStation1 == 137" reaches this file, RadioStream137.msf,
             ' and the two numbers must stay equal. Layout and failure cases follow station 1.
-            If System.IO.File.Exists("Radio Stations\RadioStream137.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream137.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream137.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
@@ -3405,7 +3405,7 @@ Partial Public Class MainForm
             ' Highest number handled: "FavoriteStation1 == 138" reads RadioStream138.msf. Any
             ' larger N, such as 139, matches no block, so clicking leaves everything as Button20's
             ' click left it.
-            If System.IO.File.Exists("Radio Stations\RadioStream138.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream138.msf") = True Then
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream138.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file

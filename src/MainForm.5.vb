@@ -24,7 +24,7 @@ Partial Public Class MainForm
             ' The relative path resolves against the process's current directory, not the folder
             ' of the executable. If those differ, the file counts as missing and this slot is
             ' skipped without any message. Exists also returns False for a path it cannot access.
-            If System.IO.File.Exists("Radio Stations\RadioStream1.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream1.msf") Then
                 ' Reads the whole file as UTF-8. If the file is removed or locked after the Exists
                 ' check, this throws, and nothing in this method catches it.
                 Dim Loaddata1 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream1.msf", System.Text.Encoding.UTF8)
@@ -67,7 +67,7 @@ Partial Public Class MainForm
 
         ' Slot 2 maps to Radio Stations\RadioStream2.msf, relative to the current directory.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 2" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream2.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream2.msf") Then
                 Dim Loaddata2 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream2.msf", System.Text.Encoding.UTF8)
 
                 Dim FavoriteArray2 As New RichTextBox
@@ -96,7 +96,7 @@ Partial Public Class MainForm
 
         ' Slot 3 needs the exact line "FavoriteStation4 == 3" and loads RadioStream3.msf.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 3" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream3.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream3.msf") Then
                 Dim Loaddata3 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream3.msf", System.Text.Encoding.UTF8)
 
                 Dim FavoriteArray3 As New RichTextBox
@@ -126,7 +126,7 @@ Partial Public Class MainForm
         ' Only "FavoriteStation4 == 4" selects RadioStream4.msf; a leading zero or an extra space
         ' matches nothing.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 4" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream4.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream4.msf") Then
                 Dim Loaddata4 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream4.msf", System.Text.Encoding.UTF8)
 
                 Dim FavoriteArray4 As New RichTextBox
@@ -154,7 +154,7 @@ Partial Public Class MainForm
 
         ' Slot 5 maps to Radio Stations\RadioStream5.msf, relative to the current directory.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 5" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream5.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream5.msf") Then
                 Dim Loaddata5 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream5.msf", System.Text.Encoding.UTF8)
 
                 Dim FavoriteArray5 As New RichTextBox
@@ -184,7 +184,7 @@ Partial Public Class MainForm
         ' Slot 6 needs the exact line "FavoriteStation4 == 6" and loads RadioStream6.msf.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 6" Then
             ' Without RadioStream6.msf, the labels, the player and the list stay as they were.
-            If System.IO.File.Exists("Radio Stations\RadioStream6.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream6.msf") Then
                 Dim Loaddata6 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream6.msf", System.Text.Encoding.UTF8)
 
                 Dim FavoriteArray6 As New RichTextBox
@@ -212,7 +212,7 @@ Partial Public Class MainForm
         ' Only "FavoriteStation4 == 7" selects RadioStream7.msf; a leading zero or an extra space
         ' matches nothing.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 7" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream7.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream7.msf") Then
                 ' RadioStream7.msf is read again on every click, so saved edits apply the next
                 ' time.
                 Dim Loaddata7 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream7.msf", System.Text.Encoding.UTF8)
@@ -241,7 +241,7 @@ Partial Public Class MainForm
 
         ' Slot 8 maps to Radio Stations\RadioStream8.msf, relative to the current directory.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 8" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream8.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream8.msf") Then
                 Dim Loaddata8 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream8.msf", System.Text.Encoding.UTF8)
 
                 Dim FavoriteArray8 As New RichTextBox
@@ -270,7 +270,7 @@ Partial Public Class MainForm
 
         ' Slot 9 needs the exact line "FavoriteStation4 == 9" and loads RadioStream9.msf.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 9" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream9.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream9.msf") Then
                 Dim Loaddata9 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream9.msf", System.Text.Encoding.UTF8)
 
                 Dim FavoriteArray9 As New RichTextBox
@@ -300,7 +300,7 @@ Partial Public Class MainForm
         ' Only "FavoriteStation4 == 10" selects RadioStream10.msf; a leading zero or an extra
         ' space matches nothing.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 10" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream10.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream10.msf") Then
                 Dim Loaddata10 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream10.msf", System.Text.Encoding.UTF8)
 
                 Dim FavoriteArray10 As New RichTextBox
@@ -328,7 +328,7 @@ Partial Public Class MainForm
 
         ' Slot 11 maps to Radio Stations\RadioStream11.msf, relative to the current directory.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 11" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream11.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream11.msf") Then
                 Dim Loaddata11 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream11.msf", System.Text.Encoding.UTF8)
 
                 Dim FavoriteArray11 As New RichTextBox
@@ -358,7 +358,7 @@ Partial Public Class MainForm
         ' Slot 12 needs the exact line "FavoriteStation4 == 12" and loads RadioStream12.msf.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 12" Then
             ' Without RadioStream12.msf, the labels, the player and the list stay as they were.
-            If System.IO.File.Exists("Radio Stations\RadioStream12.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream12.msf") Then
                 Dim Loaddata12 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream12.msf", System.Text.Encoding.UTF8)
 
                 Dim FavoriteArray12 As New RichTextBox
@@ -386,7 +386,7 @@ Partial Public Class MainForm
         ' Only "FavoriteStation4 == 13" selects RadioStream13.msf; a leading zero or an extra
         ' space matches nothing.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 13" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream13.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream13.msf") Then
                 ' RadioStream13.msf is read again on every click, so saved edits apply the next
                 ' time.
                 Dim Loaddata13 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream13.msf", System.Text.Encoding.UTF8)
@@ -415,7 +415,7 @@ Partial Public Class MainForm
 
         ' Slot 14 maps to Radio Stations\RadioStream14.msf, relative to the current directory.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 14" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream14.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream14.msf") Then
                 Dim Loaddata14 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream14.msf", System.Text.Encoding.UTF8)
 
                 Dim FavoriteArray14 As New RichTextBox
@@ -444,7 +444,7 @@ Partial Public Class MainForm
 
         ' Slot 15 needs the exact line "FavoriteStation4 == 15" and loads RadioStream15.msf.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 15" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream15.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream15.msf") Then
                 Dim Loaddata15 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream15.msf", System.Text.Encoding.UTF8)
 
                 Dim FavoriteArray15 As New RichTextBox
@@ -474,7 +474,7 @@ Partial Public Class MainForm
         ' Only "FavoriteStation4 == 16" selects RadioStream16.msf; a leading zero or an extra
         ' space matches nothing.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 16" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream16.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream16.msf") Then
                 Dim Loaddata16 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream16.msf", System.Text.Encoding.UTF8)
 
                 Dim FavoriteArray16 As New RichTextBox
@@ -502,7 +502,7 @@ Partial Public Class MainForm
 
         ' Slot 17 maps to Radio Stations\RadioStream17.msf, relative to the current directory.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 17" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream17.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream17.msf") Then
                 Dim Loaddata17 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream17.msf", System.Text.Encoding.UTF8)
 
                 Dim FavoriteArray17 As New RichTextBox
@@ -532,7 +532,7 @@ Partial Public Class MainForm
         ' Slot 18 needs the exact line "FavoriteStation4 == 18" and loads RadioStream18.msf.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 18" Then
             ' Without RadioStream18.msf, the labels, the player and the list stay as they were.
-            If System.IO.File.Exists("Radio Stations\RadioStream18.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream18.msf") Then
                 Dim Loaddata18 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream18.msf", System.Text.Encoding.UTF8)
 
                 Dim FavoriteArray18 As New RichTextBox
@@ -560,7 +560,7 @@ Partial Public Class MainForm
         ' Only "FavoriteStation4 == 19" selects RadioStream19.msf; a leading zero or an extra
         ' space matches nothing.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 19" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream19.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream19.msf") Then
                 ' RadioStream19.msf is read again on every click, so saved edits apply the next
                 ' time.
                 Dim Loaddata19 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream19.msf", System.Text.Encoding.UTF8)
@@ -589,7 +589,7 @@ Partial Public Class MainForm
 
         ' Slot 20 maps to Radio Stations\RadioStream20.msf, relative to the current directory.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 20" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream20.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream20.msf") Then
                 Dim Loaddata20 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream20.msf", System.Text.Encoding.UTF8)
 
                 Dim FavoriteArray20 As New RichTextBox
@@ -618,7 +618,7 @@ Partial Public Class MainForm
 
         ' Slot 21 needs the exact line "FavoriteStation4 == 21" and loads RadioStream21.msf.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 21" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream21.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream21.msf") Then
                 Dim Loaddata21 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream21.msf", System.Text.Encoding.UTF8)
 
                 Dim FavoriteArray21 As New RichTextBox
@@ -648,7 +648,7 @@ Partial Public Class MainForm
         ' Only "FavoriteStation4 == 22" selects RadioStream22.msf; a leading zero or an extra
         ' space matches nothing.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 22" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream22.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream22.msf") Then
                 Dim Loaddata22 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream22.msf", System.Text.Encoding.UTF8)
 
                 Dim FavoriteArray22 As New RichTextBox
@@ -676,7 +676,7 @@ Partial Public Class MainForm
 
         ' Slot 23 maps to Radio Stations\RadioStream23.msf, relative to the current directory.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 23" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream23.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream23.msf") Then
                 Dim Loaddata23 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream23.msf", System.Text.Encoding.UTF8)
 
                 Dim FavoriteArray23 As New RichTextBox
@@ -706,7 +706,7 @@ Partial Public Class MainForm
         ' Slot 24 needs the exact line "FavoriteStation4 == 24" and loads RadioStream24.msf.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 24" Then
             ' Without RadioStream24.msf, the labels, the player and the list stay as they were.
-            If System.IO.File.Exists("Radio Stations\RadioStream24.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream24.msf") Then
                 Dim Loaddata24 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream24.msf", System.Text.Encoding.UTF8)
 
                 Dim FavoriteArray24 As New RichTextBox
@@ -734,7 +734,7 @@ Partial Public Class MainForm
         ' Only "FavoriteStation4 == 25" selects RadioStream25.msf; a leading zero or an extra
         ' space matches nothing.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 25" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream25.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream25.msf") Then
                 ' RadioStream25.msf is read again on every click, so saved edits apply the next
                 ' time.
                 Dim Loaddata25 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream25.msf", System.Text.Encoding.UTF8)
@@ -763,7 +763,7 @@ Partial Public Class MainForm
 
         ' Slot 26 maps to Radio Stations\RadioStream26.msf, relative to the current directory.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 26" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream26.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream26.msf") Then
                 Dim Loaddata26 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream26.msf", System.Text.Encoding.UTF8)
 
                 Dim FavoriteArray26 As New RichTextBox
@@ -792,7 +792,7 @@ Partial Public Class MainForm
 
         ' Slot 27 needs the exact line "FavoriteStation4 == 27" and loads RadioStream27.msf.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 27" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream27.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream27.msf") Then
                 Dim Loaddata27 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream27.msf", System.Text.Encoding.UTF8)
 
                 Dim FavoriteArray27 As New RichTextBox
@@ -822,7 +822,7 @@ Partial Public Class MainForm
         ' Only "FavoriteStation4 == 28" selects RadioStream28.msf; a leading zero or an extra
         ' space matches nothing.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 28" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream28.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream28.msf") Then
                 Dim Loaddata28 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream28.msf", System.Text.Encoding.UTF8)
 
                 Dim FavoriteArray28 As New RichTextBox
@@ -850,7 +850,7 @@ Partial Public Class MainForm
 
         ' Slot 29 maps to Radio Stations\RadioStream29.msf, relative to the current directory.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 29" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream29.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream29.msf") Then
                 Dim Loaddata29 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream29.msf", System.Text.Encoding.UTF8)
 
                 Dim FavoriteArray29 As New RichTextBox
@@ -880,7 +880,7 @@ Partial Public Class MainForm
         ' Slot 30 needs the exact line "FavoriteStation4 == 30" and loads RadioStream30.msf.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 30" Then
             ' Without RadioStream30.msf, the labels, the player and the list stay as they were.
-            If System.IO.File.Exists("Radio Stations\RadioStream30.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream30.msf") Then
                 Dim Loaddata30 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream30.msf", System.Text.Encoding.UTF8)
 
                 Dim FavoriteArray30 As New RichTextBox
@@ -908,7 +908,7 @@ Partial Public Class MainForm
         ' Only "FavoriteStation4 == 31" selects RadioStream31.msf; a leading zero or an extra
         ' space matches nothing.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 31" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream31.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream31.msf") Then
                 ' RadioStream31.msf is read again on every click, so saved edits apply the next
                 ' time.
                 Dim Loaddata31 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream31.msf", System.Text.Encoding.UTF8)
@@ -937,7 +937,7 @@ Partial Public Class MainForm
 
         ' Slot 32 maps to Radio Stations\RadioStream32.msf, relative to the current directory.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 32" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream32.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream32.msf") Then
                 Dim Loaddata32 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream32.msf", System.Text.Encoding.UTF8)
 
                 Dim FavoriteArray32 As New RichTextBox
@@ -966,7 +966,7 @@ Partial Public Class MainForm
 
         ' Slot 33 needs the exact line "FavoriteStation4 == 33" and loads RadioStream33.msf.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 33" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream33.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream33.msf") Then
                 Dim Loaddata33 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream33.msf", System.Text.Encoding.UTF8)
 
                 Dim FavoriteArray33 As New RichTextBox
@@ -996,7 +996,7 @@ Partial Public Class MainForm
         ' Only "FavoriteStation4 == 34" selects RadioStream34.msf; a leading zero or an extra
         ' space matches nothing.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 34" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream34.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream34.msf") Then
                 Dim Loaddata34 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream34.msf", System.Text.Encoding.UTF8)
 
                 Dim FavoriteArray34 As New RichTextBox
@@ -1024,7 +1024,7 @@ Partial Public Class MainForm
 
         ' Slot 35 maps to Radio Stations\RadioStream35.msf, relative to the current directory.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 35" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream35.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream35.msf") Then
                 Dim Loaddata35 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream35.msf", System.Text.Encoding.UTF8)
 
                 Dim FavoriteArray35 As New RichTextBox
@@ -1054,7 +1054,7 @@ Partial Public Class MainForm
         ' Slot 36 needs the exact line "FavoriteStation4 == 36" and loads RadioStream36.msf.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 36" Then
             ' Without RadioStream36.msf, the labels, the player and the list stay as they were.
-            If System.IO.File.Exists("Radio Stations\RadioStream36.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream36.msf") Then
                 Dim Loaddata36 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream36.msf", System.Text.Encoding.UTF8)
 
                 Dim FavoriteArray36 As New RichTextBox
@@ -1082,7 +1082,7 @@ Partial Public Class MainForm
         ' Only "FavoriteStation4 == 37" selects RadioStream37.msf; a leading zero or an extra
         ' space matches nothing.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 37" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream37.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream37.msf") Then
                 ' RadioStream37.msf is read again on every click, so saved edits apply the next
                 ' time.
                 Dim Loaddata37 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream37.msf", System.Text.Encoding.UTF8)
@@ -1111,7 +1111,7 @@ Partial Public Class MainForm
 
         ' Slot 38 maps to Radio Stations\RadioStream38.msf, relative to the current directory.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 38" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream38.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream38.msf") Then
                 Dim Loaddata38 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream38.msf", System.Text.Encoding.UTF8)
 
                 Dim FavoriteArray38 As New RichTextBox
@@ -1140,7 +1140,7 @@ Partial Public Class MainForm
 
         ' Slot 39 needs the exact line "FavoriteStation4 == 39" and loads RadioStream39.msf.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 39" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream39.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream39.msf") Then
                 Dim Loaddata39 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream39.msf", System.Text.Encoding.UTF8)
 
                 Dim FavoriteArray39 As New RichTextBox
@@ -1170,7 +1170,7 @@ Partial Public Class MainForm
         ' Only "FavoriteStation4 == 40" selects RadioStream40.msf; a leading zero or an extra
         ' space matches nothing.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 40" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream40.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream40.msf") Then
                 Dim Loaddata40 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream40.msf", System.Text.Encoding.UTF8)
 
                 Dim FavoriteArray40 As New RichTextBox
@@ -1198,7 +1198,7 @@ Partial Public Class MainForm
 
         ' Slot 41 maps to Radio Stations\RadioStream41.msf, relative to the current directory.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 41" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream41.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream41.msf") Then
                 Dim Loaddata41 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream41.msf", System.Text.Encoding.UTF8)
 
                 Dim FavoriteArray41 As New RichTextBox
@@ -1228,7 +1228,7 @@ Partial Public Class MainForm
         ' Slot 42 needs the exact line "FavoriteStation4 == 42" and loads RadioStream42.msf.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 42" Then
             ' Without RadioStream42.msf, the labels, the player and the list stay as they were.
-            If System.IO.File.Exists("Radio Stations\RadioStream42.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream42.msf") Then
                 Dim Loaddata42 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream42.msf", System.Text.Encoding.UTF8)
 
                 Dim FavoriteArray42 As New RichTextBox
@@ -1256,7 +1256,7 @@ Partial Public Class MainForm
         ' Only "FavoriteStation4 == 43" selects RadioStream43.msf; a leading zero or an extra
         ' space matches nothing.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 43" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream43.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream43.msf") Then
                 ' RadioStream43.msf is read again on every click, so saved edits apply the next
                 ' time.
                 Dim Loaddata43 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream43.msf", System.Text.Encoding.UTF8)
@@ -1285,7 +1285,7 @@ Partial Public Class MainForm
 
         ' Slot 44 maps to Radio Stations\RadioStream44.msf, relative to the current directory.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 44" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream44.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream44.msf") Then
                 Dim Loaddata44 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream44.msf", System.Text.Encoding.UTF8)
 
                 Dim FavoriteArray44 As New RichTextBox
@@ -1314,7 +1314,7 @@ Partial Public Class MainForm
 
         ' Slot 45 needs the exact line "FavoriteStation4 == 45" and loads RadioStream45.msf.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 45" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream45.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream45.msf") Then
                 Dim Loaddata45 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream45.msf", System.Text.Encoding.UTF8)
 
                 Dim FavoriteArray45 As New RichTextBox
@@ -1344,7 +1344,7 @@ Partial Public Class MainForm
         ' Only "FavoriteStation4 == 46" selects RadioStream46.msf; a leading zero or an extra
         ' space matches nothing.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 46" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream46.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream46.msf") Then
                 Dim Loaddata46 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream46.msf", System.Text.Encoding.UTF8)
 
                 Dim FavoriteArray46 As New RichTextBox
@@ -1372,7 +1372,7 @@ Partial Public Class MainForm
 
         ' Slot 47 maps to Radio Stations\RadioStream47.msf, relative to the current directory.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 47" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream47.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream47.msf") Then
                 Dim Loaddata47 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream47.msf", System.Text.Encoding.UTF8)
 
                 Dim FavoriteArray47 As New RichTextBox
@@ -1402,7 +1402,7 @@ Partial Public Class MainForm
         ' Slot 48 needs the exact line "FavoriteStation4 == 48" and loads RadioStream48.msf.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 48" Then
             ' Without RadioStream48.msf, the labels, the player and the list stay as they were.
-            If System.IO.File.Exists("Radio Stations\RadioStream48.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream48.msf") Then
                 Dim Loaddata48 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream48.msf", System.Text.Encoding.UTF8)
 
                 Dim FavoriteArray48 As New RichTextBox
@@ -1430,7 +1430,7 @@ Partial Public Class MainForm
         ' Only "FavoriteStation4 == 49" selects RadioStream49.msf; a leading zero or an extra
         ' space matches nothing.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 49" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream49.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream49.msf") Then
                 ' RadioStream49.msf is read again on every click, so saved edits apply the next
                 ' time.
                 Dim Loaddata49 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream49.msf", System.Text.Encoding.UTF8)
@@ -1459,7 +1459,7 @@ Partial Public Class MainForm
 
         ' Slot 50 maps to Radio Stations\RadioStream50.msf, relative to the current directory.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 50" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream50.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream50.msf") Then
                 Dim Loaddata50 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream50.msf", System.Text.Encoding.UTF8)
 
                 Dim FavoriteArray50 As New RichTextBox
@@ -1488,7 +1488,7 @@ Partial Public Class MainForm
 
         ' Slot 51 needs the exact line "FavoriteStation4 == 51" and loads RadioStream51.msf.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 51" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream51.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream51.msf") Then
                 Dim Loaddata51 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream51.msf", System.Text.Encoding.UTF8)
 
                 Dim FavoriteArray51 As New RichTextBox
@@ -1518,7 +1518,7 @@ Partial Public Class MainForm
         ' Only "FavoriteStation4 == 52" selects RadioStream52.msf; a leading zero or an extra
         ' space matches nothing.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 52" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream52.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream52.msf") Then
                 Dim Loaddata52 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream52.msf", System.Text.Encoding.UTF8)
 
                 Dim FavoriteArray52 As New RichTextBox
@@ -1546,7 +1546,7 @@ Partial Public Class MainForm
 
         ' Slot 53 maps to Radio Stations\RadioStream53.msf, relative to the current directory.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 53" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream53.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream53.msf") Then
                 Dim Loaddata53 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream53.msf", System.Text.Encoding.UTF8)
 
                 Dim FavoriteArray53 As New RichTextBox
@@ -1576,7 +1576,7 @@ Partial Public Class MainForm
         ' Slot 54 needs the exact line "FavoriteStation4 == 54" and loads RadioStream54.msf.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 54" Then
             ' Without RadioStream54.msf, the labels, the player and the list stay as they were.
-            If System.IO.File.Exists("Radio Stations\RadioStream54.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream54.msf") Then
                 Dim Loaddata54 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream54.msf", System.Text.Encoding.UTF8)
 
                 Dim FavoriteArray54 As New RichTextBox
@@ -1604,7 +1604,7 @@ Partial Public Class MainForm
         ' Only "FavoriteStation4 == 55" selects RadioStream55.msf; a leading zero or an extra
         ' space matches nothing.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 55" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream55.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream55.msf") Then
                 ' RadioStream55.msf is read again on every click, so saved edits apply the next
                 ' time.
                 Dim Loaddata55 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream55.msf", System.Text.Encoding.UTF8)
@@ -1633,7 +1633,7 @@ Partial Public Class MainForm
 
         ' Slot 56 maps to Radio Stations\RadioStream56.msf, relative to the current directory.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 56" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream56.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream56.msf") Then
                 Dim Loaddata56 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream56.msf", System.Text.Encoding.UTF8)
 
                 Dim FavoriteArray56 As New RichTextBox
@@ -1662,7 +1662,7 @@ Partial Public Class MainForm
 
         ' Slot 57 needs the exact line "FavoriteStation4 == 57" and loads RadioStream57.msf.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 57" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream57.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream57.msf") Then
                 Dim Loaddata57 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream57.msf", System.Text.Encoding.UTF8)
 
                 Dim FavoriteArray57 As New RichTextBox
@@ -1692,7 +1692,7 @@ Partial Public Class MainForm
         ' Only "FavoriteStation4 == 58" selects RadioStream58.msf; a leading zero or an extra
         ' space matches nothing.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 58" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream58.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream58.msf") Then
                 Dim Loaddata58 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream58.msf", System.Text.Encoding.UTF8)
 
                 Dim FavoriteArray58 As New RichTextBox
@@ -1720,7 +1720,7 @@ Partial Public Class MainForm
 
         ' Slot 59 maps to Radio Stations\RadioStream59.msf, relative to the current directory.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 59" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream59.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream59.msf") Then
                 Dim Loaddata59 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream59.msf", System.Text.Encoding.UTF8)
 
                 Dim FavoriteArray59 As New RichTextBox
@@ -1750,7 +1750,7 @@ Partial Public Class MainForm
         ' Slot 60 needs the exact line "FavoriteStation4 == 60" and loads RadioStream60.msf.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 60" Then
             ' Without RadioStream60.msf, the labels, the player and the list stay as they were.
-            If System.IO.File.Exists("Radio Stations\RadioStream60.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream60.msf") Then
                 Dim Loaddata60 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream60.msf", System.Text.Encoding.UTF8)
 
                 Dim FavoriteArray60 As New RichTextBox
@@ -1778,7 +1778,7 @@ Partial Public Class MainForm
         ' Only "FavoriteStation4 == 61" selects RadioStream61.msf; a leading zero or an extra
         ' space matches nothing.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 61" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream61.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream61.msf") Then
                 ' RadioStream61.msf is read again on every click, so saved edits apply the next
                 ' time.
                 Dim Loaddata61 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream61.msf", System.Text.Encoding.UTF8)
@@ -1807,7 +1807,7 @@ Partial Public Class MainForm
 
         ' Slot 62 maps to Radio Stations\RadioStream62.msf, relative to the current directory.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 62" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream62.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream62.msf") Then
                 Dim Loaddata62 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream62.msf", System.Text.Encoding.UTF8)
 
                 Dim FavoriteArray62 As New RichTextBox
@@ -1836,7 +1836,7 @@ Partial Public Class MainForm
 
         ' Slot 63 needs the exact line "FavoriteStation4 == 63" and loads RadioStream63.msf.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 63" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream63.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream63.msf") Then
                 Dim Loaddata63 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream63.msf", System.Text.Encoding.UTF8)
 
                 Dim FavoriteArray63 As New RichTextBox
@@ -1866,7 +1866,7 @@ Partial Public Class MainForm
         ' Only "FavoriteStation4 == 64" selects RadioStream64.msf; a leading zero or an extra
         ' space matches nothing.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 64" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream64.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream64.msf") Then
                 Dim Loaddata64 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream64.msf", System.Text.Encoding.UTF8)
 
                 Dim FavoriteArray64 As New RichTextBox
@@ -1894,7 +1894,7 @@ Partial Public Class MainForm
 
         ' Slot 65 maps to Radio Stations\RadioStream65.msf, relative to the current directory.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 65" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream65.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream65.msf") Then
                 Dim Loaddata65 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream65.msf", System.Text.Encoding.UTF8)
 
                 Dim FavoriteArray65 As New RichTextBox
@@ -1924,7 +1924,7 @@ Partial Public Class MainForm
         ' Slot 66 needs the exact line "FavoriteStation4 == 66" and loads RadioStream66.msf.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 66" Then
             ' Without RadioStream66.msf, the labels, the player and the list stay as they were.
-            If System.IO.File.Exists("Radio Stations\RadioStream66.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream66.msf") Then
                 Dim Loaddata66 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream66.msf", System.Text.Encoding.UTF8)
 
                 Dim FavoriteArray66 As New RichTextBox
@@ -1952,7 +1952,7 @@ Partial Public Class MainForm
         ' Only "FavoriteStation4 == 67" selects RadioStream67.msf; a leading zero or an extra
         ' space matches nothing.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 67" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream67.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream67.msf") Then
                 ' RadioStream67.msf is read again on every click, so saved edits apply the next
                 ' time.
                 Dim Loaddata67 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream67.msf", System.Text.Encoding.UTF8)
@@ -1981,7 +1981,7 @@ Partial Public Class MainForm
 
         ' Slot 68 maps to Radio Stations\RadioStream68.msf, relative to the current directory.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 68" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream68.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream68.msf") Then
                 Dim Loaddata68 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream68.msf", System.Text.Encoding.UTF8)
 
                 Dim FavoriteArray68 As New RichTextBox
@@ -2010,7 +2010,7 @@ Partial Public Class MainForm
 
         ' Slot 69 needs the exact line "FavoriteStation4 == 69" and loads RadioStream69.msf.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 69" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream69.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream69.msf") Then
                 Dim Loaddata69 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream69.msf", System.Text.Encoding.UTF8)
 
                 Dim FavoriteArray69 As New RichTextBox
@@ -2040,7 +2040,7 @@ Partial Public Class MainForm
         ' Only "FavoriteStation4 == 70" selects RadioStream70.msf; a leading zero or an extra
         ' space matches nothing.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 70" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream70.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream70.msf") Then
                 Dim Loaddata70 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream70.msf", System.Text.Encoding.UTF8)
 
                 Dim FavoriteArray70 As New RichTextBox
@@ -2068,7 +2068,7 @@ Partial Public Class MainForm
 
         ' Slot 71 maps to Radio Stations\RadioStream71.msf, relative to the current directory.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 71" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream71.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream71.msf") Then
                 Dim Loaddata71 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream71.msf", System.Text.Encoding.UTF8)
 
                 Dim FavoriteArray71 As New RichTextBox
@@ -2098,7 +2098,7 @@ Partial Public Class MainForm
         ' Slot 72 needs the exact line "FavoriteStation4 == 72" and loads RadioStream72.msf.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 72" Then
             ' Without RadioStream72.msf, the labels, the player and the list stay as they were.
-            If System.IO.File.Exists("Radio Stations\RadioStream72.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream72.msf") Then
                 Dim Loaddata72 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream72.msf", System.Text.Encoding.UTF8)
 
                 Dim FavoriteArray72 As New RichTextBox
@@ -2126,7 +2126,7 @@ Partial Public Class MainForm
         ' Only "FavoriteStation4 == 73" selects RadioStream73.msf; a leading zero or an extra
         ' space matches nothing.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 73" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream73.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream73.msf") Then
                 ' RadioStream73.msf is read again on every click, so saved edits apply the next
                 ' time.
                 Dim Loaddata73 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream73.msf", System.Text.Encoding.UTF8)
@@ -2155,7 +2155,7 @@ Partial Public Class MainForm
 
         ' Slot 74 maps to Radio Stations\RadioStream74.msf, relative to the current directory.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 74" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream74.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream74.msf") Then
                 Dim Loaddata74 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream74.msf", System.Text.Encoding.UTF8)
 
                 Dim FavoriteArray74 As New RichTextBox
@@ -2184,7 +2184,7 @@ Partial Public Class MainForm
 
         ' Slot 75 needs the exact line "FavoriteStation4 == 75" and loads RadioStream75.msf.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 75" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream75.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream75.msf") Then
                 Dim Loaddata75 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream75.msf", System.Text.Encoding.UTF8)
 
                 Dim FavoriteArray75 As New RichTextBox
@@ -2214,7 +2214,7 @@ Partial Public Class MainForm
         ' Only "FavoriteStation4 == 76" selects RadioStream76.msf; a leading zero or an extra
         ' space matches nothing.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 76" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream76.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream76.msf") Then
                 Dim Loaddata76 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream76.msf", System.Text.Encoding.UTF8)
 
                 Dim FavoriteArray76 As New RichTextBox
@@ -2242,7 +2242,7 @@ Partial Public Class MainForm
 
         ' Slot 77 maps to Radio Stations\RadioStream77.msf, relative to the current directory.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 77" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream77.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream77.msf") Then
                 Dim Loaddata77 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream77.msf", System.Text.Encoding.UTF8)
 
                 Dim FavoriteArray77 As New RichTextBox
@@ -2272,7 +2272,7 @@ Partial Public Class MainForm
         ' Slot 78 needs the exact line "FavoriteStation4 == 78" and loads RadioStream78.msf.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 78" Then
             ' Without RadioStream78.msf, the labels, the player and the list stay as they were.
-            If System.IO.File.Exists("Radio Stations\RadioStream78.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream78.msf") Then
                 Dim Loaddata78 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream78.msf", System.Text.Encoding.UTF8)
 
                 Dim FavoriteArray78 As New RichTextBox
@@ -2300,7 +2300,7 @@ Partial Public Class MainForm
         ' Only "FavoriteStation4 == 79" selects RadioStream79.msf; a leading zero or an extra
         ' space matches nothing.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 79" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream79.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream79.msf") Then
                 ' RadioStream79.msf is read again on every click, so saved edits apply the next
                 ' time.
                 Dim Loaddata79 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream79.msf", System.Text.Encoding.UTF8)
@@ -2329,7 +2329,7 @@ Partial Public Class MainForm
 
         ' Slot 80 maps to Radio Stations\RadioStream80.msf, relative to the current directory.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 80" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream80.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream80.msf") Then
                 Dim Loaddata80 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream80.msf", System.Text.Encoding.UTF8)
 
                 Dim FavoriteArray80 As New RichTextBox
@@ -2358,7 +2358,7 @@ Partial Public Class MainForm
 
         ' Slot 81 needs the exact line "FavoriteStation4 == 81" and loads RadioStream81.msf.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 81" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream81.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream81.msf") Then
                 Dim Loaddata81 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream81.msf", System.Text.Encoding.UTF8)
 
                 Dim FavoriteArray81 As New RichTextBox
@@ -2388,7 +2388,7 @@ Partial Public Class MainForm
         ' Only "FavoriteStation4 == 82" selects RadioStream82.msf; a leading zero or an extra
         ' space matches nothing.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 82" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream82.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream82.msf") Then
                 Dim Loaddata82 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream82.msf", System.Text.Encoding.UTF8)
 
                 Dim FavoriteArray82 As New RichTextBox
@@ -2416,7 +2416,7 @@ Partial Public Class MainForm
 
         ' Slot 83 maps to Radio Stations\RadioStream83.msf, relative to the current directory.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 83" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream83.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream83.msf") Then
                 Dim Loaddata83 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream83.msf", System.Text.Encoding.UTF8)
 
                 Dim FavoriteArray83 As New RichTextBox
@@ -2446,7 +2446,7 @@ Partial Public Class MainForm
         ' Slot 84 needs the exact line "FavoriteStation4 == 84" and loads RadioStream84.msf.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 84" Then
             ' Without RadioStream84.msf, the labels, the player and the list stay as they were.
-            If System.IO.File.Exists("Radio Stations\RadioStream84.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream84.msf") Then
                 Dim Loaddata84 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream84.msf", System.Text.Encoding.UTF8)
 
                 Dim FavoriteArray84 As New RichTextBox
@@ -2474,7 +2474,7 @@ Partial Public Class MainForm
         ' Only "FavoriteStation4 == 85" selects RadioStream85.msf; a leading zero or an extra
         ' space matches nothing.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 85" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream85.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream85.msf") Then
                 ' RadioStream85.msf is read again on every click, so saved edits apply the next
                 ' time.
                 Dim Loaddata85 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream85.msf", System.Text.Encoding.UTF8)
@@ -2503,7 +2503,7 @@ Partial Public Class MainForm
 
         ' Slot 86 maps to Radio Stations\RadioStream86.msf, relative to the current directory.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 86" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream86.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream86.msf") Then
                 Dim Loaddata86 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream86.msf", System.Text.Encoding.UTF8)
 
                 Dim FavoriteArray86 As New RichTextBox
@@ -2532,7 +2532,7 @@ Partial Public Class MainForm
 
         ' Slot 87 needs the exact line "FavoriteStation4 == 87" and loads RadioStream87.msf.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 87" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream87.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream87.msf") Then
                 Dim Loaddata87 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream87.msf", System.Text.Encoding.UTF8)
 
                 Dim FavoriteArray87 As New RichTextBox
@@ -2562,7 +2562,7 @@ Partial Public Class MainForm
         ' Only "FavoriteStation4 == 88" selects RadioStream88.msf; a leading zero or an extra
         ' space matches nothing.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 88" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream88.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream88.msf") Then
                 Dim Loaddata88 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream88.msf", System.Text.Encoding.UTF8)
 
                 Dim FavoriteArray88 As New RichTextBox
@@ -2590,7 +2590,7 @@ Partial Public Class MainForm
 
         ' Slot 89 maps to Radio Stations\RadioStream89.msf, relative to the current directory.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 89" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream89.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream89.msf") Then
                 Dim Loaddata89 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream89.msf", System.Text.Encoding.UTF8)
 
                 Dim FavoriteArray89 As New RichTextBox
@@ -2620,7 +2620,7 @@ Partial Public Class MainForm
         ' Slot 90 needs the exact line "FavoriteStation4 == 90" and loads RadioStream90.msf.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 90" Then
             ' Without RadioStream90.msf, the labels, the player and the list stay as they were.
-            If System.IO.File.Exists("Radio Stations\RadioStream90.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream90.msf") Then
                 Dim Loaddata90 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream90.msf", System.Text.Encoding.UTF8)
 
                 Dim FavoriteArray90 As New RichTextBox
@@ -2648,7 +2648,7 @@ Partial Public Class MainForm
         ' Only "FavoriteStation4 == 91" selects RadioStream91.msf; a leading zero or an extra
         ' space matches nothing.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 91" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream91.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream91.msf") Then
                 ' RadioStream91.msf is read again on every click, so saved edits apply the next
                 ' time.
                 Dim Loaddata91 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream91.msf", System.Text.Encoding.UTF8)
@@ -2677,7 +2677,7 @@ Partial Public Class MainForm
 
         ' Slot 92 maps to Radio Stations\RadioStream92.msf, relative to the current directory.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 92" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream92.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream92.msf") Then
                 Dim Loaddata92 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream92.msf", System.Text.Encoding.UTF8)
 
                 Dim FavoriteArray92 As New RichTextBox
@@ -2706,7 +2706,7 @@ Partial Public Class MainForm
 
         ' Slot 93 needs the exact line "FavoriteStation4 == 93" and loads RadioStream93.msf.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 93" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream93.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream93.msf") Then
                 Dim Loaddata93 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream93.msf", System.Text.Encoding.UTF8)
 
                 Dim FavoriteArray93 As New RichTextBox
@@ -2736,7 +2736,7 @@ Partial Public Class MainForm
         ' Only "FavoriteStation4 == 94" selects RadioStream94.msf; a leading zero or an extra
         ' space matches nothing.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 94" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream94.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream94.msf") Then
                 Dim Loaddata94 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream94.msf", System.Text.Encoding.UTF8)
 
                 Dim FavoriteArray94 As New RichTextBox
@@ -2764,7 +2764,7 @@ Partial Public Class MainForm
 
         ' Slot 95 maps to Radio Stations\RadioStream95.msf, relative to the current directory.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 95" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream95.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream95.msf") Then
                 Dim Loaddata95 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream95.msf", System.Text.Encoding.UTF8)
 
                 Dim FavoriteArray95 As New RichTextBox
@@ -2794,7 +2794,7 @@ Partial Public Class MainForm
         ' Slot 96 needs the exact line "FavoriteStation4 == 96" and loads RadioStream96.msf.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 96" Then
             ' Without RadioStream96.msf, the labels, the player and the list stay as they were.
-            If System.IO.File.Exists("Radio Stations\RadioStream96.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream96.msf") Then
                 Dim Loaddata96 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream96.msf", System.Text.Encoding.UTF8)
 
                 Dim FavoriteArray96 As New RichTextBox
@@ -2822,7 +2822,7 @@ Partial Public Class MainForm
         ' Only "FavoriteStation4 == 97" selects RadioStream97.msf; a leading zero or an extra
         ' space matches nothing.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 97" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream97.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream97.msf") Then
                 ' RadioStream97.msf is read again on every click, so saved edits apply the next
                 ' time.
                 Dim Loaddata97 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream97.msf", System.Text.Encoding.UTF8)
@@ -2851,7 +2851,7 @@ Partial Public Class MainForm
 
         ' Slot 98 maps to Radio Stations\RadioStream98.msf, relative to the current directory.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 98" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream98.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream98.msf") Then
                 Dim Loaddata98 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream98.msf", System.Text.Encoding.UTF8)
 
                 Dim FavoriteArray98 As New RichTextBox
@@ -2880,7 +2880,7 @@ Partial Public Class MainForm
 
         ' Slot 99 needs the exact line "FavoriteStation4 == 99" and loads RadioStream99.msf.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 99" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream99.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream99.msf") Then
                 Dim Loaddata99 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream99.msf", System.Text.Encoding.UTF8)
 
                 Dim FavoriteArray99 As New RichTextBox
@@ -2910,7 +2910,7 @@ Partial Public Class MainForm
         ' Only "FavoriteStation4 == 100" selects RadioStream100.msf; a leading zero or an extra
         ' space matches nothing.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 100" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream100.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream100.msf") Then
                 Dim Loaddata100 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream100.msf", System.Text.Encoding.UTF8)
 
                 Dim FavoriteArray100 As New RichTextBox
@@ -2939,7 +2939,7 @@ Partial Public Class MainForm
 
         ' Slot 101 maps to Radio Stations\RadioStream101.msf, relative to the current directory.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 101" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream101.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream101.msf") Then
                 Dim Loaddata101 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream101.msf", System.Text.Encoding.UTF8)
 
                 Dim FavoriteArray101 As New RichTextBox
@@ -2969,7 +2969,7 @@ Partial Public Class MainForm
         ' Slot 102 needs the exact line "FavoriteStation4 == 102" and loads RadioStream102.msf.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 102" Then
             ' Without RadioStream102.msf, the labels, the player and the list stay as they were.
-            If System.IO.File.Exists("Radio Stations\RadioStream102.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream102.msf") Then
                 Dim Loaddata102 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream102.msf", System.Text.Encoding.UTF8)
 
                 Dim FavoriteArray102 As New RichTextBox
@@ -2997,7 +2997,7 @@ Partial Public Class MainForm
         ' Only "FavoriteStation4 == 103" selects RadioStream103.msf; a leading zero or an extra
         ' space matches nothing.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 103" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream103.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream103.msf") Then
                 ' RadioStream103.msf is read again on every click, so saved edits apply the next
                 ' time.
                 Dim Loaddata103 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream103.msf", System.Text.Encoding.UTF8)
@@ -3026,7 +3026,7 @@ Partial Public Class MainForm
 
         ' Slot 104 maps to Radio Stations\RadioStream104.msf, relative to the current directory.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 104" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream104.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream104.msf") Then
                 Dim Loaddata104 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream104.msf", System.Text.Encoding.UTF8)
 
                 Dim FavoriteArray104 As New RichTextBox
@@ -3055,7 +3055,7 @@ Partial Public Class MainForm
 
         ' Slot 105 needs the exact line "FavoriteStation4 == 105" and loads RadioStream105.msf.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 105" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream105.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream105.msf") Then
                 Dim Loaddata105 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream105.msf", System.Text.Encoding.UTF8)
 
                 Dim FavoriteArray105 As New RichTextBox
@@ -3085,7 +3085,7 @@ Partial Public Class MainForm
         ' Only "FavoriteStation4 == 106" selects RadioStream106.msf; a leading zero or an extra
         ' space matches nothing.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 106" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream106.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream106.msf") Then
                 Dim Loaddata106 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream106.msf", System.Text.Encoding.UTF8)
 
                 Dim FavoriteArray106 As New RichTextBox
@@ -3114,7 +3114,7 @@ Partial Public Class MainForm
 
         ' Slot 107 maps to Radio Stations\RadioStream107.msf, relative to the current directory.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 107" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream107.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream107.msf") Then
                 Dim Loaddata107 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream107.msf", System.Text.Encoding.UTF8)
 
                 Dim FavoriteArray107 As New RichTextBox
@@ -3144,7 +3144,7 @@ Partial Public Class MainForm
         ' Slot 108 needs the exact line "FavoriteStation4 == 108" and loads RadioStream108.msf.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 108" Then
             ' Without RadioStream108.msf, the labels, the player and the list stay as they were.
-            If System.IO.File.Exists("Radio Stations\RadioStream108.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream108.msf") Then
                 Dim Loaddata108 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream108.msf", System.Text.Encoding.UTF8)
 
                 Dim FavoriteArray108 As New RichTextBox
@@ -3172,7 +3172,7 @@ Partial Public Class MainForm
         ' Only "FavoriteStation4 == 109" selects RadioStream109.msf; a leading zero or an extra
         ' space matches nothing.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 109" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream109.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream109.msf") Then
                 ' RadioStream109.msf is read again on every click, so saved edits apply the next
                 ' time.
                 Dim Loaddata109 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream109.msf", System.Text.Encoding.UTF8)
@@ -3201,7 +3201,7 @@ Partial Public Class MainForm
 
         ' Slot 110 maps to Radio Stations\RadioStream110.msf, relative to the current directory.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 110" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream110.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream110.msf") Then
                 Dim Loaddata110 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream110.msf", System.Text.Encoding.UTF8)
 
                 Dim FavoriteArray110 As New RichTextBox
@@ -3230,7 +3230,7 @@ Partial Public Class MainForm
 
         ' Slot 111 needs the exact line "FavoriteStation4 == 111" and loads RadioStream111.msf.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 111" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream111.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream111.msf") Then
                 Dim Loaddata111 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream111.msf", System.Text.Encoding.UTF8)
 
                 Dim FavoriteArray111 As New RichTextBox
@@ -3260,7 +3260,7 @@ Partial Public Class MainForm
         ' Only "FavoriteStation4 == 112" selects RadioStream112.msf; a leading zero or an extra
         ' space matches nothing.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 112" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream112.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream112.msf") Then
                 Dim Loaddata112 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream112.msf", System.Text.Encoding.UTF8)
 
                 Dim FavoriteArray112 As New RichTextBox
@@ -3289,7 +3289,7 @@ Partial Public Class MainForm
 
         ' Slot 113 maps to Radio Stations\RadioStream113.msf, relative to the current directory.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 113" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream113.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream113.msf") Then
                 Dim Loaddata113 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream113.msf", System.Text.Encoding.UTF8)
 
                 Dim FavoriteArray113 As New RichTextBox
@@ -3319,7 +3319,7 @@ Partial Public Class MainForm
         ' Slot 114 needs the exact line "FavoriteStation4 == 114" and loads RadioStream114.msf.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 114" Then
             ' Without RadioStream114.msf, the labels, the player and the list stay as they were.
-            If System.IO.File.Exists("Radio Stations\RadioStream114.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream114.msf") Then
                 Dim Loaddata114 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream114.msf", System.Text.Encoding.UTF8)
 
                 Dim FavoriteArray114 As New RichTextBox
@@ -3347,7 +3347,7 @@ Partial Public Class MainForm
         ' Only "FavoriteStation4 == 115" selects RadioStream115.msf; a leading zero or an extra
         ' space matches nothing.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 115" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream115.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream115.msf") Then
                 ' RadioStream115.msf is read again on every click, so saved edits apply the next
                 ' time.
                 Dim Loaddata115 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream115.msf", System.Text.Encoding.UTF8)
@@ -3376,7 +3376,7 @@ Partial Public Class MainForm
 
         ' Slot 116 maps to Radio Stations\RadioStream116.msf, relative to the current directory.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 116" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream116.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream116.msf") Then
                 Dim Loaddata116 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream116.msf", System.Text.Encoding.UTF8)
 
                 Dim FavoriteArray116 As New RichTextBox
@@ -3405,7 +3405,7 @@ Partial Public Class MainForm
 
         ' Slot 117 needs the exact line "FavoriteStation4 == 117" and loads RadioStream117.msf.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 117" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream117.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream117.msf") Then
                 Dim Loaddata117 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream117.msf", System.Text.Encoding.UTF8)
 
                 Dim FavoriteArray117 As New RichTextBox
@@ -3435,7 +3435,7 @@ Partial Public Class MainForm
         ' Only "FavoriteStation4 == 118" selects RadioStream118.msf; a leading zero or an extra
         ' space matches nothing.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 118" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream118.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream118.msf") Then
                 Dim Loaddata118 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream118.msf", System.Text.Encoding.UTF8)
 
                 Dim FavoriteArray118 As New RichTextBox
@@ -3464,7 +3464,7 @@ Partial Public Class MainForm
 
         ' Slot 119 maps to Radio Stations\RadioStream119.msf, relative to the current directory.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 119" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream119.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream119.msf") Then
                 Dim Loaddata119 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream119.msf", System.Text.Encoding.UTF8)
 
                 Dim FavoriteArray119 As New RichTextBox
@@ -3494,7 +3494,7 @@ Partial Public Class MainForm
         ' Slot 120 needs the exact line "FavoriteStation4 == 120" and loads RadioStream120.msf.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 120" Then
             ' Without RadioStream120.msf, the labels, the player and the list stay as they were.
-            If System.IO.File.Exists("Radio Stations\RadioStream120.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream120.msf") Then
                 Dim Loaddata120 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream120.msf", System.Text.Encoding.UTF8)
 
                 Dim FavoriteArray120 As New RichTextBox
@@ -3522,7 +3522,7 @@ Partial Public Class MainForm
         ' Only "FavoriteStation4 == 121" selects RadioStream121.msf; a leading zero or an extra
         ' space matches nothing.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 121" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream121.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream121.msf") Then
                 ' RadioStream121.msf is read again on every click, so saved edits apply the next
                 ' time.
                 Dim Loaddata121 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream121.msf", System.Text.Encoding.UTF8)
@@ -3551,7 +3551,7 @@ Partial Public Class MainForm
 
         ' Slot 122 maps to Radio Stations\RadioStream122.msf, relative to the current directory.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 122" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream122.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream122.msf") Then
                 Dim Loaddata122 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream122.msf", System.Text.Encoding.UTF8)
 
                 Dim FavoriteArray122 As New RichTextBox
@@ -3580,7 +3580,7 @@ Partial Public Class MainForm
 
         ' Slot 123 needs the exact line "FavoriteStation4 == 123" and loads RadioStream123.msf.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 123" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream123.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream123.msf") Then
                 Dim Loaddata123 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream123.msf", System.Text.Encoding.UTF8)
 
                 Dim FavoriteArray123 As New RichTextBox
@@ -3610,7 +3610,7 @@ Partial Public Class MainForm
         ' Only "FavoriteStation4 == 124" selects RadioStream124.msf; a leading zero or an extra
         ' space matches nothing.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 124" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream124.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream124.msf") Then
                 Dim Loaddata124 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream124.msf", System.Text.Encoding.UTF8)
 
                 Dim FavoriteArray124 As New RichTextBox
@@ -3639,7 +3639,7 @@ Partial Public Class MainForm
 
         ' Slot 125 maps to Radio Stations\RadioStream125.msf, relative to the current directory.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 125" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream125.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream125.msf") Then
                 Dim Loaddata125 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream125.msf", System.Text.Encoding.UTF8)
 
                 Dim FavoriteArray125 As New RichTextBox
@@ -3669,7 +3669,7 @@ Partial Public Class MainForm
         ' Slot 126 needs the exact line "FavoriteStation4 == 126" and loads RadioStream126.msf.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 126" Then
             ' Without RadioStream126.msf, the labels, the player and the list stay as they were.
-            If System.IO.File.Exists("Radio Stations\RadioStream126.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream126.msf") Then
                 Dim Loaddata126 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream126.msf", System.Text.Encoding.UTF8)
 
                 Dim FavoriteArray126 As New RichTextBox
@@ -3697,7 +3697,7 @@ Partial Public Class MainForm
         ' Only "FavoriteStation4 == 127" selects RadioStream127.msf; a leading zero or an extra
         ' space matches nothing.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 127" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream127.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream127.msf") Then
                 ' RadioStream127.msf is read again on every click, so saved edits apply the next
                 ' time.
                 Dim Loaddata127 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream127.msf", System.Text.Encoding.UTF8)
@@ -3726,7 +3726,7 @@ Partial Public Class MainForm
 
         ' Slot 128 maps to Radio Stations\RadioStream128.msf, relative to the current directory.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 128" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream128.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream128.msf") Then
                 Dim Loaddata128 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream128.msf", System.Text.Encoding.UTF8)
 
                 Dim FavoriteArray128 As New RichTextBox
@@ -3755,7 +3755,7 @@ Partial Public Class MainForm
 
         ' Slot 129 needs the exact line "FavoriteStation4 == 129" and loads RadioStream129.msf.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 129" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream129.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream129.msf") Then
                 Dim Loaddata129 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream129.msf", System.Text.Encoding.UTF8)
 
                 Dim FavoriteArray129 As New RichTextBox
@@ -3785,7 +3785,7 @@ Partial Public Class MainForm
         ' Only "FavoriteStation4 == 130" selects RadioStream130.msf; a leading zero or an extra
         ' space matches nothing.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 130" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream130.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream130.msf") Then
                 Dim Loaddata130 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream130.msf", System.Text.Encoding.UTF8)
 
                 Dim FavoriteArray130 As New RichTextBox
@@ -3814,7 +3814,7 @@ Partial Public Class MainForm
 
         ' Slot 131 maps to Radio Stations\RadioStream131.msf, relative to the current directory.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 131" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream131.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream131.msf") Then
                 Dim Loaddata131 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream131.msf", System.Text.Encoding.UTF8)
 
                 Dim FavoriteArray131 As New RichTextBox
@@ -3844,7 +3844,7 @@ Partial Public Class MainForm
         ' Slot 132 needs the exact line "FavoriteStation4 == 132" and loads RadioStream132.msf.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 132" Then
             ' Without RadioStream132.msf, the labels, the player and the list stay as they were.
-            If System.IO.File.Exists("Radio Stations\RadioStream132.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream132.msf") Then
                 Dim Loaddata132 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream132.msf", System.Text.Encoding.UTF8)
 
                 Dim FavoriteArray132 As New RichTextBox
@@ -3872,7 +3872,7 @@ Partial Public Class MainForm
         ' Only "FavoriteStation4 == 133" selects RadioStream133.msf; a leading zero or an extra
         ' space matches nothing.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 133" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream133.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream133.msf") Then
                 ' RadioStream133.msf is read again on every click, so saved edits apply the next
                 ' time.
                 Dim Loaddata133 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream133.msf", System.Text.Encoding.UTF8)
@@ -3901,7 +3901,7 @@ Partial Public Class MainForm
 
         ' Slot 134 maps to Radio Stations\RadioStream134.msf, relative to the current directory.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 134" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream134.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream134.msf") Then
                 Dim Loaddata134 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream134.msf", System.Text.Encoding.UTF8)
 
                 Dim FavoriteArray134 As New RichTextBox
@@ -3930,7 +3930,7 @@ Partial Public Class MainForm
 
         ' Slot 135 needs the exact line "FavoriteStation4 == 135" and loads RadioStream135.msf.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 135" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream135.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream135.msf") Then
                 Dim Loaddata135 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream135.msf", System.Text.Encoding.UTF8)
 
                 Dim FavoriteArray135 As New RichTextBox
@@ -3960,7 +3960,7 @@ Partial Public Class MainForm
         ' Only "FavoriteStation4 == 136" selects RadioStream136.msf; a leading zero or an extra
         ' space matches nothing.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 136" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream136.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream136.msf") Then
                 Dim Loaddata136 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream136.msf", System.Text.Encoding.UTF8)
 
                 Dim FavoriteArray136 As New RichTextBox
@@ -3989,7 +3989,7 @@ Partial Public Class MainForm
 
         ' Slot 137 maps to Radio Stations\RadioStream137.msf, relative to the current directory.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 137" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream137.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream137.msf") Then
                 Dim Loaddata137 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream137.msf", System.Text.Encoding.UTF8)
 
                 Dim FavoriteArray137 As New RichTextBox
@@ -4020,7 +4020,7 @@ Partial Public Class MainForm
         ' 139" or any higher number matches nothing, so the click changes nothing here.
         If RichTextBox1.Lines(5).ToString = "FavoriteStation4 == 138" Then
             ' Without RadioStream138.msf, the labels, the player and the list stay as they were.
-            If System.IO.File.Exists("Radio Stations\RadioStream138.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream138.msf") Then
                 Dim Loaddata138 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream138.msf", System.Text.Encoding.UTF8)
 
                 Dim FavoriteArray138 As New RichTextBox

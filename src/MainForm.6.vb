@@ -31,7 +31,7 @@ Partial Public Class MainForm
             ' behave like a missing file: nothing loads and Favorites stays visible. A True result
             ' does not guarantee the read below succeeds, because the file can be removed or
             ' locked in between.
-            If IO.File.Exists("Radio Stations\RadioStream1.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream1.msf") Then
                 ' The whole file is read at once as UTF-8 text. No format check is made beyond the
                 ' line counts the indexing below needs.
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream1.msf", System.Text.Encoding.UTF8)
@@ -71,7 +71,7 @@ Partial Public Class MainForm
         ' Slot value 2 opens RadioStream2.msf. The steps inside repeat the slot 1 block line for
         ' line, so a change to the file layout has to be made in all 138 blocks.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 2" Then
-            If IO.File.Exists("Radio Stations\RadioStream2.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream2.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream2.msf", System.Text.Encoding.UTF8)
                 Dim rtb19 As New RichTextBox
                 rtb19.Text = stream
@@ -91,7 +91,7 @@ Partial Public Class MainForm
         ' Only "FavoriteStation5 == 3" reaches this block, which reads RadioStream3.msf with the
         ' same nine-line layout.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 3" Then
-            If IO.File.Exists("Radio Stations\RadioStream3.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream3.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream3.msf", System.Text.Encoding.UTF8)
                 Dim rtb21 As New RichTextBox
                 rtb21.Text = stream
@@ -110,7 +110,7 @@ Partial Public Class MainForm
         ' For value 4, a missing RadioStream4.msf leaves the labels and browser as they were and
         ' Favorites still shown.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 4" Then
-            If IO.File.Exists("Radio Stations\RadioStream4.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream4.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream4.msf", System.Text.Encoding.UTF8)
                 Dim rtb23 As New RichTextBox
                 rtb23.Text = stream
@@ -129,7 +129,7 @@ Partial Public Class MainForm
         ' If RadioStream5.msf has fewer than nine lines, this block throws part-way, after some
         ' labels already show its details.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 5" Then
-            If IO.File.Exists("Radio Stations\RadioStream5.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream5.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream5.msf", System.Text.Encoding.UTF8)
                 Dim rtb25 As New RichTextBox
                 rtb25.Text = stream
@@ -148,7 +148,7 @@ Partial Public Class MainForm
         ' Value 6 loads "Radio Stations\RadioStream6.msf", and the ninth line of that file becomes
         ' the browser address.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 6" Then
-            If IO.File.Exists("Radio Stations\RadioStream6.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream6.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream6.msf", System.Text.Encoding.UTF8)
                 Dim rtb27 As New RichTextBox
                 rtb27.Text = stream
@@ -167,7 +167,7 @@ Partial Public Class MainForm
         ' Only "FavoriteStation5 == 7" reaches this block. It reads RadioStream7.msf, with the
         ' title on its first line.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 7" Then
-            If IO.File.Exists("Radio Stations\RadioStream7.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream7.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream7.msf", System.Text.Encoding.UTF8)
                 Dim rtb29 As New RichTextBox
                 rtb29.Text = stream
@@ -186,7 +186,7 @@ Partial Public Class MainForm
         ' For value 8, the file checked and the file read must both be RadioStream8.msf. A
         ' mismatch between the two paths would read a file that was never checked.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 8" Then
-            If IO.File.Exists("Radio Stations\RadioStream8.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream8.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream8.msf", System.Text.Encoding.UTF8)
                 Dim rtb31 As New RichTextBox
                 rtb31.Text = stream
@@ -204,7 +204,7 @@ Partial Public Class MainForm
         End If
         ' If RadioStream9.msf is empty, Lines(0) throws before the fallback title can apply.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 9" Then
-            If IO.File.Exists("Radio Stations\RadioStream9.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream9.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream9.msf", System.Text.Encoding.UTF8)
                 Dim rtb33 As New RichTextBox
                 rtb33.Text = stream
@@ -223,7 +223,7 @@ Partial Public Class MainForm
         ' Whole-line equality keeps "== 1" from matching here. A prefix test would let value 1
         ' also hit the blocks for 10 to 19 and 100 to 138.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 10" Then
-            If IO.File.Exists("Radio Stations\RadioStream10.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream10.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream10.msf", System.Text.Encoding.UTF8)
                 Dim rtb35 As New RichTextBox
                 rtb35.Text = stream
@@ -242,7 +242,7 @@ Partial Public Class MainForm
         ' Value 11 opens RadioStream11.msf. Line index 7 of that file is ignored, but it still has
         ' to exist for index 8 to be read.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 11" Then
-            If IO.File.Exists("Radio Stations\RadioStream11.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream11.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream11.msf", System.Text.Encoding.UTF8)
                 Dim rtb37 As New RichTextBox
                 rtb37.Text = stream
@@ -261,7 +261,7 @@ Partial Public Class MainForm
         ' Only "FavoriteStation5 == 12" reaches this block. It loads RadioStream12.msf and hides
         ' Favorites only if every line read succeeds.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 12" Then
-            If IO.File.Exists("Radio Stations\RadioStream12.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream12.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream12.msf", System.Text.Encoding.UTF8)
                 Dim rtb39 As New RichTextBox
                 rtb39.Text = stream
@@ -280,7 +280,7 @@ Partial Public Class MainForm
         ' For value 13, a missing RadioStream13.msf makes the click do nothing beyond Button20's
         ' handler.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 13" Then
-            If IO.File.Exists("Radio Stations\RadioStream13.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream13.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream13.msf", System.Text.Encoding.UTF8)
                 Dim rtb41 As New RichTextBox
                 rtb41.Text = stream
@@ -299,7 +299,7 @@ Partial Public Class MainForm
         ' If RadioStream14.msf has a blank first line, Label2 shows the fallback title and the
         ' remaining labels show the file's lines as stored.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 14" Then
-            If IO.File.Exists("Radio Stations\RadioStream14.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream14.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream14.msf", System.Text.Encoding.UTF8)
                 Dim rtb43 As New RichTextBox
                 rtb43.Text = stream
@@ -317,7 +317,7 @@ Partial Public Class MainForm
         End If
         ' Value 15 loads "Radio Stations\RadioStream15.msf" and navigates to its ninth line.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 15" Then
-            If IO.File.Exists("Radio Stations\RadioStream15.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream15.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream15.msf", System.Text.Encoding.UTF8)
                 Dim rtb45 As New RichTextBox
                 rtb45.Text = stream
@@ -336,7 +336,7 @@ Partial Public Class MainForm
         ' Only "FavoriteStation5 == 16" reaches this block, which reads RadioStream16.msf relative
         ' to the current directory.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 16" Then
-            If IO.File.Exists("Radio Stations\RadioStream16.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream16.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream16.msf", System.Text.Encoding.UTF8)
                 Dim rtb47 As New RichTextBox
                 rtb47.Text = stream
@@ -355,7 +355,7 @@ Partial Public Class MainForm
         ' For value 17, a RadioStream17.msf with fewer than nine lines leaves partial details on
         ' screen and Favorites still open.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 17" Then
-            If IO.File.Exists("Radio Stations\RadioStream17.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream17.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream17.msf", System.Text.Encoding.UTF8)
                 Dim rtb49 As New RichTextBox
                 rtb49.Text = stream
@@ -374,7 +374,7 @@ Partial Public Class MainForm
         ' Value 18 maps to RadioStream18.msf. The number in the test string and the number in both
         ' paths must agree.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 18" Then
-            If IO.File.Exists("Radio Stations\RadioStream18.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream18.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream18.msf", System.Text.Encoding.UTF8)
                 Dim rtb51 As New RichTextBox
                 rtb51.Text = stream
@@ -392,7 +392,7 @@ Partial Public Class MainForm
         End If
         ' Only "FavoriteStation5 == 19" reaches this block. It reads RadioStream19.msf as UTF-8.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 19" Then
-            If IO.File.Exists("Radio Stations\RadioStream19.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream19.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream19.msf", System.Text.Encoding.UTF8)
                 Dim rtb53 As New RichTextBox
                 rtb53.Text = stream
@@ -410,7 +410,7 @@ Partial Public Class MainForm
         End If
         ' Value 20 opens RadioStream20.msf, and the browser address comes from its line index 8.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 20" Then
-            If IO.File.Exists("Radio Stations\RadioStream20.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream20.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream20.msf", System.Text.Encoding.UTF8)
                 Dim rtb55 As New RichTextBox
                 rtb55.Text = stream
@@ -429,7 +429,7 @@ Partial Public Class MainForm
         ' For value 21, RadioStream21.msf must exist at test time. A missing file skips the whole
         ' block silently.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 21" Then
-            If IO.File.Exists("Radio Stations\RadioStream21.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream21.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream21.msf", System.Text.Encoding.UTF8)
                 Dim rtb57 As New RichTextBox
                 rtb57.Text = stream
@@ -448,7 +448,7 @@ Partial Public Class MainForm
         ' Only "FavoriteStation5 == 22" reaches this block, which loads RadioStream22.msf into the
         ' same seven labels as every other block.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 22" Then
-            If IO.File.Exists("Radio Stations\RadioStream22.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream22.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream22.msf", System.Text.Encoding.UTF8)
                 Dim rtb59 As New RichTextBox
                 rtb59.Text = stream
@@ -467,7 +467,7 @@ Partial Public Class MainForm
         ' Value 23 loads "Radio Stations\RadioStream23.msf". If it is too short, the exception
         ' escapes this handler.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 23" Then
-            If IO.File.Exists("Radio Stations\RadioStream23.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream23.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream23.msf", System.Text.Encoding.UTF8)
                 Dim rtb61 As New RichTextBox
                 rtb61.Text = stream
@@ -486,7 +486,7 @@ Partial Public Class MainForm
         ' For value 24, RadioStream24.msf supplies the title, six detail lines and, on its ninth
         ' line, the stream address.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 24" Then
-            If IO.File.Exists("Radio Stations\RadioStream24.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream24.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream24.msf", System.Text.Encoding.UTF8)
                 Dim rtb63 As New RichTextBox
                 rtb63.Text = stream
@@ -504,7 +504,7 @@ Partial Public Class MainForm
         End If
         ' Only "FavoriteStation5 == 25" reaches this block, which opens RadioStream25.msf.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 25" Then
-            If IO.File.Exists("Radio Stations\RadioStream25.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream25.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream25.msf", System.Text.Encoding.UTF8)
                 Dim rtb65 As New RichTextBox
                 rtb65.Text = stream
@@ -523,7 +523,7 @@ Partial Public Class MainForm
         ' Value 26 maps to RadioStream26.msf. Navigation starts only after all seven labels are
         ' set.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 26" Then
-            If IO.File.Exists("Radio Stations\RadioStream26.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream26.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream26.msf", System.Text.Encoding.UTF8)
                 Dim rtb67 As New RichTextBox
                 rtb67.Text = stream
@@ -542,7 +542,7 @@ Partial Public Class MainForm
         ' For value 27, an empty RadioStream27.msf throws at Lines(0) and leaves the labels
         ' unchanged.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 27" Then
-            If IO.File.Exists("Radio Stations\RadioStream27.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream27.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream27.msf", System.Text.Encoding.UTF8)
                 Dim rtb69 As New RichTextBox
                 rtb69.Text = stream
@@ -560,7 +560,7 @@ Partial Public Class MainForm
         End If
         ' Only "FavoriteStation5 == 28" reaches this block, which reads RadioStream28.msf.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 28" Then
-            If IO.File.Exists("Radio Stations\RadioStream28.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream28.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream28.msf", System.Text.Encoding.UTF8)
                 Dim rtb71 As New RichTextBox
                 rtb71.Text = stream
@@ -579,7 +579,7 @@ Partial Public Class MainForm
         ' Value 29 loads RadioStream29.msf. Favorites is hidden right after Navigate returns,
         ' before the stream has loaded.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 29" Then
-            If IO.File.Exists("Radio Stations\RadioStream29.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream29.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream29.msf", System.Text.Encoding.UTF8)
                 Dim rtb73 As New RichTextBox
                 rtb73.Text = stream
@@ -597,7 +597,7 @@ Partial Public Class MainForm
         End If
         ' For value 30, RadioStream30.msf is read only when File.Exists reports it present.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 30" Then
-            If IO.File.Exists("Radio Stations\RadioStream30.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream30.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream30.msf", System.Text.Encoding.UTF8)
                 Dim rtb75 As New RichTextBox
                 rtb75.Text = stream
@@ -616,7 +616,7 @@ Partial Public Class MainForm
         ' Only "FavoriteStation5 == 31" reaches this block, which opens RadioStream31.msf with its
         ' title on the first line.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 31" Then
-            If IO.File.Exists("Radio Stations\RadioStream31.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream31.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream31.msf", System.Text.Encoding.UTF8)
                 Dim rtb77 As New RichTextBox
                 rtb77.Text = stream
@@ -634,7 +634,7 @@ Partial Public Class MainForm
         End If
         ' Value 32 opens RadioStream32.msf, and its ninth line is passed to Navigate unchanged.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 32" Then
-            If IO.File.Exists("Radio Stations\RadioStream32.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream32.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream32.msf", System.Text.Encoding.UTF8)
                 Dim rtb79 As New RichTextBox
                 rtb79.Text = stream
@@ -653,7 +653,7 @@ Partial Public Class MainForm
         ' For value 33, a RadioStream33.msf with fewer than nine lines throws after some labels
         ' are already updated.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 33" Then
-            If IO.File.Exists("Radio Stations\RadioStream33.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream33.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream33.msf", System.Text.Encoding.UTF8)
                 Dim rtb81 As New RichTextBox
                 rtb81.Text = stream
@@ -671,7 +671,7 @@ Partial Public Class MainForm
         End If
         ' Only "FavoriteStation5 == 34" reaches this block, which loads RadioStream34.msf.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 34" Then
-            If IO.File.Exists("Radio Stations\RadioStream34.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream34.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream34.msf", System.Text.Encoding.UTF8)
                 Dim rtb83 As New RichTextBox
                 rtb83.Text = stream
@@ -690,7 +690,7 @@ Partial Public Class MainForm
         ' Value 35 maps to "Radio Stations\RadioStream35.msf". A path outside the current
         ' directory's subfolder is never tried.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 35" Then
-            If IO.File.Exists("Radio Stations\RadioStream35.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream35.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream35.msf", System.Text.Encoding.UTF8)
                 Dim rtb85 As New RichTextBox
                 rtb85.Text = stream
@@ -709,7 +709,7 @@ Partial Public Class MainForm
         ' For value 36, a missing RadioStream36.msf leaves the window as Button20's handler left
         ' it.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 36" Then
-            If IO.File.Exists("Radio Stations\RadioStream36.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream36.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream36.msf", System.Text.Encoding.UTF8)
                 Dim rtb87 As New RichTextBox
                 rtb87.Text = stream
@@ -727,7 +727,7 @@ Partial Public Class MainForm
         End If
         ' Only "FavoriteStation5 == 37" reaches this block, which reads RadioStream37.msf.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 37" Then
-            If IO.File.Exists("Radio Stations\RadioStream37.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream37.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream37.msf", System.Text.Encoding.UTF8)
                 Dim rtb89 As New RichTextBox
                 rtb89.Text = stream
@@ -745,7 +745,7 @@ Partial Public Class MainForm
         End If
         ' Value 38 loads RadioStream38.msf. A blank first line in it shows the fallback title.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 38" Then
-            If IO.File.Exists("Radio Stations\RadioStream38.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream38.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream38.msf", System.Text.Encoding.UTF8)
                 Dim rtb91 As New RichTextBox
                 rtb91.Text = stream
@@ -763,7 +763,7 @@ Partial Public Class MainForm
         End If
         ' For value 39, RadioStream39.msf needs at least nine lines for Favorites to be hidden.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 39" Then
-            If IO.File.Exists("Radio Stations\RadioStream39.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream39.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream39.msf", System.Text.Encoding.UTF8)
                 Dim rtb93 As New RichTextBox
                 rtb93.Text = stream
@@ -781,7 +781,7 @@ Partial Public Class MainForm
         End If
         ' Only "FavoriteStation5 == 40" reaches this block, which opens RadioStream40.msf.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 40" Then
-            If IO.File.Exists("Radio Stations\RadioStream40.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream40.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream40.msf", System.Text.Encoding.UTF8)
                 Dim rtb95 As New RichTextBox
                 rtb95.Text = stream
@@ -799,7 +799,7 @@ Partial Public Class MainForm
         End If
         ' Value 41 opens RadioStream41.msf and navigates the browser to its ninth line.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 41" Then
-            If IO.File.Exists("Radio Stations\RadioStream41.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream41.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream41.msf", System.Text.Encoding.UTF8)
                 Dim rtb97 As New RichTextBox
                 rtb97.Text = stream
@@ -818,7 +818,7 @@ Partial Public Class MainForm
         ' For value 42, a line reading "FavoriteStation5 == 42" selects RadioStream42.msf, and
         ' that file's line index 8 becomes the address.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 42" Then
-            If IO.File.Exists("Radio Stations\RadioStream42.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream42.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream42.msf", System.Text.Encoding.UTF8)
                 Dim rtb99 As New RichTextBox
                 rtb99.Text = stream
@@ -836,7 +836,7 @@ Partial Public Class MainForm
         End If
         ' Only "FavoriteStation5 == 43" reaches this block, which loads RadioStream43.msf.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 43" Then
-            If IO.File.Exists("Radio Stations\RadioStream43.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream43.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream43.msf", System.Text.Encoding.UTF8)
                 Dim rtb101 As New RichTextBox
                 rtb101.Text = stream
@@ -854,7 +854,7 @@ Partial Public Class MainForm
         End If
         ' Value 44 maps to RadioStream44.msf. An exception while it is read is not caught here.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 44" Then
-            If IO.File.Exists("Radio Stations\RadioStream44.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream44.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream44.msf", System.Text.Encoding.UTF8)
                 Dim rtb103 As New RichTextBox
                 rtb103.Text = stream
@@ -873,7 +873,7 @@ Partial Public Class MainForm
         ' For value 45, RadioStream45.msf fills Label2, Label12, Label17, Label11, Label19, Label7
         ' and Label21 in that order.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 45" Then
-            If IO.File.Exists("Radio Stations\RadioStream45.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream45.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream45.msf", System.Text.Encoding.UTF8)
                 Dim rtb105 As New RichTextBox
                 rtb105.Text = stream
@@ -891,7 +891,7 @@ Partial Public Class MainForm
         End If
         ' Only "FavoriteStation5 == 46" reaches this block, which reads RadioStream46.msf.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 46" Then
-            If IO.File.Exists("Radio Stations\RadioStream46.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream46.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream46.msf", System.Text.Encoding.UTF8)
                 Dim rtb107 As New RichTextBox
                 rtb107.Text = stream
@@ -910,7 +910,7 @@ Partial Public Class MainForm
         ' Value 47 loads RadioStream47.msf. Its line index 7 is skipped, but that line must still
         ' be present.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 47" Then
-            If IO.File.Exists("Radio Stations\RadioStream47.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream47.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream47.msf", System.Text.Encoding.UTF8)
                 Dim rtb109 As New RichTextBox
                 rtb109.Text = stream
@@ -928,7 +928,7 @@ Partial Public Class MainForm
         End If
         ' For value 48, a missing RadioStream48.msf keeps Favorites visible.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 48" Then
-            If IO.File.Exists("Radio Stations\RadioStream48.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream48.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream48.msf", System.Text.Encoding.UTF8)
                 Dim rtb111 As New RichTextBox
                 rtb111.Text = stream
@@ -946,7 +946,7 @@ Partial Public Class MainForm
         End If
         ' Only "FavoriteStation5 == 49" reaches this block, which opens RadioStream49.msf.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 49" Then
-            If IO.File.Exists("Radio Stations\RadioStream49.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream49.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream49.msf", System.Text.Encoding.UTF8)
                 Dim rtb113 As New RichTextBox
                 rtb113.Text = stream
@@ -965,7 +965,7 @@ Partial Public Class MainForm
         ' Value 50 opens RadioStream50.msf. A file with fewer than nine lines throws part-way
         ' through the labels or at the address line.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 50" Then
-            If IO.File.Exists("Radio Stations\RadioStream50.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream50.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream50.msf", System.Text.Encoding.UTF8)
                 Dim rtb115 As New RichTextBox
                 rtb115.Text = stream
@@ -983,7 +983,7 @@ Partial Public Class MainForm
         End If
         ' For value 51, RadioStream51.msf is read as UTF-8 and split into lines.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 51" Then
-            If IO.File.Exists("Radio Stations\RadioStream51.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream51.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream51.msf", System.Text.Encoding.UTF8)
                 Dim rtb117 As New RichTextBox
                 rtb117.Text = stream
@@ -1001,7 +1001,7 @@ Partial Public Class MainForm
         End If
         ' Only "FavoriteStation5 == 52" reaches this block, which loads RadioStream52.msf.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 52" Then
-            If IO.File.Exists("Radio Stations\RadioStream52.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream52.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream52.msf", System.Text.Encoding.UTF8)
                 Dim rtb119 As New RichTextBox
                 rtb119.Text = stream
@@ -1019,7 +1019,7 @@ Partial Public Class MainForm
         End If
         ' Value 53 maps to RadioStream53.msf. Navigate returns before the stream plays.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 53" Then
-            If IO.File.Exists("Radio Stations\RadioStream53.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream53.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream53.msf", System.Text.Encoding.UTF8)
                 Dim rtb121 As New RichTextBox
                 rtb121.Text = stream
@@ -1037,7 +1037,7 @@ Partial Public Class MainForm
         End If
         ' For value 54, an empty RadioStream54.msf throws before any label changes.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 54" Then
-            If IO.File.Exists("Radio Stations\RadioStream54.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream54.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream54.msf", System.Text.Encoding.UTF8)
                 Dim rtb123 As New RichTextBox
                 rtb123.Text = stream
@@ -1055,7 +1055,7 @@ Partial Public Class MainForm
         End If
         ' Only "FavoriteStation5 == 55" reaches this block, which reads RadioStream55.msf.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 55" Then
-            If IO.File.Exists("Radio Stations\RadioStream55.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream55.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream55.msf", System.Text.Encoding.UTF8)
                 Dim rtb125 As New RichTextBox
                 rtb125.Text = stream
@@ -1073,7 +1073,7 @@ Partial Public Class MainForm
         End If
         ' Value 56 loads RadioStream56.msf and hides Favorites after navigating.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 56" Then
-            If IO.File.Exists("Radio Stations\RadioStream56.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream56.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream56.msf", System.Text.Encoding.UTF8)
                 Dim rtb127 As New RichTextBox
                 rtb127.Text = stream
@@ -1092,7 +1092,7 @@ Partial Public Class MainForm
         ' For value 57, RadioStream57.msf must sit in "Radio Stations" under the current
         ' directory.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 57" Then
-            If IO.File.Exists("Radio Stations\RadioStream57.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream57.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream57.msf", System.Text.Encoding.UTF8)
                 Dim rtb129 As New RichTextBox
                 rtb129.Text = stream
@@ -1110,7 +1110,7 @@ Partial Public Class MainForm
         End If
         ' Only "FavoriteStation5 == 58" reaches this block, which opens RadioStream58.msf.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 58" Then
-            If IO.File.Exists("Radio Stations\RadioStream58.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream58.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream58.msf", System.Text.Encoding.UTF8)
                 Dim rtb131 As New RichTextBox
                 rtb131.Text = stream
@@ -1129,7 +1129,7 @@ Partial Public Class MainForm
         ' Value 59 opens RadioStream59.msf. Its first line becomes Label2's text unless that line
         ' is blank.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 59" Then
-            If IO.File.Exists("Radio Stations\RadioStream59.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream59.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream59.msf", System.Text.Encoding.UTF8)
                 Dim rtb133 As New RichTextBox
                 rtb133.Text = stream
@@ -1148,7 +1148,7 @@ Partial Public Class MainForm
         ' For value 60, a short RadioStream60.msf leaves earlier labels changed and the browser
         ' untouched.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 60" Then
-            If IO.File.Exists("Radio Stations\RadioStream60.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream60.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream60.msf", System.Text.Encoding.UTF8)
                 Dim rtb135 As New RichTextBox
                 rtb135.Text = stream
@@ -1166,7 +1166,7 @@ Partial Public Class MainForm
         End If
         ' Only "FavoriteStation5 == 61" reaches this block, which loads RadioStream61.msf.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 61" Then
-            If IO.File.Exists("Radio Stations\RadioStream61.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream61.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream61.msf", System.Text.Encoding.UTF8)
                 Dim rtb137 As New RichTextBox
                 rtb137.Text = stream
@@ -1184,7 +1184,7 @@ Partial Public Class MainForm
         End If
         ' Value 62 maps to RadioStream62.msf, whose ninth line holds the address.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 62" Then
-            If IO.File.Exists("Radio Stations\RadioStream62.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream62.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream62.msf", System.Text.Encoding.UTF8)
                 Dim rtb139 As New RichTextBox
                 rtb139.Text = stream
@@ -1203,7 +1203,7 @@ Partial Public Class MainForm
         ' For value 63, a missing RadioStream63.msf makes the click a no-op beyond Button20's
         ' handler.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 63" Then
-            If IO.File.Exists("Radio Stations\RadioStream63.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream63.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream63.msf", System.Text.Encoding.UTF8)
                 Dim rtb141 As New RichTextBox
                 rtb141.Text = stream
@@ -1221,7 +1221,7 @@ Partial Public Class MainForm
         End If
         ' Only "FavoriteStation5 == 64" reaches this block, which reads RadioStream64.msf.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 64" Then
-            If IO.File.Exists("Radio Stations\RadioStream64.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream64.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream64.msf", System.Text.Encoding.UTF8)
                 Dim rtb143 As New RichTextBox
                 rtb143.Text = stream
@@ -1240,7 +1240,7 @@ Partial Public Class MainForm
         ' Value 65 loads RadioStream65.msf with the same nine-line layout as every other station
         ' file.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 65" Then
-            If IO.File.Exists("Radio Stations\RadioStream65.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream65.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream65.msf", System.Text.Encoding.UTF8)
                 Dim rtb145 As New RichTextBox
                 rtb145.Text = stream
@@ -1258,7 +1258,7 @@ Partial Public Class MainForm
         End If
         ' For value 66, RadioStream66.msf needs nine lines. Eight lines would throw at Lines(8).
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 66" Then
-            If IO.File.Exists("Radio Stations\RadioStream66.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream66.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream66.msf", System.Text.Encoding.UTF8)
                 Dim rtb147 As New RichTextBox
                 rtb147.Text = stream
@@ -1276,7 +1276,7 @@ Partial Public Class MainForm
         End If
         ' Only "FavoriteStation5 == 67" reaches this block, which opens RadioStream67.msf.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 67" Then
-            If IO.File.Exists("Radio Stations\RadioStream67.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream67.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream67.msf", System.Text.Encoding.UTF8)
                 Dim rtb149 As New RichTextBox
                 rtb149.Text = stream
@@ -1294,7 +1294,7 @@ Partial Public Class MainForm
         End If
         ' Value 68 opens RadioStream68.msf and passes its ninth line to Navigate as it is.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 68" Then
-            If IO.File.Exists("Radio Stations\RadioStream68.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream68.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream68.msf", System.Text.Encoding.UTF8)
                 Dim rtb151 As New RichTextBox
                 rtb151.Text = stream
@@ -1313,7 +1313,7 @@ Partial Public Class MainForm
         ' For value 69, a RadioStream69.msf that disappears after the Exists check throws at the
         ' read.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 69" Then
-            If IO.File.Exists("Radio Stations\RadioStream69.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream69.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream69.msf", System.Text.Encoding.UTF8)
                 Dim rtb153 As New RichTextBox
                 rtb153.Text = stream
@@ -1331,7 +1331,7 @@ Partial Public Class MainForm
         End If
         ' Only "FavoriteStation5 == 70" reaches this block, which loads RadioStream70.msf.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 70" Then
-            If IO.File.Exists("Radio Stations\RadioStream70.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream70.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream70.msf", System.Text.Encoding.UTF8)
                 Dim rtb155 As New RichTextBox
                 rtb155.Text = stream
@@ -1349,7 +1349,7 @@ Partial Public Class MainForm
         End If
         ' Value 71 maps to RadioStream71.msf. Blank detail lines show as empty labels.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 71" Then
-            If IO.File.Exists("Radio Stations\RadioStream71.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream71.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream71.msf", System.Text.Encoding.UTF8)
                 Dim rtb157 As New RichTextBox
                 rtb157.Text = stream
@@ -1367,7 +1367,7 @@ Partial Public Class MainForm
         End If
         ' For value 72, RadioStream72.msf is read only if File.Exists returns True.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 72" Then
-            If IO.File.Exists("Radio Stations\RadioStream72.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream72.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream72.msf", System.Text.Encoding.UTF8)
                 Dim rtb159 As New RichTextBox
                 rtb159.Text = stream
@@ -1385,7 +1385,7 @@ Partial Public Class MainForm
         End If
         ' Only "FavoriteStation5 == 73" reaches this block, which reads RadioStream73.msf.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 73" Then
-            If IO.File.Exists("Radio Stations\RadioStream73.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream73.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream73.msf", System.Text.Encoding.UTF8)
                 Dim rtb161 As New RichTextBox
                 rtb161.Text = stream
@@ -1404,7 +1404,7 @@ Partial Public Class MainForm
         ' Value 74 loads RadioStream74.msf, and Favorites is hidden only after all of its lines
         ' are read.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 74" Then
-            If IO.File.Exists("Radio Stations\RadioStream74.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream74.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream74.msf", System.Text.Encoding.UTF8)
                 Dim rtb163 As New RichTextBox
                 rtb163.Text = stream
@@ -1422,7 +1422,7 @@ Partial Public Class MainForm
         End If
         ' For value 75, an empty RadioStream75.msf throws at Lines(0).
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 75" Then
-            If IO.File.Exists("Radio Stations\RadioStream75.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream75.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream75.msf", System.Text.Encoding.UTF8)
                 Dim rtb165 As New RichTextBox
                 rtb165.Text = stream
@@ -1440,7 +1440,7 @@ Partial Public Class MainForm
         End If
         ' Only "FavoriteStation5 == 76" reaches this block, which opens RadioStream76.msf.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 76" Then
-            If IO.File.Exists("Radio Stations\RadioStream76.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream76.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream76.msf", System.Text.Encoding.UTF8)
                 Dim rtb167 As New RichTextBox
                 rtb167.Text = stream
@@ -1458,7 +1458,7 @@ Partial Public Class MainForm
         End If
         ' Value 77 opens RadioStream77.msf. Its title line falls back to fixed text when blank.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 77" Then
-            If IO.File.Exists("Radio Stations\RadioStream77.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream77.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream77.msf", System.Text.Encoding.UTF8)
                 Dim rtb169 As New RichTextBox
                 rtb169.Text = stream
@@ -1476,7 +1476,7 @@ Partial Public Class MainForm
         End If
         ' For value 78, a missing RadioStream78.msf keeps the current station details on screen.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 78" Then
-            If IO.File.Exists("Radio Stations\RadioStream78.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream78.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream78.msf", System.Text.Encoding.UTF8)
                 Dim rtb171 As New RichTextBox
                 rtb171.Text = stream
@@ -1494,7 +1494,7 @@ Partial Public Class MainForm
         End If
         ' Only "FavoriteStation5 == 79" reaches this block, which loads RadioStream79.msf.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 79" Then
-            If IO.File.Exists("Radio Stations\RadioStream79.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream79.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream79.msf", System.Text.Encoding.UTF8)
                 Dim rtb173 As New RichTextBox
                 rtb173.Text = stream
@@ -1512,7 +1512,7 @@ Partial Public Class MainForm
         End If
         ' Value 80 maps to RadioStream80.msf, and the address comes from its line index 8.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 80" Then
-            If IO.File.Exists("Radio Stations\RadioStream80.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream80.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream80.msf", System.Text.Encoding.UTF8)
                 Dim rtb175 As New RichTextBox
                 rtb175.Text = stream
@@ -1531,7 +1531,7 @@ Partial Public Class MainForm
         ' For value 81, RadioStream81.msf with fewer than nine lines throws after partial label
         ' updates.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 81" Then
-            If IO.File.Exists("Radio Stations\RadioStream81.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream81.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream81.msf", System.Text.Encoding.UTF8)
                 Dim rtb177 As New RichTextBox
                 rtb177.Text = stream
@@ -1549,7 +1549,7 @@ Partial Public Class MainForm
         End If
         ' Only "FavoriteStation5 == 82" reaches this block, which reads RadioStream82.msf.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 82" Then
-            If IO.File.Exists("Radio Stations\RadioStream82.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream82.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream82.msf", System.Text.Encoding.UTF8)
                 Dim rtb179 As New RichTextBox
                 rtb179.Text = stream
@@ -1567,7 +1567,7 @@ Partial Public Class MainForm
         End If
         ' Value 83 loads RadioStream83.msf. Navigation does not wait for the stream.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 83" Then
-            If IO.File.Exists("Radio Stations\RadioStream83.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream83.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream83.msf", System.Text.Encoding.UTF8)
                 Dim rtb181 As New RichTextBox
                 rtb181.Text = stream
@@ -1585,7 +1585,7 @@ Partial Public Class MainForm
         End If
         ' For value 84, RadioStream84.msf is looked up relative to the current directory.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 84" Then
-            If IO.File.Exists("Radio Stations\RadioStream84.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream84.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream84.msf", System.Text.Encoding.UTF8)
                 Dim rtb183 As New RichTextBox
                 rtb183.Text = stream
@@ -1603,7 +1603,7 @@ Partial Public Class MainForm
         End If
         ' Only "FavoriteStation5 == 85" reaches this block, which opens RadioStream85.msf.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 85" Then
-            If IO.File.Exists("Radio Stations\RadioStream85.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream85.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream85.msf", System.Text.Encoding.UTF8)
                 Dim rtb185 As New RichTextBox
                 rtb185.Text = stream
@@ -1621,7 +1621,7 @@ Partial Public Class MainForm
         End If
         ' Value 86 opens RadioStream86.msf and fills the seven labels in a fixed order.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 86" Then
-            If IO.File.Exists("Radio Stations\RadioStream86.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream86.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream86.msf", System.Text.Encoding.UTF8)
                 Dim rtb187 As New RichTextBox
                 rtb187.Text = stream
@@ -1639,7 +1639,7 @@ Partial Public Class MainForm
         End If
         ' For value 87, a missing RadioStream87.msf leaves Favorites shown.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 87" Then
-            If IO.File.Exists("Radio Stations\RadioStream87.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream87.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream87.msf", System.Text.Encoding.UTF8)
                 Dim rtb189 As New RichTextBox
                 rtb189.Text = stream
@@ -1657,7 +1657,7 @@ Partial Public Class MainForm
         End If
         ' Only "FavoriteStation5 == 88" reaches this block, which loads RadioStream88.msf.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 88" Then
-            If IO.File.Exists("Radio Stations\RadioStream88.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream88.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream88.msf", System.Text.Encoding.UTF8)
                 Dim rtb191 As New RichTextBox
                 rtb191.Text = stream
@@ -1675,7 +1675,7 @@ Partial Public Class MainForm
         End If
         ' Value 89 maps to RadioStream89.msf. Its line index 7 is never read here.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 89" Then
-            If IO.File.Exists("Radio Stations\RadioStream89.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream89.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream89.msf", System.Text.Encoding.UTF8)
                 Dim rtb193 As New RichTextBox
                 rtb193.Text = stream
@@ -1693,7 +1693,7 @@ Partial Public Class MainForm
         End If
         ' For value 90, RadioStream90.msf must have at least nine lines.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 90" Then
-            If IO.File.Exists("Radio Stations\RadioStream90.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream90.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream90.msf", System.Text.Encoding.UTF8)
                 Dim rtb195 As New RichTextBox
                 rtb195.Text = stream
@@ -1711,7 +1711,7 @@ Partial Public Class MainForm
         End If
         ' Only "FavoriteStation5 == 91" reaches this block, which reads RadioStream91.msf.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 91" Then
-            If IO.File.Exists("Radio Stations\RadioStream91.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream91.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream91.msf", System.Text.Encoding.UTF8)
                 Dim rtb197 As New RichTextBox
                 rtb197.Text = stream
@@ -1729,7 +1729,7 @@ Partial Public Class MainForm
         End If
         ' Value 92 loads RadioStream92.msf, and its ninth line becomes the browser address.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 92" Then
-            If IO.File.Exists("Radio Stations\RadioStream92.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream92.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream92.msf", System.Text.Encoding.UTF8)
                 Dim rtb199 As New RichTextBox
                 rtb199.Text = stream
@@ -1747,7 +1747,7 @@ Partial Public Class MainForm
         End If
         ' For value 93, an empty RadioStream93.msf throws before the fallback title applies.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 93" Then
-            If IO.File.Exists("Radio Stations\RadioStream93.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream93.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream93.msf", System.Text.Encoding.UTF8)
                 Dim rtb201 As New RichTextBox
                 rtb201.Text = stream
@@ -1765,7 +1765,7 @@ Partial Public Class MainForm
         End If
         ' Only "FavoriteStation5 == 94" reaches this block, which opens RadioStream94.msf.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 94" Then
-            If IO.File.Exists("Radio Stations\RadioStream94.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream94.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream94.msf", System.Text.Encoding.UTF8)
                 Dim rtb203 As New RichTextBox
                 rtb203.Text = stream
@@ -1783,7 +1783,7 @@ Partial Public Class MainForm
         End If
         ' Value 95 opens RadioStream95.msf. A read failure escapes this handler uncaught.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 95" Then
-            If IO.File.Exists("Radio Stations\RadioStream95.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream95.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream95.msf", System.Text.Encoding.UTF8)
                 Dim rtb205 As New RichTextBox
                 rtb205.Text = stream
@@ -1801,7 +1801,7 @@ Partial Public Class MainForm
         End If
         ' For value 96, RadioStream96.msf fills the labels before Navigate is called.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 96" Then
-            If IO.File.Exists("Radio Stations\RadioStream96.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream96.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream96.msf", System.Text.Encoding.UTF8)
                 Dim rtb207 As New RichTextBox
                 rtb207.Text = stream
@@ -1819,7 +1819,7 @@ Partial Public Class MainForm
         End If
         ' Only "FavoriteStation5 == 97" reaches this block, which loads RadioStream97.msf.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 97" Then
-            If IO.File.Exists("Radio Stations\RadioStream97.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream97.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream97.msf", System.Text.Encoding.UTF8)
                 Dim rtb209 As New RichTextBox
                 rtb209.Text = stream
@@ -1837,7 +1837,7 @@ Partial Public Class MainForm
         End If
         ' Value 98 maps to RadioStream98.msf. A missing file skips the block without a message.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 98" Then
-            If IO.File.Exists("Radio Stations\RadioStream98.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream98.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream98.msf", System.Text.Encoding.UTF8)
                 Dim rtb211 As New RichTextBox
                 rtb211.Text = stream
@@ -1856,7 +1856,7 @@ Partial Public Class MainForm
         ' For value 99, RadioStream99.msf with eight or fewer lines throws at or before the
         ' address line.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 99" Then
-            If IO.File.Exists("Radio Stations\RadioStream99.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream99.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream99.msf", System.Text.Encoding.UTF8)
                 Dim rtb213 As New RichTextBox
                 rtb213.Text = stream
@@ -1875,7 +1875,7 @@ Partial Public Class MainForm
         ' The first three-digit value. Only the exact text "FavoriteStation5 == 100" matches, so a
         ' padded form such as "== 0100" reaches no block.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 100" Then
-            If IO.File.Exists("Radio Stations\RadioStream100.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream100.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream100.msf", System.Text.Encoding.UTF8)
                 Dim rtb215 As New RichTextBox
                 rtb215.Text = stream
@@ -1893,7 +1893,7 @@ Partial Public Class MainForm
         End If
         ' Value 101 loads RadioStream101.msf, and its ninth line becomes the stream address.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 101" Then
-            If IO.File.Exists("Radio Stations\RadioStream101.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream101.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream101.msf", System.Text.Encoding.UTF8)
                 Dim rtb217 As New RichTextBox
                 rtb217.Text = stream
@@ -1911,7 +1911,7 @@ Partial Public Class MainForm
         End If
         ' Only "FavoriteStation5 == 102" reaches this block, which reads RadioStream102.msf.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 102" Then
-            If IO.File.Exists("Radio Stations\RadioStream102.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream102.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream102.msf", System.Text.Encoding.UTF8)
                 Dim rtb219 As New RichTextBox
                 rtb219.Text = stream
@@ -1929,7 +1929,7 @@ Partial Public Class MainForm
         End If
         ' For value 103, a missing RadioStream103.msf leaves the labels and browser unchanged.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 103" Then
-            If IO.File.Exists("Radio Stations\RadioStream103.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream103.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream103.msf", System.Text.Encoding.UTF8)
                 Dim rtb221 As New RichTextBox
                 rtb221.Text = stream
@@ -1947,7 +1947,7 @@ Partial Public Class MainForm
         End If
         ' Value 104 opens RadioStream104.msf. A blank first line shows the fallback title.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 104" Then
-            If IO.File.Exists("Radio Stations\RadioStream104.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream104.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream104.msf", System.Text.Encoding.UTF8)
                 Dim rtb223 As New RichTextBox
                 rtb223.Text = stream
@@ -1965,7 +1965,7 @@ Partial Public Class MainForm
         End If
         ' Only "FavoriteStation5 == 105" reaches this block, which loads RadioStream105.msf.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 105" Then
-            If IO.File.Exists("Radio Stations\RadioStream105.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream105.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream105.msf", System.Text.Encoding.UTF8)
                 Dim rtb225 As New RichTextBox
                 rtb225.Text = stream
@@ -1983,7 +1983,7 @@ Partial Public Class MainForm
         End If
         ' For value 106, RadioStream106.msf needs nine lines for navigation and hiding to run.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 106" Then
-            If IO.File.Exists("Radio Stations\RadioStream106.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream106.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream106.msf", System.Text.Encoding.UTF8)
                 Dim rtb227 As New RichTextBox
                 rtb227.Text = stream
@@ -2001,7 +2001,7 @@ Partial Public Class MainForm
         End If
         ' Value 107 maps to RadioStream107.msf, which is read as UTF-8.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 107" Then
-            If IO.File.Exists("Radio Stations\RadioStream107.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream107.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream107.msf", System.Text.Encoding.UTF8)
                 Dim rtb229 As New RichTextBox
                 rtb229.Text = stream
@@ -2019,7 +2019,7 @@ Partial Public Class MainForm
         End If
         ' Only "FavoriteStation5 == 108" reaches this block, which opens RadioStream108.msf.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 108" Then
-            If IO.File.Exists("Radio Stations\RadioStream108.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream108.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream108.msf", System.Text.Encoding.UTF8)
                 Dim rtb231 As New RichTextBox
                 rtb231.Text = stream
@@ -2037,7 +2037,7 @@ Partial Public Class MainForm
         End If
         ' For value 109, an empty RadioStream109.msf throws at Lines(0).
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 109" Then
-            If IO.File.Exists("Radio Stations\RadioStream109.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream109.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream109.msf", System.Text.Encoding.UTF8)
                 Dim rtb233 As New RichTextBox
                 rtb233.Text = stream
@@ -2055,7 +2055,7 @@ Partial Public Class MainForm
         End If
         ' Value 110 loads RadioStream110.msf and navigates to its line index 8.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 110" Then
-            If IO.File.Exists("Radio Stations\RadioStream110.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream110.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream110.msf", System.Text.Encoding.UTF8)
                 Dim rtb235 As New RichTextBox
                 rtb235.Text = stream
@@ -2073,7 +2073,7 @@ Partial Public Class MainForm
         End If
         ' Only "FavoriteStation5 == 111" reaches this block, which reads RadioStream111.msf.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 111" Then
-            If IO.File.Exists("Radio Stations\RadioStream111.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream111.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream111.msf", System.Text.Encoding.UTF8)
                 Dim rtb237 As New RichTextBox
                 rtb237.Text = stream
@@ -2092,7 +2092,7 @@ Partial Public Class MainForm
         ' For value 112, a short RadioStream112.msf leaves partial details shown and Favorites
         ' open.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 112" Then
-            If IO.File.Exists("Radio Stations\RadioStream112.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream112.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream112.msf", System.Text.Encoding.UTF8)
                 Dim rtb239 As New RichTextBox
                 rtb239.Text = stream
@@ -2110,7 +2110,7 @@ Partial Public Class MainForm
         End If
         ' Value 113 opens RadioStream113.msf. Favorites is hidden as soon as Navigate returns.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 113" Then
-            If IO.File.Exists("Radio Stations\RadioStream113.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream113.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream113.msf", System.Text.Encoding.UTF8)
                 Dim rtb241 As New RichTextBox
                 rtb241.Text = stream
@@ -2128,7 +2128,7 @@ Partial Public Class MainForm
         End If
         ' Only "FavoriteStation5 == 114" reaches this block, which loads RadioStream114.msf.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 114" Then
-            If IO.File.Exists("Radio Stations\RadioStream114.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream114.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream114.msf", System.Text.Encoding.UTF8)
                 Dim rtb243 As New RichTextBox
                 rtb243.Text = stream
@@ -2146,7 +2146,7 @@ Partial Public Class MainForm
         End If
         ' For value 115, a missing RadioStream115.msf makes the click do nothing here.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 115" Then
-            If IO.File.Exists("Radio Stations\RadioStream115.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream115.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream115.msf", System.Text.Encoding.UTF8)
                 Dim rtb245 As New RichTextBox
                 rtb245.Text = stream
@@ -2164,7 +2164,7 @@ Partial Public Class MainForm
         End If
         ' Value 116 maps to RadioStream116.msf, with its title on line index 0.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 116" Then
-            If IO.File.Exists("Radio Stations\RadioStream116.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream116.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream116.msf", System.Text.Encoding.UTF8)
                 Dim rtb247 As New RichTextBox
                 rtb247.Text = stream
@@ -2182,7 +2182,7 @@ Partial Public Class MainForm
         End If
         ' Only "FavoriteStation5 == 117" reaches this block, which reads RadioStream117.msf.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 117" Then
-            If IO.File.Exists("Radio Stations\RadioStream117.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream117.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream117.msf", System.Text.Encoding.UTF8)
                 Dim rtb249 As New RichTextBox
                 rtb249.Text = stream
@@ -2200,7 +2200,7 @@ Partial Public Class MainForm
         End If
         ' For value 118, RadioStream118.msf must keep the nine-line layout.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 118" Then
-            If IO.File.Exists("Radio Stations\RadioStream118.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream118.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream118.msf", System.Text.Encoding.UTF8)
                 Dim rtb251 As New RichTextBox
                 rtb251.Text = stream
@@ -2219,7 +2219,7 @@ Partial Public Class MainForm
         ' Value 119 loads RadioStream119.msf. Exceptions from reading or indexing it are not
         ' caught.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 119" Then
-            If IO.File.Exists("Radio Stations\RadioStream119.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream119.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream119.msf", System.Text.Encoding.UTF8)
                 Dim rtb253 As New RichTextBox
                 rtb253.Text = stream
@@ -2237,7 +2237,7 @@ Partial Public Class MainForm
         End If
         ' Only "FavoriteStation5 == 120" reaches this block, which opens RadioStream120.msf.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 120" Then
-            If IO.File.Exists("Radio Stations\RadioStream120.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream120.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream120.msf", System.Text.Encoding.UTF8)
                 Dim rtb255 As New RichTextBox
                 rtb255.Text = stream
@@ -2255,7 +2255,7 @@ Partial Public Class MainForm
         End If
         ' For value 121, RadioStream121.msf is read only after File.Exists confirms it.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 121" Then
-            If IO.File.Exists("Radio Stations\RadioStream121.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream121.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream121.msf", System.Text.Encoding.UTF8)
                 Dim rtb257 As New RichTextBox
                 rtb257.Text = stream
@@ -2273,7 +2273,7 @@ Partial Public Class MainForm
         End If
         ' Value 122 opens RadioStream122.msf and passes its ninth line to Navigate.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 122" Then
-            If IO.File.Exists("Radio Stations\RadioStream122.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream122.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream122.msf", System.Text.Encoding.UTF8)
                 Dim rtb259 As New RichTextBox
                 rtb259.Text = stream
@@ -2291,7 +2291,7 @@ Partial Public Class MainForm
         End If
         ' Only "FavoriteStation5 == 123" reaches this block, which loads RadioStream123.msf.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 123" Then
-            If IO.File.Exists("Radio Stations\RadioStream123.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream123.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream123.msf", System.Text.Encoding.UTF8)
                 Dim rtb261 As New RichTextBox
                 rtb261.Text = stream
@@ -2309,7 +2309,7 @@ Partial Public Class MainForm
         End If
         ' For value 124, an empty RadioStream124.msf throws before any label changes.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 124" Then
-            If IO.File.Exists("Radio Stations\RadioStream124.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream124.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream124.msf", System.Text.Encoding.UTF8)
                 Dim rtb263 As New RichTextBox
                 rtb263.Text = stream
@@ -2327,7 +2327,7 @@ Partial Public Class MainForm
         End If
         ' Value 125 maps to RadioStream125.msf. Blank detail lines set empty label text.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 125" Then
-            If IO.File.Exists("Radio Stations\RadioStream125.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream125.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream125.msf", System.Text.Encoding.UTF8)
                 Dim rtb265 As New RichTextBox
                 rtb265.Text = stream
@@ -2345,7 +2345,7 @@ Partial Public Class MainForm
         End If
         ' Only "FavoriteStation5 == 126" reaches this block, which reads RadioStream126.msf.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 126" Then
-            If IO.File.Exists("Radio Stations\RadioStream126.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream126.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream126.msf", System.Text.Encoding.UTF8)
                 Dim rtb267 As New RichTextBox
                 rtb267.Text = stream
@@ -2363,7 +2363,7 @@ Partial Public Class MainForm
         End If
         ' For value 127, a missing RadioStream127.msf keeps Favorites visible.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 127" Then
-            If IO.File.Exists("Radio Stations\RadioStream127.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream127.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream127.msf", System.Text.Encoding.UTF8)
                 Dim rtb269 As New RichTextBox
                 rtb269.Text = stream
@@ -2381,7 +2381,7 @@ Partial Public Class MainForm
         End If
         ' Value 128 loads RadioStream128.msf, and its ninth line is the stream address.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 128" Then
-            If IO.File.Exists("Radio Stations\RadioStream128.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream128.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream128.msf", System.Text.Encoding.UTF8)
                 Dim rtb271 As New RichTextBox
                 rtb271.Text = stream
@@ -2399,7 +2399,7 @@ Partial Public Class MainForm
         End If
         ' Only "FavoriteStation5 == 129" reaches this block, which opens RadioStream129.msf.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 129" Then
-            If IO.File.Exists("Radio Stations\RadioStream129.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream129.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream129.msf", System.Text.Encoding.UTF8)
                 Dim rtb273 As New RichTextBox
                 rtb273.Text = stream
@@ -2417,7 +2417,7 @@ Partial Public Class MainForm
         End If
         ' For value 130, RadioStream130.msf with fewer than nine lines throws part-way.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 130" Then
-            If IO.File.Exists("Radio Stations\RadioStream130.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream130.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream130.msf", System.Text.Encoding.UTF8)
                 Dim rtb275 As New RichTextBox
                 rtb275.Text = stream
@@ -2435,7 +2435,7 @@ Partial Public Class MainForm
         End If
         ' Value 131 opens RadioStream131.msf with the same label order as every other block.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 131" Then
-            If IO.File.Exists("Radio Stations\RadioStream131.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream131.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream131.msf", System.Text.Encoding.UTF8)
                 Dim rtb277 As New RichTextBox
                 rtb277.Text = stream
@@ -2453,7 +2453,7 @@ Partial Public Class MainForm
         End If
         ' Only "FavoriteStation5 == 132" reaches this block, which loads RadioStream132.msf.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 132" Then
-            If IO.File.Exists("Radio Stations\RadioStream132.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream132.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream132.msf", System.Text.Encoding.UTF8)
                 Dim rtb279 As New RichTextBox
                 rtb279.Text = stream
@@ -2472,7 +2472,7 @@ Partial Public Class MainForm
         ' For value 133, RadioStream133.msf is looked up under "Radio Stations" in the current
         ' directory.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 133" Then
-            If IO.File.Exists("Radio Stations\RadioStream133.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream133.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream133.msf", System.Text.Encoding.UTF8)
                 Dim rtb281 As New RichTextBox
                 rtb281.Text = stream
@@ -2490,7 +2490,7 @@ Partial Public Class MainForm
         End If
         ' Value 134 maps to RadioStream134.msf. Navigation begins after the labels are filled.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 134" Then
-            If IO.File.Exists("Radio Stations\RadioStream134.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream134.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream134.msf", System.Text.Encoding.UTF8)
                 Dim rtb283 As New RichTextBox
                 rtb283.Text = stream
@@ -2508,7 +2508,7 @@ Partial Public Class MainForm
         End If
         ' Only "FavoriteStation5 == 135" reaches this block, which reads RadioStream135.msf.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 135" Then
-            If IO.File.Exists("Radio Stations\RadioStream135.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream135.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream135.msf", System.Text.Encoding.UTF8)
                 Dim rtb285 As New RichTextBox
                 rtb285.Text = stream
@@ -2526,7 +2526,7 @@ Partial Public Class MainForm
         End If
         ' For value 136, an empty RadioStream136.msf throws at Lines(0).
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 136" Then
-            If IO.File.Exists("Radio Stations\RadioStream136.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream136.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream136.msf", System.Text.Encoding.UTF8)
                 Dim rtb287 As New RichTextBox
                 rtb287.Text = stream
@@ -2544,7 +2544,7 @@ Partial Public Class MainForm
         End If
         ' Value 137 loads RadioStream137.msf and hides Favorites once navigation has started.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 137" Then
-            If IO.File.Exists("Radio Stations\RadioStream137.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream137.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream137.msf", System.Text.Encoding.UTF8)
                 Dim rtb289 As New RichTextBox
                 rtb289.Text = stream
@@ -2564,7 +2564,7 @@ Partial Public Class MainForm
         ' no block, and supporting value 139 takes another block like this one plus a
         ' RadioStream139.msf file.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 138" Then
-            If IO.File.Exists("Radio Stations\RadioStream138.msf") Then
+            If IO.File.Exists("Radio Stations/RadioStream138.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream138.msf", System.Text.Encoding.UTF8)
                 Dim rtb291 As New RichTextBox
                 rtb291.Text = stream

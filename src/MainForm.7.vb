@@ -23,7 +23,7 @@ Partial Public Class MainForm
             ' is not necessarily the program's folder. File.Exists returns False instead of
             ' throwing when the file is missing or cannot be checked, so such a slot silently does
             ' nothing.
-            If System.IO.File.Exists("Radio Stations\RadioStream1.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream1.msf") = True Then
                 ' The file is decoded as UTF-8. A station file saved in another encoding shows
                 ' wrong characters for any non-ASCII text.
                 Dim text1 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream1.msf", System.Text.Encoding.UTF8)
@@ -63,7 +63,7 @@ Partial Public Class MainForm
         ' and RadioStream2.msf exists; otherwise this block changes nothing and Favorites is not
         ' hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 2" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream2.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream2.msf") = True Then
                 Dim text2 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream2.msf", System.Text.Encoding.UTF8)
                 Dim rich2 As New RichTextBox
                 rich2.Text = text2
@@ -87,7 +87,7 @@ Partial Public Class MainForm
         ' and RadioStream3.msf exists; otherwise this block changes nothing and Favorites is not
         ' hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 3" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream3.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream3.msf") = True Then
                 Dim text3 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream3.msf", System.Text.Encoding.UTF8)
                 Dim rich3 As New RichTextBox
                 rich3.Text = text3
@@ -111,7 +111,7 @@ Partial Public Class MainForm
         ' and RadioStream4.msf exists; otherwise this block changes nothing and Favorites is not
         ' hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 4" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream4.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream4.msf") = True Then
                 Dim text4 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream4.msf", System.Text.Encoding.UTF8)
                 Dim rich4 As New RichTextBox
                 rich4.Text = text4
@@ -135,7 +135,7 @@ Partial Public Class MainForm
         ' and RadioStream5.msf exists; otherwise this block changes nothing and Favorites is not
         ' hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 5" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream5.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream5.msf") = True Then
                 Dim text5 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream5.msf", System.Text.Encoding.UTF8)
                 Dim rich5 As New RichTextBox
                 rich5.Text = text5
@@ -159,7 +159,7 @@ Partial Public Class MainForm
         ' and RadioStream6.msf exists; otherwise this block changes nothing and Favorites is not
         ' hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 6" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream6.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream6.msf") = True Then
                 Dim text6 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream6.msf", System.Text.Encoding.UTF8)
                 Dim rich6 As New RichTextBox
                 rich6.Text = text6
@@ -183,7 +183,7 @@ Partial Public Class MainForm
         ' and RadioStream7.msf exists; otherwise this block changes nothing and Favorites is not
         ' hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 7" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream7.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream7.msf") = True Then
                 Dim text7 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream7.msf", System.Text.Encoding.UTF8)
                 Dim rich7 As New RichTextBox
                 rich7.Text = text7
@@ -207,7 +207,7 @@ Partial Public Class MainForm
         ' and RadioStream8.msf exists; otherwise this block changes nothing and Favorites is not
         ' hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 8" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream8.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream8.msf") = True Then
                 Dim text8 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream8.msf", System.Text.Encoding.UTF8)
                 Dim rich8 As New RichTextBox
                 rich8.Text = text8
@@ -231,7 +231,7 @@ Partial Public Class MainForm
         ' and RadioStream9.msf exists; otherwise this block changes nothing and Favorites is not
         ' hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 9" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream9.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream9.msf") = True Then
                 Dim text9 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream9.msf", System.Text.Encoding.UTF8)
                 Dim rich9 As New RichTextBox
                 rich9.Text = text9
@@ -255,7 +255,7 @@ Partial Public Class MainForm
         ' and RadioStream10.msf exists; otherwise this block changes nothing and Favorites is not
         ' hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 10" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream10.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream10.msf") = True Then
                 Dim text10 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream10.msf", System.Text.Encoding.UTF8)
                 Dim rich10 As New RichTextBox
                 rich10.Text = text10
@@ -279,7 +279,7 @@ Partial Public Class MainForm
         ' and RadioStream11.msf exists; otherwise this block changes nothing and Favorites is not
         ' hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 11" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream11.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream11.msf") = True Then
                 Dim text11 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream11.msf", System.Text.Encoding.UTF8)
                 Dim rich11 As New RichTextBox
                 rich11.Text = text11
@@ -303,7 +303,7 @@ Partial Public Class MainForm
         ' and RadioStream12.msf exists; otherwise this block changes nothing and Favorites is not
         ' hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 12" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream12.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream12.msf") = True Then
                 Dim text12 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream12.msf", System.Text.Encoding.UTF8)
                 Dim rich12 As New RichTextBox
                 rich12.Text = text12
@@ -327,7 +327,7 @@ Partial Public Class MainForm
         ' and RadioStream13.msf exists; otherwise this block changes nothing and Favorites is not
         ' hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 13" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream13.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream13.msf") = True Then
                 Dim text13 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream13.msf", System.Text.Encoding.UTF8)
                 Dim rich13 As New RichTextBox
                 rich13.Text = text13
@@ -351,7 +351,7 @@ Partial Public Class MainForm
         ' and RadioStream14.msf exists; otherwise this block changes nothing and Favorites is not
         ' hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 14" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream14.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream14.msf") = True Then
                 Dim text14 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream14.msf", System.Text.Encoding.UTF8)
                 Dim rich14 As New RichTextBox
                 rich14.Text = text14
@@ -375,7 +375,7 @@ Partial Public Class MainForm
         ' and RadioStream15.msf exists; otherwise this block changes nothing and Favorites is not
         ' hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 15" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream15.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream15.msf") = True Then
                 Dim text15 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream15.msf", System.Text.Encoding.UTF8)
                 Dim rich15 As New RichTextBox
                 rich15.Text = text15
@@ -399,7 +399,7 @@ Partial Public Class MainForm
         ' and RadioStream16.msf exists; otherwise this block changes nothing and Favorites is not
         ' hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 16" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream16.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream16.msf") = True Then
                 Dim text16 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream16.msf", System.Text.Encoding.UTF8)
                 Dim rich16 As New RichTextBox
                 rich16.Text = text16
@@ -423,7 +423,7 @@ Partial Public Class MainForm
         ' and RadioStream17.msf exists; otherwise this block changes nothing and Favorites is not
         ' hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 17" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream17.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream17.msf") = True Then
                 Dim text17 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream17.msf", System.Text.Encoding.UTF8)
                 Dim rich17 As New RichTextBox
                 rich17.Text = text17
@@ -447,7 +447,7 @@ Partial Public Class MainForm
         ' and RadioStream18.msf exists; otherwise this block changes nothing and Favorites is not
         ' hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 18" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream18.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream18.msf") = True Then
                 Dim text18 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream18.msf", System.Text.Encoding.UTF8)
                 Dim rich18 As New RichTextBox
                 rich18.Text = text18
@@ -471,7 +471,7 @@ Partial Public Class MainForm
         ' and RadioStream19.msf exists; otherwise this block changes nothing and Favorites is not
         ' hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 19" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream19.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream19.msf") = True Then
                 Dim text19 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream19.msf", System.Text.Encoding.UTF8)
                 Dim rich19 As New RichTextBox
                 rich19.Text = text19
@@ -495,7 +495,7 @@ Partial Public Class MainForm
         ' and RadioStream20.msf exists; otherwise this block changes nothing and Favorites is not
         ' hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 20" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream20.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream20.msf") = True Then
                 Dim text20 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream20.msf", System.Text.Encoding.UTF8)
                 Dim rich20 As New RichTextBox
                 rich20.Text = text20
@@ -519,7 +519,7 @@ Partial Public Class MainForm
         ' and RadioStream21.msf exists; otherwise this block changes nothing and Favorites is not
         ' hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 21" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream21.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream21.msf") = True Then
                 Dim text21 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream21.msf", System.Text.Encoding.UTF8)
                 Dim rich21 As New RichTextBox
                 rich21.Text = text21
@@ -543,7 +543,7 @@ Partial Public Class MainForm
         ' and RadioStream22.msf exists; otherwise this block changes nothing and Favorites is not
         ' hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 22" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream22.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream22.msf") = True Then
                 Dim text22 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream22.msf", System.Text.Encoding.UTF8)
                 Dim rich22 As New RichTextBox
                 rich22.Text = text22
@@ -567,7 +567,7 @@ Partial Public Class MainForm
         ' and RadioStream23.msf exists; otherwise this block changes nothing and Favorites is not
         ' hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 23" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream23.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream23.msf") = True Then
                 Dim text23 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream23.msf", System.Text.Encoding.UTF8)
                 Dim rich23 As New RichTextBox
                 rich23.Text = text23
@@ -591,7 +591,7 @@ Partial Public Class MainForm
         ' and RadioStream24.msf exists; otherwise this block changes nothing and Favorites is not
         ' hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 24" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream24.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream24.msf") = True Then
                 Dim text24 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream24.msf", System.Text.Encoding.UTF8)
                 Dim rich24 As New RichTextBox
                 rich24.Text = text24
@@ -615,7 +615,7 @@ Partial Public Class MainForm
         ' and RadioStream25.msf exists; otherwise this block changes nothing and Favorites is not
         ' hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 25" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream25.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream25.msf") = True Then
                 Dim text25 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream25.msf", System.Text.Encoding.UTF8)
                 Dim rich25 As New RichTextBox
                 rich25.Text = text25
@@ -639,7 +639,7 @@ Partial Public Class MainForm
         ' and RadioStream26.msf exists; otherwise this block changes nothing and Favorites is not
         ' hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 26" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream26.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream26.msf") = True Then
                 Dim text26 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream26.msf", System.Text.Encoding.UTF8)
                 Dim rich26 As New RichTextBox
                 rich26.Text = text26
@@ -663,7 +663,7 @@ Partial Public Class MainForm
         ' and RadioStream27.msf exists; otherwise this block changes nothing and Favorites is not
         ' hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 27" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream27.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream27.msf") = True Then
                 Dim text27 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream27.msf", System.Text.Encoding.UTF8)
                 Dim rich27 As New RichTextBox
                 rich27.Text = text27
@@ -687,7 +687,7 @@ Partial Public Class MainForm
         ' and RadioStream28.msf exists; otherwise this block changes nothing and Favorites is not
         ' hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 28" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream28.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream28.msf") = True Then
                 Dim text28 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream28.msf", System.Text.Encoding.UTF8)
                 Dim rich28 As New RichTextBox
                 rich28.Text = text28
@@ -711,7 +711,7 @@ Partial Public Class MainForm
         ' and RadioStream29.msf exists; otherwise this block changes nothing and Favorites is not
         ' hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 29" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream29.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream29.msf") = True Then
                 Dim text29 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream29.msf", System.Text.Encoding.UTF8)
                 Dim rich29 As New RichTextBox
                 rich29.Text = text29
@@ -735,7 +735,7 @@ Partial Public Class MainForm
         ' and RadioStream30.msf exists; otherwise this block changes nothing and Favorites is not
         ' hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 30" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream30.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream30.msf") = True Then
                 Dim text30 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream30.msf", System.Text.Encoding.UTF8)
                 Dim rich30 As New RichTextBox
                 rich30.Text = text30
@@ -759,7 +759,7 @@ Partial Public Class MainForm
         ' and RadioStream31.msf exists; otherwise this block changes nothing and Favorites is not
         ' hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 31" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream31.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream31.msf") = True Then
                 Dim text31 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream31.msf", System.Text.Encoding.UTF8)
                 Dim rich31 As New RichTextBox
                 rich31.Text = text31
@@ -783,7 +783,7 @@ Partial Public Class MainForm
         ' and RadioStream32.msf exists; otherwise this block changes nothing and Favorites is not
         ' hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 32" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream32.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream32.msf") = True Then
                 Dim text32 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream32.msf", System.Text.Encoding.UTF8)
                 Dim rich32 As New RichTextBox
                 rich32.Text = text32
@@ -807,7 +807,7 @@ Partial Public Class MainForm
         ' and RadioStream33.msf exists; otherwise this block changes nothing and Favorites is not
         ' hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 33" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream33.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream33.msf") = True Then
                 Dim text33 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream33.msf", System.Text.Encoding.UTF8)
                 Dim rich33 As New RichTextBox
                 rich33.Text = text33
@@ -831,7 +831,7 @@ Partial Public Class MainForm
         ' and RadioStream34.msf exists; otherwise this block changes nothing and Favorites is not
         ' hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 34" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream34.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream34.msf") = True Then
                 Dim text34 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream34.msf", System.Text.Encoding.UTF8)
                 Dim rich34 As New RichTextBox
                 rich34.Text = text34
@@ -855,7 +855,7 @@ Partial Public Class MainForm
         ' and RadioStream35.msf exists; otherwise this block changes nothing and Favorites is not
         ' hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 35" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream35.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream35.msf") = True Then
                 Dim text35 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream35.msf", System.Text.Encoding.UTF8)
                 Dim rich35 As New RichTextBox
                 rich35.Text = text35
@@ -879,7 +879,7 @@ Partial Public Class MainForm
         ' and RadioStream36.msf exists; otherwise this block changes nothing and Favorites is not
         ' hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 36" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream36.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream36.msf") = True Then
                 Dim text36 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream36.msf", System.Text.Encoding.UTF8)
                 Dim rich36 As New RichTextBox
                 rich36.Text = text36
@@ -903,7 +903,7 @@ Partial Public Class MainForm
         ' and RadioStream37.msf exists; otherwise this block changes nothing and Favorites is not
         ' hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 37" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream37.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream37.msf") = True Then
                 Dim text37 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream37.msf", System.Text.Encoding.UTF8)
                 Dim rich37 As New RichTextBox
                 rich37.Text = text37
@@ -927,7 +927,7 @@ Partial Public Class MainForm
         ' and RadioStream38.msf exists; otherwise this block changes nothing and Favorites is not
         ' hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 38" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream38.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream38.msf") = True Then
                 Dim text38 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream38.msf", System.Text.Encoding.UTF8)
                 Dim rich38 As New RichTextBox
                 rich38.Text = text38
@@ -951,7 +951,7 @@ Partial Public Class MainForm
         ' and RadioStream39.msf exists; otherwise this block changes nothing and Favorites is not
         ' hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 39" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream39.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream39.msf") = True Then
                 Dim text39 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream39.msf", System.Text.Encoding.UTF8)
                 Dim rich39 As New RichTextBox
                 rich39.Text = text39
@@ -975,7 +975,7 @@ Partial Public Class MainForm
         ' and RadioStream40.msf exists; otherwise this block changes nothing and Favorites is not
         ' hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 40" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream40.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream40.msf") = True Then
                 Dim text40 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream40.msf", System.Text.Encoding.UTF8)
                 Dim rich40 As New RichTextBox
                 rich40.Text = text40
@@ -999,7 +999,7 @@ Partial Public Class MainForm
         ' and RadioStream41.msf exists; otherwise this block changes nothing and Favorites is not
         ' hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 41" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream41.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream41.msf") = True Then
                 Dim text41 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream41.msf", System.Text.Encoding.UTF8)
                 Dim rich41 As New RichTextBox
                 rich41.Text = text41
@@ -1023,7 +1023,7 @@ Partial Public Class MainForm
         ' and RadioStream42.msf exists; otherwise this block changes nothing and Favorites is not
         ' hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 42" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream42.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream42.msf") = True Then
                 Dim text42 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream42.msf", System.Text.Encoding.UTF8)
                 Dim rich42 As New RichTextBox
                 rich42.Text = text42
@@ -1047,7 +1047,7 @@ Partial Public Class MainForm
         ' and RadioStream43.msf exists; otherwise this block changes nothing and Favorites is not
         ' hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 43" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream43.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream43.msf") = True Then
                 Dim text43 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream43.msf", System.Text.Encoding.UTF8)
                 Dim rich43 As New RichTextBox
                 rich43.Text = text43
@@ -1071,7 +1071,7 @@ Partial Public Class MainForm
         ' and RadioStream44.msf exists; otherwise this block changes nothing and Favorites is not
         ' hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 44" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream44.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream44.msf") = True Then
                 Dim text44 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream44.msf", System.Text.Encoding.UTF8)
                 Dim rich44 As New RichTextBox
                 rich44.Text = text44
@@ -1095,7 +1095,7 @@ Partial Public Class MainForm
         ' and RadioStream45.msf exists; otherwise this block changes nothing and Favorites is not
         ' hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 45" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream45.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream45.msf") = True Then
                 Dim text45 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream45.msf", System.Text.Encoding.UTF8)
                 Dim rich45 As New RichTextBox
                 rich45.Text = text45
@@ -1119,7 +1119,7 @@ Partial Public Class MainForm
         ' and RadioStream46.msf exists; otherwise this block changes nothing and Favorites is not
         ' hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 46" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream46.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream46.msf") = True Then
                 Dim text46 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream46.msf", System.Text.Encoding.UTF8)
                 Dim rich46 As New RichTextBox
                 rich46.Text = text46
@@ -1143,7 +1143,7 @@ Partial Public Class MainForm
         ' and RadioStream47.msf exists; otherwise this block changes nothing and Favorites is not
         ' hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 47" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream47.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream47.msf") = True Then
                 Dim text47 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream47.msf", System.Text.Encoding.UTF8)
                 Dim rich47 As New RichTextBox
                 rich47.Text = text47
@@ -1167,7 +1167,7 @@ Partial Public Class MainForm
         ' and RadioStream48.msf exists; otherwise this block changes nothing and Favorites is not
         ' hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 48" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream48.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream48.msf") = True Then
                 Dim text48 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream48.msf", System.Text.Encoding.UTF8)
                 Dim rich48 As New RichTextBox
                 rich48.Text = text48
@@ -1191,7 +1191,7 @@ Partial Public Class MainForm
         ' and RadioStream49.msf exists; otherwise this block changes nothing and Favorites is not
         ' hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 49" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream49.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream49.msf") = True Then
                 Dim text49 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream49.msf", System.Text.Encoding.UTF8)
                 Dim rich49 As New RichTextBox
                 rich49.Text = text49
@@ -1215,7 +1215,7 @@ Partial Public Class MainForm
         ' and RadioStream50.msf exists; otherwise this block changes nothing and Favorites is not
         ' hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 50" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream50.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream50.msf") = True Then
                 Dim text50 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream50.msf", System.Text.Encoding.UTF8)
                 Dim rich50 As New RichTextBox
                 rich50.Text = text50
@@ -1239,7 +1239,7 @@ Partial Public Class MainForm
         ' and RadioStream51.msf exists; otherwise this block changes nothing and Favorites is not
         ' hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 51" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream51.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream51.msf") = True Then
                 Dim text51 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream51.msf", System.Text.Encoding.UTF8)
                 Dim rich51 As New RichTextBox
                 rich51.Text = text51
@@ -1263,7 +1263,7 @@ Partial Public Class MainForm
         ' and RadioStream52.msf exists; otherwise this block changes nothing and Favorites is not
         ' hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 52" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream52.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream52.msf") = True Then
                 Dim text52 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream52.msf", System.Text.Encoding.UTF8)
                 Dim rich52 As New RichTextBox
                 rich52.Text = text52
@@ -1287,7 +1287,7 @@ Partial Public Class MainForm
         ' and RadioStream53.msf exists; otherwise this block changes nothing and Favorites is not
         ' hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 53" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream53.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream53.msf") = True Then
                 Dim text53 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream53.msf", System.Text.Encoding.UTF8)
                 Dim rich53 As New RichTextBox
                 rich53.Text = text53
@@ -1311,7 +1311,7 @@ Partial Public Class MainForm
         ' and RadioStream54.msf exists; otherwise this block changes nothing and Favorites is not
         ' hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 54" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream54.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream54.msf") = True Then
                 Dim text54 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream54.msf", System.Text.Encoding.UTF8)
                 Dim rich54 As New RichTextBox
                 rich54.Text = text54
@@ -1335,7 +1335,7 @@ Partial Public Class MainForm
         ' and RadioStream55.msf exists; otherwise this block changes nothing and Favorites is not
         ' hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 55" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream55.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream55.msf") = True Then
                 Dim text55 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream55.msf", System.Text.Encoding.UTF8)
                 Dim rich55 As New RichTextBox
                 rich55.Text = text55
@@ -1359,7 +1359,7 @@ Partial Public Class MainForm
         ' and RadioStream56.msf exists; otherwise this block changes nothing and Favorites is not
         ' hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 56" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream56.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream56.msf") = True Then
                 Dim text56 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream56.msf", System.Text.Encoding.UTF8)
                 Dim rich56 As New RichTextBox
                 rich56.Text = text56
@@ -1383,7 +1383,7 @@ Partial Public Class MainForm
         ' and RadioStream57.msf exists; otherwise this block changes nothing and Favorites is not
         ' hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 57" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream57.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream57.msf") = True Then
                 Dim text57 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream57.msf", System.Text.Encoding.UTF8)
                 Dim rich57 As New RichTextBox
                 rich57.Text = text57
@@ -1407,7 +1407,7 @@ Partial Public Class MainForm
         ' and RadioStream58.msf exists; otherwise this block changes nothing and Favorites is not
         ' hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 58" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream58.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream58.msf") = True Then
                 Dim text58 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream58.msf", System.Text.Encoding.UTF8)
                 Dim rich58 As New RichTextBox
                 rich58.Text = text58
@@ -1431,7 +1431,7 @@ Partial Public Class MainForm
         ' and RadioStream59.msf exists; otherwise this block changes nothing and Favorites is not
         ' hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 59" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream59.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream59.msf") = True Then
                 Dim text59 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream59.msf", System.Text.Encoding.UTF8)
                 Dim rich59 As New RichTextBox
                 rich59.Text = text59
@@ -1455,7 +1455,7 @@ Partial Public Class MainForm
         ' and RadioStream60.msf exists; otherwise this block changes nothing and Favorites is not
         ' hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 60" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream60.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream60.msf") = True Then
                 Dim text60 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream60.msf", System.Text.Encoding.UTF8)
                 Dim rich60 As New RichTextBox
                 rich60.Text = text60
@@ -1479,7 +1479,7 @@ Partial Public Class MainForm
         ' and RadioStream61.msf exists; otherwise this block changes nothing and Favorites is not
         ' hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 61" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream61.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream61.msf") = True Then
                 Dim text61 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream61.msf", System.Text.Encoding.UTF8)
                 Dim rich61 As New RichTextBox
                 rich61.Text = text61
@@ -1503,7 +1503,7 @@ Partial Public Class MainForm
         ' and RadioStream62.msf exists; otherwise this block changes nothing and Favorites is not
         ' hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 62" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream62.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream62.msf") = True Then
                 Dim text62 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream62.msf", System.Text.Encoding.UTF8)
                 Dim rich62 As New RichTextBox
                 rich62.Text = text62
@@ -1527,7 +1527,7 @@ Partial Public Class MainForm
         ' and RadioStream63.msf exists; otherwise this block changes nothing and Favorites is not
         ' hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 63" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream63.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream63.msf") = True Then
                 Dim text63 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream63.msf", System.Text.Encoding.UTF8)
                 Dim rich63 As New RichTextBox
                 rich63.Text = text63
@@ -1551,7 +1551,7 @@ Partial Public Class MainForm
         ' and RadioStream64.msf exists; otherwise this block changes nothing and Favorites is not
         ' hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 64" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream64.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream64.msf") = True Then
                 Dim text64 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream64.msf", System.Text.Encoding.UTF8)
                 Dim rich64 As New RichTextBox
                 rich64.Text = text64
@@ -1575,7 +1575,7 @@ Partial Public Class MainForm
         ' and RadioStream65.msf exists; otherwise this block changes nothing and Favorites is not
         ' hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 65" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream65.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream65.msf") = True Then
                 Dim text65 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream65.msf", System.Text.Encoding.UTF8)
                 Dim rich65 As New RichTextBox
                 rich65.Text = text65
@@ -1599,7 +1599,7 @@ Partial Public Class MainForm
         ' and RadioStream66.msf exists; otherwise this block changes nothing and Favorites is not
         ' hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 66" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream66.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream66.msf") = True Then
                 Dim text66 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream66.msf", System.Text.Encoding.UTF8)
                 Dim rich66 As New RichTextBox
                 rich66.Text = text66
@@ -1623,7 +1623,7 @@ Partial Public Class MainForm
         ' and RadioStream67.msf exists; otherwise this block changes nothing and Favorites is not
         ' hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 67" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream67.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream67.msf") = True Then
                 Dim text67 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream67.msf", System.Text.Encoding.UTF8)
                 Dim rich67 As New RichTextBox
                 rich67.Text = text67
@@ -1647,7 +1647,7 @@ Partial Public Class MainForm
         ' and RadioStream68.msf exists; otherwise this block changes nothing and Favorites is not
         ' hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 68" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream68.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream68.msf") = True Then
                 Dim text68 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream68.msf", System.Text.Encoding.UTF8)
                 Dim rich68 As New RichTextBox
                 rich68.Text = text68
@@ -1671,7 +1671,7 @@ Partial Public Class MainForm
         ' and RadioStream69.msf exists; otherwise this block changes nothing and Favorites is not
         ' hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 69" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream69.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream69.msf") = True Then
                 Dim text69 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream69.msf", System.Text.Encoding.UTF8)
                 Dim rich69 As New RichTextBox
                 rich69.Text = text69
@@ -1695,7 +1695,7 @@ Partial Public Class MainForm
         ' and RadioStream70.msf exists; otherwise this block changes nothing and Favorites is not
         ' hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 70" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream70.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream70.msf") = True Then
                 Dim text70 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream70.msf", System.Text.Encoding.UTF8)
                 Dim rich70 As New RichTextBox
                 rich70.Text = text70
@@ -1719,7 +1719,7 @@ Partial Public Class MainForm
         ' and RadioStream71.msf exists; otherwise this block changes nothing and Favorites is not
         ' hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 71" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream71.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream71.msf") = True Then
                 Dim text71 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream71.msf", System.Text.Encoding.UTF8)
                 Dim rich71 As New RichTextBox
                 rich71.Text = text71
@@ -1743,7 +1743,7 @@ Partial Public Class MainForm
         ' and RadioStream72.msf exists; otherwise this block changes nothing and Favorites is not
         ' hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 72" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream72.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream72.msf") = True Then
                 Dim text72 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream72.msf", System.Text.Encoding.UTF8)
                 Dim rich72 As New RichTextBox
                 rich72.Text = text72
@@ -1767,7 +1767,7 @@ Partial Public Class MainForm
         ' and RadioStream73.msf exists; otherwise this block changes nothing and Favorites is not
         ' hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 73" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream73.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream73.msf") = True Then
                 Dim text73 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream73.msf", System.Text.Encoding.UTF8)
                 Dim rich73 As New RichTextBox
                 rich73.Text = text73
@@ -1791,7 +1791,7 @@ Partial Public Class MainForm
         ' and RadioStream74.msf exists; otherwise this block changes nothing and Favorites is not
         ' hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 74" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream74.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream74.msf") = True Then
                 Dim text74 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream74.msf", System.Text.Encoding.UTF8)
                 Dim rich74 As New RichTextBox
                 rich74.Text = text74
@@ -1815,7 +1815,7 @@ Partial Public Class MainForm
         ' and RadioStream75.msf exists; otherwise this block changes nothing and Favorites is not
         ' hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 75" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream75.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream75.msf") = True Then
                 Dim text75 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream75.msf", System.Text.Encoding.UTF8)
                 Dim rich75 As New RichTextBox
                 rich75.Text = text75
@@ -1839,7 +1839,7 @@ Partial Public Class MainForm
         ' and RadioStream76.msf exists; otherwise this block changes nothing and Favorites is not
         ' hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 76" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream76.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream76.msf") = True Then
                 Dim text76 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream76.msf", System.Text.Encoding.UTF8)
                 Dim rich76 As New RichTextBox
                 rich76.Text = text76
@@ -1863,7 +1863,7 @@ Partial Public Class MainForm
         ' and RadioStream77.msf exists; otherwise this block changes nothing and Favorites is not
         ' hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 77" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream77.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream77.msf") = True Then
                 Dim text77 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream77.msf", System.Text.Encoding.UTF8)
                 Dim rich77 As New RichTextBox
                 rich77.Text = text77
@@ -1887,7 +1887,7 @@ Partial Public Class MainForm
         ' and RadioStream78.msf exists; otherwise this block changes nothing and Favorites is not
         ' hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 78" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream78.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream78.msf") = True Then
                 Dim text78 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream78.msf", System.Text.Encoding.UTF8)
                 Dim rich78 As New RichTextBox
                 rich78.Text = text78
@@ -1911,7 +1911,7 @@ Partial Public Class MainForm
         ' and RadioStream79.msf exists; otherwise this block changes nothing and Favorites is not
         ' hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 79" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream79.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream79.msf") = True Then
                 Dim text79 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream79.msf", System.Text.Encoding.UTF8)
                 Dim rich79 As New RichTextBox
                 rich79.Text = text79
@@ -1935,7 +1935,7 @@ Partial Public Class MainForm
         ' and RadioStream80.msf exists; otherwise this block changes nothing and Favorites is not
         ' hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 80" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream80.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream80.msf") = True Then
                 Dim text80 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream80.msf", System.Text.Encoding.UTF8)
                 Dim rich80 As New RichTextBox
                 rich80.Text = text80
@@ -1959,7 +1959,7 @@ Partial Public Class MainForm
         ' and RadioStream81.msf exists; otherwise this block changes nothing and Favorites is not
         ' hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 81" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream81.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream81.msf") = True Then
                 Dim text81 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream81.msf", System.Text.Encoding.UTF8)
                 Dim rich81 As New RichTextBox
                 rich81.Text = text81
@@ -1983,7 +1983,7 @@ Partial Public Class MainForm
         ' and RadioStream82.msf exists; otherwise this block changes nothing and Favorites is not
         ' hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 82" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream82.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream82.msf") = True Then
                 Dim text82 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream82.msf", System.Text.Encoding.UTF8)
                 Dim rich82 As New RichTextBox
                 rich82.Text = text82
@@ -2007,7 +2007,7 @@ Partial Public Class MainForm
         ' and RadioStream83.msf exists; otherwise this block changes nothing and Favorites is not
         ' hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 83" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream83.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream83.msf") = True Then
                 Dim text83 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream83.msf", System.Text.Encoding.UTF8)
                 Dim rich83 As New RichTextBox
                 rich83.Text = text83
@@ -2031,7 +2031,7 @@ Partial Public Class MainForm
         ' and RadioStream84.msf exists; otherwise this block changes nothing and Favorites is not
         ' hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 84" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream84.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream84.msf") = True Then
                 Dim text84 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream84.msf", System.Text.Encoding.UTF8)
                 Dim rich84 As New RichTextBox
                 rich84.Text = text84
@@ -2055,7 +2055,7 @@ Partial Public Class MainForm
         ' and RadioStream85.msf exists; otherwise this block changes nothing and Favorites is not
         ' hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 85" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream85.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream85.msf") = True Then
                 Dim text85 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream85.msf", System.Text.Encoding.UTF8)
                 Dim rich85 As New RichTextBox
                 rich85.Text = text85
@@ -2079,7 +2079,7 @@ Partial Public Class MainForm
         ' and RadioStream86.msf exists; otherwise this block changes nothing and Favorites is not
         ' hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 86" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream86.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream86.msf") = True Then
                 Dim text86 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream86.msf", System.Text.Encoding.UTF8)
                 Dim rich86 As New RichTextBox
                 rich86.Text = text86
@@ -2103,7 +2103,7 @@ Partial Public Class MainForm
         ' and RadioStream87.msf exists; otherwise this block changes nothing and Favorites is not
         ' hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 87" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream87.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream87.msf") = True Then
                 Dim text87 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream87.msf", System.Text.Encoding.UTF8)
                 Dim rich87 As New RichTextBox
                 rich87.Text = text87
@@ -2127,7 +2127,7 @@ Partial Public Class MainForm
         ' and RadioStream88.msf exists; otherwise this block changes nothing and Favorites is not
         ' hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 88" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream88.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream88.msf") = True Then
                 Dim text88 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream88.msf", System.Text.Encoding.UTF8)
                 Dim rich88 As New RichTextBox
                 rich88.Text = text88
@@ -2151,7 +2151,7 @@ Partial Public Class MainForm
         ' and RadioStream89.msf exists; otherwise this block changes nothing and Favorites is not
         ' hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 89" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream89.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream89.msf") = True Then
                 Dim text89 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream89.msf", System.Text.Encoding.UTF8)
                 Dim rich89 As New RichTextBox
                 rich89.Text = text89
@@ -2175,7 +2175,7 @@ Partial Public Class MainForm
         ' and RadioStream90.msf exists; otherwise this block changes nothing and Favorites is not
         ' hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 90" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream90.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream90.msf") = True Then
                 Dim text90 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream90.msf", System.Text.Encoding.UTF8)
                 Dim rich90 As New RichTextBox
                 rich90.Text = text90
@@ -2199,7 +2199,7 @@ Partial Public Class MainForm
         ' and RadioStream91.msf exists; otherwise this block changes nothing and Favorites is not
         ' hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 91" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream91.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream91.msf") = True Then
                 Dim text91 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream91.msf", System.Text.Encoding.UTF8)
                 Dim rich91 As New RichTextBox
                 rich91.Text = text91
@@ -2223,7 +2223,7 @@ Partial Public Class MainForm
         ' and RadioStream92.msf exists; otherwise this block changes nothing and Favorites is not
         ' hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 92" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream92.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream92.msf") = True Then
                 Dim text92 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream92.msf", System.Text.Encoding.UTF8)
                 Dim rich92 As New RichTextBox
                 rich92.Text = text92
@@ -2247,7 +2247,7 @@ Partial Public Class MainForm
         ' and RadioStream93.msf exists; otherwise this block changes nothing and Favorites is not
         ' hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 93" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream93.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream93.msf") = True Then
                 Dim text93 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream93.msf", System.Text.Encoding.UTF8)
                 Dim rich93 As New RichTextBox
                 rich93.Text = text93
@@ -2271,7 +2271,7 @@ Partial Public Class MainForm
         ' and RadioStream94.msf exists; otherwise this block changes nothing and Favorites is not
         ' hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 94" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream94.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream94.msf") = True Then
                 Dim text94 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream94.msf", System.Text.Encoding.UTF8)
                 Dim rich94 As New RichTextBox
                 rich94.Text = text94
@@ -2295,7 +2295,7 @@ Partial Public Class MainForm
         ' and RadioStream95.msf exists; otherwise this block changes nothing and Favorites is not
         ' hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 95" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream95.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream95.msf") = True Then
                 Dim text95 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream95.msf", System.Text.Encoding.UTF8)
                 Dim rich95 As New RichTextBox
                 rich95.Text = text95
@@ -2319,7 +2319,7 @@ Partial Public Class MainForm
         ' and RadioStream96.msf exists; otherwise this block changes nothing and Favorites is not
         ' hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 96" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream96.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream96.msf") = True Then
                 Dim text96 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream96.msf", System.Text.Encoding.UTF8)
                 Dim rich96 As New RichTextBox
                 rich96.Text = text96
@@ -2343,7 +2343,7 @@ Partial Public Class MainForm
         ' and RadioStream97.msf exists; otherwise this block changes nothing and Favorites is not
         ' hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 97" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream97.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream97.msf") = True Then
                 Dim text97 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream97.msf", System.Text.Encoding.UTF8)
                 Dim rich97 As New RichTextBox
                 rich97.Text = text97
@@ -2367,7 +2367,7 @@ Partial Public Class MainForm
         ' and RadioStream98.msf exists; otherwise this block changes nothing and Favorites is not
         ' hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 98" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream98.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream98.msf") = True Then
                 Dim text98 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream98.msf", System.Text.Encoding.UTF8)
                 Dim rich98 As New RichTextBox
                 rich98.Text = text98
@@ -2391,7 +2391,7 @@ Partial Public Class MainForm
         ' and RadioStream99.msf exists; otherwise this block changes nothing and Favorites is not
         ' hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 99" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream99.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream99.msf") = True Then
                 Dim text99 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream99.msf", System.Text.Encoding.UTF8)
                 Dim rich99 As New RichTextBox
                 rich99.Text = text99
@@ -2415,7 +2415,7 @@ Partial Public Class MainForm
         ' 100" and RadioStream100.msf exists; otherwise this block changes nothing and Favorites
         ' is not hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 100" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream100.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream100.msf") = True Then
                 Dim text100 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream100.msf", System.Text.Encoding.UTF8)
                 Dim rich100 As New RichTextBox
                 rich100.Text = text100
@@ -2439,7 +2439,7 @@ Partial Public Class MainForm
         ' 101" and RadioStream101.msf exists; otherwise this block changes nothing and Favorites
         ' is not hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 101" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream101.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream101.msf") = True Then
                 Dim text101 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream101.msf", System.Text.Encoding.UTF8)
                 Dim rich101 As New RichTextBox
                 rich101.Text = text101
@@ -2463,7 +2463,7 @@ Partial Public Class MainForm
         ' 102" and RadioStream102.msf exists; otherwise this block changes nothing and Favorites
         ' is not hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 102" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream102.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream102.msf") = True Then
                 Dim text102 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream102.msf", System.Text.Encoding.UTF8)
                 Dim rich102 As New RichTextBox
                 rich102.Text = text102
@@ -2487,7 +2487,7 @@ Partial Public Class MainForm
         ' 103" and RadioStream103.msf exists; otherwise this block changes nothing and Favorites
         ' is not hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 103" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream103.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream103.msf") = True Then
                 Dim text103 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream103.msf", System.Text.Encoding.UTF8)
                 Dim rich103 As New RichTextBox
                 rich103.Text = text103
@@ -2511,7 +2511,7 @@ Partial Public Class MainForm
         ' 104" and RadioStream104.msf exists; otherwise this block changes nothing and Favorites
         ' is not hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 104" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream104.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream104.msf") = True Then
                 Dim text104 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream104.msf", System.Text.Encoding.UTF8)
                 Dim rich104 As New RichTextBox
                 rich104.Text = text104
@@ -2535,7 +2535,7 @@ Partial Public Class MainForm
         ' 105" and RadioStream105.msf exists; otherwise this block changes nothing and Favorites
         ' is not hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 105" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream105.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream105.msf") = True Then
                 Dim text105 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream105.msf", System.Text.Encoding.UTF8)
                 Dim rich105 As New RichTextBox
                 rich105.Text = text105
@@ -2559,7 +2559,7 @@ Partial Public Class MainForm
         ' 106" and RadioStream106.msf exists; otherwise this block changes nothing and Favorites
         ' is not hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 106" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream106.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream106.msf") = True Then
                 Dim text106 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream106.msf", System.Text.Encoding.UTF8)
                 Dim rich106 As New RichTextBox
                 rich106.Text = text106
@@ -2583,7 +2583,7 @@ Partial Public Class MainForm
         ' 107" and RadioStream107.msf exists; otherwise this block changes nothing and Favorites
         ' is not hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 107" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream107.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream107.msf") = True Then
                 Dim text107 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream107.msf", System.Text.Encoding.UTF8)
                 Dim rich107 As New RichTextBox
                 rich107.Text = text107
@@ -2607,7 +2607,7 @@ Partial Public Class MainForm
         ' 108" and RadioStream108.msf exists; otherwise this block changes nothing and Favorites
         ' is not hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 108" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream108.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream108.msf") = True Then
                 Dim text108 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream108.msf", System.Text.Encoding.UTF8)
                 Dim rich108 As New RichTextBox
                 rich108.Text = text108
@@ -2631,7 +2631,7 @@ Partial Public Class MainForm
         ' 109" and RadioStream109.msf exists; otherwise this block changes nothing and Favorites
         ' is not hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 109" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream109.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream109.msf") = True Then
                 Dim text109 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream109.msf", System.Text.Encoding.UTF8)
                 Dim rich109 As New RichTextBox
                 rich109.Text = text109
@@ -2655,7 +2655,7 @@ Partial Public Class MainForm
         ' 110" and RadioStream110.msf exists; otherwise this block changes nothing and Favorites
         ' is not hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 110" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream110.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream110.msf") = True Then
                 Dim text110 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream110.msf", System.Text.Encoding.UTF8)
                 Dim rich110 As New RichTextBox
                 rich110.Text = text110
@@ -2679,7 +2679,7 @@ Partial Public Class MainForm
         ' 111" and RadioStream111.msf exists; otherwise this block changes nothing and Favorites
         ' is not hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 111" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream111.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream111.msf") = True Then
                 Dim text111 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream111.msf", System.Text.Encoding.UTF8)
                 Dim rich111 As New RichTextBox
                 rich111.Text = text111
@@ -2703,7 +2703,7 @@ Partial Public Class MainForm
         ' 112" and RadioStream112.msf exists; otherwise this block changes nothing and Favorites
         ' is not hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 112" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream112.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream112.msf") = True Then
                 Dim text112 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream112.msf", System.Text.Encoding.UTF8)
                 Dim rich112 As New RichTextBox
                 rich112.Text = text112
@@ -2727,7 +2727,7 @@ Partial Public Class MainForm
         ' 113" and RadioStream113.msf exists; otherwise this block changes nothing and Favorites
         ' is not hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 113" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream113.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream113.msf") = True Then
                 Dim text113 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream113.msf", System.Text.Encoding.UTF8)
                 Dim rich113 As New RichTextBox
                 rich113.Text = text113
@@ -2751,7 +2751,7 @@ Partial Public Class MainForm
         ' 114" and RadioStream114.msf exists; otherwise this block changes nothing and Favorites
         ' is not hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 114" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream114.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream114.msf") = True Then
                 Dim text114 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream114.msf", System.Text.Encoding.UTF8)
                 Dim rich114 As New RichTextBox
                 rich114.Text = text114
@@ -2775,7 +2775,7 @@ Partial Public Class MainForm
         ' 115" and RadioStream115.msf exists; otherwise this block changes nothing and Favorites
         ' is not hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 115" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream115.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream115.msf") = True Then
                 Dim text115 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream115.msf", System.Text.Encoding.UTF8)
                 Dim rich115 As New RichTextBox
                 rich115.Text = text115
@@ -2799,7 +2799,7 @@ Partial Public Class MainForm
         ' 116" and RadioStream116.msf exists; otherwise this block changes nothing and Favorites
         ' is not hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 116" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream116.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream116.msf") = True Then
                 Dim text116 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream116.msf", System.Text.Encoding.UTF8)
                 Dim rich116 As New RichTextBox
                 rich116.Text = text116
@@ -2823,7 +2823,7 @@ Partial Public Class MainForm
         ' 117" and RadioStream117.msf exists; otherwise this block changes nothing and Favorites
         ' is not hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 117" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream117.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream117.msf") = True Then
                 Dim text117 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream117.msf", System.Text.Encoding.UTF8)
                 Dim rich117 As New RichTextBox
                 rich117.Text = text117
@@ -2847,7 +2847,7 @@ Partial Public Class MainForm
         ' 118" and RadioStream118.msf exists; otherwise this block changes nothing and Favorites
         ' is not hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 118" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream118.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream118.msf") = True Then
                 Dim text118 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream118.msf", System.Text.Encoding.UTF8)
                 Dim rich118 As New RichTextBox
                 rich118.Text = text118
@@ -2871,7 +2871,7 @@ Partial Public Class MainForm
         ' 119" and RadioStream119.msf exists; otherwise this block changes nothing and Favorites
         ' is not hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 119" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream119.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream119.msf") = True Then
                 Dim text119 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream119.msf", System.Text.Encoding.UTF8)
                 Dim rich119 As New RichTextBox
                 rich119.Text = text119
@@ -2895,7 +2895,7 @@ Partial Public Class MainForm
         ' 120" and RadioStream120.msf exists; otherwise this block changes nothing and Favorites
         ' is not hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 120" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream120.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream120.msf") = True Then
                 Dim text120 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream120.msf", System.Text.Encoding.UTF8)
                 Dim rich120 As New RichTextBox
                 rich120.Text = text120
@@ -2919,7 +2919,7 @@ Partial Public Class MainForm
         ' 121" and RadioStream121.msf exists; otherwise this block changes nothing and Favorites
         ' is not hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 121" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream121.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream121.msf") = True Then
                 Dim text121 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream121.msf", System.Text.Encoding.UTF8)
                 Dim rich121 As New RichTextBox
                 rich121.Text = text121
@@ -2943,7 +2943,7 @@ Partial Public Class MainForm
         ' 122" and RadioStream122.msf exists; otherwise this block changes nothing and Favorites
         ' is not hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 122" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream122.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream122.msf") = True Then
                 Dim text122 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream122.msf", System.Text.Encoding.UTF8)
                 Dim rich122 As New RichTextBox
                 rich122.Text = text122
@@ -2967,7 +2967,7 @@ Partial Public Class MainForm
         ' 123" and RadioStream123.msf exists; otherwise this block changes nothing and Favorites
         ' is not hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 123" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream123.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream123.msf") = True Then
                 Dim text123 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream123.msf", System.Text.Encoding.UTF8)
                 Dim rich123 As New RichTextBox
                 rich123.Text = text123
@@ -2991,7 +2991,7 @@ Partial Public Class MainForm
         ' 124" and RadioStream124.msf exists; otherwise this block changes nothing and Favorites
         ' is not hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 124" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream124.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream124.msf") = True Then
                 Dim text124 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream124.msf", System.Text.Encoding.UTF8)
                 Dim rich124 As New RichTextBox
                 rich124.Text = text124
@@ -3015,7 +3015,7 @@ Partial Public Class MainForm
         ' 125" and RadioStream125.msf exists; otherwise this block changes nothing and Favorites
         ' is not hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 125" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream125.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream125.msf") = True Then
                 Dim text125 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream125.msf", System.Text.Encoding.UTF8)
                 Dim rich125 As New RichTextBox
                 rich125.Text = text125
@@ -3039,7 +3039,7 @@ Partial Public Class MainForm
         ' 126" and RadioStream126.msf exists; otherwise this block changes nothing and Favorites
         ' is not hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 126" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream126.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream126.msf") = True Then
                 Dim text126 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream126.msf", System.Text.Encoding.UTF8)
                 Dim rich126 As New RichTextBox
                 rich126.Text = text126
@@ -3063,7 +3063,7 @@ Partial Public Class MainForm
         ' 127" and RadioStream127.msf exists; otherwise this block changes nothing and Favorites
         ' is not hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 127" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream127.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream127.msf") = True Then
                 Dim text127 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream127.msf", System.Text.Encoding.UTF8)
                 Dim rich127 As New RichTextBox
                 rich127.Text = text127
@@ -3087,7 +3087,7 @@ Partial Public Class MainForm
         ' 128" and RadioStream128.msf exists; otherwise this block changes nothing and Favorites
         ' is not hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 128" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream128.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream128.msf") = True Then
                 Dim text128 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream128.msf", System.Text.Encoding.UTF8)
                 Dim rich128 As New RichTextBox
                 rich128.Text = text128
@@ -3111,7 +3111,7 @@ Partial Public Class MainForm
         ' 129" and RadioStream129.msf exists; otherwise this block changes nothing and Favorites
         ' is not hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 129" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream129.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream129.msf") = True Then
                 Dim text129 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream129.msf", System.Text.Encoding.UTF8)
                 Dim rich129 As New RichTextBox
                 rich129.Text = text129
@@ -3135,7 +3135,7 @@ Partial Public Class MainForm
         ' 130" and RadioStream130.msf exists; otherwise this block changes nothing and Favorites
         ' is not hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 130" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream130.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream130.msf") = True Then
                 Dim text130 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream130.msf", System.Text.Encoding.UTF8)
                 Dim rich130 As New RichTextBox
                 rich130.Text = text130
@@ -3159,7 +3159,7 @@ Partial Public Class MainForm
         ' 131" and RadioStream131.msf exists; otherwise this block changes nothing and Favorites
         ' is not hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 131" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream131.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream131.msf") = True Then
                 Dim text131 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream131.msf", System.Text.Encoding.UTF8)
                 Dim rich131 As New RichTextBox
                 rich131.Text = text131
@@ -3183,7 +3183,7 @@ Partial Public Class MainForm
         ' 132" and RadioStream132.msf exists; otherwise this block changes nothing and Favorites
         ' is not hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 132" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream132.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream132.msf") = True Then
                 Dim text132 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream132.msf", System.Text.Encoding.UTF8)
                 Dim rich132 As New RichTextBox
                 rich132.Text = text132
@@ -3207,7 +3207,7 @@ Partial Public Class MainForm
         ' 133" and RadioStream133.msf exists; otherwise this block changes nothing and Favorites
         ' is not hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 133" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream133.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream133.msf") = True Then
                 Dim text133 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream133.msf", System.Text.Encoding.UTF8)
                 Dim rich133 As New RichTextBox
                 rich133.Text = text133
@@ -3231,7 +3231,7 @@ Partial Public Class MainForm
         ' 134" and RadioStream134.msf exists; otherwise this block changes nothing and Favorites
         ' is not hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 134" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream134.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream134.msf") = True Then
                 Dim text134 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream134.msf", System.Text.Encoding.UTF8)
                 Dim rich134 As New RichTextBox
                 rich134.Text = text134
@@ -3255,7 +3255,7 @@ Partial Public Class MainForm
         ' 135" and RadioStream135.msf exists; otherwise this block changes nothing and Favorites
         ' is not hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 135" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream135.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream135.msf") = True Then
                 Dim text135 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream135.msf", System.Text.Encoding.UTF8)
                 Dim rich135 As New RichTextBox
                 rich135.Text = text135
@@ -3279,7 +3279,7 @@ Partial Public Class MainForm
         ' 136" and RadioStream136.msf exists; otherwise this block changes nothing and Favorites
         ' is not hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 136" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream136.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream136.msf") = True Then
                 Dim text136 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream136.msf", System.Text.Encoding.UTF8)
                 Dim rich136 As New RichTextBox
                 rich136.Text = text136
@@ -3303,7 +3303,7 @@ Partial Public Class MainForm
         ' 137" and RadioStream137.msf exists; otherwise this block changes nothing and Favorites
         ' is not hidden.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 137" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream137.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream137.msf") = True Then
                 Dim text137 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream137.msf", System.Text.Encoding.UTF8)
                 Dim rich137 As New RichTextBox
                 rich137.Text = text137
@@ -3327,7 +3327,7 @@ Partial Public Class MainForm
         ' exactly "FavoriteStation6 == 138" and RadioStream138.msf exists. A higher slot number
         ' matches nothing, and only the Button20 step takes effect.
         If RichTextBox1.Lines(7).ToString = "FavoriteStation6 == 138" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream138.msf") = True Then
+            If System.IO.File.Exists("Radio Stations/RadioStream138.msf") = True Then
                 Dim text138 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream138.msf", System.Text.Encoding.UTF8)
                 Dim rich138 As New RichTextBox
                 rich138.Text = text138

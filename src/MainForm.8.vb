@@ -25,7 +25,7 @@ Partial Public Class MainForm
             ' path the process may not read, so each of these skips the slot silently. The path is
             ' relative and resolves against the process's current directory, which is not always
             ' the folder holding the executable.
-            If System.IO.File.Exists("Radio Stations\RadioStream1.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream1.msf") Then
                 ' Encoding.UTF8 is used only when the file has no byte-order mark; a file that
                 ' starts with a UTF-16 or UTF-8 mark is decoded by that mark. If the file is
                 ' removed or locked between Exists and this call, ReadAllText throws before
@@ -65,7 +65,7 @@ Partial Public Class MainForm
         ' Slot 2 reads RadioStream2.msf. Slots 20 to 29 begin with the same text, and only
         ' whole-line matching keeps them apart from this one.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 2" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream2.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream2.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream2.msf", System.Text.Encoding.UTF8)
                 Dim rt2 As New RichTextBox
                 rt2.Text = DirectoryScan
@@ -83,7 +83,7 @@ Partial Public Class MainForm
         ' Slot 3 reads RadioStream3.msf. Slots 30 to 39 share this prefix, so the test has to stay
         ' a whole-line equality and not a prefix or contains match.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 3" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream3.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream3.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream3.msf", System.Text.Encoding.UTF8)
                 Dim rt3 As New RichTextBox
                 rt3.Text = DirectoryScan
@@ -101,7 +101,7 @@ Partial Public Class MainForm
         ' Slot 4 reads RadioStream4.msf. A ninth line naming 40 to 49 starts with this text but is
         ' not equal to it, so it skips this block.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 4" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream4.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream4.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream4.msf", System.Text.Encoding.UTF8)
                 Dim rt4 As New RichTextBox
                 rt4.Text = DirectoryScan
@@ -119,7 +119,7 @@ Partial Public Class MainForm
         ' Slot 5 reads RadioStream5.msf. Slots 50 to 59 share the prefix "FavoriteStation7 == 5",
         ' and only exact equality keeps them out of this block.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 5" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream5.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream5.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream5.msf", System.Text.Encoding.UTF8)
                 Dim rt5 As New RichTextBox
                 rt5.Text = DirectoryScan
@@ -137,7 +137,7 @@ Partial Public Class MainForm
         ' Slot 6 reads RadioStream6.msf. The lines for slots 60 to 69 begin with this text, so
         ' matching on the start of the line would load the wrong station.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 6" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream6.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream6.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream6.msf", System.Text.Encoding.UTF8)
                 Dim rt6 As New RichTextBox
                 rt6.Text = DirectoryScan
@@ -155,7 +155,7 @@ Partial Public Class MainForm
         ' Slot 7 reads RadioStream7.msf. Slots 70 to 79 share the prefix and stay apart from this
         ' block only because the whole line is compared.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 7" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream7.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream7.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream7.msf", System.Text.Encoding.UTF8)
                 Dim rt7 As New RichTextBox
                 rt7.Text = DirectoryScan
@@ -173,7 +173,7 @@ Partial Public Class MainForm
         ' Slot 8 reads RadioStream8.msf. A ninth line for slots 80 to 89 starts the same way but
         ' is not equal to this one, so this block is skipped.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 8" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream8.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream8.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream8.msf", System.Text.Encoding.UTF8)
                 Dim rt8 As New RichTextBox
                 rt8.Text = DirectoryScan
@@ -191,7 +191,7 @@ Partial Public Class MainForm
         ' Slot 9 reads RadioStream9.msf. Slots 90 to 99 begin with this text, and whole-line
         ' equality keeps each of them to its own block.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 9" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream9.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream9.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream9.msf", System.Text.Encoding.UTF8)
                 Dim rt9 As New RichTextBox
                 rt9.Text = DirectoryScan
@@ -209,7 +209,7 @@ Partial Public Class MainForm
         ' Slot 10 reads RadioStream10.msf. The lines for slots 100 to 109 extend this text by one
         ' digit and do not match here.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 10" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream10.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream10.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream10.msf", System.Text.Encoding.UTF8)
                 Dim rt10 As New RichTextBox
                 rt10.Text = DirectoryScan
@@ -227,7 +227,7 @@ Partial Public Class MainForm
         ' Slot 11 reads RadioStream11.msf. Slots 110 to 119 share the prefix, and only exact
         ' equality separates them from this slot.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 11" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream11.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream11.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream11.msf", System.Text.Encoding.UTF8)
                 Dim rt11 As New RichTextBox
                 rt11.Text = DirectoryScan
@@ -245,7 +245,7 @@ Partial Public Class MainForm
         ' Slot 12 reads RadioStream12.msf. A ninth line for slots 120 to 129 starts with this text
         ' but is longer, so it does not select this file.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 12" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream12.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream12.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream12.msf", System.Text.Encoding.UTF8)
                 Dim rt12 As New RichTextBox
                 rt12.Text = DirectoryScan
@@ -263,7 +263,7 @@ Partial Public Class MainForm
         ' Slot 13 reads RadioStream13.msf. Slots 130 to 138 share the prefix, and 13 is the last
         ' number here that is the start of another slot's number.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 13" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream13.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream13.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream13.msf", System.Text.Encoding.UTF8)
                 Dim rt13 As New RichTextBox
                 rt13.Text = DirectoryScan
@@ -281,7 +281,7 @@ Partial Public Class MainForm
         ' Slot 14 reads RadioStream14.msf, and only when the ninth line is exactly
         ' "FavoriteStation7 == 14".
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 14" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream14.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream14.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream14.msf", System.Text.Encoding.UTF8)
                 Dim rt14 As New RichTextBox
                 rt14.Text = DirectoryScan
@@ -299,7 +299,7 @@ Partial Public Class MainForm
         ' Slot 15: if RadioStream15.msf is absent, this block does nothing and the form is left as
         ' it was before the click.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 15" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream15.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream15.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream15.msf", System.Text.Encoding.UTF8)
                 Dim rt15 As New RichTextBox
                 rt15.Text = DirectoryScan
@@ -317,7 +317,7 @@ Partial Public Class MainForm
         ' Slot 16 reads RadioStream16.msf with the same nine-line layout as slot 1, so a shorter
         ' file throws part-way through the label updates.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 16" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream16.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream16.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream16.msf", System.Text.Encoding.UTF8)
                 Dim rt16 As New RichTextBox
                 rt16.Text = DirectoryScan
@@ -335,7 +335,7 @@ Partial Public Class MainForm
         ' Slot 17: this check still runs after an earlier slot has matched, reading the ninth line
         ' afresh.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 17" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream17.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream17.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream17.msf", System.Text.Encoding.UTF8)
                 Dim rt17 As New RichTextBox
                 rt17.Text = DirectoryScan
@@ -353,7 +353,7 @@ Partial Public Class MainForm
         ' Slot 18 reads RadioStream18.msf. "FavoriteStation7 == 018", or 18 followed by a space,
         ' does not select this file.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 18" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream18.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream18.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream18.msf", System.Text.Encoding.UTF8)
                 Dim rt18 As New RichTextBox
                 rt18.Text = DirectoryScan
@@ -371,7 +371,7 @@ Partial Public Class MainForm
         ' Slot 19 reads RadioStream19.msf, and only when the ninth line is exactly
         ' "FavoriteStation7 == 19".
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 19" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream19.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream19.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream19.msf", System.Text.Encoding.UTF8)
                 Dim rt19 As New RichTextBox
                 rt19.Text = DirectoryScan
@@ -389,7 +389,7 @@ Partial Public Class MainForm
         ' Slot 20: if RadioStream20.msf is absent, this block does nothing and the form is left as
         ' it was before the click.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 20" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream20.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream20.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream20.msf", System.Text.Encoding.UTF8)
                 Dim rt20 As New RichTextBox
                 rt20.Text = DirectoryScan
@@ -407,7 +407,7 @@ Partial Public Class MainForm
         ' Slot 21 reads RadioStream21.msf with the same nine-line layout as slot 1, so a shorter
         ' file throws part-way through the label updates.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 21" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream21.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream21.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream21.msf", System.Text.Encoding.UTF8)
                 Dim rt21 As New RichTextBox
                 rt21.Text = DirectoryScan
@@ -425,7 +425,7 @@ Partial Public Class MainForm
         ' Slot 22: this check still runs after an earlier slot has matched, reading the ninth line
         ' afresh.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 22" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream22.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream22.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream22.msf", System.Text.Encoding.UTF8)
                 Dim rt22 As New RichTextBox
                 rt22.Text = DirectoryScan
@@ -443,7 +443,7 @@ Partial Public Class MainForm
         ' Slot 23 reads RadioStream23.msf. "FavoriteStation7 == 023", or 23 followed by a space,
         ' does not select this file.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 23" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream23.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream23.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream23.msf", System.Text.Encoding.UTF8)
                 Dim rt23 As New RichTextBox
                 rt23.Text = DirectoryScan
@@ -461,7 +461,7 @@ Partial Public Class MainForm
         ' Slot 24 reads RadioStream24.msf, and only when the ninth line is exactly
         ' "FavoriteStation7 == 24".
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 24" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream24.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream24.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream24.msf", System.Text.Encoding.UTF8)
                 Dim rt24 As New RichTextBox
                 rt24.Text = DirectoryScan
@@ -479,7 +479,7 @@ Partial Public Class MainForm
         ' Slot 25: if RadioStream25.msf is absent, this block does nothing and the form is left as
         ' it was before the click.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 25" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream25.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream25.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream25.msf", System.Text.Encoding.UTF8)
                 Dim rt25 As New RichTextBox
                 rt25.Text = DirectoryScan
@@ -497,7 +497,7 @@ Partial Public Class MainForm
         ' Slot 26 reads RadioStream26.msf with the same nine-line layout as slot 1, so a shorter
         ' file throws part-way through the label updates.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 26" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream26.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream26.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream26.msf", System.Text.Encoding.UTF8)
                 Dim rt26 As New RichTextBox
                 rt26.Text = DirectoryScan
@@ -515,7 +515,7 @@ Partial Public Class MainForm
         ' Slot 27: this check still runs after an earlier slot has matched, reading the ninth line
         ' afresh.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 27" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream27.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream27.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream27.msf", System.Text.Encoding.UTF8)
                 Dim rt27 As New RichTextBox
                 rt27.Text = DirectoryScan
@@ -533,7 +533,7 @@ Partial Public Class MainForm
         ' Slot 28 reads RadioStream28.msf. "FavoriteStation7 == 028", or 28 followed by a space,
         ' does not select this file.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 28" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream28.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream28.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream28.msf", System.Text.Encoding.UTF8)
                 Dim rt28 As New RichTextBox
                 rt28.Text = DirectoryScan
@@ -551,7 +551,7 @@ Partial Public Class MainForm
         ' Slot 29 reads RadioStream29.msf, and only when the ninth line is exactly
         ' "FavoriteStation7 == 29".
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 29" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream29.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream29.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream29.msf", System.Text.Encoding.UTF8)
                 Dim rt29 As New RichTextBox
                 rt29.Text = DirectoryScan
@@ -569,7 +569,7 @@ Partial Public Class MainForm
         ' Slot 30: if RadioStream30.msf is absent, this block does nothing and the form is left as
         ' it was before the click.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 30" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream30.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream30.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream30.msf", System.Text.Encoding.UTF8)
                 Dim rt30 As New RichTextBox
                 rt30.Text = DirectoryScan
@@ -587,7 +587,7 @@ Partial Public Class MainForm
         ' Slot 31 reads RadioStream31.msf with the same nine-line layout as slot 1, so a shorter
         ' file throws part-way through the label updates.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 31" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream31.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream31.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream31.msf", System.Text.Encoding.UTF8)
                 Dim rt31 As New RichTextBox
                 rt31.Text = DirectoryScan
@@ -605,7 +605,7 @@ Partial Public Class MainForm
         ' Slot 32: this check still runs after an earlier slot has matched, reading the ninth line
         ' afresh.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 32" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream32.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream32.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream32.msf", System.Text.Encoding.UTF8)
                 Dim rt32 As New RichTextBox
                 rt32.Text = DirectoryScan
@@ -623,7 +623,7 @@ Partial Public Class MainForm
         ' Slot 33 reads RadioStream33.msf. "FavoriteStation7 == 033", or 33 followed by a space,
         ' does not select this file.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 33" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream33.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream33.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream33.msf", System.Text.Encoding.UTF8)
                 Dim rt33 As New RichTextBox
                 rt33.Text = DirectoryScan
@@ -641,7 +641,7 @@ Partial Public Class MainForm
         ' Slot 34 reads RadioStream34.msf, and only when the ninth line is exactly
         ' "FavoriteStation7 == 34".
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 34" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream34.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream34.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream34.msf", System.Text.Encoding.UTF8)
                 Dim rt34 As New RichTextBox
                 rt34.Text = DirectoryScan
@@ -659,7 +659,7 @@ Partial Public Class MainForm
         ' Slot 35: if RadioStream35.msf is absent, this block does nothing and the form is left as
         ' it was before the click.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 35" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream35.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream35.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream35.msf", System.Text.Encoding.UTF8)
                 Dim rt35 As New RichTextBox
                 rt35.Text = DirectoryScan
@@ -677,7 +677,7 @@ Partial Public Class MainForm
         ' Slot 36 reads RadioStream36.msf with the same nine-line layout as slot 1, so a shorter
         ' file throws part-way through the label updates.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 36" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream36.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream36.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream36.msf", System.Text.Encoding.UTF8)
                 Dim rt36 As New RichTextBox
                 rt36.Text = DirectoryScan
@@ -695,7 +695,7 @@ Partial Public Class MainForm
         ' Slot 37: this check still runs after an earlier slot has matched, reading the ninth line
         ' afresh.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 37" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream37.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream37.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream37.msf", System.Text.Encoding.UTF8)
                 Dim rt37 As New RichTextBox
                 rt37.Text = DirectoryScan
@@ -713,7 +713,7 @@ Partial Public Class MainForm
         ' Slot 38 reads RadioStream38.msf. "FavoriteStation7 == 038", or 38 followed by a space,
         ' does not select this file.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 38" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream38.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream38.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream38.msf", System.Text.Encoding.UTF8)
                 Dim rt38 As New RichTextBox
                 rt38.Text = DirectoryScan
@@ -731,7 +731,7 @@ Partial Public Class MainForm
         ' Slot 39 reads RadioStream39.msf, and only when the ninth line is exactly
         ' "FavoriteStation7 == 39".
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 39" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream39.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream39.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream39.msf", System.Text.Encoding.UTF8)
                 Dim rt39 As New RichTextBox
                 rt39.Text = DirectoryScan
@@ -749,7 +749,7 @@ Partial Public Class MainForm
         ' Slot 40: if RadioStream40.msf is absent, this block does nothing and the form is left as
         ' it was before the click.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 40" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream40.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream40.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream40.msf", System.Text.Encoding.UTF8)
                 Dim rt40 As New RichTextBox
                 rt40.Text = DirectoryScan
@@ -767,7 +767,7 @@ Partial Public Class MainForm
         ' Slot 41 reads RadioStream41.msf with the same nine-line layout as slot 1, so a shorter
         ' file throws part-way through the label updates.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 41" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream41.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream41.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream41.msf", System.Text.Encoding.UTF8)
                 Dim rt41 As New RichTextBox
                 rt41.Text = DirectoryScan
@@ -785,7 +785,7 @@ Partial Public Class MainForm
         ' Slot 42: this check still runs after an earlier slot has matched, reading the ninth line
         ' afresh.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 42" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream42.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream42.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream42.msf", System.Text.Encoding.UTF8)
                 Dim rt42 As New RichTextBox
                 rt42.Text = DirectoryScan
@@ -803,7 +803,7 @@ Partial Public Class MainForm
         ' Slot 43 reads RadioStream43.msf. "FavoriteStation7 == 043", or 43 followed by a space,
         ' does not select this file.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 43" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream43.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream43.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream43.msf", System.Text.Encoding.UTF8)
                 Dim rt43 As New RichTextBox
                 rt43.Text = DirectoryScan
@@ -821,7 +821,7 @@ Partial Public Class MainForm
         ' Slot 44 reads RadioStream44.msf, and only when the ninth line is exactly
         ' "FavoriteStation7 == 44".
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 44" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream44.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream44.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream44.msf", System.Text.Encoding.UTF8)
                 Dim rt44 As New RichTextBox
                 rt44.Text = DirectoryScan
@@ -839,7 +839,7 @@ Partial Public Class MainForm
         ' Slot 45: if RadioStream45.msf is absent, this block does nothing and the form is left as
         ' it was before the click.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 45" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream45.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream45.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream45.msf", System.Text.Encoding.UTF8)
                 Dim rt45 As New RichTextBox
                 rt45.Text = DirectoryScan
@@ -857,7 +857,7 @@ Partial Public Class MainForm
         ' Slot 46 reads RadioStream46.msf with the same nine-line layout as slot 1, so a shorter
         ' file throws part-way through the label updates.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 46" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream46.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream46.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream46.msf", System.Text.Encoding.UTF8)
                 Dim rt46 As New RichTextBox
                 rt46.Text = DirectoryScan
@@ -875,7 +875,7 @@ Partial Public Class MainForm
         ' Slot 47: this check still runs after an earlier slot has matched, reading the ninth line
         ' afresh.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 47" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream47.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream47.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream47.msf", System.Text.Encoding.UTF8)
                 Dim rt47 As New RichTextBox
                 rt47.Text = DirectoryScan
@@ -893,7 +893,7 @@ Partial Public Class MainForm
         ' Slot 48 reads RadioStream48.msf. "FavoriteStation7 == 048", or 48 followed by a space,
         ' does not select this file.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 48" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream48.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream48.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream48.msf", System.Text.Encoding.UTF8)
                 Dim rt48 As New RichTextBox
                 rt48.Text = DirectoryScan
@@ -911,7 +911,7 @@ Partial Public Class MainForm
         ' Slot 49 reads RadioStream49.msf, and only when the ninth line is exactly
         ' "FavoriteStation7 == 49".
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 49" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream49.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream49.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream49.msf", System.Text.Encoding.UTF8)
                 Dim rt49 As New RichTextBox
                 rt49.Text = DirectoryScan
@@ -929,7 +929,7 @@ Partial Public Class MainForm
         ' Slot 50: if RadioStream50.msf is absent, this block does nothing and the form is left as
         ' it was before the click.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 50" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream50.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream50.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream50.msf", System.Text.Encoding.UTF8)
                 Dim rt50 As New RichTextBox
                 rt50.Text = DirectoryScan
@@ -947,7 +947,7 @@ Partial Public Class MainForm
         ' Slot 51 reads RadioStream51.msf with the same nine-line layout as slot 1, so a shorter
         ' file throws part-way through the label updates.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 51" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream51.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream51.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream51.msf", System.Text.Encoding.UTF8)
                 Dim rt51 As New RichTextBox
                 rt51.Text = DirectoryScan
@@ -965,7 +965,7 @@ Partial Public Class MainForm
         ' Slot 52: this check still runs after an earlier slot has matched, reading the ninth line
         ' afresh.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 52" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream52.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream52.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream52.msf", System.Text.Encoding.UTF8)
                 Dim rt52 As New RichTextBox
                 rt52.Text = DirectoryScan
@@ -983,7 +983,7 @@ Partial Public Class MainForm
         ' Slot 53 reads RadioStream53.msf. "FavoriteStation7 == 053", or 53 followed by a space,
         ' does not select this file.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 53" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream53.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream53.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream53.msf", System.Text.Encoding.UTF8)
                 Dim rt53 As New RichTextBox
                 rt53.Text = DirectoryScan
@@ -1001,7 +1001,7 @@ Partial Public Class MainForm
         ' Slot 54 reads RadioStream54.msf, and only when the ninth line is exactly
         ' "FavoriteStation7 == 54".
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 54" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream54.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream54.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream54.msf", System.Text.Encoding.UTF8)
                 Dim rt54 As New RichTextBox
                 rt54.Text = DirectoryScan
@@ -1019,7 +1019,7 @@ Partial Public Class MainForm
         ' Slot 55: if RadioStream55.msf is absent, this block does nothing and the form is left as
         ' it was before the click.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 55" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream55.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream55.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream55.msf", System.Text.Encoding.UTF8)
                 Dim rt55 As New RichTextBox
                 rt55.Text = DirectoryScan
@@ -1037,7 +1037,7 @@ Partial Public Class MainForm
         ' Slot 56 reads RadioStream56.msf with the same nine-line layout as slot 1, so a shorter
         ' file throws part-way through the label updates.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 56" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream56.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream56.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream56.msf", System.Text.Encoding.UTF8)
                 Dim rt56 As New RichTextBox
                 rt56.Text = DirectoryScan
@@ -1055,7 +1055,7 @@ Partial Public Class MainForm
         ' Slot 57: this check still runs after an earlier slot has matched, reading the ninth line
         ' afresh.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 57" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream57.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream57.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream57.msf", System.Text.Encoding.UTF8)
                 Dim rt57 As New RichTextBox
                 rt57.Text = DirectoryScan
@@ -1073,7 +1073,7 @@ Partial Public Class MainForm
         ' Slot 58 reads RadioStream58.msf. "FavoriteStation7 == 058", or 58 followed by a space,
         ' does not select this file.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 58" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream58.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream58.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream58.msf", System.Text.Encoding.UTF8)
                 Dim rt58 As New RichTextBox
                 rt58.Text = DirectoryScan
@@ -1091,7 +1091,7 @@ Partial Public Class MainForm
         ' Slot 59 reads RadioStream59.msf, and only when the ninth line is exactly
         ' "FavoriteStation7 == 59".
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 59" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream59.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream59.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream59.msf", System.Text.Encoding.UTF8)
                 Dim rt59 As New RichTextBox
                 rt59.Text = DirectoryScan
@@ -1109,7 +1109,7 @@ Partial Public Class MainForm
         ' Slot 60: if RadioStream60.msf is absent, this block does nothing and the form is left as
         ' it was before the click.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 60" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream60.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream60.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream60.msf", System.Text.Encoding.UTF8)
                 Dim rt60 As New RichTextBox
                 rt60.Text = DirectoryScan
@@ -1127,7 +1127,7 @@ Partial Public Class MainForm
         ' Slot 61 reads RadioStream61.msf with the same nine-line layout as slot 1, so a shorter
         ' file throws part-way through the label updates.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 61" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream61.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream61.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream61.msf", System.Text.Encoding.UTF8)
                 Dim rt61 As New RichTextBox
                 rt61.Text = DirectoryScan
@@ -1145,7 +1145,7 @@ Partial Public Class MainForm
         ' Slot 62: this check still runs after an earlier slot has matched, reading the ninth line
         ' afresh.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 62" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream62.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream62.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream62.msf", System.Text.Encoding.UTF8)
                 Dim rt62 As New RichTextBox
                 rt62.Text = DirectoryScan
@@ -1163,7 +1163,7 @@ Partial Public Class MainForm
         ' Slot 63 reads RadioStream63.msf. "FavoriteStation7 == 063", or 63 followed by a space,
         ' does not select this file.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 63" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream63.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream63.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream63.msf", System.Text.Encoding.UTF8)
                 Dim rt63 As New RichTextBox
                 rt63.Text = DirectoryScan
@@ -1181,7 +1181,7 @@ Partial Public Class MainForm
         ' Slot 64 reads RadioStream64.msf, and only when the ninth line is exactly
         ' "FavoriteStation7 == 64".
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 64" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream64.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream64.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream64.msf", System.Text.Encoding.UTF8)
                 Dim rt64 As New RichTextBox
                 rt64.Text = DirectoryScan
@@ -1199,7 +1199,7 @@ Partial Public Class MainForm
         ' Slot 65: if RadioStream65.msf is absent, this block does nothing and the form is left as
         ' it was before the click.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 65" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream65.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream65.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream65.msf", System.Text.Encoding.UTF8)
                 Dim rt65 As New RichTextBox
                 rt65.Text = DirectoryScan
@@ -1217,7 +1217,7 @@ Partial Public Class MainForm
         ' Slot 66 reads RadioStream66.msf with the same nine-line layout as slot 1, so a shorter
         ' file throws part-way through the label updates.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 66" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream66.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream66.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream66.msf", System.Text.Encoding.UTF8)
                 Dim rt66 As New RichTextBox
                 rt66.Text = DirectoryScan
@@ -1235,7 +1235,7 @@ Partial Public Class MainForm
         ' Slot 67: this check still runs after an earlier slot has matched, reading the ninth line
         ' afresh.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 67" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream67.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream67.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream67.msf", System.Text.Encoding.UTF8)
                 Dim rt67 As New RichTextBox
                 rt67.Text = DirectoryScan
@@ -1253,7 +1253,7 @@ Partial Public Class MainForm
         ' Slot 68 reads RadioStream68.msf. "FavoriteStation7 == 068", or 68 followed by a space,
         ' does not select this file.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 68" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream68.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream68.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream68.msf", System.Text.Encoding.UTF8)
                 Dim rt68 As New RichTextBox
                 rt68.Text = DirectoryScan
@@ -1271,7 +1271,7 @@ Partial Public Class MainForm
         ' Slot 69 reads RadioStream69.msf, and only when the ninth line is exactly
         ' "FavoriteStation7 == 69".
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 69" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream69.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream69.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream69.msf", System.Text.Encoding.UTF8)
                 Dim rt69 As New RichTextBox
                 rt69.Text = DirectoryScan
@@ -1289,7 +1289,7 @@ Partial Public Class MainForm
         ' Slot 70: if RadioStream70.msf is absent, this block does nothing and the form is left as
         ' it was before the click.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 70" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream70.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream70.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream70.msf", System.Text.Encoding.UTF8)
                 Dim rt70 As New RichTextBox
                 rt70.Text = DirectoryScan
@@ -1307,7 +1307,7 @@ Partial Public Class MainForm
         ' Slot 71 reads RadioStream71.msf with the same nine-line layout as slot 1, so a shorter
         ' file throws part-way through the label updates.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 71" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream71.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream71.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream71.msf", System.Text.Encoding.UTF8)
                 Dim rt71 As New RichTextBox
                 rt71.Text = DirectoryScan
@@ -1325,7 +1325,7 @@ Partial Public Class MainForm
         ' Slot 72: this check still runs after an earlier slot has matched, reading the ninth line
         ' afresh.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 72" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream72.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream72.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream72.msf", System.Text.Encoding.UTF8)
                 Dim rt72 As New RichTextBox
                 rt72.Text = DirectoryScan
@@ -1343,7 +1343,7 @@ Partial Public Class MainForm
         ' Slot 73 reads RadioStream73.msf. "FavoriteStation7 == 073", or 73 followed by a space,
         ' does not select this file.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 73" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream73.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream73.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream73.msf", System.Text.Encoding.UTF8)
                 Dim rt73 As New RichTextBox
                 rt73.Text = DirectoryScan
@@ -1361,7 +1361,7 @@ Partial Public Class MainForm
         ' Slot 74 reads RadioStream74.msf, and only when the ninth line is exactly
         ' "FavoriteStation7 == 74".
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 74" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream74.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream74.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream74.msf", System.Text.Encoding.UTF8)
                 Dim rt74 As New RichTextBox
                 rt74.Text = DirectoryScan
@@ -1379,7 +1379,7 @@ Partial Public Class MainForm
         ' Slot 75: if RadioStream75.msf is absent, this block does nothing and the form is left as
         ' it was before the click.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 75" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream75.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream75.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream75.msf", System.Text.Encoding.UTF8)
                 Dim rt75 As New RichTextBox
                 rt75.Text = DirectoryScan
@@ -1397,7 +1397,7 @@ Partial Public Class MainForm
         ' Slot 76 reads RadioStream76.msf with the same nine-line layout as slot 1, so a shorter
         ' file throws part-way through the label updates.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 76" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream76.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream76.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream76.msf", System.Text.Encoding.UTF8)
                 Dim rt76 As New RichTextBox
                 rt76.Text = DirectoryScan
@@ -1415,7 +1415,7 @@ Partial Public Class MainForm
         ' Slot 77: this check still runs after an earlier slot has matched, reading the ninth line
         ' afresh.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 77" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream77.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream77.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream77.msf", System.Text.Encoding.UTF8)
                 Dim rt77 As New RichTextBox
                 rt77.Text = DirectoryScan
@@ -1433,7 +1433,7 @@ Partial Public Class MainForm
         ' Slot 78 reads RadioStream78.msf. "FavoriteStation7 == 078", or 78 followed by a space,
         ' does not select this file.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 78" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream78.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream78.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream78.msf", System.Text.Encoding.UTF8)
                 Dim rt78 As New RichTextBox
                 rt78.Text = DirectoryScan
@@ -1451,7 +1451,7 @@ Partial Public Class MainForm
         ' Slot 79 reads RadioStream79.msf, and only when the ninth line is exactly
         ' "FavoriteStation7 == 79".
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 79" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream79.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream79.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream79.msf", System.Text.Encoding.UTF8)
                 Dim rt79 As New RichTextBox
                 rt79.Text = DirectoryScan
@@ -1469,7 +1469,7 @@ Partial Public Class MainForm
         ' Slot 80: if RadioStream80.msf is absent, this block does nothing and the form is left as
         ' it was before the click.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 80" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream80.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream80.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream80.msf", System.Text.Encoding.UTF8)
                 Dim rt80 As New RichTextBox
                 rt80.Text = DirectoryScan
@@ -1487,7 +1487,7 @@ Partial Public Class MainForm
         ' Slot 81 reads RadioStream81.msf with the same nine-line layout as slot 1, so a shorter
         ' file throws part-way through the label updates.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 81" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream81.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream81.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream81.msf", System.Text.Encoding.UTF8)
                 Dim rt81 As New RichTextBox
                 rt81.Text = DirectoryScan
@@ -1505,7 +1505,7 @@ Partial Public Class MainForm
         ' Slot 82: this check still runs after an earlier slot has matched, reading the ninth line
         ' afresh.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 82" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream82.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream82.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream82.msf", System.Text.Encoding.UTF8)
                 Dim rt82 As New RichTextBox
                 rt82.Text = DirectoryScan
@@ -1523,7 +1523,7 @@ Partial Public Class MainForm
         ' Slot 83 reads RadioStream83.msf. "FavoriteStation7 == 083", or 83 followed by a space,
         ' does not select this file.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 83" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream83.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream83.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream83.msf", System.Text.Encoding.UTF8)
                 Dim rt83 As New RichTextBox
                 rt83.Text = DirectoryScan
@@ -1541,7 +1541,7 @@ Partial Public Class MainForm
         ' Slot 84 reads RadioStream84.msf, and only when the ninth line is exactly
         ' "FavoriteStation7 == 84".
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 84" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream84.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream84.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream84.msf", System.Text.Encoding.UTF8)
                 Dim rt84 As New RichTextBox
                 rt84.Text = DirectoryScan
@@ -1559,7 +1559,7 @@ Partial Public Class MainForm
         ' Slot 85: if RadioStream85.msf is absent, this block does nothing and the form is left as
         ' it was before the click.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 85" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream85.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream85.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream85.msf", System.Text.Encoding.UTF8)
                 Dim rt85 As New RichTextBox
                 rt85.Text = DirectoryScan
@@ -1577,7 +1577,7 @@ Partial Public Class MainForm
         ' Slot 86 reads RadioStream86.msf with the same nine-line layout as slot 1, so a shorter
         ' file throws part-way through the label updates.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 86" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream86.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream86.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream86.msf", System.Text.Encoding.UTF8)
                 Dim rt86 As New RichTextBox
                 rt86.Text = DirectoryScan
@@ -1595,7 +1595,7 @@ Partial Public Class MainForm
         ' Slot 87: this check still runs after an earlier slot has matched, reading the ninth line
         ' afresh.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 87" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream87.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream87.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream87.msf", System.Text.Encoding.UTF8)
                 Dim rt87 As New RichTextBox
                 rt87.Text = DirectoryScan
@@ -1613,7 +1613,7 @@ Partial Public Class MainForm
         ' Slot 88 reads RadioStream88.msf. "FavoriteStation7 == 088", or 88 followed by a space,
         ' does not select this file.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 88" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream88.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream88.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream88.msf", System.Text.Encoding.UTF8)
                 Dim rt88 As New RichTextBox
                 rt88.Text = DirectoryScan
@@ -1631,7 +1631,7 @@ Partial Public Class MainForm
         ' Slot 89 reads RadioStream89.msf, and only when the ninth line is exactly
         ' "FavoriteStation7 == 89".
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 89" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream89.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream89.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream89.msf", System.Text.Encoding.UTF8)
                 Dim rt89 As New RichTextBox
                 rt89.Text = DirectoryScan
@@ -1649,7 +1649,7 @@ Partial Public Class MainForm
         ' Slot 90: if RadioStream90.msf is absent, this block does nothing and the form is left as
         ' it was before the click.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 90" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream90.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream90.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream90.msf", System.Text.Encoding.UTF8)
                 Dim rt90 As New RichTextBox
                 rt90.Text = DirectoryScan
@@ -1667,7 +1667,7 @@ Partial Public Class MainForm
         ' Slot 91 reads RadioStream91.msf with the same nine-line layout as slot 1, so a shorter
         ' file throws part-way through the label updates.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 91" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream91.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream91.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream91.msf", System.Text.Encoding.UTF8)
                 Dim rt91 As New RichTextBox
                 rt91.Text = DirectoryScan
@@ -1685,7 +1685,7 @@ Partial Public Class MainForm
         ' Slot 92: this check still runs after an earlier slot has matched, reading the ninth line
         ' afresh.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 92" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream92.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream92.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream92.msf", System.Text.Encoding.UTF8)
                 Dim rt92 As New RichTextBox
                 rt92.Text = DirectoryScan
@@ -1703,7 +1703,7 @@ Partial Public Class MainForm
         ' Slot 93 reads RadioStream93.msf. "FavoriteStation7 == 093", or 93 followed by a space,
         ' does not select this file.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 93" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream93.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream93.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream93.msf", System.Text.Encoding.UTF8)
                 Dim rt93 As New RichTextBox
                 rt93.Text = DirectoryScan
@@ -1721,7 +1721,7 @@ Partial Public Class MainForm
         ' Slot 94 reads RadioStream94.msf, and only when the ninth line is exactly
         ' "FavoriteStation7 == 94".
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 94" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream94.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream94.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream94.msf", System.Text.Encoding.UTF8)
                 Dim rt94 As New RichTextBox
                 rt94.Text = DirectoryScan
@@ -1739,7 +1739,7 @@ Partial Public Class MainForm
         ' Slot 95: if RadioStream95.msf is absent, this block does nothing and the form is left as
         ' it was before the click.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 95" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream95.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream95.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream95.msf", System.Text.Encoding.UTF8)
                 Dim rt95 As New RichTextBox
                 rt95.Text = DirectoryScan
@@ -1757,7 +1757,7 @@ Partial Public Class MainForm
         ' Slot 96 reads RadioStream96.msf with the same nine-line layout as slot 1, so a shorter
         ' file throws part-way through the label updates.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 96" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream96.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream96.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream96.msf", System.Text.Encoding.UTF8)
                 Dim rt96 As New RichTextBox
                 rt96.Text = DirectoryScan
@@ -1775,7 +1775,7 @@ Partial Public Class MainForm
         ' Slot 97: this check still runs after an earlier slot has matched, reading the ninth line
         ' afresh.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 97" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream97.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream97.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream97.msf", System.Text.Encoding.UTF8)
                 Dim rt97 As New RichTextBox
                 rt97.Text = DirectoryScan
@@ -1793,7 +1793,7 @@ Partial Public Class MainForm
         ' Slot 98 reads RadioStream98.msf. "FavoriteStation7 == 098", or 98 followed by a space,
         ' does not select this file.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 98" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream98.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream98.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream98.msf", System.Text.Encoding.UTF8)
                 Dim rt98 As New RichTextBox
                 rt98.Text = DirectoryScan
@@ -1811,7 +1811,7 @@ Partial Public Class MainForm
         ' Slot 99 reads RadioStream99.msf, and only when the ninth line is exactly
         ' "FavoriteStation7 == 99".
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 99" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream99.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream99.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream99.msf", System.Text.Encoding.UTF8)
                 Dim rt99 As New RichTextBox
                 rt99.Text = DirectoryScan
@@ -1829,7 +1829,7 @@ Partial Public Class MainForm
         ' Slot 100: if RadioStream100.msf is absent, this block does nothing and the form is left
         ' as it was before the click.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 100" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream100.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream100.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream100.msf", System.Text.Encoding.UTF8)
                 Dim rt100 As New RichTextBox
                 rt100.Text = DirectoryScan
@@ -1847,7 +1847,7 @@ Partial Public Class MainForm
         ' Slot 101 reads RadioStream101.msf with the same nine-line layout as slot 1, so a shorter
         ' file throws part-way through the label updates.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 101" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream101.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream101.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream101.msf", System.Text.Encoding.UTF8)
                 Dim rt101 As New RichTextBox
                 rt101.Text = DirectoryScan
@@ -1865,7 +1865,7 @@ Partial Public Class MainForm
         ' Slot 102: this check still runs after an earlier slot has matched, reading the ninth
         ' line afresh.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 102" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream102.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream102.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream102.msf", System.Text.Encoding.UTF8)
                 Dim rt102 As New RichTextBox
                 rt102.Text = DirectoryScan
@@ -1883,7 +1883,7 @@ Partial Public Class MainForm
         ' Slot 103 reads RadioStream103.msf. "FavoriteStation7 == 0103", or 103 followed by a
         ' space, does not select this file.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 103" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream103.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream103.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream103.msf", System.Text.Encoding.UTF8)
                 Dim rt103 As New RichTextBox
                 rt103.Text = DirectoryScan
@@ -1901,7 +1901,7 @@ Partial Public Class MainForm
         ' Slot 104 reads RadioStream104.msf, and only when the ninth line is exactly
         ' "FavoriteStation7 == 104".
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 104" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream104.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream104.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream104.msf", System.Text.Encoding.UTF8)
                 Dim rt104 As New RichTextBox
                 rt104.Text = DirectoryScan
@@ -1919,7 +1919,7 @@ Partial Public Class MainForm
         ' Slot 105: if RadioStream105.msf is absent, this block does nothing and the form is left
         ' as it was before the click.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 105" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream105.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream105.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream105.msf", System.Text.Encoding.UTF8)
                 Dim rt105 As New RichTextBox
                 rt105.Text = DirectoryScan
@@ -1937,7 +1937,7 @@ Partial Public Class MainForm
         ' Slot 106 reads RadioStream106.msf with the same nine-line layout as slot 1, so a shorter
         ' file throws part-way through the label updates.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 106" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream106.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream106.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream106.msf", System.Text.Encoding.UTF8)
                 Dim rt106 As New RichTextBox
                 rt106.Text = DirectoryScan
@@ -1955,7 +1955,7 @@ Partial Public Class MainForm
         ' Slot 107: this check still runs after an earlier slot has matched, reading the ninth
         ' line afresh.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 107" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream107.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream107.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream107.msf", System.Text.Encoding.UTF8)
                 Dim rt107 As New RichTextBox
                 rt107.Text = DirectoryScan
@@ -1973,7 +1973,7 @@ Partial Public Class MainForm
         ' Slot 108 reads RadioStream108.msf. "FavoriteStation7 == 0108", or 108 followed by a
         ' space, does not select this file.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 108" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream108.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream108.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream108.msf", System.Text.Encoding.UTF8)
                 Dim rt108 As New RichTextBox
                 rt108.Text = DirectoryScan
@@ -1991,7 +1991,7 @@ Partial Public Class MainForm
         ' Slot 109 reads RadioStream109.msf, and only when the ninth line is exactly
         ' "FavoriteStation7 == 109".
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 109" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream109.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream109.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream109.msf", System.Text.Encoding.UTF8)
                 Dim rt109 As New RichTextBox
                 rt109.Text = DirectoryScan
@@ -2009,7 +2009,7 @@ Partial Public Class MainForm
         ' Slot 110: if RadioStream110.msf is absent, this block does nothing and the form is left
         ' as it was before the click.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 110" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream110.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream110.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream110.msf", System.Text.Encoding.UTF8)
                 Dim rt110 As New RichTextBox
                 rt110.Text = DirectoryScan
@@ -2027,7 +2027,7 @@ Partial Public Class MainForm
         ' Slot 111 reads RadioStream111.msf with the same nine-line layout as slot 1, so a shorter
         ' file throws part-way through the label updates.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 111" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream111.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream111.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream111.msf", System.Text.Encoding.UTF8)
                 Dim rt111 As New RichTextBox
                 rt111.Text = DirectoryScan
@@ -2045,7 +2045,7 @@ Partial Public Class MainForm
         ' Slot 112: this check still runs after an earlier slot has matched, reading the ninth
         ' line afresh.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 112" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream112.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream112.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream112.msf", System.Text.Encoding.UTF8)
                 Dim rt112 As New RichTextBox
                 rt112.Text = DirectoryScan
@@ -2063,7 +2063,7 @@ Partial Public Class MainForm
         ' Slot 113 reads RadioStream113.msf. "FavoriteStation7 == 0113", or 113 followed by a
         ' space, does not select this file.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 113" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream113.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream113.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream113.msf", System.Text.Encoding.UTF8)
                 Dim rt113 As New RichTextBox
                 rt113.Text = DirectoryScan
@@ -2081,7 +2081,7 @@ Partial Public Class MainForm
         ' Slot 114 reads RadioStream114.msf, and only when the ninth line is exactly
         ' "FavoriteStation7 == 114".
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 114" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream114.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream114.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream114.msf", System.Text.Encoding.UTF8)
                 Dim rt114 As New RichTextBox
                 rt114.Text = DirectoryScan
@@ -2099,7 +2099,7 @@ Partial Public Class MainForm
         ' Slot 115: if RadioStream115.msf is absent, this block does nothing and the form is left
         ' as it was before the click.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 115" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream115.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream115.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream115.msf", System.Text.Encoding.UTF8)
                 Dim rt115 As New RichTextBox
                 rt115.Text = DirectoryScan
@@ -2117,7 +2117,7 @@ Partial Public Class MainForm
         ' Slot 116 reads RadioStream116.msf with the same nine-line layout as slot 1, so a shorter
         ' file throws part-way through the label updates.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 116" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream116.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream116.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream116.msf", System.Text.Encoding.UTF8)
                 Dim rt116 As New RichTextBox
                 rt116.Text = DirectoryScan
@@ -2135,7 +2135,7 @@ Partial Public Class MainForm
         ' Slot 117: this check still runs after an earlier slot has matched, reading the ninth
         ' line afresh.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 117" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream117.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream117.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream117.msf", System.Text.Encoding.UTF8)
                 Dim rt117 As New RichTextBox
                 rt117.Text = DirectoryScan
@@ -2153,7 +2153,7 @@ Partial Public Class MainForm
         ' Slot 118 reads RadioStream118.msf. "FavoriteStation7 == 0118", or 118 followed by a
         ' space, does not select this file.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 118" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream118.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream118.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream118.msf", System.Text.Encoding.UTF8)
                 Dim rt118 As New RichTextBox
                 rt118.Text = DirectoryScan
@@ -2171,7 +2171,7 @@ Partial Public Class MainForm
         ' Slot 119 reads RadioStream119.msf, and only when the ninth line is exactly
         ' "FavoriteStation7 == 119".
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 119" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream119.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream119.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream119.msf", System.Text.Encoding.UTF8)
                 Dim rt119 As New RichTextBox
                 rt119.Text = DirectoryScan
@@ -2189,7 +2189,7 @@ Partial Public Class MainForm
         ' Slot 120: if RadioStream120.msf is absent, this block does nothing and the form is left
         ' as it was before the click.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 120" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream120.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream120.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream120.msf", System.Text.Encoding.UTF8)
                 Dim rt120 As New RichTextBox
                 rt120.Text = DirectoryScan
@@ -2207,7 +2207,7 @@ Partial Public Class MainForm
         ' Slot 121 reads RadioStream121.msf with the same nine-line layout as slot 1, so a shorter
         ' file throws part-way through the label updates.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 121" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream121.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream121.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream121.msf", System.Text.Encoding.UTF8)
                 Dim rt121 As New RichTextBox
                 rt121.Text = DirectoryScan
@@ -2225,7 +2225,7 @@ Partial Public Class MainForm
         ' Slot 122: this check still runs after an earlier slot has matched, reading the ninth
         ' line afresh.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 122" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream122.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream122.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream122.msf", System.Text.Encoding.UTF8)
                 Dim rt122 As New RichTextBox
                 rt122.Text = DirectoryScan
@@ -2243,7 +2243,7 @@ Partial Public Class MainForm
         ' Slot 123 reads RadioStream123.msf. "FavoriteStation7 == 0123", or 123 followed by a
         ' space, does not select this file.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 123" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream123.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream123.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream123.msf", System.Text.Encoding.UTF8)
                 Dim rt123 As New RichTextBox
                 rt123.Text = DirectoryScan
@@ -2261,7 +2261,7 @@ Partial Public Class MainForm
         ' Slot 124 reads RadioStream124.msf, and only when the ninth line is exactly
         ' "FavoriteStation7 == 124".
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 124" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream124.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream124.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream124.msf", System.Text.Encoding.UTF8)
                 Dim rt124 As New RichTextBox
                 rt124.Text = DirectoryScan
@@ -2279,7 +2279,7 @@ Partial Public Class MainForm
         ' Slot 125: if RadioStream125.msf is absent, this block does nothing and the form is left
         ' as it was before the click.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 125" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream125.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream125.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream125.msf", System.Text.Encoding.UTF8)
                 Dim rt125 As New RichTextBox
                 rt125.Text = DirectoryScan
@@ -2297,7 +2297,7 @@ Partial Public Class MainForm
         ' Slot 126 reads RadioStream126.msf with the same nine-line layout as slot 1, so a shorter
         ' file throws part-way through the label updates.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 126" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream126.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream126.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream126.msf", System.Text.Encoding.UTF8)
                 Dim rt126 As New RichTextBox
                 rt126.Text = DirectoryScan
@@ -2315,7 +2315,7 @@ Partial Public Class MainForm
         ' Slot 127: this check still runs after an earlier slot has matched, reading the ninth
         ' line afresh.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 127" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream127.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream127.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream127.msf", System.Text.Encoding.UTF8)
                 Dim rt127 As New RichTextBox
                 rt127.Text = DirectoryScan
@@ -2333,7 +2333,7 @@ Partial Public Class MainForm
         ' Slot 128 reads RadioStream128.msf. "FavoriteStation7 == 0128", or 128 followed by a
         ' space, does not select this file.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 128" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream128.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream128.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream128.msf", System.Text.Encoding.UTF8)
                 Dim rt128 As New RichTextBox
                 rt128.Text = DirectoryScan
@@ -2351,7 +2351,7 @@ Partial Public Class MainForm
         ' Slot 129 reads RadioStream129.msf, and only when the ninth line is exactly
         ' "FavoriteStation7 == 129".
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 129" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream129.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream129.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream129.msf", System.Text.Encoding.UTF8)
                 Dim rt129 As New RichTextBox
                 rt129.Text = DirectoryScan
@@ -2369,7 +2369,7 @@ Partial Public Class MainForm
         ' Slot 130: if RadioStream130.msf is absent, this block does nothing and the form is left
         ' as it was before the click.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 130" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream130.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream130.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream130.msf", System.Text.Encoding.UTF8)
                 Dim rt130 As New RichTextBox
                 rt130.Text = DirectoryScan
@@ -2387,7 +2387,7 @@ Partial Public Class MainForm
         ' Slot 131 reads RadioStream131.msf with the same nine-line layout as slot 1, so a shorter
         ' file throws part-way through the label updates.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 131" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream131.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream131.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream131.msf", System.Text.Encoding.UTF8)
                 Dim rt131 As New RichTextBox
                 rt131.Text = DirectoryScan
@@ -2405,7 +2405,7 @@ Partial Public Class MainForm
         ' Slot 132: this check still runs after an earlier slot has matched, reading the ninth
         ' line afresh.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 132" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream132.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream132.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream132.msf", System.Text.Encoding.UTF8)
                 Dim rt132 As New RichTextBox
                 rt132.Text = DirectoryScan
@@ -2423,7 +2423,7 @@ Partial Public Class MainForm
         ' Slot 133 reads RadioStream133.msf. "FavoriteStation7 == 0133", or 133 followed by a
         ' space, does not select this file.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 133" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream133.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream133.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream133.msf", System.Text.Encoding.UTF8)
                 Dim rt133 As New RichTextBox
                 rt133.Text = DirectoryScan
@@ -2441,7 +2441,7 @@ Partial Public Class MainForm
         ' Slot 134 reads RadioStream134.msf, and only when the ninth line is exactly
         ' "FavoriteStation7 == 134".
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 134" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream134.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream134.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream134.msf", System.Text.Encoding.UTF8)
                 Dim rt134 As New RichTextBox
                 rt134.Text = DirectoryScan
@@ -2459,7 +2459,7 @@ Partial Public Class MainForm
         ' Slot 135: if RadioStream135.msf is absent, this block does nothing and the form is left
         ' as it was before the click.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 135" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream135.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream135.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream135.msf", System.Text.Encoding.UTF8)
                 Dim rt135 As New RichTextBox
                 rt135.Text = DirectoryScan
@@ -2477,7 +2477,7 @@ Partial Public Class MainForm
         ' Slot 136 reads RadioStream136.msf with the same nine-line layout as slot 1, so a shorter
         ' file throws part-way through the label updates.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 136" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream136.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream136.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream136.msf", System.Text.Encoding.UTF8)
                 Dim rt136 As New RichTextBox
                 rt136.Text = DirectoryScan
@@ -2495,7 +2495,7 @@ Partial Public Class MainForm
         ' Slot 137: this check still runs after an earlier slot has matched, reading the ninth
         ' line afresh.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 137" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream137.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream137.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream137.msf", System.Text.Encoding.UTF8)
                 Dim rt137 As New RichTextBox
                 rt137.Text = DirectoryScan
@@ -2513,7 +2513,7 @@ Partial Public Class MainForm
         ' Slot 138 is the last one. A ninth line naming 139 or higher fails every check and loads
         ' nothing, although Button20 has already been clicked at the top.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 138" Then
-            If System.IO.File.Exists("Radio Stations\RadioStream138.msf") Then
+            If System.IO.File.Exists("Radio Stations/RadioStream138.msf") Then
                 Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream138.msf", System.Text.Encoding.UTF8)
                 Dim rt138 As New RichTextBox
                 rt138.Text = DirectoryScan
