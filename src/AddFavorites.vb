@@ -1,3 +1,50 @@
 Public Class AddFavorites
-    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' Sets favorite slot K (NumericUpDown1) to station N (NumericUpDown2): line K + 1 of
+    ''' Configuration.dll becomes "FavoriteStationK == N" when the station file exists.
+    ''' </summary>
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        Dim Slot As Integer = CInt(NumericUpDown1.Value)
+        Dim Station As Integer = CInt(NumericUpDown2.Value)
+        ' Forward slashes: Mono's File.Exists finds relative paths only in this form.
+        If Not IO.File.Exists("Radio Stations/RadioStream" & Station & ".msf") Then
+            FileDoesNotExist.Show()
+            Exit Sub
+        End If
+        Dim ConfigDLL As String = My.Application.Info.DirectoryPath & "\Configuration.dll"
+        ' Only the slot's line changes; the others and the line separator are written back as read.
+        Dim ConfigLines() As String = Split(IO.File.ReadAllText(ConfigDLL), vbLf)
+        Dim Text As String = "FavoriteStation" & Slot & " == " & Station
+        If ConfigLines(Slot + 1).EndsWith(vbCr) Then Text &= vbCr
+        ConfigLines(Slot + 1) = Text
+        IO.File.WriteAllText(ConfigDLL, Join(ConfigLines, vbLf))
+        Favorites_Succes.Show()
+    End Sub
+
+    Private Sub AddFavorites_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+
+        Dim ConfigDLL As String = My.Application.Info.DirectoryPath & "\Configuration.dll"
+
+        If (IO.File.Exists(ConfigDLL)) Then
+
+            Dim ConfigSetings As New IO.StreamReader(ConfigDLL)
+
+            RichTextBox1.Text = ConfigSetings.ReadToEnd
+
+            ConfigSetings.Close()
+
+        End If
+
+        ' Line 12 selects the background; any other text keeps the designer background.
+        Select Case RichTextBox1.Lines(12).ToString
+            Case "SelectedTheme == 0" : Me.BackgroundImage = My.Resources.Resources.Background
+            Case "SelectedTheme == 1" : Me.BackgroundImage = My.Resources.Resources.Background1
+            Case "SelectedTheme == 2" : Me.BackgroundImage = My.Resources.Resources.Background2
+            Case "SelectedTheme == 3" : Me.BackgroundImage = My.Resources.Resources.Background3
+            Case "SelectedTheme == 4" : Me.BackgroundImage = My.Resources.Resources.Background4
+            Case "SelectedTheme == 5" : Me.BackgroundImage = My.Resources.Resources.Background5
+            Case "SelectedTheme == 6" : Me.BackgroundImage = My.Resources.Resources.Background6
+        End Select
+    End Sub
 End Class

@@ -1,0 +1,44 @@
+''' <summary>
+''' The program's files beside the test, and its start as the user runs it.
+''' </summary>
+Module Program
+    ReadOnly Property Folder As String = AppDomain.CurrentDomain.BaseDirectory
+
+    ReadOnly Property ConfigFile As String = Path.Combine(Folder, "Configuration.dll")
+
+    ''' <summary>A configuration in the shipped layout: favourite K plays station K.</summary>
+    Function Config(Optional autoStart As String = "AutoStartStation == 1", Optional theme As Integer = 0) As String()
+        Dim lines As New List(Of String) From {autoStart, ""}
+        For k = 1 To 9
+            lines.Add("FavoriteStation" & k & " == " & k)
+        Next
+        lines.Add("")
+        lines.Add("SelectedTheme == " & theme)
+        Return lines.ToArray()
+    End Function
+
+    Sub WriteConfig(lines As String())
+        File.WriteAllText(ConfigFile, String.Join(vbLf, lines) & vbLf)
+    End Sub
+
+    Function ReadConfig() As String()
+        Return File.ReadAllText(ConfigFile).TrimEnd(ChrW(10)).Split(ChrW(10))
+    End Function
+
+    ''' <summary>Starts the program as its entry does, once: InitialForm, which shows MainForm.</summary>
+    Sub Start()
+        If Ui.Get(Function() Application.OpenForms.OfType(Of MainForm).Any()) Then Return
+        WriteConfig(Config())
+        Ui.Run(Sub() MyProject.Forms.InitialForm.Show())
+        Assert.True(Ui.WaitFor(Function() Application.OpenForms.OfType(Of MainForm).Any(Function(f) f.Visible)))
+    End Sub
+
+    Function Main() As MainForm
+        Start()
+        Return Ui.Get(Function() MyProject.Forms.MainForm)
+    End Function
+
+    Function Address() As String
+        Return Ui.Get(Function() If(MyProject.Forms.decoder.WebBrowser1.Url Is Nothing, Nothing, MyProject.Forms.decoder.WebBrowser1.Url.ToString))
+    End Function
+End Module

@@ -1,0 +1,11 @@
+Public Class StartTests
+    <Fact>
+    Sub StartShowsMainFormWithTheThemeOfLine12()
+        WriteConfig(Config(theme:=3))
+        Ui.Run(Sub() MyProject.Forms.InitialForm.Show())
+        Assert.True(Ui.WaitFor(Function() Application.OpenForms.OfType(Of MainForm).Any(Function(f) f.Visible)))
+        Dim shown = Ui.Get(Function() CType(MyProject.Forms.MainForm.BackgroundImage, Bitmap).GetPixel(0, 0))
+        Dim expected = Ui.Get(Function() QuameRix.My.Resources.Background3.GetPixel(0, 0))
+        Assert.Equal(expected, shown)
+    End Sub
+End Class
