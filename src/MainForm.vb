@@ -386,6 +386,8 @@ Partial Public Class MainForm
             Reader = New StreamReader(installfile)
             RichTextBox1.Text = Reader.ReadToEnd
             Reader.Close()
+        Else
+            RichTextBox1.Text = ""
         End If
         ' Rereads the configuration. An absent or empty file shows InitialError modally.
         If RichTextBox1.Text = "" Then

@@ -17,9 +17,6 @@ Public Class WebBrowser
         CurrentUrl = New Uri(urlString)
     End Sub
 
-    Public Shadows Sub [Stop]()
-    End Sub
-
     Public Shadows ReadOnly Property Url As Uri
         Get
             Return CurrentUrl

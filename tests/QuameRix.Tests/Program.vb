@@ -42,3 +42,18 @@ Module Program
         Return Ui.Get(Function() If(MyProject.Forms.decoder.WebBrowser1.Url Is Nothing, Nothing, MyProject.Forms.decoder.WebBrowser1.Url.ToString))
     End Function
 End Module
+
+''' <summary>Clicks a link the way a mouse click does.</summary>
+Module Links
+    Sub Click(link As LinkLabel)
+        GetType(LinkLabel).GetMethod("OnLinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance) _
+            .Invoke(link, {New LinkLabelLinkClickedEventArgs(link.Links(0))})
+    End Sub
+
+    ''' <summary>Presses a key on the form, through its ProcessCmdKey as a key press goes.</summary>
+    Sub Press(form As Form, key As Keys)
+        Dim msg = Message.Create(form.Handle, &H100, New IntPtr(key), IntPtr.Zero)
+        GetType(Form).GetMethod("ProcessCmdKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance) _
+            .Invoke(form, {msg, key})
+    End Sub
+End Module

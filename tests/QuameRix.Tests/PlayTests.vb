@@ -1,0 +1,111 @@
+Public Class PlayTests
+    Private Function Labels(f As MainForm) As String()
+        Return {f.Label2.Text, f.Label12.Text, f.Label17.Text, f.Label19.Text, f.Label7.Text, f.Label21.Text}
+    End Function
+
+    <Fact>
+    Sub PresetPlaysTheStationItsLineNames()
+        Dim f = Program.Main()
+        Dim lines = Config()
+        lines(4) = "FavoriteStation3 == 5"
+        WriteConfig(lines)
+        Ui.Run(Sub()
+                   MyProject.Forms.Favorites.Show()
+                   f.Button12.PerformClick()
+               End Sub)
+        Assert.Equal({"Radio Sarajevo", "90.20 MHz", "Zabavna, Pop, Rock, Dance", "Vrlo Dobar - 4.4", "Bosna i Hercegovina(Sarajevo)", "Vrlo Dobar - 4"}, Ui.Get(Function() Labels(f)))
+        Assert.Equal("http://radiomap.eu/ba/play/sarajevo", Address())
+        Assert.False(Ui.Get(Function() MyProject.Forms.Favorites.Visible))
+    End Sub
+
+    <Fact>
+    Sub NumberKeyPlaysItsPreset()
+        Dim f = Program.Main()
+        WriteConfig(Config())
+        Ui.Run(Sub() Press(f, Keys.D7))
+        Assert.Equal("Kalman Radio", Ui.Get(Function() f.Label2.Text))
+        Assert.Equal("http://www.uzivoradio.com/kalman-sarajevo.html", Address())
+    End Sub
+
+    <Fact>
+    Sub PresetWithoutItsStationFileLeavesEverythingAsItWas()
+        Dim f = Program.Main()
+        Dim lines = Config()
+        lines(2) = "FavoriteStation1 == 100"
+        WriteConfig(lines)
+        Ui.Run(Sub() f.Button18.PerformClick())
+        Dim before = Ui.Get(Function() Labels(f))
+        Dim address = Program.Address()
+        Ui.Run(Sub() f.Button10.PerformClick())
+        Assert.Equal(before, Ui.Get(Function() Labels(f)))
+        Assert.Equal(address, Program.Address())
+    End Sub
+
+    <Fact>
+    Sub StopThenResumeComesBackToTheStation()
+        Dim f = Program.Main()
+        WriteConfig(Config())
+        Ui.Run(Sub() f.Button11.PerformClick())
+        Ui.Run(Sub() f.Button2.PerformClick())
+        Assert.Equal("http://www.stop-page.example/", Address())
+        Ui.Run(Sub() f.Button3.PerformClick())
+        Assert.Equal("http://radiomap.eu/ba/play/vogosca", Address())
+        Ui.Run(Sub() Press(f, Keys.S))
+        Assert.Equal("http://www.stop-page.example/", Address())
+        Ui.Run(Sub() Press(f, Keys.P))
+        Assert.Equal("http://radiomap.eu/ba/play/vogosca", Address())
+    End Sub
+
+    <Fact>
+    Sub AutostartPlaysTheStationOfLine0()
+        Dim f = Program.Main()
+        WriteConfig(Config(autoStart:="AutoStartStation == 8"))
+        Ui.Run(Sub() f.Button14.PerformClick())
+        Assert.Equal("OSM Radio", Ui.Get(Function() f.Label2.Text))
+        Assert.Equal("http://radiomap.eu/ba/play/osm", Address())
+    End Sub
+
+    <Fact>
+    Sub StreamFileOnTheCommandLineIsLoaded()
+        Dim f = Program.Main()
+        Dim file = Path.Combine(Folder, "Radio Stations", "RadioStream6.msf")
+        Ui.Run(Sub()
+                   Ui.CommandLine(file)
+                   Try
+                       AssociateExtensionForm.Main()
+                   Finally
+                       Ui.CommandLine()
+                   End Try
+               End Sub)
+        Assert.Equal({"Antena Sarajevo", "90.80 MHz", "Pop", "Odličan - 4.5", "Bosna i Hercegovina(Sarajevo)", "Vrlo Dobar - 3.6"}, Ui.Get(Function() Labels(f)))
+        Assert.Equal("http://www.uzivoradio.com/antena-sarajevo.html", Address())
+    End Sub
+
+    <Fact>
+    Sub StreamFileWithoutAnAddressIsInvalid()
+        Program.Main()
+        Dim file = Path.Combine(Folder, "invalid.msf")
+        IO.File.WriteAllText(file, "Radio X" & vbLf & "99.00 MHz" & vbLf & vbLf & vbLf & vbLf & vbLf & vbLf & vbLf & vbLf)
+        Dim dialogs = Ui.Run(Sub()
+                                 Ui.CommandLine(file)
+                                 Try
+                                     AssociateExtensionForm.Main()
+                                 Finally
+                                     Ui.CommandLine()
+                                 End Try
+                             End Sub)
+        Assert.Equal({"MessageBoxForm"}, dialogs)
+        Assert.Equal("Radio X", Ui.Get(Function() MyProject.Forms.MainForm.Label2.Text))
+    End Sub
+
+    <Fact>
+    Sub ReloadWithoutConfigurationShowsInitialError()
+        Dim f = Program.Main()
+        IO.File.Delete(ConfigFile)
+        Try
+            Assert.Equal({"InitialError"}, Ui.Run(Sub() f.Button20.PerformClick()))
+        Finally
+            WriteConfig(Config())
+        End Try
+    End Sub
+End Class
