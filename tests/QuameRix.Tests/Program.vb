@@ -35,6 +35,8 @@ Module Program
 
     Function Main() As MainForm
         Start()
+        ' An InitialForm still counting shows MainForm again when it reaches the end.
+        Assert.True(Ui.WaitFor(Function() Not Application.OpenForms.OfType(Of InitialForm).Any()))
         Return Ui.Get(Function() MyProject.Forms.MainForm)
     End Function
 

@@ -38,13 +38,16 @@ Module Ui
     Function Run(action As Action) As List(Of String)
         EnsureStarted()
         Dim dialogs As New List(Of String)
+        Dim handled As New HashSet(Of Form)
         Dim failure As Exception = Nothing
         Invoker.Invoke(Sub()
                            Dim closer As New System.Windows.Forms.Timer With {.Interval = 50}
                            AddHandler closer.Tick, Sub()
+                                                       handled.RemoveWhere(Function(f) Not f.Visible)
                                                        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                                           If f.Modal AndAlso f.Visible Then
+                                                           If f.Modal AndAlso f.Visible AndAlso handled.Add(f) Then
                                                                dialogs.Add(f.GetType().Name)
+                                                               f.DialogResult = DialogResult.None
                                                                f.DialogResult = DialogResult.Cancel
                                                            End If
                                                        Next

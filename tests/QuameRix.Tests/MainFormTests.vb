@@ -1,0 +1,54 @@
+Public Class MainFormTests
+    <Fact>
+    Sub HelpMenusOpenTheHelpWindow()
+        Dim f = Program.Main()
+        For Each item In Ui.Get(Function() {f.PomoćToolStripMenuItem, f.PomoćToolStripMenuItem1})
+            Ui.Run(Sub() item.PerformClick())
+            Assert.True(Ui.Get(Function() MyProject.Forms.TabControl.Visible))
+            Ui.Run(Sub() MyProject.Forms.TabControl.Button1.PerformClick())
+        Next
+    End Sub
+
+    <Fact>
+    Sub UpdatesMenuOpensUpdateCheck()
+        Dim f = Program.Main()
+        Ui.Run(Sub() f.AžuriranjaProgramaToolStripMenuItem1.PerformClick())
+        Assert.True(Ui.Get(Function() MyProject.Forms.UpdateCheck.Visible))
+        Ui.Run(Sub() MyProject.Forms.UpdateCheck.Button5.PerformClick())
+        Assert.False(Ui.Get(Function() Application.OpenForms.OfType(Of UpdateCheck).Any()))
+    End Sub
+
+    <Fact>
+    Sub VolumeHandlersRun()
+        Dim f = Program.Main()
+        Ui.Run(Sub()
+                   f.Button8.PerformClick()
+                   f.Button9.PerformClick()
+                   f.IncreaseVolumeToolStripMenuItem.PerformClick()
+                   f.DecreaseVolumeToolStripMenuItem2.PerformClick()
+               End Sub)
+    End Sub
+
+    <Fact>
+    Sub BackgroundListeningSwitchesTheTrayMenu()
+        Dim f = Program.Main()
+        Ui.Run(Sub() f.Button7.PerformClick())
+        Assert.False(Ui.Get(Function() f.Visible))
+        Assert.Same(Ui.Get(Function() f.ContextMenuStrip1), Ui.Get(Function() f.NotifyIcon1.ContextMenuStrip))
+        Ui.Run(Sub() f.ToolStripMenuItem29.PerformClick())
+        Assert.True(Ui.Get(Function() f.Visible))
+        Assert.Same(Ui.Get(Function() f.ContextMenuStrip2), Ui.Get(Function() f.NotifyIcon1.ContextMenuStrip))
+    End Sub
+
+    <Fact>
+    Sub ReportShowsTheFailureWhenTheServerCannotBeReached()
+        Program.Main()
+        Dim listener As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        listener.Start()
+        Dim port = CType(listener.LocalEndpoint, Net.IPEndPoint).Port
+        listener.Stop()
+        Dim dialogs = Ui.Run(Sub() sendEmail("maintainer@mail.example", "", "Name of Radio Station is: Radio Nes", "sender@mail.example", "x", "localhost", port))
+        Assert.Equal({"MailForm_Sucess"}, dialogs)
+        Assert.Equal("Informations is not successfully sent!", Ui.Get(Function() MyProject.Forms.MailForm_Sucess.Label1.Text))
+    End Sub
+End Class
