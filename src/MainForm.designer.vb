@@ -20,6 +20,7 @@ Partial Class MainForm
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(MainForm))
         Me.TrackBar1 = New System.Windows.Forms.TrackBar()
         Me.Label1 = New System.Windows.Forms.Label()
         Me.Label2 = New System.Windows.Forms.Label()
@@ -150,6 +151,7 @@ Partial Class MainForm
         'NotifyIcon1
         Me.NotifyIcon1.BalloonTipIcon = System.Windows.Forms.ToolTipIcon.Info
         Me.NotifyIcon1.ContextMenuStrip = Me.ContextMenuStrip2
+        Me.NotifyIcon1.Icon = CType(resources.GetObject("NotifyIcon1.Icon"), System.Drawing.Icon)
         Me.NotifyIcon1.Text = "Kliknite desni klik za mogućnosti..."
         Me.NotifyIcon1.Visible = True
         'ContextMenuStrip2
@@ -353,6 +355,7 @@ Partial Class MainForm
         Me.Button3.Location = New System.Drawing.Point(9, 32)
         Me.Button3.Name = "Button3"
         Me.Button3.Size = New System.Drawing.Size(32, 32)
+        Me.Button3.Text = "►"
         Me.Button3.TabIndex = 8
         Me.Button3.UseVisualStyleBackColor = True
         'Button2
@@ -362,6 +365,7 @@ Partial Class MainForm
         Me.Button2.Location = New System.Drawing.Point(47, 32)
         Me.Button2.Name = "Button2"
         Me.Button2.Size = New System.Drawing.Size(32, 32)
+        Me.Button2.Text = "■"
         Me.Button2.TabIndex = 7
         Me.Button2.UseVisualStyleBackColor = True
         'Button4
@@ -371,6 +375,7 @@ Partial Class MainForm
         Me.Button4.Location = New System.Drawing.Point(85, 32)
         Me.Button4.Name = "Button4"
         Me.Button4.Size = New System.Drawing.Size(32, 32)
+        Me.Button4.Text = "..."
         Me.Button4.TabIndex = 9
         Me.Button4.UseVisualStyleBackColor = True
         'Button7
@@ -380,6 +385,7 @@ Partial Class MainForm
         Me.Button7.Location = New System.Drawing.Point(123, 32)
         Me.Button7.Name = "Button7"
         Me.Button7.Size = New System.Drawing.Size(32, 32)
+        Me.Button7.Text = "_"
         Me.Button7.TabIndex = 27
         Me.Button7.UseVisualStyleBackColor = True
         'Button1
@@ -413,6 +419,7 @@ Partial Class MainForm
         Me.Button8.Location = New System.Drawing.Point(246, 32)
         Me.Button8.Name = "Button8"
         Me.Button8.Size = New System.Drawing.Size(32, 32)
+        Me.Button8.Text = "-"
         Me.Button8.TabIndex = 15
         Me.Button8.UseVisualStyleBackColor = True
         'Button9
@@ -422,6 +429,7 @@ Partial Class MainForm
         Me.Button9.Location = New System.Drawing.Point(284, 32)
         Me.Button9.Name = "Button9"
         Me.Button9.Size = New System.Drawing.Size(32, 32)
+        Me.Button9.Text = "+"
         Me.Button9.TabIndex = 16
         Me.Button9.UseVisualStyleBackColor = True
         'LinkLabel1
@@ -682,6 +690,7 @@ Partial Class MainForm
         Me.Controls.Add(Me.Label2)
         Me.Controls.Add(Me.TrackBar1)
         Me.Controls.Add(Me.MenuStrip1)
+        Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.MainMenuStrip = Me.MenuStrip1
         Me.MaximizeBox = False
         Me.Name = "MainForm"

@@ -1,6 +1,5 @@
 ''' <summary>
-''' A window of the program's settings that nothing in this version opens for the user; the
-''' other windows only preload, show or close it.
+''' A window that Form1, the main window of another version, shows; it holds only what Form1 calls.
 ''' </summary>
 Public Class SelectViewStation
     Inherits System.Windows.Forms.Form
