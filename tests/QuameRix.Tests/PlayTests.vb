@@ -66,6 +66,20 @@ Public Class PlayTests
     End Sub
 
     <Fact>
+    Sub OpenedStreamFileFillsTheLabelsAndPlays()
+        Dim f = Program.Main()
+        Dim file = Path.Combine(Folder, "Radio Stations", "RadioStream4.msf")
+        Ui.Answer = Function(dialog) Links.OpenFile(dialog, file)
+        Try
+            Ui.Run(Sub() f.OpenStreamFileToolStripMenuItem.PerformClick())
+        Finally
+            Ui.Answer = Nothing
+        End Try
+        Assert.Equal({"ASK Radio", "89.90 MHz", "Narodna, Zabavna", "Vrlo Dobar - 4.1", "Bosna i Hercegovina(Sarajevo)", "Vrlo Dobar - 3.7"}, Ui.Get(Function() Labels(f)))
+        Assert.Equal("http://www.uzivoradio.com/ask-ilidza-sarajevo.html", Address())
+    End Sub
+
+    <Fact>
     Sub StreamFileOnTheCommandLineIsLoaded()
         Dim f = Program.Main()
         Dim file = Path.Combine(Folder, "Radio Stations", "RadioStream6.msf")

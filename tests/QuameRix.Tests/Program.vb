@@ -52,6 +52,13 @@ Module Links
             .Invoke(link, {New LinkLabelLinkClickedEventArgs(link.Links(0))})
     End Sub
 
+    ''' <summary>Answers an open-file dialog with the file, as a user types its name and clicks Open.</summary>
+    Function OpenFile(dialog As Form, file As String) As Boolean
+        dialog.Controls.OfType(Of ComboBox)().First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso Not c.Text.Contains("*.")).Text = file
+        dialog.Controls.OfType(Of Button)().First(Function(b) b.Text = "Open").PerformClick()
+        Return True
+    End Function
+
     ''' <summary>Presses a key on the form, through its ProcessCmdKey as a key press goes.</summary>
     Sub Press(form As Form, key As Keys)
         Dim msg = Message.Create(form.Handle, &H100, New IntPtr(key), IntPtr.Zero)

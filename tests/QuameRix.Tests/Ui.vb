@@ -10,6 +10,9 @@ Module Ui
     Private ReadOnly Started As New ManualResetEvent(False)
     Private ReadOnly Errors As New List(Of Exception)
 
+    ''' <summary>Answers a dialog in place of closing it, when it returns True.</summary>
+    Public Answer As Func(Of Form, Boolean)
+
     Private Sub EnsureStarted()
         If Invoker IsNot Nothing Then Return
         Dim t As New Thread(Sub()
@@ -47,6 +50,7 @@ Module Ui
                                                        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
                                                            If f.Modal AndAlso f.Visible AndAlso handled.Add(f) Then
                                                                dialogs.Add(f.GetType().Name)
+                                                               If Answer IsNot Nothing AndAlso Answer(f) Then Continue For
                                                                f.DialogResult = DialogResult.None
                                                                f.DialogResult = DialogResult.Cancel
                                                            End If
