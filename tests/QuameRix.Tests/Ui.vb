@@ -1,5 +1,3 @@
-Imports System.Threading
-
 ''' <summary>
 ''' Runs test steps on one thread with a message loop, the way the program runs, so that the
 ''' default form instances are shared between steps. Modal dialogs opened by a step are closed as
