@@ -12,13 +12,7 @@ Public Class AddFavorites
             FileDoesNotExist.Show()
             Exit Sub
         End If
-        Dim ConfigDLL As String = My.Application.Info.DirectoryPath & "\Configuration.dll"
-        ' Only the slot's line changes; the others and the line separator are written back as read.
-        Dim ConfigLines() As String = Split(IO.File.ReadAllText(ConfigDLL), vbLf)
-        Dim Text As String = "FavoriteStation" & Slot & " == " & Station
-        If ConfigLines(Slot + 1).EndsWith(vbCr) Then Text &= vbCr
-        ConfigLines(Slot + 1) = Text
-        IO.File.WriteAllText(ConfigDLL, Join(ConfigLines, vbLf))
+        SaveConfigurationLine(Slot + 1, "FavoriteStation" & Slot & " == " & Station)
         Favorites_Succes.Show()
     End Sub
 

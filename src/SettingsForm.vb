@@ -10,7 +10,7 @@ Public Class SettingsForm
             FileDoesNotExist.Show()
             Exit Sub
         End If
-        SaveLine(0, "AutoStartStation == " & Station)
+        SaveConfigurationLine(0, "AutoStartStation == " & Station)
         Settings_Succes.Show()
     End Sub
 
@@ -18,20 +18,8 @@ Public Class SettingsForm
     ''' Saves the theme (line 12 of Configuration.dll).
     ''' </summary>
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-        SaveLine(12, "SelectedTheme == " & CInt(NumericUpDown2.Value))
+        SaveConfigurationLine(12, "SelectedTheme == " & CInt(NumericUpDown2.Value))
         Theme_Succes.Show()
-    End Sub
-
-    ''' <summary>
-    ''' Replaces one line of Configuration.dll and writes every other line back as it was,
-    ''' keeping the file's line separator.
-    ''' </summary>
-    Private Sub SaveLine(ByVal Index As Integer, ByVal Text As String)
-        Dim ConfigDLL As String = My.Application.Info.DirectoryPath & "\Configuration.dll"
-        Dim ConfigLines() As String = Split(IO.File.ReadAllText(ConfigDLL), vbLf)
-        If ConfigLines(Index).EndsWith(vbCr) Then Text &= vbCr
-        ConfigLines(Index) = Text
-        IO.File.WriteAllText(ConfigDLL, Join(ConfigLines, vbLf))
     End Sub
 
     Private Sub SettingsForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

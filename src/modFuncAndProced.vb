@@ -49,4 +49,16 @@ Module modFuncAndProced
         End Try
 
     End Sub
+
+    ''' <summary>
+    ''' Replaces one line of Configuration.dll and writes every other line back as it was,
+    ''' keeping the file's line separator.
+    ''' </summary>
+    Sub SaveConfigurationLine(ByVal Index As Integer, ByVal Text As String)
+        Dim ConfigDLL As String = My.Application.Info.DirectoryPath & "\Configuration.dll"
+        Dim ConfigLines() As String = Split(IO.File.ReadAllText(ConfigDLL), vbLf)
+        If ConfigLines(Index).EndsWith(vbCr) Then Text &= vbCr
+        ConfigLines(Index) = Text
+        IO.File.WriteAllText(ConfigDLL, Join(ConfigLines, vbLf))
+    End Sub
 End Module
