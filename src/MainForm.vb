@@ -61,7 +61,7 @@ Partial Public Class MainForm
 
         If msg.WParam.ToInt32 = Keys.F1 Then
 
-            System.Diagnostics.Process.Start("http://www.player-help.example/how-to-play-radio-stations.html")
+            Process.Start("http://www.player-help.example/how-to-play-radio-stations.html")
 
             Return True
         ElseIf msg.WParam.ToInt32 = Keys.D0 + 1 Then

@@ -10,6 +10,25 @@ Public Class MainFormTests
     End Sub
 
     <Fact>
+    Sub F1HandsTheHelpAddressToTheBrowserLauncher()
+        Dim f = Program.Main()
+        Dim bin = Directory.CreateDirectory(Path.Combine(Folder, "launcher")).FullName
+        Dim record = Path.Combine(bin, "opened")
+        File.Delete(record)
+        File.WriteAllText(Path.Combine(bin, "xdg-open"), "#!/bin/sh" & vbLf & "echo ""$1"" > """ & record & """" & vbLf)
+        Diagnostics.Process.Start("chmod", "+x """ & Path.Combine(bin, "xdg-open") & """").WaitForExit()
+        Dim oldPath = Environment.GetEnvironmentVariable("PATH")
+        Environment.SetEnvironmentVariable("PATH", bin & ":" & oldPath)
+        Try
+            Ui.Run(Sub() Press(f, Keys.F1))
+            Assert.True(Ui.WaitFor(Function() File.Exists(record) AndAlso File.ReadAllText(record) <> ""))
+            Assert.Equal("http://www.player-help.example/how-to-play-radio-stations.html", File.ReadAllText(record).Trim())
+        Finally
+            Environment.SetEnvironmentVariable("PATH", oldPath)
+        End Try
+    End Sub
+
+    <Fact>
     Sub UpdatesMenuOpensUpdateCheck()
         Dim f = Program.Main()
         Ui.Run(Sub() f.AžuriranjaProgramaToolStripMenuItem1.PerformClick())
