@@ -288,7 +288,6 @@ Partial Public Class MainForm
         NotifyIcon1.ContextMenuStrip = ContextMenuStrip2
     End Sub
     Private Sub Button7_Click_2(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
-        Me.ShowInTaskbar = False
         Me.Visible = False
         ' The tray menu follows the window's visibility. ContextMenuStrip1 is set while the window
         ' is hidden and ContextMenuStrip2 while it is shown. Every hide and show handler sets the
@@ -299,7 +298,6 @@ Partial Public Class MainForm
         UpdateCheck.Show()
     End Sub
     Private Sub SlušanjeUPozadiniToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SlušanjeUPozadiniToolStripMenuItem.Click
-        Me.ShowInTaskbar = False
         Me.Visible = False
         NotifyIcon1.ContextMenuStrip = ContextMenuStrip1
     End Sub
@@ -337,7 +335,6 @@ Partial Public Class MainForm
     End Sub
     Private Sub ToolStripMenuItem29_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem29.Click
         ' Shows the window again and gives the tray icon its menu for the visible state.
-        Me.ShowInTaskbar = True
         Me.Visible = True
         NotifyIcon1.ContextMenuStrip = ContextMenuStrip2
     End Sub
@@ -452,7 +449,6 @@ Partial Public Class MainForm
         Favorites.Show()
     End Sub
     Private Sub SlušanjeUPozadiniToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SlušanjeUPozadiniToolStripMenuItem1.Click
-        Me.ShowInTaskbar = False
         Me.Visible = False
         NotifyIcon1.ContextMenuStrip = ContextMenuStrip1
     End Sub

@@ -51,8 +51,12 @@ Public Class MainFormTests
     <Fact>
     Sub BackgroundListeningSwitchesTheTrayMenu()
         Dim f = Program.Main()
+        WriteConfig(Config())
+        Ui.Run(Sub() f.Button11.PerformClick())
         Ui.Run(Sub() f.Button7.PerformClick())
-        Assert.False(Ui.Get(Function() f.Visible))
+        ' The start must not run again: no start screen, no autostart station, no window shown.
+        Assert.False(Ui.WaitFor(Function() f.Visible OrElse Application.OpenForms.OfType(Of InitialForm).Any(), 3))
+        Assert.Equal("http://radiomap.eu/ba/play/vogosca", Address())
         Assert.Same(Ui.Get(Function() f.ContextMenuStrip1), Ui.Get(Function() f.NotifyIcon1.ContextMenuStrip))
         Ui.Run(Sub() f.ToolStripMenuItem29.PerformClick())
         Assert.True(Ui.Get(Function() f.Visible))
