@@ -29,6 +29,25 @@ Public Class MainFormTests
     End Sub
 
     <Fact>
+    Sub LanguagePackGivesTheOpenDialogItsTitle()
+        Dim f = Program.Main()
+        Dim pack = Path.Combine(Folder, "Lang.lmg")
+        File.WriteAllLines(pack, Enumerable.Range(0, 230).Select(Function(i) "Line " & i & "|*.msf"))
+        Dim title As String = Nothing
+        Ui.Answer = Function(dialog)
+                        title = dialog.Text
+                        Return False
+                    End Function
+        Try
+            Ui.Run(Sub() f.Button4.PerformClick())
+        Finally
+            Ui.Answer = Nothing
+            File.Delete(pack)
+        End Try
+        Assert.Equal("Line 226|*.msf", title)
+    End Sub
+
+    <Fact>
     Sub UpdatesMenuOpensUpdateCheck()
         Dim f = Program.Main()
         Ui.Run(Sub() f.AžuriranjaProgramaToolStripMenuItem1.PerformClick())
