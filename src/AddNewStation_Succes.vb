@@ -61,26 +61,28 @@ Public Class AddNewStation_Succes
             sw.Close()
         End If
         'Set the theme
-        If RichTextBox1.Lines(12).ToString = "SelectedTheme == 0" Then
-            BackgroundImage = My.Resources.Background
-        End If
-        If RichTextBox1.Lines(12).ToString = "SelectedTheme == 1" Then
-            BackgroundImage = My.Resources.Background1
-        End If
-        If RichTextBox1.Lines(12).ToString = "SelectedTheme == 2" Then
-            BackgroundImage = My.Resources.Background2
-        End If
-        If RichTextBox1.Lines(12).ToString = "SelectedTheme == 3" Then
-            BackgroundImage = My.Resources.Background3
-        End If
-        If RichTextBox1.Lines(12).ToString = "SelectedTheme == 4" Then
-            BackgroundImage = My.Resources.Background4
-        End If
-        If RichTextBox1.Lines(12).ToString = "SelectedTheme == 5" Then
-            BackgroundImage = My.Resources.Background5
-        End If
-        If RichTextBox1.Lines(12).ToString = "SelectedTheme == 6" Then
-            BackgroundImage = My.Resources.Background6
+        If RichTextBox1.Lines.Length > 12 Then
+            If RichTextBox1.Lines(12).ToString = "SelectedTheme == 0" Then
+                BackgroundImage = My.Resources.Background
+            End If
+            If RichTextBox1.Lines(12).ToString = "SelectedTheme == 1" Then
+                BackgroundImage = My.Resources.Background1
+            End If
+            If RichTextBox1.Lines(12).ToString = "SelectedTheme == 2" Then
+                BackgroundImage = My.Resources.Background2
+            End If
+            If RichTextBox1.Lines(12).ToString = "SelectedTheme == 3" Then
+                BackgroundImage = My.Resources.Background3
+            End If
+            If RichTextBox1.Lines(12).ToString = "SelectedTheme == 4" Then
+                BackgroundImage = My.Resources.Background4
+            End If
+            If RichTextBox1.Lines(12).ToString = "SelectedTheme == 5" Then
+                BackgroundImage = My.Resources.Background5
+            End If
+            If RichTextBox1.Lines(12).ToString = "SelectedTheme == 6" Then
+                BackgroundImage = My.Resources.Background6
+            End If
         End If
 
         Dim lngf As String = My.Application.Info.DirectoryPath & "\Lang.lmg"
