@@ -5,8 +5,13 @@ Module AssociateExtensionForm
 
             MainForm.RichTextBox2.Text = (My.Computer.FileSystem.ReadAllText(My.Application.CommandLineArgs.Item(0)))
 
+            If MainForm.RichTextBox2.Lines.Length < 9 Then
+                MsgBox("Invalid stream file")
+                Exit Sub
+            End If
+
             If MainForm.RichTextBox2.Lines(8).ToString = "" Then
-                ' The warning does not stop loading; the remaining lines are still applied.
+                ' When all lines are present, the warning does not stop loading; the remaining lines are still applied.
                 MsgBox("Invalid stream file")
             End If
 
