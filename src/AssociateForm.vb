@@ -6,10 +6,14 @@ Public Class AssociateForm
             ext = "." & ext
         End If
         ' ".msf" gives "msf", so HKCR\.msf names the class HKCR\msf, whose open command is the
-        ' program followed by "%l" in quotes.
+        ' quoted program followed by "%l" in quotes.
         Dim extname As String = ext.Substring(1, ext.Length - 1)
-        My.Computer.Registry.ClassesRoot.CreateSubKey(ext).SetValue("", extname, Microsoft.Win32.RegistryValueKind.String)
-        My.Computer.Registry.ClassesRoot.CreateSubKey(extname & "\shell\open\command").SetValue("", txtProgram.Text & " ""%l"" ", Microsoft.Win32.RegistryValueKind.String)
+        Using extKey As Microsoft.Win32.RegistryKey = My.Computer.Registry.ClassesRoot.CreateSubKey(ext)
+            extKey.SetValue("", extname, Microsoft.Win32.RegistryValueKind.String)
+        End Using
+        Using cmdKey As Microsoft.Win32.RegistryKey = My.Computer.Registry.ClassesRoot.CreateSubKey(extname & "\shell\open\command")
+            cmdKey.SetValue("", """" & txtProgram.Text & """ ""%l"" ", Microsoft.Win32.RegistryValueKind.String)
+        End Using
     End Sub
 
     Private Sub btnRegedit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRegedit.Click
