@@ -52,29 +52,31 @@ Partial Public Class FileDoesNotExist
             RichTextBox1.Text = sr.ReadToEnd()
             sr.Close()
         End If
-        ' Expects at least 13 lines. Index 12 is the 13th line and must match exactly, e.g.
-        ' "SelectedTheme == 5" selects Background5. Any other text keeps the designer's default
+        ' Index 12 is the 13th line and must match exactly, e.g. "SelectedTheme == 5" selects
+        ' Background5. Any other text, or fewer than 13 lines, keeps the designer's default
         ' Background.
-        If (RichTextBox1.Lines(12).ToString() = "SelectedTheme == 0") Then
-            Me.BackgroundImage = My.Resources.Background
-        End If
-        If (RichTextBox1.Lines(12).ToString() = "SelectedTheme == 1") Then
-            Me.BackgroundImage = My.Resources.Background1
-        End If
-        If (RichTextBox1.Lines(12).ToString() = "SelectedTheme == 2") Then
-            Me.BackgroundImage = My.Resources.Background2
-        End If
-        If (RichTextBox1.Lines(12).ToString() = "SelectedTheme == 3") Then
-            Me.BackgroundImage = My.Resources.Background3
-        End If
-        If (RichTextBox1.Lines(12).ToString() = "SelectedTheme == 4") Then
-            Me.BackgroundImage = My.Resources.Background4
-        End If
-        If (RichTextBox1.Lines(12).ToString() = "SelectedTheme == 5") Then
-            Me.BackgroundImage = My.Resources.Background5
-        End If
-        If (RichTextBox1.Lines(12).ToString() = "SelectedTheme == 6") Then
-            Me.BackgroundImage = My.Resources.Background6
+        If RichTextBox1.Lines.Length > 12 Then
+            If (RichTextBox1.Lines(12).ToString() = "SelectedTheme == 0") Then
+                Me.BackgroundImage = My.Resources.Background
+            End If
+            If (RichTextBox1.Lines(12).ToString() = "SelectedTheme == 1") Then
+                Me.BackgroundImage = My.Resources.Background1
+            End If
+            If (RichTextBox1.Lines(12).ToString() = "SelectedTheme == 2") Then
+                Me.BackgroundImage = My.Resources.Background2
+            End If
+            If (RichTextBox1.Lines(12).ToString() = "SelectedTheme == 3") Then
+                Me.BackgroundImage = My.Resources.Background3
+            End If
+            If (RichTextBox1.Lines(12).ToString() = "SelectedTheme == 4") Then
+                Me.BackgroundImage = My.Resources.Background4
+            End If
+            If (RichTextBox1.Lines(12).ToString() = "SelectedTheme == 5") Then
+                Me.BackgroundImage = My.Resources.Background5
+            End If
+            If (RichTextBox1.Lines(12).ToString() = "SelectedTheme == 6") Then
+                Me.BackgroundImage = My.Resources.Background6
+            End If
         End If
 
         Dim strPath1 As String
