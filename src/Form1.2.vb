@@ -53,11 +53,11 @@ Partial Public Class Form1
             Label2.Text = "Radio Nes"
             MiniWidget.Label2.Text = "Radio Nes"
             ' Navigate returns before the page finishes loading, so the label writes that follow
-            ' do not wait for the stream. No-signal blocks make no Navigate call, so
-            ' decoder.WebBrowser1 keeps the page it was last sent to. While the slider is dragged,
+            ' do not wait for the stream. No-signal blocks make no Navigate call of their own;
+            ' the check at the end of this handler sends decoder.WebBrowser1 to a blank page
+            ' instead. While the slider is dragged,
             ' Scroll fires for intermediate values too, so passing over a station value also
-            ' starts its page. A later station replaces that page; a later no-signal value does
-            ' not.
+            ' starts its page. A later station or a later no-signal value replaces that page.
             decoder.WebBrowser1.Navigate("http://radiomap.eu/ba/play/nes.htm")
             ' Station blocks repeat the frequency here, so Label12 matches Label1 only while a
             ' station is tuned.
@@ -2381,6 +2381,10 @@ Partial Public Class Form1
             Label17.Text = "Infromacija nije dostupna"
             Label19.Text = "Infromacija nije dostupna"
             Label21.Text = "Infromacija nije dostupna"
+        End If
+        ' When no station is tuned, a blank page replaces the last station's stream.
+        If Label2.Text = "Nema signala" Then
+            decoder.WebBrowser1.Navigate("about:blank")
         End If
     End Sub
 End Class
