@@ -123,7 +123,7 @@ Partial Public Class Form1
         If (TrackBar1.Value = 118) Then
             Label1.Text = "99.30 MHz"
             Label2.Text = "Radio AS"
-            decoder.WebBrowser1.Navigate("http://vaughnlive.tv/embed/video/radioas")
+            decoder.WebBrowser1.Navigate("http://www.uzivoradio.com/as-sabac.html")
         End If
         If (TrackBar1.Value = 139) Then
             Label1.Text = "101.40 MHz"
@@ -588,8 +588,8 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Value 118 gives 99.30 MHz. The page opened here is not the one Button3_Click opens for value
-    ''' 118, so a slider tune and this menu entry load different pages for the same station.
+    ''' Value 118 gives 99.30 MHz. The same station and page are in Button3_Click's block for
+    ''' 118.
     ''' </summary>
     Private Sub ToolStripMenuItem6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         TrackBar1.Value = 118
