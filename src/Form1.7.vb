@@ -141,6 +141,8 @@ Partial Public Class Form1
         TrackBar1.Value = 109
         Label1.Text = "98.40 MHz"
         Label2.Text = "Radio BN"
+        MiniWidget.Label2.Text = "Radio BN"
+        MiniWidget.Label1.Text = "98.40 MHz"
         decoder.WebBrowser1.Navigate("http://www.uzivoradio.com/bn-bijeljina.html")
         Label12.Text = "98.40 MHz"
         ' This region uses Republika Srpska as the first part in place of the country name.
@@ -227,6 +229,8 @@ Partial Public Class Form1
         TrackBar1.Value = 175
         Label1.Text = "105.00 MHz"
         Label2.Text = "Radio Brčko"
+        MiniWidget.Label2.Text = "Radio Brčko"
+        MiniWidget.Label1.Text = "105.00 MHz"
         decoder.WebBrowser1.Navigate("http://streema.com/radios/play/4085")
         Label12.Text = "105.00 MHz"
         Label7.Text = "Republika Srpska(Brčko)"
@@ -291,6 +295,8 @@ Partial Public Class Form1
         ' throws, those three changes have already happened and the remaining labels keep the
         ' previous station's text.
         TrackBar1.Value = 8
+        MiniWidget.Label2.Text = "Radio Dalmacija"
+        MiniWidget.Label1.Text = "88.30 MHz"
         Label12.Text = "88.30 MHz"
         Label7.Text = "Hrvatska(Dubrovnik)"
         Label17.Text = "Mix"
