@@ -21,26 +21,28 @@ Public Class MailForm_Sucess
 
         ' The theme is read from index 12, the thirteenth line of the configuration text; a value
         ' outside 0 to 6 keeps the designer background.
-        If RichTextBox1.Lines(12).ToString = "SelectedTheme == 0" Then
-            Me.BackgroundImage = My.Resources.Background
-        End If
-        If RichTextBox1.Lines(12).ToString = "SelectedTheme == 1" Then
-            Me.BackgroundImage = My.Resources.Background1
-        End If
-        If RichTextBox1.Lines(12).ToString = "SelectedTheme == 2" Then
-            Me.BackgroundImage = My.Resources.Background2
-        End If
-        If RichTextBox1.Lines(12).ToString = "SelectedTheme == 3" Then
-            Me.BackgroundImage = My.Resources.Background3
-        End If
-        If RichTextBox1.Lines(12).ToString = "SelectedTheme == 4" Then
-            Me.BackgroundImage = My.Resources.Background4
-        End If
-        If RichTextBox1.Lines(12).ToString = "SelectedTheme == 5" Then
-            Me.BackgroundImage = My.Resources.Background5
-        End If
-        If RichTextBox1.Lines(12).ToString = "SelectedTheme == 6" Then
-            Me.BackgroundImage = My.Resources.Background6
+        If RichTextBox1.Lines.Length > 12 Then
+            If RichTextBox1.Lines(12).ToString = "SelectedTheme == 0" Then
+                Me.BackgroundImage = My.Resources.Background
+            End If
+            If RichTextBox1.Lines(12).ToString = "SelectedTheme == 1" Then
+                Me.BackgroundImage = My.Resources.Background1
+            End If
+            If RichTextBox1.Lines(12).ToString = "SelectedTheme == 2" Then
+                Me.BackgroundImage = My.Resources.Background2
+            End If
+            If RichTextBox1.Lines(12).ToString = "SelectedTheme == 3" Then
+                Me.BackgroundImage = My.Resources.Background3
+            End If
+            If RichTextBox1.Lines(12).ToString = "SelectedTheme == 4" Then
+                Me.BackgroundImage = My.Resources.Background4
+            End If
+            If RichTextBox1.Lines(12).ToString = "SelectedTheme == 5" Then
+                Me.BackgroundImage = My.Resources.Background5
+            End If
+            If RichTextBox1.Lines(12).ToString = "SelectedTheme == 6" Then
+                Me.BackgroundImage = My.Resources.Background6
+            End If
         End If
 
 
