@@ -46,11 +46,11 @@ Partial Public Class MainForm
 
     ''' <summary>
     ''' The Url must be read before navigating away. Otherwise SaveURL would hold the halt page and
-    ''' Play could not return to the station. A page must already be loaded, because Url is Nothing
-    ''' before the first navigation.
+    ''' Play could not return to the station. Url is Nothing before the first navigation, and then
+    ''' SaveURL is left as it is.
     ''' </summary>
     Private Sub StopRadioStationToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles StopRadioStationToolStripMenuItem.Click
-        SaveURL.Text = (decoder.WebBrowser1.Url.ToString)
+        If decoder.WebBrowser1.Url IsNot Nothing Then SaveURL.Text = (decoder.WebBrowser1.Url.ToString)
         ' Loading another page ends the stream, since the audio plays only while the station's
         ' page is shown in WebBrowser1.
         decoder.WebBrowser1.Navigate("www.halt-page.example")
@@ -109,7 +109,7 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub StopRadioStationToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles StopRadioStationToolStripMenuItem1.Click
-        SaveURL.Text = (decoder.WebBrowser1.Url.ToString)
+        If decoder.WebBrowser1.Url IsNot Nothing Then SaveURL.Text = (decoder.WebBrowser1.Url.ToString)
         decoder.WebBrowser1.Navigate("www.halt-page.example")
     End Sub
 
@@ -166,7 +166,7 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub StopRadioStationToolStripMenuItem2_Click(sender As Object, e As EventArgs) Handles StopRadioStationToolStripMenuItem2.Click
-        SaveURL.Text = (decoder.WebBrowser1.Url.ToString)
+        If decoder.WebBrowser1.Url IsNot Nothing Then SaveURL.Text = (decoder.WebBrowser1.Url.ToString)
         decoder.WebBrowser1.Navigate("www.halt-page.example")
     End Sub
 
