@@ -65,32 +65,34 @@ Public Class Settings_Succes
         ' The theme is read from the thirteenth line (index 12) of Configuration.dll and must
         ' match exactly, such as "SelectedTheme == 3"; any other text keeps the designer
         ' background.
-        If RichTextBox1.Lines(12).ToString = "SelectedTheme == 0" Then
-            Me.BackgroundImage = My.Resources.Resources.Background
-        End If
+        If RichTextBox1.Lines.Length > 12 Then
+            If RichTextBox1.Lines(12).ToString = "SelectedTheme == 0" Then
+                Me.BackgroundImage = My.Resources.Resources.Background
+            End If
 
-        If RichTextBox1.Lines(12).ToString = "SelectedTheme == 1" Then
-            Me.BackgroundImage = My.Resources.Resources.Background1
-        End If
+            If RichTextBox1.Lines(12).ToString = "SelectedTheme == 1" Then
+                Me.BackgroundImage = My.Resources.Resources.Background1
+            End If
 
-        If RichTextBox1.Lines(12).ToString = "SelectedTheme == 2" Then
-            Me.BackgroundImage = My.Resources.Resources.Background2
-        End If
+            If RichTextBox1.Lines(12).ToString = "SelectedTheme == 2" Then
+                Me.BackgroundImage = My.Resources.Resources.Background2
+            End If
 
-        If RichTextBox1.Lines(12).ToString = "SelectedTheme == 3" Then
-            Me.BackgroundImage = My.Resources.Resources.Background3
-        End If
+            If RichTextBox1.Lines(12).ToString = "SelectedTheme == 3" Then
+                Me.BackgroundImage = My.Resources.Resources.Background3
+            End If
 
-        If RichTextBox1.Lines(12).ToString = "SelectedTheme == 4" Then
-            Me.BackgroundImage = My.Resources.Resources.Background4
-        End If
+            If RichTextBox1.Lines(12).ToString = "SelectedTheme == 4" Then
+                Me.BackgroundImage = My.Resources.Resources.Background4
+            End If
 
-        If RichTextBox1.Lines(12).ToString = "SelectedTheme == 5" Then
-            Me.BackgroundImage = My.Resources.Resources.Background5
-        End If
+            If RichTextBox1.Lines(12).ToString = "SelectedTheme == 5" Then
+                Me.BackgroundImage = My.Resources.Resources.Background5
+            End If
 
-        If RichTextBox1.Lines(12).ToString = "SelectedTheme == 6" Then
-            Me.BackgroundImage = My.Resources.Resources.Background6
+            If RichTextBox1.Lines(12).ToString = "SelectedTheme == 6" Then
+                Me.BackgroundImage = My.Resources.Resources.Background6
+            End If
         End If
 
 
