@@ -58,29 +58,31 @@ Public Class Theme_Succes
         End If
         ' Index 12 is the file's thirteenth line. It must read "SelectedTheme == N" with N from 0
         ' to 6. Any other text keeps the designer's Background image.
-        If RichTextBox1.Lines(12).ToString = "SelectedTheme == 0" Then
-            Me.BackgroundImage = My.Resources.Background
-        End If
-        If RichTextBox1.Lines(12).ToString = "SelectedTheme == 1" Then
-            Me.BackgroundImage = My.Resources.Background1
-        End If
-        If RichTextBox1.Lines(12).ToString = "SelectedTheme == 2" Then
-            Me.BackgroundImage = My.Resources.Background2
-        End If
-        If RichTextBox1.Lines(12).ToString = "SelectedTheme == 3" Then
-            Me.BackgroundImage = My.Resources.Background3
-        End If
-        If RichTextBox1.Lines(12).ToString = "SelectedTheme == 4" Then
-            Me.BackgroundImage = My.Resources.Background4
-        End If
-        If RichTextBox1.Lines(12).ToString = "SelectedTheme == 5" Then
-            Me.BackgroundImage = My.Resources.Background5
-        End If
-        If RichTextBox1.Lines(12).ToString = "SelectedTheme == 6" Then
-            Me.BackgroundImage = My.Resources.Background6
+        If RichTextBox1.Lines.Length > 12 Then
+            If RichTextBox1.Lines(12).ToString = "SelectedTheme == 0" Then
+                Me.BackgroundImage = My.Resources.Background
+            End If
+            If RichTextBox1.Lines(12).ToString = "SelectedTheme == 1" Then
+                Me.BackgroundImage = My.Resources.Background1
+            End If
+            If RichTextBox1.Lines(12).ToString = "SelectedTheme == 2" Then
+                Me.BackgroundImage = My.Resources.Background2
+            End If
+            If RichTextBox1.Lines(12).ToString = "SelectedTheme == 3" Then
+                Me.BackgroundImage = My.Resources.Background3
+            End If
+            If RichTextBox1.Lines(12).ToString = "SelectedTheme == 4" Then
+                Me.BackgroundImage = My.Resources.Background4
+            End If
+            If RichTextBox1.Lines(12).ToString = "SelectedTheme == 5" Then
+                Me.BackgroundImage = My.Resources.Background5
+            End If
+            If RichTextBox1.Lines(12).ToString = "SelectedTheme == 6" Then
+                Me.BackgroundImage = My.Resources.Background6
+            End If
         End If
         ' When the language file exists, the lines below replace this "OK".
-        If RichTextBox1.Lines(0).ToString = "Null" Then
+        If RichTextBox1.Lines.Length > 0 AndAlso RichTextBox1.Lines(0).ToString = "Null" Then
             Button3.Text = "OK"
         End If
 
