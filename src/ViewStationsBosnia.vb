@@ -238,7 +238,7 @@ Public Class ViewStationsBosnia
         MainForm.Label12.Text = "98.40 MHz"
         ' This is the first row whose region is not Sarajevo. The text is shown exactly as written
         ' here.
-        MainForm.Label7.Text = "Republika Srpska(Biljeljina)"
+        MainForm.Label7.Text = "Republika Srpska(Bijeljina)"
         MainForm.Label17.Text = "Narodna, Folk"
 
         MainForm.Label19.Text = "Vrlo Dobar - 4.1"
