@@ -17,19 +17,25 @@ Module modFuncAndProced
         Try
             Dim smtp As New SmtpClient
             Dim Mail As New MailMessage
-            ' EnableSsl makes SmtpClient use STARTTLS, which port 587 expects. SmtpClient doesn't
-            ' support implicit TLS.
-            smtp.EnableSsl = True
-            smtp.Credentials = New System.Net.NetworkCredential(PstrFromAdd, PstrPass)
-            smtp.Port = PstrSMTP_Port
-            smtp.Host = PstrSMTP_Host
-            Mail = New MailMessage()
-            Mail.From = New MailAddress(PstrFromAdd, "QuameRix User")
-            ' A blank or malformed recipient throws here and ends in the failure branch.
-            Mail.To.Add(PstrRecip)
-            Mail.Subject = PstrSubj
-            Mail.Body = PstrMsg
-            smtp.Send(Mail)
+            Try
+                ' EnableSsl makes SmtpClient use STARTTLS, which port 587 expects. SmtpClient doesn't
+                ' support implicit TLS.
+                smtp.EnableSsl = True
+                smtp.Credentials = New System.Net.NetworkCredential(PstrFromAdd, PstrPass)
+                smtp.Port = PstrSMTP_Port
+                smtp.Host = PstrSMTP_Host
+                Mail.Dispose()
+                Mail = New MailMessage()
+                Mail.From = New MailAddress(PstrFromAdd, "QuameRix User")
+                ' A blank or malformed recipient throws here and ends in the failure branch.
+                Mail.To.Add(PstrRecip)
+                Mail.Subject = PstrSubj
+                Mail.Body = PstrMsg
+                smtp.Send(Mail)
+            Finally
+                Mail.Dispose()
+                smtp.Dispose()
+            End Try
             MailForm_Sucess.Label1.Text = "Informations has successfully sent!"
             If Not AddNewStation.RichTextBox1.Text = "" Then
                 MailForm_Sucess.ShowDialog()
@@ -46,6 +52,7 @@ Module modFuncAndProced
             MailForm_Sucess.Size = New Size(505, 166)
             MailForm_Sucess.Button12.Location = New Point(385, 88)
             MailForm_Sucess.ShowDialog()
+            MailForm_Sucess.Dispose()
         End Try
 
     End Sub

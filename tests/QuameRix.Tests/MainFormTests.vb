@@ -89,8 +89,18 @@ Public Class MainFormTests
         listener.Start()
         Dim port = CType(listener.LocalEndpoint, Net.IPEndPoint).Port
         listener.Stop()
-        Dim dialogs = Ui.Run(Sub() sendEmail("maintainer@mail.example", "", "Name of Radio Station is: Radio Nes", "sender@mail.example", "x", "localhost", port))
+        Dim shown As String = Nothing
+        Ui.Answer = Function(dialog)
+                        shown = CType(dialog, MailForm_Sucess).Label1.Text
+                        Return False
+                    End Function
+        Dim dialogs As List(Of String)
+        Try
+            dialogs = Ui.Run(Sub() sendEmail("maintainer@mail.example", "", "Name of Radio Station is: Radio Nes", "sender@mail.example", "x", "localhost", port))
+        Finally
+            Ui.Answer = Nothing
+        End Try
         Assert.Equal({"MailForm_Sucess"}, dialogs)
-        Assert.Equal("Informations is not successfully sent!", Ui.Get(Function() MyProject.Forms.MailForm_Sucess.Label1.Text))
+        Assert.Equal("Informations is not successfully sent!", shown)
     End Sub
 End Class
