@@ -109,7 +109,7 @@ Partial Public Class MainForm
         ElseIf msg.WParam.ToInt32 = Keys.S Then
             ' The current URL must be copied before navigating away. After Navigate, Url would
             ' point at the stop page, and P would then resume nothing.
-            SaveURL.Text = decoder.WebBrowser1.Url.ToString
+            If decoder.WebBrowser1.Url IsNot Nothing Then SaveURL.Text = decoder.WebBrowser1.Url.ToString
             decoder.WebBrowser1.Navigate("www.stop-page.example")
             Return True
         ElseIf msg.WParam.ToInt32 = Keys.P Then
@@ -256,7 +256,7 @@ Partial Public Class MainForm
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         ' This stops playback the same way as the S hotkey: remember the URL, then load the stop
         ' page.
-        SaveURL.Text = decoder.WebBrowser1.Url.ToString
+        If decoder.WebBrowser1.Url IsNot Nothing Then SaveURL.Text = decoder.WebBrowser1.Url.ToString
         decoder.WebBrowser1.Navigate("www.stop-page.example")
     End Sub
 

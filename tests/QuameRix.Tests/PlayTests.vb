@@ -45,6 +45,11 @@ Public Class PlayTests
     Sub StopThenResumeComesBackToTheStation()
         Dim f = Program.Main()
         WriteConfig(Config())
+        ' Before any page has loaded the player has no address to keep, and stopping still works.
+        For Each halt As Action In {Sub() f.Button2.PerformClick(), Sub() Press(f, Keys.S), Sub() f.StopRadioStationToolStripMenuItem.PerformClick()}
+            Ui.Run(Sub() MyProject.Forms.decoder = Nothing)
+            Ui.Run(halt)
+        Next
         Ui.Run(Sub() f.Button11.PerformClick())
         Ui.Run(Sub() f.Button2.PerformClick())
         Assert.Equal("http://www.stop-page.example/", Address())
