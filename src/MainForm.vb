@@ -421,6 +421,10 @@ Partial Public Class MainForm
             Reader = New StreamReader(StreamFile)
             RichTextBox2.Text = Reader.ReadToEnd
             Reader.Close()
+            If RichTextBox2.Lines.Length < 9 Then
+                MsgBox("Invalid stream file")
+                Exit Sub
+            End If
             If RichTextBox2.Lines(8).ToString = "" Then
                 MsgBox("Invalid stream file")
             End If
@@ -500,6 +504,10 @@ Partial Public Class MainForm
             Reader = New StreamReader(StreamFile)
             RichTextBox2.Text = Reader.ReadToEnd
             Reader.Close()
+            If RichTextBox2.Lines.Length < 9 Then
+                MsgBox("Invalid stream file")
+                Exit Sub
+            End If
             If RichTextBox2.Lines(8).ToString = "" Then
                 MsgBox("Invalid stream file")
             End If

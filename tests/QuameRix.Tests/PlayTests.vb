@@ -102,19 +102,29 @@ Public Class PlayTests
 
     <Fact>
     Sub StreamFileWithoutAnAddressIsInvalid()
-        Program.Main()
+        Dim f = Program.Main()
         Dim file = Path.Combine(Folder, "invalid.msf")
         IO.File.WriteAllText(file, "Radio X" & vbLf & "99.00 MHz" & vbLf & vbLf & vbLf & vbLf & vbLf & vbLf & vbLf & vbLf)
-        Dim dialogs = Ui.Run(Sub()
-                                 Ui.CommandLine(file)
-                                 Try
-                                     AssociateExtensionForm.Main()
-                                 Finally
-                                     Ui.CommandLine()
-                                 End Try
-                             End Sub)
-        Assert.Equal({"MessageBoxForm"}, dialogs)
-        Assert.Equal("Radio X", Ui.Get(Function() MyProject.Forms.MainForm.Label2.Text))
+        Dim openAtStart = Sub()
+                              Ui.CommandLine(file)
+                              Try
+                                  AssociateExtensionForm.Main()
+                              Finally
+                                  Ui.CommandLine()
+                              End Try
+                          End Sub
+        Assert.Equal({"MessageBoxForm"}, Ui.Run(openAtStart))
+        Assert.Equal("Radio X", Ui.Get(Function() f.Label2.Text))
+        ' A file that ends before the address line is refused too, and changes nothing.
+        IO.File.WriteAllText(file, "Radio Y" & vbLf & "99.10 MHz")
+        Assert.Equal({"MessageBoxForm"}, Ui.Run(openAtStart))
+        Ui.Answer = Function(dialog) dialog.Text = "Select Stream File" AndAlso Links.OpenFile(dialog, file)
+        Try
+            Assert.Contains("MessageBoxForm", Ui.Run(Sub() f.Button4.PerformClick()))
+        Finally
+            Ui.Answer = Nothing
+        End Try
+        Assert.Equal("Radio X", Ui.Get(Function() f.Label2.Text))
     End Sub
 
     <Fact>
