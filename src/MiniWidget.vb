@@ -141,7 +141,7 @@ Public Class MiniWidget
         If Form1.TrackBar1.Value = 118 Then
             Label1.Text = "99.30 MHz"
             Label2.Text = "Radio AS"
-            decoder.WebBrowser1.Navigate("http://vaughnlive.tv/embed/video/radioas")
+            decoder.WebBrowser1.Navigate("http://www.uzivoradio.com/as-sabac.html")
         End If
         If Form1.TrackBar1.Value = 139 Then
             Label1.Text = "101.40 MHz"
