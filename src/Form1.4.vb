@@ -439,6 +439,8 @@ Partial Public Class Form1
         TrackBar1.Value = 21
         Label1.Text = "89.60 MHz"
         Label2.Text = "Radio Vladimirci"
+        MiniWidget.Label2.Text = "Radio Vladimirci"
+        MiniWidget.Label1.Text = "89.60 MHz"
         decoder.WebBrowser1.Navigate("http://www.uzivoradio.com/vladimirci.html")
 
         Label12.Text = "89.60 MHz"
@@ -454,6 +456,8 @@ Partial Public Class Form1
         TrackBar1.Value = 34
         Label1.Text = "90.90 MHz"
         Label2.Text = "Radio S3"
+        MiniWidget.Label2.Text = "Radio S3"
+        MiniWidget.Label1.Text = "90.90 MHz"
         decoder.WebBrowser1.Navigate("http://www.smedia.rs/stream/index/pingvin")
 
         Label12.Text = "90.90 MHz"
@@ -469,6 +473,8 @@ Partial Public Class Form1
         TrackBar1.Value = 44
         Label1.Text = "91.90 MHz"
         Label2.Text = "Radio Morava"
+        MiniWidget.Label2.Text = "Radio Morava"
+        MiniWidget.Label1.Text = "91.90 MHz"
         decoder.WebBrowser1.Navigate("http://www.uzivoradio.com/morava-jagodina.html")
 
 
@@ -485,6 +491,8 @@ Partial Public Class Form1
         TrackBar1.Value = 76
         Label1.Text = "95.10 MHz"
         Label2.Text = "Radio B92"
+        MiniWidget.Label2.Text = "Radio B92"
+        MiniWidget.Label1.Text = "95.10 MHz"
         decoder.WebBrowser1.Navigate("http://www.uzivoradio.com/b92-beograd.html")
 
         Label12.Text = "95.10 MHz"
@@ -500,6 +508,8 @@ Partial Public Class Form1
         TrackBar1.Value = 78
         Label1.Text = "95.30 MHz"
         Label2.Text = "Radio Beograd I"
+        MiniWidget.Label2.Text = "Radio Beograd I"
+        MiniWidget.Label1.Text = "95.30 MHz"
         decoder.WebBrowser1.Navigate("http://www.navidiku.eu/radio-stanice-uzivo/radio-beograd-1")
 
         Label12.Text = "95.30 MHz"
@@ -515,6 +525,8 @@ Partial Public Class Form1
         TrackBar1.Value = 88
         Label1.Text = "96.30 MHz"
         Label2.Text = "Radio S2"
+        MiniWidget.Label2.Text = "Radio S2"
+        MiniWidget.Label1.Text = "96.30 MHz"
         decoder.WebBrowser1.Navigate("http://www.uzivoradio.com/index-beograd.html")
 
         Label7.Text = "Srbija(Beograd)"
@@ -530,6 +542,8 @@ Partial Public Class Form1
         TrackBar1.Value = 94
         Label1.Text = "96.90 MHz"
         Label2.Text = "Naxi Radio"
+        MiniWidget.Label2.Text = "Naxi Radio"
+        MiniWidget.Label1.Text = "96.90 MHz"
         decoder.WebBrowser1.Navigate("http://www.uzivoradio.com/naxi-beograd.html")
         Label12.Text = "96.90 MHz"
         Label7.Text = "Srbija(Beograd)"
@@ -544,6 +558,8 @@ Partial Public Class Form1
         TrackBar1.Value = 99
         Label1.Text = "97.40 MHz"
         Label2.Text = "OK Radio"
+        MiniWidget.Label2.Text = "OK Radio"
+        MiniWidget.Label1.Text = "97.40 MHz"
         decoder.WebBrowser1.Navigate("http://streema.com/radios/play/2903")
 
         Label12.Text = "97.40 MHz"
@@ -561,6 +577,8 @@ Partial Public Class Form1
         TrackBar1.Value = 118
         Label1.Text = "99.30 MHz"
         Label2.Text = "Radio AS"
+        MiniWidget.Label2.Text = "Radio AS"
+        MiniWidget.Label1.Text = "99.30 MHz"
         decoder.WebBrowser1.Navigate("http://www.uzivoradio.com/as-sabac.html")
 
         Label12.Text = "99.30 MHz"
@@ -576,6 +594,8 @@ Partial Public Class Form1
         TrackBar1.Value = 139
         Label1.Text = "101.40 MHz"
         Label2.Text = "Fokus Radio"
+        MiniWidget.Label2.Text = "Fokus Radio"
+        MiniWidget.Label1.Text = "101.40 MHz"
         decoder.WebBrowser1.Navigate("http://www.uzivoradio.com/fokus-beograd.html")
 
         Label12.Text = "101.40 MHz"
@@ -592,6 +612,8 @@ Partial Public Class Form1
         TrackBar1.Value = 173
         Label1.Text = "104.80 MHz"
         Label2.Text = "Radio S1"
+        MiniWidget.Label2.Text = "Radio S1"
+        MiniWidget.Label1.Text = "104.80 MHz"
         decoder.WebBrowser1.Navigate("http://www.smedia.rs/stream/index/radios")
 
         Label12.Text = "104.80 MHz"
@@ -607,6 +629,8 @@ Partial Public Class Form1
         TrackBar1.Value = 187
         Label1.Text = "106.20 MHz"
         Label2.Text = "Radio Javor"
+        MiniWidget.Label2.Text = "Radio Javor"
+        MiniWidget.Label1.Text = "106.20 MHz"
         decoder.WebBrowser1.Navigate("http://www.uzivoradio.net/radio-javor-ivanjica/")
         Label12.Text = "106.20 MHz"
         Label7.Text = "Srbija(Ivanjica)"
@@ -622,6 +646,8 @@ Partial Public Class Form1
         TrackBar1.Value = 193
         Label1.Text = "106.80 MHz"
         Label2.Text = "Radio TopFM"
+        MiniWidget.Label2.Text = "Radio TopFM"
+        MiniWidget.Label1.Text = "106.80 MHz"
         decoder.WebBrowser1.Navigate("http://www.uzivoradio.com/top-fm-beograd.html")
         Label12.Text = "106.80 MHz"
         Label7.Text = "Srbija(Beograd)"
@@ -758,7 +784,7 @@ Partial Public Class Form1
         TrackBar1.Value = 40
         Label1.Text = "91.50 MHz"
         Label2.Text = "Kalman Radio"
-        MiniWidget.Label2.Text = "Nema signala"
+        MiniWidget.Label2.Text = "Kalman Radio"
         MiniWidget.Label1.Text = "91.50 MHz"
         decoder.WebBrowser1.Navigate("http://www.uzivoradio.com/kalman-sarajevo.html")
         Label12.Text = "91.50 MHz"

@@ -84,6 +84,8 @@ Partial Public Class Form1
         TrackBar1.Value = 109
         Label1.Text = "98.40 MHz"
         Label2.Text = "Radio BN"
+        MiniWidget.Label2.Text = "Radio BN"
+        MiniWidget.Label1.Text = "98.40 MHz"
         decoder.WebBrowser1.Navigate("http://www.uzivoradio.com/bn-bijeljina.html")
         Label12.Text = "98.40 MHz"
         Label7.Text = "Republika Srpska(Biljeljina)"
@@ -183,6 +185,8 @@ Partial Public Class Form1
         TrackBar1.Value = 175
         Label1.Text = "105.00 MHz"
         Label2.Text = "Radio Brčko"
+        MiniWidget.Label2.Text = "Radio Brčko"
+        MiniWidget.Label1.Text = "105.00 MHz"
         decoder.WebBrowser1.Navigate("http://streema.com/radios/play/4085")
         Label12.Text = "105.00 MHz"
         Label7.Text = "Republika Srpska(Brčko)"
@@ -227,6 +231,8 @@ Partial Public Class Form1
     Private Sub RadioDalmacijaToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioDalmacijaToolStripMenuItem1.Click
         Label1.Text = "88.30 MHz"
         Label2.Text = "Radio Dalmacija"
+        MiniWidget.Label2.Text = "Radio Dalmacija"
+        MiniWidget.Label1.Text = "88.30 MHz"
         decoder.WebBrowser1.Navigate("http://www.uzivoradio.com/dalmacija-split.html")
         ' Here the slider is set after the labels and Navigate, so an out-of-range value would
         ' throw only after those have already changed. 88.30 MHz gives (88.30 - 87.50) × 10 = 8.
@@ -381,6 +387,8 @@ Partial Public Class Form1
         TrackBar1.Value = 21
         Label1.Text = "89.60 MHz"
         Label2.Text = "Radio Vladimirci"
+        MiniWidget.Label2.Text = "Radio Vladimirci"
+        MiniWidget.Label1.Text = "89.60 MHz"
         decoder.WebBrowser1.Navigate("http://www.uzivoradio.com/vladimirci.html")
         Label12.Text = "89.60 MHz"
         Label7.Text = "Srbija(Šabac)"
@@ -396,6 +404,8 @@ Partial Public Class Form1
         TrackBar1.Value = 34
         Label1.Text = "90.90 MHz"
         Label2.Text = "Radio S3"
+        MiniWidget.Label2.Text = "Radio S3"
+        MiniWidget.Label1.Text = "90.90 MHz"
         decoder.WebBrowser1.Navigate("http://www.smedia.rs/stream/index/pingvin")
         Label12.Text = "90.90 MHz"
         Label7.Text = "Srbija(Beograd)"
@@ -411,6 +421,8 @@ Partial Public Class Form1
         TrackBar1.Value = 44
         Label1.Text = "91.90 MHz"
         Label2.Text = "Radio Morava"
+        MiniWidget.Label2.Text = "Radio Morava"
+        MiniWidget.Label1.Text = "91.90 MHz"
         decoder.WebBrowser1.Navigate("http://www.uzivoradio.com/morava-jagodina.html")
         Label12.Text = "91.90 MHz"
         Label7.Text = "Srbija(Jagodina)"
@@ -427,6 +439,8 @@ Partial Public Class Form1
         TrackBar1.Value = 76
         Label1.Text = "95.10 MHz"
         Label2.Text = "Radio B92"
+        MiniWidget.Label2.Text = "Radio B92"
+        MiniWidget.Label1.Text = "95.10 MHz"
         decoder.WebBrowser1.Navigate("http://www.uzivoradio.com/b92-beograd.html")
         Label12.Text = "95.10 MHz"
         Label7.Text = "Srbija(Beograd)"
@@ -442,6 +456,8 @@ Partial Public Class Form1
         TrackBar1.Value = 78
         Label1.Text = "95.30 MHz"
         Label2.Text = "Radio Beograd I"
+        MiniWidget.Label2.Text = "Radio Beograd I"
+        MiniWidget.Label1.Text = "95.30 MHz"
         decoder.WebBrowser1.Navigate("http://www.navidiku.eu/radio-stanice-uzivo/radio-beograd-1")
         Label12.Text = "95.30 MHz"
         Label7.Text = "Srbija(Beograd)"
@@ -458,6 +474,8 @@ Partial Public Class Form1
         TrackBar1.Value = 88
         Label1.Text = "96.30 MHz"
         Label2.Text = "Radio S2"
+        MiniWidget.Label2.Text = "Radio S2"
+        MiniWidget.Label1.Text = "96.30 MHz"
         decoder.WebBrowser1.Navigate("http://www.uzivoradio.com/index-beograd.html")
         Label7.Text = "Srbija(Beograd)"
         Label12.Text = "96.30 MHz"
@@ -473,6 +491,8 @@ Partial Public Class Form1
         TrackBar1.Value = 94
         Label1.Text = "96.90 MHz"
         Label2.Text = "Naxi Radio"
+        MiniWidget.Label2.Text = "Naxi Radio"
+        MiniWidget.Label1.Text = "96.90 MHz"
         decoder.WebBrowser1.Navigate("http://www.uzivoradio.com/naxi-beograd.html")
         Label12.Text = "96.90 MHz"
         Label7.Text = "Srbija(Beograd)"
@@ -488,6 +508,8 @@ Partial Public Class Form1
         TrackBar1.Value = 99
         Label1.Text = "97.40 MHz"
         Label2.Text = "OK Radio"
+        MiniWidget.Label2.Text = "OK Radio"
+        MiniWidget.Label1.Text = "97.40 MHz"
         decoder.WebBrowser1.Navigate("http://streema.com/radios/play/2903")
         Label12.Text = "97.40 MHz"
         Label7.Text = "Srbija(Beograd)"
@@ -503,6 +525,8 @@ Partial Public Class Form1
         TrackBar1.Value = 118
         Label1.Text = "99.30 MHz"
         Label2.Text = "Radio AS"
+        MiniWidget.Label2.Text = "Radio AS"
+        MiniWidget.Label1.Text = "99.30 MHz"
         decoder.WebBrowser1.Navigate("http://www.uzivoradio.com/as-sabac.html")
         Label12.Text = "99.30 MHz"
         Label7.Text = "Srbija(Šabac)"
@@ -518,6 +542,8 @@ Partial Public Class Form1
         TrackBar1.Value = 139
         Label1.Text = "101.40 MHz"
         Label2.Text = "Fokus Radio"
+        MiniWidget.Label2.Text = "Fokus Radio"
+        MiniWidget.Label1.Text = "101.40 MHz"
         decoder.WebBrowser1.Navigate("http://www.uzivoradio.com/fokus-beograd.html")
         Label12.Text = "101.40 MHz"
         Label7.Text = "Srbija(Beograd)"
@@ -533,6 +559,8 @@ Partial Public Class Form1
         TrackBar1.Value = 173
         Label1.Text = "104.80 MHz"
         Label2.Text = "Radio S1"
+        MiniWidget.Label2.Text = "Radio S1"
+        MiniWidget.Label1.Text = "104.80 MHz"
         decoder.WebBrowser1.Navigate("http://www.smedia.rs/stream/index/radios")
         Label12.Text = "104.80 MHz"
         Label7.Text = "Srbija(Beograd)"
@@ -565,6 +593,8 @@ Partial Public Class Form1
         TrackBar1.Value = 187
         Label1.Text = "106.20 MHz"
         Label2.Text = "Radio Javor"
+        MiniWidget.Label2.Text = "Radio Javor"
+        MiniWidget.Label1.Text = "106.20 MHz"
         decoder.WebBrowser1.Navigate("http://www.uzivoradio.net/radio-javor-ivanjica/")
         Label12.Text = "106.20 MHz"
         Label7.Text = "Srbija(Ivanjica)"
@@ -580,6 +610,8 @@ Partial Public Class Form1
         TrackBar1.Value = 193
         Label1.Text = "106.80 MHz"
         Label2.Text = "Radio TopFM"
+        MiniWidget.Label2.Text = "Radio TopFM"
+        MiniWidget.Label1.Text = "106.80 MHz"
         decoder.WebBrowser1.Navigate("http://www.uzivoradio.com/top-fm-beograd.html")
         Label12.Text = "106.80 MHz"
         Label7.Text = "Srbija(Beograd)"

@@ -12,7 +12,7 @@ Partial Public Class Form1
         ' value above. Changing one means recomputing and changing all of them.
         Label1.Text = "91.50 MHz"
         Label2.Text = "Kalman Radio"
-        MiniWidget.Label2.Text = "Nema signala"
+        MiniWidget.Label2.Text = "Kalman Radio"
         MiniWidget.Label1.Text = "91.50 MHz"
         ' Navigate returns before the page loads. The labels below are set at once, whether or not
         ' the stream page ever loads.

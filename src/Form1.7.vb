@@ -55,7 +55,7 @@ Partial Public Class Form1
         Label1.Text = "91.50 MHz"
         Label2.Text = "Kalman Radio"
         ' Unlike the main Label2, the widget gets a fixed text here rather than the station name.
-        MiniWidget.Label2.Text = "Nema signala"
+        MiniWidget.Label2.Text = "Kalman Radio"
         MiniWidget.Label1.Text = "91.50 MHz"
         decoder.WebBrowser1.Navigate("http://www.uzivoradio.com/kalman-sarajevo.html")
         Label12.Text = "91.50 MHz"

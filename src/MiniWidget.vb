@@ -15,8 +15,8 @@ Public Class MiniWidget
         Me.Close()
     End Sub
     Private Sub MiniWidget_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
-        ' The labels are copied once, when the form loads. Later dial moves on Form1 reach this
-        ' form only through the play button.
+        ' The labels are copied once, when the form loads. Later, Form1's dial and station menu
+        ' items write them as they tune.
         Label1.Text = Form1.Label1.Text
         Label2.Text = Form1.Label2.Text
 
