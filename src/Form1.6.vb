@@ -105,7 +105,7 @@ Partial Public Class Form1
         MiniWidget.Label1.Text = "98.40 MHz"
         decoder.WebBrowser1.Navigate("http://www.uzivoradio.com/bn-bijeljina.html")
         Label12.Text = "98.40 MHz"
-        Label7.Text = "Republika Srpska(Biljeljina)"
+        Label7.Text = "Republika Srpska(Bijeljina)"
         Label17.Text = "Narodna, Folk"
         Label19.Text = "Vrlo Dobar - 4.1"
         Label21.Text = "Odličan - 4.5"

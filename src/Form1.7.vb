@@ -146,7 +146,7 @@ Partial Public Class Form1
         decoder.WebBrowser1.Navigate("http://www.uzivoradio.com/bn-bijeljina.html")
         Label12.Text = "98.40 MHz"
         ' This region uses Republika Srpska as the first part in place of the country name.
-        Label7.Text = "Republika Srpska(Biljeljina)"
+        Label7.Text = "Republika Srpska(Bijeljina)"
         Label17.Text = "Narodna, Folk"
         Label19.Text = "Vrlo Dobar - 4.1"
         Label21.Text = "Odličan - 4.5"

@@ -7,7 +7,7 @@ Public Class Radio10
     Public Sub New()
         Label2.Text = "Radio BN"
         Label12.Text = "98.40 MHz"
-        Label7.Text = "Republika Srpska(Biljeljina)"
+        Label7.Text = "Republika Srpska(Bijeljina)"
         Label17.Text = "Narodna, Folk"
         Label19.Text = "Vrlo Dobar - 4.1"
         Label21.Text = "Odličan - 4.5"
