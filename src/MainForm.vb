@@ -161,30 +161,32 @@ Partial Public Class MainForm
 
         ' Line index 12, the thirteenth line of the configuration, selects the theme as
         ' "SelectedTheme == N" with N from 0 to 6. Any other text keeps the designer background.
-        ' The configuration needs at least 13 lines. With fewer, including an empty configuration
-        ' on a machine with network, Lines(12) throws.
-        If RichTextBox1.Lines(12).ToString = "SelectedTheme == 0" Then
-            Me.BackgroundImage = My.Resources.Background
-        End If
+        ' With fewer than 13 lines, including an empty configuration on a machine with network,
+        ' the designer background stays.
+        If RichTextBox1.Lines.Length > 12 Then
+            If RichTextBox1.Lines(12).ToString = "SelectedTheme == 0" Then
+                Me.BackgroundImage = My.Resources.Background
+            End If
 
-        If RichTextBox1.Lines(12).ToString = "SelectedTheme == 1" Then
-            Me.BackgroundImage = My.Resources.Background1
-        End If
+            If RichTextBox1.Lines(12).ToString = "SelectedTheme == 1" Then
+                Me.BackgroundImage = My.Resources.Background1
+            End If
 
-        If RichTextBox1.Lines(12).ToString = "SelectedTheme == 2" Then
-            Me.BackgroundImage = My.Resources.Background2
-        End If
-        If RichTextBox1.Lines(12).ToString = "SelectedTheme == 3" Then
-            Me.BackgroundImage = My.Resources.Background3
-        End If
-        If RichTextBox1.Lines(12).ToString = "SelectedTheme == 4" Then
-            Me.BackgroundImage = My.Resources.Background4
-        End If
-        If RichTextBox1.Lines(12).ToString = "SelectedTheme == 5" Then
-            Me.BackgroundImage = My.Resources.Background5
-        End If
-        If RichTextBox1.Lines(12).ToString = "SelectedTheme == 6" Then
-            Me.BackgroundImage = My.Resources.Background6
+            If RichTextBox1.Lines(12).ToString = "SelectedTheme == 2" Then
+                Me.BackgroundImage = My.Resources.Background2
+            End If
+            If RichTextBox1.Lines(12).ToString = "SelectedTheme == 3" Then
+                Me.BackgroundImage = My.Resources.Background3
+            End If
+            If RichTextBox1.Lines(12).ToString = "SelectedTheme == 4" Then
+                Me.BackgroundImage = My.Resources.Background4
+            End If
+            If RichTextBox1.Lines(12).ToString = "SelectedTheme == 5" Then
+                Me.BackgroundImage = My.Resources.Background5
+            End If
+            If RichTextBox1.Lines(12).ToString = "SelectedTheme == 6" Then
+                Me.BackgroundImage = My.Resources.Background6
+            End If
         End If
         Button14.PerformClick()
         Dim LangPackFile As String = My.Application.Info.DirectoryPath + "\Lang.lmg"

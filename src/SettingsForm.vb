@@ -37,14 +37,16 @@ Public Class SettingsForm
         End If
 
         ' Line 12 selects the background; any other text keeps the designer background.
-        Select Case RichTextBox1.Lines(12).ToString
-            Case "SelectedTheme == 0" : Me.BackgroundImage = My.Resources.Resources.Background
-            Case "SelectedTheme == 1" : Me.BackgroundImage = My.Resources.Resources.Background1
-            Case "SelectedTheme == 2" : Me.BackgroundImage = My.Resources.Resources.Background2
-            Case "SelectedTheme == 3" : Me.BackgroundImage = My.Resources.Resources.Background3
-            Case "SelectedTheme == 4" : Me.BackgroundImage = My.Resources.Resources.Background4
-            Case "SelectedTheme == 5" : Me.BackgroundImage = My.Resources.Resources.Background5
-            Case "SelectedTheme == 6" : Me.BackgroundImage = My.Resources.Resources.Background6
-        End Select
+        If RichTextBox1.Lines.Length > 12 Then
+            Select Case RichTextBox1.Lines(12).ToString
+                Case "SelectedTheme == 0" : Me.BackgroundImage = My.Resources.Resources.Background
+                Case "SelectedTheme == 1" : Me.BackgroundImage = My.Resources.Resources.Background1
+                Case "SelectedTheme == 2" : Me.BackgroundImage = My.Resources.Resources.Background2
+                Case "SelectedTheme == 3" : Me.BackgroundImage = My.Resources.Resources.Background3
+                Case "SelectedTheme == 4" : Me.BackgroundImage = My.Resources.Resources.Background4
+                Case "SelectedTheme == 5" : Me.BackgroundImage = My.Resources.Resources.Background5
+                Case "SelectedTheme == 6" : Me.BackgroundImage = My.Resources.Resources.Background6
+            End Select
+        End If
     End Sub
 End Class
