@@ -133,7 +133,7 @@ Partial Public Class MainForm
         NotifyIcon1.Visible = False
         Environment.Exit(1)
     End Sub
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub MainForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The configuration is plain text even though the file is named Configuration.dll. It is
         ' read whole into RichTextBox1 so that it can be indexed by line.
         Dim installfile As String = My.Application.Info.DirectoryPath + "\Configuration.dll"
