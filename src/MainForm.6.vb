@@ -57,11 +57,10 @@ Partial Public Class MainForm
                 ' Index 8 is the ninth line, so the file needs at least nine lines even though
                 ' index 7 is skipped. The address is used exactly as stored, with no trimming or
                 ' check.
-                Dim URLRD5 As String = (rtb3.Lines(8).ToString)
                 ' Navigate starts an asynchronous load and returns at once. The next line
                 ' therefore runs without waiting, and a stream that fails to load is not noticed
                 ' here.
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb3.Lines(8).ToString)
                 ' Hide, not Close, so the Favorites form keeps its state for the next time it is
                 ' shown. This runs only after every label and the navigation call have succeeded.
                 Favorites.Hide()
@@ -82,8 +81,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb19.Lines(4).ToString
                 Label7.Text = rtb19.Lines(5).ToString
                 Label21.Text = rtb19.Lines(6).ToString
-                Dim URLRD5 As String = (rtb19.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb19.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -102,8 +100,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb21.Lines(4).ToString
                 Label7.Text = rtb21.Lines(5).ToString
                 Label21.Text = rtb21.Lines(6).ToString
-                Dim URLRD5 As String = (rtb21.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb21.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -121,8 +118,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb23.Lines(4).ToString
                 Label7.Text = rtb23.Lines(5).ToString
                 Label21.Text = rtb23.Lines(6).ToString
-                Dim URLRD5 As String = (rtb23.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb23.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -140,8 +136,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb25.Lines(4).ToString
                 Label7.Text = rtb25.Lines(5).ToString
                 Label21.Text = rtb25.Lines(6).ToString
-                Dim URLRD5 As String = (rtb25.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb25.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -159,8 +154,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb27.Lines(4).ToString
                 Label7.Text = rtb27.Lines(5).ToString
                 Label21.Text = rtb27.Lines(6).ToString
-                Dim URLRD5 As String = (rtb27.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb27.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -178,8 +172,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb29.Lines(4).ToString
                 Label7.Text = rtb29.Lines(5).ToString
                 Label21.Text = rtb29.Lines(6).ToString
-                Dim URLRD5 As String = (rtb29.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb29.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -197,8 +190,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb31.Lines(4).ToString
                 Label7.Text = rtb31.Lines(5).ToString
                 Label21.Text = rtb31.Lines(6).ToString
-                Dim URLRD5 As String = (rtb31.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb31.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -215,8 +207,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb33.Lines(4).ToString
                 Label7.Text = rtb33.Lines(5).ToString
                 Label21.Text = rtb33.Lines(6).ToString
-                Dim URLRD5 As String = (rtb33.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb33.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -234,8 +225,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb35.Lines(4).ToString
                 Label7.Text = rtb35.Lines(5).ToString
                 Label21.Text = rtb35.Lines(6).ToString
-                Dim URLRD5 As String = (rtb35.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb35.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -253,8 +243,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb37.Lines(4).ToString
                 Label7.Text = rtb37.Lines(5).ToString
                 Label21.Text = rtb37.Lines(6).ToString
-                Dim URLRD5 As String = (rtb37.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb37.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -272,8 +261,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb39.Lines(4).ToString
                 Label7.Text = rtb39.Lines(5).ToString
                 Label21.Text = rtb39.Lines(6).ToString
-                Dim URLRD5 As String = (rtb39.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb39.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -291,8 +279,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb41.Lines(4).ToString
                 Label7.Text = rtb41.Lines(5).ToString
                 Label21.Text = rtb41.Lines(6).ToString
-                Dim URLRD5 As String = (rtb41.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb41.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -310,8 +297,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb43.Lines(4).ToString
                 Label7.Text = rtb43.Lines(5).ToString
                 Label21.Text = rtb43.Lines(6).ToString
-                Dim URLRD5 As String = (rtb43.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb43.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -328,8 +314,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb45.Lines(4).ToString
                 Label7.Text = rtb45.Lines(5).ToString
                 Label21.Text = rtb45.Lines(6).ToString
-                Dim URLRD5 As String = (rtb45.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb45.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -347,8 +332,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb47.Lines(4).ToString
                 Label7.Text = rtb47.Lines(5).ToString
                 Label21.Text = rtb47.Lines(6).ToString
-                Dim URLRD5 As String = (rtb47.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb47.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -366,8 +350,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb49.Lines(4).ToString
                 Label7.Text = rtb49.Lines(5).ToString
                 Label21.Text = rtb49.Lines(6).ToString
-                Dim URLRD5 As String = (rtb49.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb49.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -385,8 +368,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb51.Lines(4).ToString
                 Label7.Text = rtb51.Lines(5).ToString
                 Label21.Text = rtb51.Lines(6).ToString
-                Dim URLRD5 As String = (rtb51.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb51.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -403,8 +385,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb53.Lines(4).ToString
                 Label7.Text = rtb53.Lines(5).ToString
                 Label21.Text = rtb53.Lines(6).ToString
-                Dim URLRD5 As String = (rtb53.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb53.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -421,8 +402,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb55.Lines(4).ToString
                 Label7.Text = rtb55.Lines(5).ToString
                 Label21.Text = rtb55.Lines(6).ToString
-                Dim URLRD5 As String = (rtb55.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb55.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -440,8 +420,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb57.Lines(4).ToString
                 Label7.Text = rtb57.Lines(5).ToString
                 Label21.Text = rtb57.Lines(6).ToString
-                Dim URLRD5 As String = (rtb57.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb57.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -459,8 +438,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb59.Lines(4).ToString
                 Label7.Text = rtb59.Lines(5).ToString
                 Label21.Text = rtb59.Lines(6).ToString
-                Dim URLRD5 As String = (rtb59.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb59.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -478,8 +456,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb61.Lines(4).ToString
                 Label7.Text = rtb61.Lines(5).ToString
                 Label21.Text = rtb61.Lines(6).ToString
-                Dim URLRD5 As String = (rtb61.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb61.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -497,8 +474,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb63.Lines(4).ToString
                 Label7.Text = rtb63.Lines(5).ToString
                 Label21.Text = rtb63.Lines(6).ToString
-                Dim URLRD5 As String = (rtb63.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb63.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -515,8 +491,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb65.Lines(4).ToString
                 Label7.Text = rtb65.Lines(5).ToString
                 Label21.Text = rtb65.Lines(6).ToString
-                Dim URLRD5 As String = (rtb65.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb65.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -534,8 +509,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb67.Lines(4).ToString
                 Label7.Text = rtb67.Lines(5).ToString
                 Label21.Text = rtb67.Lines(6).ToString
-                Dim URLRD5 As String = (rtb67.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb67.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -553,8 +527,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb69.Lines(4).ToString
                 Label7.Text = rtb69.Lines(5).ToString
                 Label21.Text = rtb69.Lines(6).ToString
-                Dim URLRD5 As String = (rtb69.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb69.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -571,8 +544,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb71.Lines(4).ToString
                 Label7.Text = rtb71.Lines(5).ToString
                 Label21.Text = rtb71.Lines(6).ToString
-                Dim URLRD5 As String = (rtb71.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb71.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -590,8 +562,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb73.Lines(4).ToString
                 Label7.Text = rtb73.Lines(5).ToString
                 Label21.Text = rtb73.Lines(6).ToString
-                Dim URLRD5 As String = (rtb73.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb73.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -608,8 +579,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb75.Lines(4).ToString
                 Label7.Text = rtb75.Lines(5).ToString
                 Label21.Text = rtb75.Lines(6).ToString
-                Dim URLRD5 As String = (rtb75.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb75.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -627,8 +597,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb77.Lines(4).ToString
                 Label7.Text = rtb77.Lines(5).ToString
                 Label21.Text = rtb77.Lines(6).ToString
-                Dim URLRD5 As String = (rtb77.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb77.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -645,8 +614,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb79.Lines(4).ToString
                 Label7.Text = rtb79.Lines(5).ToString
                 Label21.Text = rtb79.Lines(6).ToString
-                Dim URLRD5 As String = (rtb79.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb79.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -664,8 +632,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb81.Lines(4).ToString
                 Label7.Text = rtb81.Lines(5).ToString
                 Label21.Text = rtb81.Lines(6).ToString
-                Dim URLRD5 As String = (rtb81.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb81.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -682,8 +649,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb83.Lines(4).ToString
                 Label7.Text = rtb83.Lines(5).ToString
                 Label21.Text = rtb83.Lines(6).ToString
-                Dim URLRD5 As String = (rtb83.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb83.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -701,8 +667,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb85.Lines(4).ToString
                 Label7.Text = rtb85.Lines(5).ToString
                 Label21.Text = rtb85.Lines(6).ToString
-                Dim URLRD5 As String = (rtb85.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb85.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -720,8 +685,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb87.Lines(4).ToString
                 Label7.Text = rtb87.Lines(5).ToString
                 Label21.Text = rtb87.Lines(6).ToString
-                Dim URLRD5 As String = (rtb87.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb87.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -738,8 +702,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb89.Lines(4).ToString
                 Label7.Text = rtb89.Lines(5).ToString
                 Label21.Text = rtb89.Lines(6).ToString
-                Dim URLRD5 As String = (rtb89.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb89.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -756,8 +719,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb91.Lines(4).ToString
                 Label7.Text = rtb91.Lines(5).ToString
                 Label21.Text = rtb91.Lines(6).ToString
-                Dim URLRD5 As String = (rtb91.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb91.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -774,8 +736,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb93.Lines(4).ToString
                 Label7.Text = rtb93.Lines(5).ToString
                 Label21.Text = rtb93.Lines(6).ToString
-                Dim URLRD5 As String = (rtb93.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb93.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -792,8 +753,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb95.Lines(4).ToString
                 Label7.Text = rtb95.Lines(5).ToString
                 Label21.Text = rtb95.Lines(6).ToString
-                Dim URLRD5 As String = (rtb95.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb95.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -810,8 +770,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb97.Lines(4).ToString
                 Label7.Text = rtb97.Lines(5).ToString
                 Label21.Text = rtb97.Lines(6).ToString
-                Dim URLRD5 As String = (rtb97.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb97.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -829,8 +788,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb99.Lines(4).ToString
                 Label7.Text = rtb99.Lines(5).ToString
                 Label21.Text = rtb99.Lines(6).ToString
-                Dim URLRD5 As String = (rtb99.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb99.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -847,8 +805,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb101.Lines(4).ToString
                 Label7.Text = rtb101.Lines(5).ToString
                 Label21.Text = rtb101.Lines(6).ToString
-                Dim URLRD5 As String = (rtb101.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb101.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -865,8 +822,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb103.Lines(4).ToString
                 Label7.Text = rtb103.Lines(5).ToString
                 Label21.Text = rtb103.Lines(6).ToString
-                Dim URLRD5 As String = (rtb103.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb103.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -884,8 +840,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb105.Lines(4).ToString
                 Label7.Text = rtb105.Lines(5).ToString
                 Label21.Text = rtb105.Lines(6).ToString
-                Dim URLRD5 As String = (rtb105.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb105.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -902,8 +857,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb107.Lines(4).ToString
                 Label7.Text = rtb107.Lines(5).ToString
                 Label21.Text = rtb107.Lines(6).ToString
-                Dim URLRD5 As String = (rtb107.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb107.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -921,8 +875,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb109.Lines(4).ToString
                 Label7.Text = rtb109.Lines(5).ToString
                 Label21.Text = rtb109.Lines(6).ToString
-                Dim URLRD5 As String = (rtb109.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb109.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -939,8 +892,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb111.Lines(4).ToString
                 Label7.Text = rtb111.Lines(5).ToString
                 Label21.Text = rtb111.Lines(6).ToString
-                Dim URLRD5 As String = (rtb111.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb111.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -957,8 +909,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb113.Lines(4).ToString
                 Label7.Text = rtb113.Lines(5).ToString
                 Label21.Text = rtb113.Lines(6).ToString
-                Dim URLRD5 As String = (rtb113.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb113.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -976,8 +927,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb115.Lines(4).ToString
                 Label7.Text = rtb115.Lines(5).ToString
                 Label21.Text = rtb115.Lines(6).ToString
-                Dim URLRD5 As String = (rtb115.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb115.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -994,8 +944,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb117.Lines(4).ToString
                 Label7.Text = rtb117.Lines(5).ToString
                 Label21.Text = rtb117.Lines(6).ToString
-                Dim URLRD5 As String = (rtb117.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb117.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -1012,8 +961,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb119.Lines(4).ToString
                 Label7.Text = rtb119.Lines(5).ToString
                 Label21.Text = rtb119.Lines(6).ToString
-                Dim URLRD5 As String = (rtb119.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb119.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -1030,8 +978,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb121.Lines(4).ToString
                 Label7.Text = rtb121.Lines(5).ToString
                 Label21.Text = rtb121.Lines(6).ToString
-                Dim URLRD5 As String = (rtb121.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb121.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -1048,8 +995,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb123.Lines(4).ToString
                 Label7.Text = rtb123.Lines(5).ToString
                 Label21.Text = rtb123.Lines(6).ToString
-                Dim URLRD5 As String = (rtb123.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb123.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -1066,8 +1012,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb125.Lines(4).ToString
                 Label7.Text = rtb125.Lines(5).ToString
                 Label21.Text = rtb125.Lines(6).ToString
-                Dim URLRD5 As String = (rtb125.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb125.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -1084,8 +1029,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb127.Lines(4).ToString
                 Label7.Text = rtb127.Lines(5).ToString
                 Label21.Text = rtb127.Lines(6).ToString
-                Dim URLRD5 As String = (rtb127.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb127.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -1103,8 +1047,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb129.Lines(4).ToString
                 Label7.Text = rtb129.Lines(5).ToString
                 Label21.Text = rtb129.Lines(6).ToString
-                Dim URLRD5 As String = (rtb129.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb129.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -1121,8 +1064,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb131.Lines(4).ToString
                 Label7.Text = rtb131.Lines(5).ToString
                 Label21.Text = rtb131.Lines(6).ToString
-                Dim URLRD5 As String = (rtb131.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb131.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -1140,8 +1082,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb133.Lines(4).ToString
                 Label7.Text = rtb133.Lines(5).ToString
                 Label21.Text = rtb133.Lines(6).ToString
-                Dim URLRD5 As String = (rtb133.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb133.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -1159,8 +1100,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb135.Lines(4).ToString
                 Label7.Text = rtb135.Lines(5).ToString
                 Label21.Text = rtb135.Lines(6).ToString
-                Dim URLRD5 As String = (rtb135.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb135.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -1177,8 +1117,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb137.Lines(4).ToString
                 Label7.Text = rtb137.Lines(5).ToString
                 Label21.Text = rtb137.Lines(6).ToString
-                Dim URLRD5 As String = (rtb137.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb137.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -1195,8 +1134,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb139.Lines(4).ToString
                 Label7.Text = rtb139.Lines(5).ToString
                 Label21.Text = rtb139.Lines(6).ToString
-                Dim URLRD5 As String = (rtb139.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb139.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -1214,8 +1152,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb141.Lines(4).ToString
                 Label7.Text = rtb141.Lines(5).ToString
                 Label21.Text = rtb141.Lines(6).ToString
-                Dim URLRD5 As String = (rtb141.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb141.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -1232,8 +1169,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb143.Lines(4).ToString
                 Label7.Text = rtb143.Lines(5).ToString
                 Label21.Text = rtb143.Lines(6).ToString
-                Dim URLRD5 As String = (rtb143.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb143.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -1251,8 +1187,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb145.Lines(4).ToString
                 Label7.Text = rtb145.Lines(5).ToString
                 Label21.Text = rtb145.Lines(6).ToString
-                Dim URLRD5 As String = (rtb145.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb145.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -1269,8 +1204,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb147.Lines(4).ToString
                 Label7.Text = rtb147.Lines(5).ToString
                 Label21.Text = rtb147.Lines(6).ToString
-                Dim URLRD5 As String = (rtb147.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb147.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -1287,8 +1221,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb149.Lines(4).ToString
                 Label7.Text = rtb149.Lines(5).ToString
                 Label21.Text = rtb149.Lines(6).ToString
-                Dim URLRD5 As String = (rtb149.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb149.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -1305,8 +1238,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb151.Lines(4).ToString
                 Label7.Text = rtb151.Lines(5).ToString
                 Label21.Text = rtb151.Lines(6).ToString
-                Dim URLRD5 As String = (rtb151.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb151.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -1324,8 +1256,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb153.Lines(4).ToString
                 Label7.Text = rtb153.Lines(5).ToString
                 Label21.Text = rtb153.Lines(6).ToString
-                Dim URLRD5 As String = (rtb153.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb153.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -1342,8 +1273,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb155.Lines(4).ToString
                 Label7.Text = rtb155.Lines(5).ToString
                 Label21.Text = rtb155.Lines(6).ToString
-                Dim URLRD5 As String = (rtb155.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb155.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -1360,8 +1290,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb157.Lines(4).ToString
                 Label7.Text = rtb157.Lines(5).ToString
                 Label21.Text = rtb157.Lines(6).ToString
-                Dim URLRD5 As String = (rtb157.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb157.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -1378,8 +1307,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb159.Lines(4).ToString
                 Label7.Text = rtb159.Lines(5).ToString
                 Label21.Text = rtb159.Lines(6).ToString
-                Dim URLRD5 As String = (rtb159.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb159.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -1396,8 +1324,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb161.Lines(4).ToString
                 Label7.Text = rtb161.Lines(5).ToString
                 Label21.Text = rtb161.Lines(6).ToString
-                Dim URLRD5 As String = (rtb161.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb161.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -1415,8 +1342,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb163.Lines(4).ToString
                 Label7.Text = rtb163.Lines(5).ToString
                 Label21.Text = rtb163.Lines(6).ToString
-                Dim URLRD5 As String = (rtb163.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb163.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -1433,8 +1359,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb165.Lines(4).ToString
                 Label7.Text = rtb165.Lines(5).ToString
                 Label21.Text = rtb165.Lines(6).ToString
-                Dim URLRD5 As String = (rtb165.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb165.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -1451,8 +1376,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb167.Lines(4).ToString
                 Label7.Text = rtb167.Lines(5).ToString
                 Label21.Text = rtb167.Lines(6).ToString
-                Dim URLRD5 As String = (rtb167.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb167.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -1469,8 +1393,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb169.Lines(4).ToString
                 Label7.Text = rtb169.Lines(5).ToString
                 Label21.Text = rtb169.Lines(6).ToString
-                Dim URLRD5 As String = (rtb169.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb169.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -1487,8 +1410,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb171.Lines(4).ToString
                 Label7.Text = rtb171.Lines(5).ToString
                 Label21.Text = rtb171.Lines(6).ToString
-                Dim URLRD5 As String = (rtb171.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb171.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -1505,8 +1427,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb173.Lines(4).ToString
                 Label7.Text = rtb173.Lines(5).ToString
                 Label21.Text = rtb173.Lines(6).ToString
-                Dim URLRD5 As String = (rtb173.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb173.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -1523,8 +1444,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb175.Lines(4).ToString
                 Label7.Text = rtb175.Lines(5).ToString
                 Label21.Text = rtb175.Lines(6).ToString
-                Dim URLRD5 As String = (rtb175.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb175.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -1542,8 +1462,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb177.Lines(4).ToString
                 Label7.Text = rtb177.Lines(5).ToString
                 Label21.Text = rtb177.Lines(6).ToString
-                Dim URLRD5 As String = (rtb177.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb177.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -1560,8 +1479,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb179.Lines(4).ToString
                 Label7.Text = rtb179.Lines(5).ToString
                 Label21.Text = rtb179.Lines(6).ToString
-                Dim URLRD5 As String = (rtb179.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb179.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -1578,8 +1496,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb181.Lines(4).ToString
                 Label7.Text = rtb181.Lines(5).ToString
                 Label21.Text = rtb181.Lines(6).ToString
-                Dim URLRD5 As String = (rtb181.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb181.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -1596,8 +1513,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb183.Lines(4).ToString
                 Label7.Text = rtb183.Lines(5).ToString
                 Label21.Text = rtb183.Lines(6).ToString
-                Dim URLRD5 As String = (rtb183.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb183.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -1614,8 +1530,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb185.Lines(4).ToString
                 Label7.Text = rtb185.Lines(5).ToString
                 Label21.Text = rtb185.Lines(6).ToString
-                Dim URLRD5 As String = (rtb185.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb185.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -1632,8 +1547,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb187.Lines(4).ToString
                 Label7.Text = rtb187.Lines(5).ToString
                 Label21.Text = rtb187.Lines(6).ToString
-                Dim URLRD5 As String = (rtb187.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb187.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -1650,8 +1564,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb189.Lines(4).ToString
                 Label7.Text = rtb189.Lines(5).ToString
                 Label21.Text = rtb189.Lines(6).ToString
-                Dim URLRD5 As String = (rtb189.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb189.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -1668,8 +1581,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb191.Lines(4).ToString
                 Label7.Text = rtb191.Lines(5).ToString
                 Label21.Text = rtb191.Lines(6).ToString
-                Dim URLRD5 As String = (rtb191.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb191.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -1686,8 +1598,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb193.Lines(4).ToString
                 Label7.Text = rtb193.Lines(5).ToString
                 Label21.Text = rtb193.Lines(6).ToString
-                Dim URLRD5 As String = (rtb193.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb193.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -1704,8 +1615,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb195.Lines(4).ToString
                 Label7.Text = rtb195.Lines(5).ToString
                 Label21.Text = rtb195.Lines(6).ToString
-                Dim URLRD5 As String = (rtb195.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb195.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -1722,8 +1632,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb197.Lines(4).ToString
                 Label7.Text = rtb197.Lines(5).ToString
                 Label21.Text = rtb197.Lines(6).ToString
-                Dim URLRD5 As String = (rtb197.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb197.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -1740,8 +1649,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb199.Lines(4).ToString
                 Label7.Text = rtb199.Lines(5).ToString
                 Label21.Text = rtb199.Lines(6).ToString
-                Dim URLRD5 As String = (rtb199.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb199.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -1758,8 +1666,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb201.Lines(4).ToString
                 Label7.Text = rtb201.Lines(5).ToString
                 Label21.Text = rtb201.Lines(6).ToString
-                Dim URLRD5 As String = (rtb201.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb201.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -1776,8 +1683,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb203.Lines(4).ToString
                 Label7.Text = rtb203.Lines(5).ToString
                 Label21.Text = rtb203.Lines(6).ToString
-                Dim URLRD5 As String = (rtb203.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb203.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -1794,8 +1700,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb205.Lines(4).ToString
                 Label7.Text = rtb205.Lines(5).ToString
                 Label21.Text = rtb205.Lines(6).ToString
-                Dim URLRD5 As String = (rtb205.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb205.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -1812,8 +1717,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb207.Lines(4).ToString
                 Label7.Text = rtb207.Lines(5).ToString
                 Label21.Text = rtb207.Lines(6).ToString
-                Dim URLRD5 As String = (rtb207.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb207.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -1830,8 +1734,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb209.Lines(4).ToString
                 Label7.Text = rtb209.Lines(5).ToString
                 Label21.Text = rtb209.Lines(6).ToString
-                Dim URLRD5 As String = (rtb209.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb209.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -1848,8 +1751,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb211.Lines(4).ToString
                 Label7.Text = rtb211.Lines(5).ToString
                 Label21.Text = rtb211.Lines(6).ToString
-                Dim URLRD5 As String = (rtb211.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb211.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -1867,8 +1769,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb213.Lines(4).ToString
                 Label7.Text = rtb213.Lines(5).ToString
                 Label21.Text = rtb213.Lines(6).ToString
-                Dim URLRD5 As String = (rtb213.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb213.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -1886,8 +1787,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb215.Lines(4).ToString
                 Label7.Text = rtb215.Lines(5).ToString
                 Label21.Text = rtb215.Lines(6).ToString
-                Dim URLRD5 As String = (rtb215.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb215.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -1904,8 +1804,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb217.Lines(4).ToString
                 Label7.Text = rtb217.Lines(5).ToString
                 Label21.Text = rtb217.Lines(6).ToString
-                Dim URLRD5 As String = (rtb217.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb217.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -1922,8 +1821,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb219.Lines(4).ToString
                 Label7.Text = rtb219.Lines(5).ToString
                 Label21.Text = rtb219.Lines(6).ToString
-                Dim URLRD5 As String = (rtb219.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb219.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -1940,8 +1838,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb221.Lines(4).ToString
                 Label7.Text = rtb221.Lines(5).ToString
                 Label21.Text = rtb221.Lines(6).ToString
-                Dim URLRD5 As String = (rtb221.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb221.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -1958,8 +1855,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb223.Lines(4).ToString
                 Label7.Text = rtb223.Lines(5).ToString
                 Label21.Text = rtb223.Lines(6).ToString
-                Dim URLRD5 As String = (rtb223.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb223.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -1976,8 +1872,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb225.Lines(4).ToString
                 Label7.Text = rtb225.Lines(5).ToString
                 Label21.Text = rtb225.Lines(6).ToString
-                Dim URLRD5 As String = (rtb225.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb225.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -1994,8 +1889,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb227.Lines(4).ToString
                 Label7.Text = rtb227.Lines(5).ToString
                 Label21.Text = rtb227.Lines(6).ToString
-                Dim URLRD5 As String = (rtb227.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb227.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -2012,8 +1906,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb229.Lines(4).ToString
                 Label7.Text = rtb229.Lines(5).ToString
                 Label21.Text = rtb229.Lines(6).ToString
-                Dim URLRD5 As String = (rtb229.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb229.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -2030,8 +1923,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb231.Lines(4).ToString
                 Label7.Text = rtb231.Lines(5).ToString
                 Label21.Text = rtb231.Lines(6).ToString
-                Dim URLRD5 As String = (rtb231.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb231.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -2048,8 +1940,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb233.Lines(4).ToString
                 Label7.Text = rtb233.Lines(5).ToString
                 Label21.Text = rtb233.Lines(6).ToString
-                Dim URLRD5 As String = (rtb233.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb233.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -2066,8 +1957,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb235.Lines(4).ToString
                 Label7.Text = rtb235.Lines(5).ToString
                 Label21.Text = rtb235.Lines(6).ToString
-                Dim URLRD5 As String = (rtb235.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb235.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -2084,8 +1974,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb237.Lines(4).ToString
                 Label7.Text = rtb237.Lines(5).ToString
                 Label21.Text = rtb237.Lines(6).ToString
-                Dim URLRD5 As String = (rtb237.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb237.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -2103,8 +1992,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb239.Lines(4).ToString
                 Label7.Text = rtb239.Lines(5).ToString
                 Label21.Text = rtb239.Lines(6).ToString
-                Dim URLRD5 As String = (rtb239.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb239.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -2121,8 +2009,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb241.Lines(4).ToString
                 Label7.Text = rtb241.Lines(5).ToString
                 Label21.Text = rtb241.Lines(6).ToString
-                Dim URLRD5 As String = (rtb241.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb241.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -2139,8 +2026,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb243.Lines(4).ToString
                 Label7.Text = rtb243.Lines(5).ToString
                 Label21.Text = rtb243.Lines(6).ToString
-                Dim URLRD5 As String = (rtb243.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb243.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -2157,8 +2043,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb245.Lines(4).ToString
                 Label7.Text = rtb245.Lines(5).ToString
                 Label21.Text = rtb245.Lines(6).ToString
-                Dim URLRD5 As String = (rtb245.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb245.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -2175,8 +2060,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb247.Lines(4).ToString
                 Label7.Text = rtb247.Lines(5).ToString
                 Label21.Text = rtb247.Lines(6).ToString
-                Dim URLRD5 As String = (rtb247.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb247.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -2193,8 +2077,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb249.Lines(4).ToString
                 Label7.Text = rtb249.Lines(5).ToString
                 Label21.Text = rtb249.Lines(6).ToString
-                Dim URLRD5 As String = (rtb249.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb249.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -2211,8 +2094,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb251.Lines(4).ToString
                 Label7.Text = rtb251.Lines(5).ToString
                 Label21.Text = rtb251.Lines(6).ToString
-                Dim URLRD5 As String = (rtb251.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb251.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -2230,8 +2112,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb253.Lines(4).ToString
                 Label7.Text = rtb253.Lines(5).ToString
                 Label21.Text = rtb253.Lines(6).ToString
-                Dim URLRD5 As String = (rtb253.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb253.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -2248,8 +2129,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb255.Lines(4).ToString
                 Label7.Text = rtb255.Lines(5).ToString
                 Label21.Text = rtb255.Lines(6).ToString
-                Dim URLRD5 As String = (rtb255.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb255.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -2266,8 +2146,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb257.Lines(4).ToString
                 Label7.Text = rtb257.Lines(5).ToString
                 Label21.Text = rtb257.Lines(6).ToString
-                Dim URLRD5 As String = (rtb257.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb257.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -2284,8 +2163,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb259.Lines(4).ToString
                 Label7.Text = rtb259.Lines(5).ToString
                 Label21.Text = rtb259.Lines(6).ToString
-                Dim URLRD5 As String = (rtb259.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb259.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -2302,8 +2180,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb261.Lines(4).ToString
                 Label7.Text = rtb261.Lines(5).ToString
                 Label21.Text = rtb261.Lines(6).ToString
-                Dim URLRD5 As String = (rtb261.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb261.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -2320,8 +2197,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb263.Lines(4).ToString
                 Label7.Text = rtb263.Lines(5).ToString
                 Label21.Text = rtb263.Lines(6).ToString
-                Dim URLRD5 As String = (rtb263.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb263.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -2338,8 +2214,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb265.Lines(4).ToString
                 Label7.Text = rtb265.Lines(5).ToString
                 Label21.Text = rtb265.Lines(6).ToString
-                Dim URLRD5 As String = (rtb265.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb265.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -2356,8 +2231,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb267.Lines(4).ToString
                 Label7.Text = rtb267.Lines(5).ToString
                 Label21.Text = rtb267.Lines(6).ToString
-                Dim URLRD5 As String = (rtb267.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb267.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -2374,8 +2248,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb269.Lines(4).ToString
                 Label7.Text = rtb269.Lines(5).ToString
                 Label21.Text = rtb269.Lines(6).ToString
-                Dim URLRD5 As String = (rtb269.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb269.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -2392,8 +2265,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb271.Lines(4).ToString
                 Label7.Text = rtb271.Lines(5).ToString
                 Label21.Text = rtb271.Lines(6).ToString
-                Dim URLRD5 As String = (rtb271.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb271.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -2410,8 +2282,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb273.Lines(4).ToString
                 Label7.Text = rtb273.Lines(5).ToString
                 Label21.Text = rtb273.Lines(6).ToString
-                Dim URLRD5 As String = (rtb273.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb273.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -2428,8 +2299,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb275.Lines(4).ToString
                 Label7.Text = rtb275.Lines(5).ToString
                 Label21.Text = rtb275.Lines(6).ToString
-                Dim URLRD5 As String = (rtb275.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb275.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -2446,8 +2316,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb277.Lines(4).ToString
                 Label7.Text = rtb277.Lines(5).ToString
                 Label21.Text = rtb277.Lines(6).ToString
-                Dim URLRD5 As String = (rtb277.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb277.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -2464,8 +2333,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb279.Lines(4).ToString
                 Label7.Text = rtb279.Lines(5).ToString
                 Label21.Text = rtb279.Lines(6).ToString
-                Dim URLRD5 As String = (rtb279.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb279.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -2483,8 +2351,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb281.Lines(4).ToString
                 Label7.Text = rtb281.Lines(5).ToString
                 Label21.Text = rtb281.Lines(6).ToString
-                Dim URLRD5 As String = (rtb281.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb281.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -2501,8 +2368,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb283.Lines(4).ToString
                 Label7.Text = rtb283.Lines(5).ToString
                 Label21.Text = rtb283.Lines(6).ToString
-                Dim URLRD5 As String = (rtb283.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb283.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -2519,8 +2385,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb285.Lines(4).ToString
                 Label7.Text = rtb285.Lines(5).ToString
                 Label21.Text = rtb285.Lines(6).ToString
-                Dim URLRD5 As String = (rtb285.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb285.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -2537,8 +2402,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb287.Lines(4).ToString
                 Label7.Text = rtb287.Lines(5).ToString
                 Label21.Text = rtb287.Lines(6).ToString
-                Dim URLRD5 As String = (rtb287.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb287.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -2555,8 +2419,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb289.Lines(4).ToString
                 Label7.Text = rtb289.Lines(5).ToString
                 Label21.Text = rtb289.Lines(6).ToString
-                Dim URLRD5 As String = (rtb289.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb289.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -2575,8 +2438,7 @@ Partial Public Class MainForm
                 Label19.Text = rtb291.Lines(4).ToString
                 Label7.Text = rtb291.Lines(5).ToString
                 Label21.Text = rtb291.Lines(6).ToString
-                Dim URLRD5 As String = (rtb291.Lines(8).ToString)
-                decoder.WebBrowser1.Navigate(URLRD5)
+                decoder.WebBrowser1.Navigate(rtb291.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
