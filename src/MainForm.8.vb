@@ -30,13 +30,13 @@ Partial Public Class MainForm
                 ' starts with a UTF-16 or UTF-8 mark is decoded by that mark. If the file is
                 ' removed or locked between Exists and this call, ReadAllText throws before
                 ' anything on the form has changed.
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream1.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream1.msf", System.Text.Encoding.UTF8)
                 Dim rt1 As New RichTextBox
                 ' The text goes into a RichTextBox only so that Lines can split it. CRLF and LF
                 ' line endings give the same lines. The stream file layout by line index is: 0 for
                 ' the name, 1 to 6 for the detail labels, 7 not read here, and 8 for the URL
                 ' passed to Navigate.
-                rt1.Text = DirectoryScan
+                rt1.Text = streamText
                 ' An empty file has no lines at all, so Lines(0) throws here. Only an exactly
                 ' empty first line gets the fallback title; a line of spaces is shown as it is.
                 ' The reads below need at least nine lines and throw IndexOutOfRangeException on a
@@ -66,9 +66,9 @@ Partial Public Class MainForm
         ' whole-line matching keeps them apart from this one.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 2" Then
             If System.IO.File.Exists("Radio Stations/RadioStream2.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream2.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream2.msf", System.Text.Encoding.UTF8)
                 Dim rt2 As New RichTextBox
-                rt2.Text = DirectoryScan
+                rt2.Text = streamText
                 If rt2.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt2.Lines(0).ToString
                 Label12.Text = rt2.Lines(1).ToString
                 Label17.Text = rt2.Lines(2).ToString
@@ -84,9 +84,9 @@ Partial Public Class MainForm
         ' a whole-line equality and not a prefix or contains match.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 3" Then
             If System.IO.File.Exists("Radio Stations/RadioStream3.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream3.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream3.msf", System.Text.Encoding.UTF8)
                 Dim rt3 As New RichTextBox
-                rt3.Text = DirectoryScan
+                rt3.Text = streamText
                 If rt3.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt3.Lines(0).ToString
                 Label12.Text = rt3.Lines(1).ToString
                 Label17.Text = rt3.Lines(2).ToString
@@ -102,9 +102,9 @@ Partial Public Class MainForm
         ' not equal to it, so it skips this block.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 4" Then
             If System.IO.File.Exists("Radio Stations/RadioStream4.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream4.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream4.msf", System.Text.Encoding.UTF8)
                 Dim rt4 As New RichTextBox
-                rt4.Text = DirectoryScan
+                rt4.Text = streamText
                 If rt4.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt4.Lines(0).ToString
                 Label12.Text = rt4.Lines(1).ToString
                 Label17.Text = rt4.Lines(2).ToString
@@ -120,9 +120,9 @@ Partial Public Class MainForm
         ' and only exact equality keeps them out of this block.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 5" Then
             If System.IO.File.Exists("Radio Stations/RadioStream5.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream5.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream5.msf", System.Text.Encoding.UTF8)
                 Dim rt5 As New RichTextBox
-                rt5.Text = DirectoryScan
+                rt5.Text = streamText
                 If rt5.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt5.Lines(0).ToString
                 Label12.Text = rt5.Lines(1).ToString
                 Label17.Text = rt5.Lines(2).ToString
@@ -138,9 +138,9 @@ Partial Public Class MainForm
         ' matching on the start of the line would load the wrong station.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 6" Then
             If System.IO.File.Exists("Radio Stations/RadioStream6.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream6.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream6.msf", System.Text.Encoding.UTF8)
                 Dim rt6 As New RichTextBox
-                rt6.Text = DirectoryScan
+                rt6.Text = streamText
                 If rt6.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt6.Lines(0).ToString
                 Label12.Text = rt6.Lines(1).ToString
                 Label17.Text = rt6.Lines(2).ToString
@@ -156,9 +156,9 @@ Partial Public Class MainForm
         ' block only because the whole line is compared.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 7" Then
             If System.IO.File.Exists("Radio Stations/RadioStream7.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream7.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream7.msf", System.Text.Encoding.UTF8)
                 Dim rt7 As New RichTextBox
-                rt7.Text = DirectoryScan
+                rt7.Text = streamText
                 If rt7.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt7.Lines(0).ToString
                 Label12.Text = rt7.Lines(1).ToString
                 Label17.Text = rt7.Lines(2).ToString
@@ -174,9 +174,9 @@ Partial Public Class MainForm
         ' is not equal to this one, so this block is skipped.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 8" Then
             If System.IO.File.Exists("Radio Stations/RadioStream8.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream8.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream8.msf", System.Text.Encoding.UTF8)
                 Dim rt8 As New RichTextBox
-                rt8.Text = DirectoryScan
+                rt8.Text = streamText
                 If rt8.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt8.Lines(0).ToString
                 Label12.Text = rt8.Lines(1).ToString
                 Label17.Text = rt8.Lines(2).ToString
@@ -192,9 +192,9 @@ Partial Public Class MainForm
         ' equality keeps each of them to its own block.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 9" Then
             If System.IO.File.Exists("Radio Stations/RadioStream9.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream9.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream9.msf", System.Text.Encoding.UTF8)
                 Dim rt9 As New RichTextBox
-                rt9.Text = DirectoryScan
+                rt9.Text = streamText
                 If rt9.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt9.Lines(0).ToString
                 Label12.Text = rt9.Lines(1).ToString
                 Label17.Text = rt9.Lines(2).ToString
@@ -210,9 +210,9 @@ Partial Public Class MainForm
         ' digit and do not match here.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 10" Then
             If System.IO.File.Exists("Radio Stations/RadioStream10.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream10.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream10.msf", System.Text.Encoding.UTF8)
                 Dim rt10 As New RichTextBox
-                rt10.Text = DirectoryScan
+                rt10.Text = streamText
                 If rt10.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt10.Lines(0).ToString
                 Label12.Text = rt10.Lines(1).ToString
                 Label17.Text = rt10.Lines(2).ToString
@@ -228,9 +228,9 @@ Partial Public Class MainForm
         ' equality separates them from this slot.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 11" Then
             If System.IO.File.Exists("Radio Stations/RadioStream11.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream11.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream11.msf", System.Text.Encoding.UTF8)
                 Dim rt11 As New RichTextBox
-                rt11.Text = DirectoryScan
+                rt11.Text = streamText
                 If rt11.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt11.Lines(0).ToString
                 Label12.Text = rt11.Lines(1).ToString
                 Label17.Text = rt11.Lines(2).ToString
@@ -246,9 +246,9 @@ Partial Public Class MainForm
         ' but is longer, so it does not select this file.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 12" Then
             If System.IO.File.Exists("Radio Stations/RadioStream12.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream12.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream12.msf", System.Text.Encoding.UTF8)
                 Dim rt12 As New RichTextBox
-                rt12.Text = DirectoryScan
+                rt12.Text = streamText
                 If rt12.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt12.Lines(0).ToString
                 Label12.Text = rt12.Lines(1).ToString
                 Label17.Text = rt12.Lines(2).ToString
@@ -264,9 +264,9 @@ Partial Public Class MainForm
         ' number here that is the start of another slot's number.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 13" Then
             If System.IO.File.Exists("Radio Stations/RadioStream13.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream13.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream13.msf", System.Text.Encoding.UTF8)
                 Dim rt13 As New RichTextBox
-                rt13.Text = DirectoryScan
+                rt13.Text = streamText
                 If rt13.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt13.Lines(0).ToString
                 Label12.Text = rt13.Lines(1).ToString
                 Label17.Text = rt13.Lines(2).ToString
@@ -282,9 +282,9 @@ Partial Public Class MainForm
         ' "FavoriteStation7 == 14".
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 14" Then
             If System.IO.File.Exists("Radio Stations/RadioStream14.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream14.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream14.msf", System.Text.Encoding.UTF8)
                 Dim rt14 As New RichTextBox
-                rt14.Text = DirectoryScan
+                rt14.Text = streamText
                 If rt14.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt14.Lines(0).ToString
                 Label12.Text = rt14.Lines(1).ToString
                 Label17.Text = rt14.Lines(2).ToString
@@ -300,9 +300,9 @@ Partial Public Class MainForm
         ' it was before the click.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 15" Then
             If System.IO.File.Exists("Radio Stations/RadioStream15.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream15.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream15.msf", System.Text.Encoding.UTF8)
                 Dim rt15 As New RichTextBox
-                rt15.Text = DirectoryScan
+                rt15.Text = streamText
                 If rt15.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt15.Lines(0).ToString
                 Label12.Text = rt15.Lines(1).ToString
                 Label17.Text = rt15.Lines(2).ToString
@@ -318,9 +318,9 @@ Partial Public Class MainForm
         ' file throws part-way through the label updates.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 16" Then
             If System.IO.File.Exists("Radio Stations/RadioStream16.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream16.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream16.msf", System.Text.Encoding.UTF8)
                 Dim rt16 As New RichTextBox
-                rt16.Text = DirectoryScan
+                rt16.Text = streamText
                 If rt16.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt16.Lines(0).ToString
                 Label12.Text = rt16.Lines(1).ToString
                 Label17.Text = rt16.Lines(2).ToString
@@ -336,9 +336,9 @@ Partial Public Class MainForm
         ' afresh.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 17" Then
             If System.IO.File.Exists("Radio Stations/RadioStream17.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream17.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream17.msf", System.Text.Encoding.UTF8)
                 Dim rt17 As New RichTextBox
-                rt17.Text = DirectoryScan
+                rt17.Text = streamText
                 If rt17.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt17.Lines(0).ToString
                 Label12.Text = rt17.Lines(1).ToString
                 Label17.Text = rt17.Lines(2).ToString
@@ -354,9 +354,9 @@ Partial Public Class MainForm
         ' does not select this file.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 18" Then
             If System.IO.File.Exists("Radio Stations/RadioStream18.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream18.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream18.msf", System.Text.Encoding.UTF8)
                 Dim rt18 As New RichTextBox
-                rt18.Text = DirectoryScan
+                rt18.Text = streamText
                 If rt18.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt18.Lines(0).ToString
                 Label12.Text = rt18.Lines(1).ToString
                 Label17.Text = rt18.Lines(2).ToString
@@ -372,9 +372,9 @@ Partial Public Class MainForm
         ' "FavoriteStation7 == 19".
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 19" Then
             If System.IO.File.Exists("Radio Stations/RadioStream19.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream19.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream19.msf", System.Text.Encoding.UTF8)
                 Dim rt19 As New RichTextBox
-                rt19.Text = DirectoryScan
+                rt19.Text = streamText
                 If rt19.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt19.Lines(0).ToString
                 Label12.Text = rt19.Lines(1).ToString
                 Label17.Text = rt19.Lines(2).ToString
@@ -390,9 +390,9 @@ Partial Public Class MainForm
         ' it was before the click.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 20" Then
             If System.IO.File.Exists("Radio Stations/RadioStream20.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream20.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream20.msf", System.Text.Encoding.UTF8)
                 Dim rt20 As New RichTextBox
-                rt20.Text = DirectoryScan
+                rt20.Text = streamText
                 If rt20.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt20.Lines(0).ToString
                 Label12.Text = rt20.Lines(1).ToString
                 Label17.Text = rt20.Lines(2).ToString
@@ -408,9 +408,9 @@ Partial Public Class MainForm
         ' file throws part-way through the label updates.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 21" Then
             If System.IO.File.Exists("Radio Stations/RadioStream21.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream21.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream21.msf", System.Text.Encoding.UTF8)
                 Dim rt21 As New RichTextBox
-                rt21.Text = DirectoryScan
+                rt21.Text = streamText
                 If rt21.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt21.Lines(0).ToString
                 Label12.Text = rt21.Lines(1).ToString
                 Label17.Text = rt21.Lines(2).ToString
@@ -426,9 +426,9 @@ Partial Public Class MainForm
         ' afresh.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 22" Then
             If System.IO.File.Exists("Radio Stations/RadioStream22.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream22.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream22.msf", System.Text.Encoding.UTF8)
                 Dim rt22 As New RichTextBox
-                rt22.Text = DirectoryScan
+                rt22.Text = streamText
                 If rt22.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt22.Lines(0).ToString
                 Label12.Text = rt22.Lines(1).ToString
                 Label17.Text = rt22.Lines(2).ToString
@@ -444,9 +444,9 @@ Partial Public Class MainForm
         ' does not select this file.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 23" Then
             If System.IO.File.Exists("Radio Stations/RadioStream23.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream23.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream23.msf", System.Text.Encoding.UTF8)
                 Dim rt23 As New RichTextBox
-                rt23.Text = DirectoryScan
+                rt23.Text = streamText
                 If rt23.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt23.Lines(0).ToString
                 Label12.Text = rt23.Lines(1).ToString
                 Label17.Text = rt23.Lines(2).ToString
@@ -462,9 +462,9 @@ Partial Public Class MainForm
         ' "FavoriteStation7 == 24".
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 24" Then
             If System.IO.File.Exists("Radio Stations/RadioStream24.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream24.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream24.msf", System.Text.Encoding.UTF8)
                 Dim rt24 As New RichTextBox
-                rt24.Text = DirectoryScan
+                rt24.Text = streamText
                 If rt24.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt24.Lines(0).ToString
                 Label12.Text = rt24.Lines(1).ToString
                 Label17.Text = rt24.Lines(2).ToString
@@ -480,9 +480,9 @@ Partial Public Class MainForm
         ' it was before the click.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 25" Then
             If System.IO.File.Exists("Radio Stations/RadioStream25.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream25.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream25.msf", System.Text.Encoding.UTF8)
                 Dim rt25 As New RichTextBox
-                rt25.Text = DirectoryScan
+                rt25.Text = streamText
                 If rt25.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt25.Lines(0).ToString
                 Label12.Text = rt25.Lines(1).ToString
                 Label17.Text = rt25.Lines(2).ToString
@@ -498,9 +498,9 @@ Partial Public Class MainForm
         ' file throws part-way through the label updates.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 26" Then
             If System.IO.File.Exists("Radio Stations/RadioStream26.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream26.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream26.msf", System.Text.Encoding.UTF8)
                 Dim rt26 As New RichTextBox
-                rt26.Text = DirectoryScan
+                rt26.Text = streamText
                 If rt26.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt26.Lines(0).ToString
                 Label12.Text = rt26.Lines(1).ToString
                 Label17.Text = rt26.Lines(2).ToString
@@ -516,9 +516,9 @@ Partial Public Class MainForm
         ' afresh.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 27" Then
             If System.IO.File.Exists("Radio Stations/RadioStream27.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream27.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream27.msf", System.Text.Encoding.UTF8)
                 Dim rt27 As New RichTextBox
-                rt27.Text = DirectoryScan
+                rt27.Text = streamText
                 If rt27.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt27.Lines(0).ToString
                 Label12.Text = rt27.Lines(1).ToString
                 Label17.Text = rt27.Lines(2).ToString
@@ -534,9 +534,9 @@ Partial Public Class MainForm
         ' does not select this file.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 28" Then
             If System.IO.File.Exists("Radio Stations/RadioStream28.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream28.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream28.msf", System.Text.Encoding.UTF8)
                 Dim rt28 As New RichTextBox
-                rt28.Text = DirectoryScan
+                rt28.Text = streamText
                 If rt28.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt28.Lines(0).ToString
                 Label12.Text = rt28.Lines(1).ToString
                 Label17.Text = rt28.Lines(2).ToString
@@ -552,9 +552,9 @@ Partial Public Class MainForm
         ' "FavoriteStation7 == 29".
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 29" Then
             If System.IO.File.Exists("Radio Stations/RadioStream29.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream29.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream29.msf", System.Text.Encoding.UTF8)
                 Dim rt29 As New RichTextBox
-                rt29.Text = DirectoryScan
+                rt29.Text = streamText
                 If rt29.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt29.Lines(0).ToString
                 Label12.Text = rt29.Lines(1).ToString
                 Label17.Text = rt29.Lines(2).ToString
@@ -570,9 +570,9 @@ Partial Public Class MainForm
         ' it was before the click.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 30" Then
             If System.IO.File.Exists("Radio Stations/RadioStream30.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream30.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream30.msf", System.Text.Encoding.UTF8)
                 Dim rt30 As New RichTextBox
-                rt30.Text = DirectoryScan
+                rt30.Text = streamText
                 If rt30.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt30.Lines(0).ToString
                 Label12.Text = rt30.Lines(1).ToString
                 Label17.Text = rt30.Lines(2).ToString
@@ -588,9 +588,9 @@ Partial Public Class MainForm
         ' file throws part-way through the label updates.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 31" Then
             If System.IO.File.Exists("Radio Stations/RadioStream31.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream31.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream31.msf", System.Text.Encoding.UTF8)
                 Dim rt31 As New RichTextBox
-                rt31.Text = DirectoryScan
+                rt31.Text = streamText
                 If rt31.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt31.Lines(0).ToString
                 Label12.Text = rt31.Lines(1).ToString
                 Label17.Text = rt31.Lines(2).ToString
@@ -606,9 +606,9 @@ Partial Public Class MainForm
         ' afresh.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 32" Then
             If System.IO.File.Exists("Radio Stations/RadioStream32.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream32.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream32.msf", System.Text.Encoding.UTF8)
                 Dim rt32 As New RichTextBox
-                rt32.Text = DirectoryScan
+                rt32.Text = streamText
                 If rt32.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt32.Lines(0).ToString
                 Label12.Text = rt32.Lines(1).ToString
                 Label17.Text = rt32.Lines(2).ToString
@@ -624,9 +624,9 @@ Partial Public Class MainForm
         ' does not select this file.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 33" Then
             If System.IO.File.Exists("Radio Stations/RadioStream33.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream33.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream33.msf", System.Text.Encoding.UTF8)
                 Dim rt33 As New RichTextBox
-                rt33.Text = DirectoryScan
+                rt33.Text = streamText
                 If rt33.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt33.Lines(0).ToString
                 Label12.Text = rt33.Lines(1).ToString
                 Label17.Text = rt33.Lines(2).ToString
@@ -642,9 +642,9 @@ Partial Public Class MainForm
         ' "FavoriteStation7 == 34".
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 34" Then
             If System.IO.File.Exists("Radio Stations/RadioStream34.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream34.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream34.msf", System.Text.Encoding.UTF8)
                 Dim rt34 As New RichTextBox
-                rt34.Text = DirectoryScan
+                rt34.Text = streamText
                 If rt34.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt34.Lines(0).ToString
                 Label12.Text = rt34.Lines(1).ToString
                 Label17.Text = rt34.Lines(2).ToString
@@ -660,9 +660,9 @@ Partial Public Class MainForm
         ' it was before the click.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 35" Then
             If System.IO.File.Exists("Radio Stations/RadioStream35.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream35.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream35.msf", System.Text.Encoding.UTF8)
                 Dim rt35 As New RichTextBox
-                rt35.Text = DirectoryScan
+                rt35.Text = streamText
                 If rt35.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt35.Lines(0).ToString
                 Label12.Text = rt35.Lines(1).ToString
                 Label17.Text = rt35.Lines(2).ToString
@@ -678,9 +678,9 @@ Partial Public Class MainForm
         ' file throws part-way through the label updates.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 36" Then
             If System.IO.File.Exists("Radio Stations/RadioStream36.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream36.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream36.msf", System.Text.Encoding.UTF8)
                 Dim rt36 As New RichTextBox
-                rt36.Text = DirectoryScan
+                rt36.Text = streamText
                 If rt36.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt36.Lines(0).ToString
                 Label12.Text = rt36.Lines(1).ToString
                 Label17.Text = rt36.Lines(2).ToString
@@ -696,9 +696,9 @@ Partial Public Class MainForm
         ' afresh.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 37" Then
             If System.IO.File.Exists("Radio Stations/RadioStream37.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream37.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream37.msf", System.Text.Encoding.UTF8)
                 Dim rt37 As New RichTextBox
-                rt37.Text = DirectoryScan
+                rt37.Text = streamText
                 If rt37.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt37.Lines(0).ToString
                 Label12.Text = rt37.Lines(1).ToString
                 Label17.Text = rt37.Lines(2).ToString
@@ -714,9 +714,9 @@ Partial Public Class MainForm
         ' does not select this file.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 38" Then
             If System.IO.File.Exists("Radio Stations/RadioStream38.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream38.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream38.msf", System.Text.Encoding.UTF8)
                 Dim rt38 As New RichTextBox
-                rt38.Text = DirectoryScan
+                rt38.Text = streamText
                 If rt38.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt38.Lines(0).ToString
                 Label12.Text = rt38.Lines(1).ToString
                 Label17.Text = rt38.Lines(2).ToString
@@ -732,9 +732,9 @@ Partial Public Class MainForm
         ' "FavoriteStation7 == 39".
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 39" Then
             If System.IO.File.Exists("Radio Stations/RadioStream39.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream39.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream39.msf", System.Text.Encoding.UTF8)
                 Dim rt39 As New RichTextBox
-                rt39.Text = DirectoryScan
+                rt39.Text = streamText
                 If rt39.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt39.Lines(0).ToString
                 Label12.Text = rt39.Lines(1).ToString
                 Label17.Text = rt39.Lines(2).ToString
@@ -750,9 +750,9 @@ Partial Public Class MainForm
         ' it was before the click.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 40" Then
             If System.IO.File.Exists("Radio Stations/RadioStream40.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream40.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream40.msf", System.Text.Encoding.UTF8)
                 Dim rt40 As New RichTextBox
-                rt40.Text = DirectoryScan
+                rt40.Text = streamText
                 If rt40.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt40.Lines(0).ToString
                 Label12.Text = rt40.Lines(1).ToString
                 Label17.Text = rt40.Lines(2).ToString
@@ -768,9 +768,9 @@ Partial Public Class MainForm
         ' file throws part-way through the label updates.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 41" Then
             If System.IO.File.Exists("Radio Stations/RadioStream41.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream41.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream41.msf", System.Text.Encoding.UTF8)
                 Dim rt41 As New RichTextBox
-                rt41.Text = DirectoryScan
+                rt41.Text = streamText
                 If rt41.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt41.Lines(0).ToString
                 Label12.Text = rt41.Lines(1).ToString
                 Label17.Text = rt41.Lines(2).ToString
@@ -786,9 +786,9 @@ Partial Public Class MainForm
         ' afresh.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 42" Then
             If System.IO.File.Exists("Radio Stations/RadioStream42.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream42.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream42.msf", System.Text.Encoding.UTF8)
                 Dim rt42 As New RichTextBox
-                rt42.Text = DirectoryScan
+                rt42.Text = streamText
                 If rt42.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt42.Lines(0).ToString
                 Label12.Text = rt42.Lines(1).ToString
                 Label17.Text = rt42.Lines(2).ToString
@@ -804,9 +804,9 @@ Partial Public Class MainForm
         ' does not select this file.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 43" Then
             If System.IO.File.Exists("Radio Stations/RadioStream43.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream43.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream43.msf", System.Text.Encoding.UTF8)
                 Dim rt43 As New RichTextBox
-                rt43.Text = DirectoryScan
+                rt43.Text = streamText
                 If rt43.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt43.Lines(0).ToString
                 Label12.Text = rt43.Lines(1).ToString
                 Label17.Text = rt43.Lines(2).ToString
@@ -822,9 +822,9 @@ Partial Public Class MainForm
         ' "FavoriteStation7 == 44".
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 44" Then
             If System.IO.File.Exists("Radio Stations/RadioStream44.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream44.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream44.msf", System.Text.Encoding.UTF8)
                 Dim rt44 As New RichTextBox
-                rt44.Text = DirectoryScan
+                rt44.Text = streamText
                 If rt44.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt44.Lines(0).ToString
                 Label12.Text = rt44.Lines(1).ToString
                 Label17.Text = rt44.Lines(2).ToString
@@ -840,9 +840,9 @@ Partial Public Class MainForm
         ' it was before the click.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 45" Then
             If System.IO.File.Exists("Radio Stations/RadioStream45.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream45.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream45.msf", System.Text.Encoding.UTF8)
                 Dim rt45 As New RichTextBox
-                rt45.Text = DirectoryScan
+                rt45.Text = streamText
                 If rt45.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt45.Lines(0).ToString
                 Label12.Text = rt45.Lines(1).ToString
                 Label17.Text = rt45.Lines(2).ToString
@@ -858,9 +858,9 @@ Partial Public Class MainForm
         ' file throws part-way through the label updates.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 46" Then
             If System.IO.File.Exists("Radio Stations/RadioStream46.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream46.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream46.msf", System.Text.Encoding.UTF8)
                 Dim rt46 As New RichTextBox
-                rt46.Text = DirectoryScan
+                rt46.Text = streamText
                 If rt46.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt46.Lines(0).ToString
                 Label12.Text = rt46.Lines(1).ToString
                 Label17.Text = rt46.Lines(2).ToString
@@ -876,9 +876,9 @@ Partial Public Class MainForm
         ' afresh.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 47" Then
             If System.IO.File.Exists("Radio Stations/RadioStream47.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream47.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream47.msf", System.Text.Encoding.UTF8)
                 Dim rt47 As New RichTextBox
-                rt47.Text = DirectoryScan
+                rt47.Text = streamText
                 If rt47.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt47.Lines(0).ToString
                 Label12.Text = rt47.Lines(1).ToString
                 Label17.Text = rt47.Lines(2).ToString
@@ -894,9 +894,9 @@ Partial Public Class MainForm
         ' does not select this file.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 48" Then
             If System.IO.File.Exists("Radio Stations/RadioStream48.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream48.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream48.msf", System.Text.Encoding.UTF8)
                 Dim rt48 As New RichTextBox
-                rt48.Text = DirectoryScan
+                rt48.Text = streamText
                 If rt48.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt48.Lines(0).ToString
                 Label12.Text = rt48.Lines(1).ToString
                 Label17.Text = rt48.Lines(2).ToString
@@ -912,9 +912,9 @@ Partial Public Class MainForm
         ' "FavoriteStation7 == 49".
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 49" Then
             If System.IO.File.Exists("Radio Stations/RadioStream49.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream49.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream49.msf", System.Text.Encoding.UTF8)
                 Dim rt49 As New RichTextBox
-                rt49.Text = DirectoryScan
+                rt49.Text = streamText
                 If rt49.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt49.Lines(0).ToString
                 Label12.Text = rt49.Lines(1).ToString
                 Label17.Text = rt49.Lines(2).ToString
@@ -930,9 +930,9 @@ Partial Public Class MainForm
         ' it was before the click.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 50" Then
             If System.IO.File.Exists("Radio Stations/RadioStream50.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream50.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream50.msf", System.Text.Encoding.UTF8)
                 Dim rt50 As New RichTextBox
-                rt50.Text = DirectoryScan
+                rt50.Text = streamText
                 If rt50.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt50.Lines(0).ToString
                 Label12.Text = rt50.Lines(1).ToString
                 Label17.Text = rt50.Lines(2).ToString
@@ -948,9 +948,9 @@ Partial Public Class MainForm
         ' file throws part-way through the label updates.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 51" Then
             If System.IO.File.Exists("Radio Stations/RadioStream51.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream51.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream51.msf", System.Text.Encoding.UTF8)
                 Dim rt51 As New RichTextBox
-                rt51.Text = DirectoryScan
+                rt51.Text = streamText
                 If rt51.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt51.Lines(0).ToString
                 Label12.Text = rt51.Lines(1).ToString
                 Label17.Text = rt51.Lines(2).ToString
@@ -966,9 +966,9 @@ Partial Public Class MainForm
         ' afresh.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 52" Then
             If System.IO.File.Exists("Radio Stations/RadioStream52.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream52.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream52.msf", System.Text.Encoding.UTF8)
                 Dim rt52 As New RichTextBox
-                rt52.Text = DirectoryScan
+                rt52.Text = streamText
                 If rt52.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt52.Lines(0).ToString
                 Label12.Text = rt52.Lines(1).ToString
                 Label17.Text = rt52.Lines(2).ToString
@@ -984,9 +984,9 @@ Partial Public Class MainForm
         ' does not select this file.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 53" Then
             If System.IO.File.Exists("Radio Stations/RadioStream53.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream53.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream53.msf", System.Text.Encoding.UTF8)
                 Dim rt53 As New RichTextBox
-                rt53.Text = DirectoryScan
+                rt53.Text = streamText
                 If rt53.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt53.Lines(0).ToString
                 Label12.Text = rt53.Lines(1).ToString
                 Label17.Text = rt53.Lines(2).ToString
@@ -1002,9 +1002,9 @@ Partial Public Class MainForm
         ' "FavoriteStation7 == 54".
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 54" Then
             If System.IO.File.Exists("Radio Stations/RadioStream54.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream54.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream54.msf", System.Text.Encoding.UTF8)
                 Dim rt54 As New RichTextBox
-                rt54.Text = DirectoryScan
+                rt54.Text = streamText
                 If rt54.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt54.Lines(0).ToString
                 Label12.Text = rt54.Lines(1).ToString
                 Label17.Text = rt54.Lines(2).ToString
@@ -1020,9 +1020,9 @@ Partial Public Class MainForm
         ' it was before the click.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 55" Then
             If System.IO.File.Exists("Radio Stations/RadioStream55.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream55.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream55.msf", System.Text.Encoding.UTF8)
                 Dim rt55 As New RichTextBox
-                rt55.Text = DirectoryScan
+                rt55.Text = streamText
                 If rt55.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt55.Lines(0).ToString
                 Label12.Text = rt55.Lines(1).ToString
                 Label17.Text = rt55.Lines(2).ToString
@@ -1038,9 +1038,9 @@ Partial Public Class MainForm
         ' file throws part-way through the label updates.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 56" Then
             If System.IO.File.Exists("Radio Stations/RadioStream56.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream56.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream56.msf", System.Text.Encoding.UTF8)
                 Dim rt56 As New RichTextBox
-                rt56.Text = DirectoryScan
+                rt56.Text = streamText
                 If rt56.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt56.Lines(0).ToString
                 Label12.Text = rt56.Lines(1).ToString
                 Label17.Text = rt56.Lines(2).ToString
@@ -1056,9 +1056,9 @@ Partial Public Class MainForm
         ' afresh.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 57" Then
             If System.IO.File.Exists("Radio Stations/RadioStream57.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream57.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream57.msf", System.Text.Encoding.UTF8)
                 Dim rt57 As New RichTextBox
-                rt57.Text = DirectoryScan
+                rt57.Text = streamText
                 If rt57.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt57.Lines(0).ToString
                 Label12.Text = rt57.Lines(1).ToString
                 Label17.Text = rt57.Lines(2).ToString
@@ -1074,9 +1074,9 @@ Partial Public Class MainForm
         ' does not select this file.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 58" Then
             If System.IO.File.Exists("Radio Stations/RadioStream58.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream58.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream58.msf", System.Text.Encoding.UTF8)
                 Dim rt58 As New RichTextBox
-                rt58.Text = DirectoryScan
+                rt58.Text = streamText
                 If rt58.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt58.Lines(0).ToString
                 Label12.Text = rt58.Lines(1).ToString
                 Label17.Text = rt58.Lines(2).ToString
@@ -1092,9 +1092,9 @@ Partial Public Class MainForm
         ' "FavoriteStation7 == 59".
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 59" Then
             If System.IO.File.Exists("Radio Stations/RadioStream59.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream59.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream59.msf", System.Text.Encoding.UTF8)
                 Dim rt59 As New RichTextBox
-                rt59.Text = DirectoryScan
+                rt59.Text = streamText
                 If rt59.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt59.Lines(0).ToString
                 Label12.Text = rt59.Lines(1).ToString
                 Label17.Text = rt59.Lines(2).ToString
@@ -1110,9 +1110,9 @@ Partial Public Class MainForm
         ' it was before the click.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 60" Then
             If System.IO.File.Exists("Radio Stations/RadioStream60.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream60.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream60.msf", System.Text.Encoding.UTF8)
                 Dim rt60 As New RichTextBox
-                rt60.Text = DirectoryScan
+                rt60.Text = streamText
                 If rt60.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt60.Lines(0).ToString
                 Label12.Text = rt60.Lines(1).ToString
                 Label17.Text = rt60.Lines(2).ToString
@@ -1128,9 +1128,9 @@ Partial Public Class MainForm
         ' file throws part-way through the label updates.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 61" Then
             If System.IO.File.Exists("Radio Stations/RadioStream61.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream61.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream61.msf", System.Text.Encoding.UTF8)
                 Dim rt61 As New RichTextBox
-                rt61.Text = DirectoryScan
+                rt61.Text = streamText
                 If rt61.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt61.Lines(0).ToString
                 Label12.Text = rt61.Lines(1).ToString
                 Label17.Text = rt61.Lines(2).ToString
@@ -1146,9 +1146,9 @@ Partial Public Class MainForm
         ' afresh.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 62" Then
             If System.IO.File.Exists("Radio Stations/RadioStream62.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream62.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream62.msf", System.Text.Encoding.UTF8)
                 Dim rt62 As New RichTextBox
-                rt62.Text = DirectoryScan
+                rt62.Text = streamText
                 If rt62.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt62.Lines(0).ToString
                 Label12.Text = rt62.Lines(1).ToString
                 Label17.Text = rt62.Lines(2).ToString
@@ -1164,9 +1164,9 @@ Partial Public Class MainForm
         ' does not select this file.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 63" Then
             If System.IO.File.Exists("Radio Stations/RadioStream63.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream63.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream63.msf", System.Text.Encoding.UTF8)
                 Dim rt63 As New RichTextBox
-                rt63.Text = DirectoryScan
+                rt63.Text = streamText
                 If rt63.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt63.Lines(0).ToString
                 Label12.Text = rt63.Lines(1).ToString
                 Label17.Text = rt63.Lines(2).ToString
@@ -1182,9 +1182,9 @@ Partial Public Class MainForm
         ' "FavoriteStation7 == 64".
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 64" Then
             If System.IO.File.Exists("Radio Stations/RadioStream64.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream64.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream64.msf", System.Text.Encoding.UTF8)
                 Dim rt64 As New RichTextBox
-                rt64.Text = DirectoryScan
+                rt64.Text = streamText
                 If rt64.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt64.Lines(0).ToString
                 Label12.Text = rt64.Lines(1).ToString
                 Label17.Text = rt64.Lines(2).ToString
@@ -1200,9 +1200,9 @@ Partial Public Class MainForm
         ' it was before the click.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 65" Then
             If System.IO.File.Exists("Radio Stations/RadioStream65.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream65.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream65.msf", System.Text.Encoding.UTF8)
                 Dim rt65 As New RichTextBox
-                rt65.Text = DirectoryScan
+                rt65.Text = streamText
                 If rt65.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt65.Lines(0).ToString
                 Label12.Text = rt65.Lines(1).ToString
                 Label17.Text = rt65.Lines(2).ToString
@@ -1218,9 +1218,9 @@ Partial Public Class MainForm
         ' file throws part-way through the label updates.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 66" Then
             If System.IO.File.Exists("Radio Stations/RadioStream66.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream66.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream66.msf", System.Text.Encoding.UTF8)
                 Dim rt66 As New RichTextBox
-                rt66.Text = DirectoryScan
+                rt66.Text = streamText
                 If rt66.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt66.Lines(0).ToString
                 Label12.Text = rt66.Lines(1).ToString
                 Label17.Text = rt66.Lines(2).ToString
@@ -1236,9 +1236,9 @@ Partial Public Class MainForm
         ' afresh.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 67" Then
             If System.IO.File.Exists("Radio Stations/RadioStream67.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream67.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream67.msf", System.Text.Encoding.UTF8)
                 Dim rt67 As New RichTextBox
-                rt67.Text = DirectoryScan
+                rt67.Text = streamText
                 If rt67.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt67.Lines(0).ToString
                 Label12.Text = rt67.Lines(1).ToString
                 Label17.Text = rt67.Lines(2).ToString
@@ -1254,9 +1254,9 @@ Partial Public Class MainForm
         ' does not select this file.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 68" Then
             If System.IO.File.Exists("Radio Stations/RadioStream68.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream68.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream68.msf", System.Text.Encoding.UTF8)
                 Dim rt68 As New RichTextBox
-                rt68.Text = DirectoryScan
+                rt68.Text = streamText
                 If rt68.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt68.Lines(0).ToString
                 Label12.Text = rt68.Lines(1).ToString
                 Label17.Text = rt68.Lines(2).ToString
@@ -1272,9 +1272,9 @@ Partial Public Class MainForm
         ' "FavoriteStation7 == 69".
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 69" Then
             If System.IO.File.Exists("Radio Stations/RadioStream69.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream69.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream69.msf", System.Text.Encoding.UTF8)
                 Dim rt69 As New RichTextBox
-                rt69.Text = DirectoryScan
+                rt69.Text = streamText
                 If rt69.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt69.Lines(0).ToString
                 Label12.Text = rt69.Lines(1).ToString
                 Label17.Text = rt69.Lines(2).ToString
@@ -1290,9 +1290,9 @@ Partial Public Class MainForm
         ' it was before the click.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 70" Then
             If System.IO.File.Exists("Radio Stations/RadioStream70.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream70.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream70.msf", System.Text.Encoding.UTF8)
                 Dim rt70 As New RichTextBox
-                rt70.Text = DirectoryScan
+                rt70.Text = streamText
                 If rt70.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt70.Lines(0).ToString
                 Label12.Text = rt70.Lines(1).ToString
                 Label17.Text = rt70.Lines(2).ToString
@@ -1308,9 +1308,9 @@ Partial Public Class MainForm
         ' file throws part-way through the label updates.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 71" Then
             If System.IO.File.Exists("Radio Stations/RadioStream71.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream71.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream71.msf", System.Text.Encoding.UTF8)
                 Dim rt71 As New RichTextBox
-                rt71.Text = DirectoryScan
+                rt71.Text = streamText
                 If rt71.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt71.Lines(0).ToString
                 Label12.Text = rt71.Lines(1).ToString
                 Label17.Text = rt71.Lines(2).ToString
@@ -1326,9 +1326,9 @@ Partial Public Class MainForm
         ' afresh.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 72" Then
             If System.IO.File.Exists("Radio Stations/RadioStream72.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream72.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream72.msf", System.Text.Encoding.UTF8)
                 Dim rt72 As New RichTextBox
-                rt72.Text = DirectoryScan
+                rt72.Text = streamText
                 If rt72.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt72.Lines(0).ToString
                 Label12.Text = rt72.Lines(1).ToString
                 Label17.Text = rt72.Lines(2).ToString
@@ -1344,9 +1344,9 @@ Partial Public Class MainForm
         ' does not select this file.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 73" Then
             If System.IO.File.Exists("Radio Stations/RadioStream73.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream73.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream73.msf", System.Text.Encoding.UTF8)
                 Dim rt73 As New RichTextBox
-                rt73.Text = DirectoryScan
+                rt73.Text = streamText
                 If rt73.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt73.Lines(0).ToString
                 Label12.Text = rt73.Lines(1).ToString
                 Label17.Text = rt73.Lines(2).ToString
@@ -1362,9 +1362,9 @@ Partial Public Class MainForm
         ' "FavoriteStation7 == 74".
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 74" Then
             If System.IO.File.Exists("Radio Stations/RadioStream74.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream74.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream74.msf", System.Text.Encoding.UTF8)
                 Dim rt74 As New RichTextBox
-                rt74.Text = DirectoryScan
+                rt74.Text = streamText
                 If rt74.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt74.Lines(0).ToString
                 Label12.Text = rt74.Lines(1).ToString
                 Label17.Text = rt74.Lines(2).ToString
@@ -1380,9 +1380,9 @@ Partial Public Class MainForm
         ' it was before the click.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 75" Then
             If System.IO.File.Exists("Radio Stations/RadioStream75.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream75.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream75.msf", System.Text.Encoding.UTF8)
                 Dim rt75 As New RichTextBox
-                rt75.Text = DirectoryScan
+                rt75.Text = streamText
                 If rt75.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt75.Lines(0).ToString
                 Label12.Text = rt75.Lines(1).ToString
                 Label17.Text = rt75.Lines(2).ToString
@@ -1398,9 +1398,9 @@ Partial Public Class MainForm
         ' file throws part-way through the label updates.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 76" Then
             If System.IO.File.Exists("Radio Stations/RadioStream76.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream76.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream76.msf", System.Text.Encoding.UTF8)
                 Dim rt76 As New RichTextBox
-                rt76.Text = DirectoryScan
+                rt76.Text = streamText
                 If rt76.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt76.Lines(0).ToString
                 Label12.Text = rt76.Lines(1).ToString
                 Label17.Text = rt76.Lines(2).ToString
@@ -1416,9 +1416,9 @@ Partial Public Class MainForm
         ' afresh.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 77" Then
             If System.IO.File.Exists("Radio Stations/RadioStream77.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream77.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream77.msf", System.Text.Encoding.UTF8)
                 Dim rt77 As New RichTextBox
-                rt77.Text = DirectoryScan
+                rt77.Text = streamText
                 If rt77.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt77.Lines(0).ToString
                 Label12.Text = rt77.Lines(1).ToString
                 Label17.Text = rt77.Lines(2).ToString
@@ -1434,9 +1434,9 @@ Partial Public Class MainForm
         ' does not select this file.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 78" Then
             If System.IO.File.Exists("Radio Stations/RadioStream78.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream78.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream78.msf", System.Text.Encoding.UTF8)
                 Dim rt78 As New RichTextBox
-                rt78.Text = DirectoryScan
+                rt78.Text = streamText
                 If rt78.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt78.Lines(0).ToString
                 Label12.Text = rt78.Lines(1).ToString
                 Label17.Text = rt78.Lines(2).ToString
@@ -1452,9 +1452,9 @@ Partial Public Class MainForm
         ' "FavoriteStation7 == 79".
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 79" Then
             If System.IO.File.Exists("Radio Stations/RadioStream79.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream79.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream79.msf", System.Text.Encoding.UTF8)
                 Dim rt79 As New RichTextBox
-                rt79.Text = DirectoryScan
+                rt79.Text = streamText
                 If rt79.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt79.Lines(0).ToString
                 Label12.Text = rt79.Lines(1).ToString
                 Label17.Text = rt79.Lines(2).ToString
@@ -1470,9 +1470,9 @@ Partial Public Class MainForm
         ' it was before the click.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 80" Then
             If System.IO.File.Exists("Radio Stations/RadioStream80.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream80.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream80.msf", System.Text.Encoding.UTF8)
                 Dim rt80 As New RichTextBox
-                rt80.Text = DirectoryScan
+                rt80.Text = streamText
                 If rt80.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt80.Lines(0).ToString
                 Label12.Text = rt80.Lines(1).ToString
                 Label17.Text = rt80.Lines(2).ToString
@@ -1488,9 +1488,9 @@ Partial Public Class MainForm
         ' file throws part-way through the label updates.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 81" Then
             If System.IO.File.Exists("Radio Stations/RadioStream81.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream81.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream81.msf", System.Text.Encoding.UTF8)
                 Dim rt81 As New RichTextBox
-                rt81.Text = DirectoryScan
+                rt81.Text = streamText
                 If rt81.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt81.Lines(0).ToString
                 Label12.Text = rt81.Lines(1).ToString
                 Label17.Text = rt81.Lines(2).ToString
@@ -1506,9 +1506,9 @@ Partial Public Class MainForm
         ' afresh.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 82" Then
             If System.IO.File.Exists("Radio Stations/RadioStream82.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream82.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream82.msf", System.Text.Encoding.UTF8)
                 Dim rt82 As New RichTextBox
-                rt82.Text = DirectoryScan
+                rt82.Text = streamText
                 If rt82.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt82.Lines(0).ToString
                 Label12.Text = rt82.Lines(1).ToString
                 Label17.Text = rt82.Lines(2).ToString
@@ -1524,9 +1524,9 @@ Partial Public Class MainForm
         ' does not select this file.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 83" Then
             If System.IO.File.Exists("Radio Stations/RadioStream83.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream83.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream83.msf", System.Text.Encoding.UTF8)
                 Dim rt83 As New RichTextBox
-                rt83.Text = DirectoryScan
+                rt83.Text = streamText
                 If rt83.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt83.Lines(0).ToString
                 Label12.Text = rt83.Lines(1).ToString
                 Label17.Text = rt83.Lines(2).ToString
@@ -1542,9 +1542,9 @@ Partial Public Class MainForm
         ' "FavoriteStation7 == 84".
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 84" Then
             If System.IO.File.Exists("Radio Stations/RadioStream84.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream84.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream84.msf", System.Text.Encoding.UTF8)
                 Dim rt84 As New RichTextBox
-                rt84.Text = DirectoryScan
+                rt84.Text = streamText
                 If rt84.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt84.Lines(0).ToString
                 Label12.Text = rt84.Lines(1).ToString
                 Label17.Text = rt84.Lines(2).ToString
@@ -1560,9 +1560,9 @@ Partial Public Class MainForm
         ' it was before the click.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 85" Then
             If System.IO.File.Exists("Radio Stations/RadioStream85.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream85.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream85.msf", System.Text.Encoding.UTF8)
                 Dim rt85 As New RichTextBox
-                rt85.Text = DirectoryScan
+                rt85.Text = streamText
                 If rt85.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt85.Lines(0).ToString
                 Label12.Text = rt85.Lines(1).ToString
                 Label17.Text = rt85.Lines(2).ToString
@@ -1578,9 +1578,9 @@ Partial Public Class MainForm
         ' file throws part-way through the label updates.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 86" Then
             If System.IO.File.Exists("Radio Stations/RadioStream86.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream86.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream86.msf", System.Text.Encoding.UTF8)
                 Dim rt86 As New RichTextBox
-                rt86.Text = DirectoryScan
+                rt86.Text = streamText
                 If rt86.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt86.Lines(0).ToString
                 Label12.Text = rt86.Lines(1).ToString
                 Label17.Text = rt86.Lines(2).ToString
@@ -1596,9 +1596,9 @@ Partial Public Class MainForm
         ' afresh.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 87" Then
             If System.IO.File.Exists("Radio Stations/RadioStream87.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream87.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream87.msf", System.Text.Encoding.UTF8)
                 Dim rt87 As New RichTextBox
-                rt87.Text = DirectoryScan
+                rt87.Text = streamText
                 If rt87.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt87.Lines(0).ToString
                 Label12.Text = rt87.Lines(1).ToString
                 Label17.Text = rt87.Lines(2).ToString
@@ -1614,9 +1614,9 @@ Partial Public Class MainForm
         ' does not select this file.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 88" Then
             If System.IO.File.Exists("Radio Stations/RadioStream88.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream88.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream88.msf", System.Text.Encoding.UTF8)
                 Dim rt88 As New RichTextBox
-                rt88.Text = DirectoryScan
+                rt88.Text = streamText
                 If rt88.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt88.Lines(0).ToString
                 Label12.Text = rt88.Lines(1).ToString
                 Label17.Text = rt88.Lines(2).ToString
@@ -1632,9 +1632,9 @@ Partial Public Class MainForm
         ' "FavoriteStation7 == 89".
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 89" Then
             If System.IO.File.Exists("Radio Stations/RadioStream89.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream89.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream89.msf", System.Text.Encoding.UTF8)
                 Dim rt89 As New RichTextBox
-                rt89.Text = DirectoryScan
+                rt89.Text = streamText
                 If rt89.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt89.Lines(0).ToString
                 Label12.Text = rt89.Lines(1).ToString
                 Label17.Text = rt89.Lines(2).ToString
@@ -1650,9 +1650,9 @@ Partial Public Class MainForm
         ' it was before the click.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 90" Then
             If System.IO.File.Exists("Radio Stations/RadioStream90.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream90.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream90.msf", System.Text.Encoding.UTF8)
                 Dim rt90 As New RichTextBox
-                rt90.Text = DirectoryScan
+                rt90.Text = streamText
                 If rt90.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt90.Lines(0).ToString
                 Label12.Text = rt90.Lines(1).ToString
                 Label17.Text = rt90.Lines(2).ToString
@@ -1668,9 +1668,9 @@ Partial Public Class MainForm
         ' file throws part-way through the label updates.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 91" Then
             If System.IO.File.Exists("Radio Stations/RadioStream91.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream91.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream91.msf", System.Text.Encoding.UTF8)
                 Dim rt91 As New RichTextBox
-                rt91.Text = DirectoryScan
+                rt91.Text = streamText
                 If rt91.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt91.Lines(0).ToString
                 Label12.Text = rt91.Lines(1).ToString
                 Label17.Text = rt91.Lines(2).ToString
@@ -1686,9 +1686,9 @@ Partial Public Class MainForm
         ' afresh.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 92" Then
             If System.IO.File.Exists("Radio Stations/RadioStream92.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream92.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream92.msf", System.Text.Encoding.UTF8)
                 Dim rt92 As New RichTextBox
-                rt92.Text = DirectoryScan
+                rt92.Text = streamText
                 If rt92.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt92.Lines(0).ToString
                 Label12.Text = rt92.Lines(1).ToString
                 Label17.Text = rt92.Lines(2).ToString
@@ -1704,9 +1704,9 @@ Partial Public Class MainForm
         ' does not select this file.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 93" Then
             If System.IO.File.Exists("Radio Stations/RadioStream93.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream93.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream93.msf", System.Text.Encoding.UTF8)
                 Dim rt93 As New RichTextBox
-                rt93.Text = DirectoryScan
+                rt93.Text = streamText
                 If rt93.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt93.Lines(0).ToString
                 Label12.Text = rt93.Lines(1).ToString
                 Label17.Text = rt93.Lines(2).ToString
@@ -1722,9 +1722,9 @@ Partial Public Class MainForm
         ' "FavoriteStation7 == 94".
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 94" Then
             If System.IO.File.Exists("Radio Stations/RadioStream94.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream94.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream94.msf", System.Text.Encoding.UTF8)
                 Dim rt94 As New RichTextBox
-                rt94.Text = DirectoryScan
+                rt94.Text = streamText
                 If rt94.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt94.Lines(0).ToString
                 Label12.Text = rt94.Lines(1).ToString
                 Label17.Text = rt94.Lines(2).ToString
@@ -1740,9 +1740,9 @@ Partial Public Class MainForm
         ' it was before the click.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 95" Then
             If System.IO.File.Exists("Radio Stations/RadioStream95.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream95.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream95.msf", System.Text.Encoding.UTF8)
                 Dim rt95 As New RichTextBox
-                rt95.Text = DirectoryScan
+                rt95.Text = streamText
                 If rt95.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt95.Lines(0).ToString
                 Label12.Text = rt95.Lines(1).ToString
                 Label17.Text = rt95.Lines(2).ToString
@@ -1758,9 +1758,9 @@ Partial Public Class MainForm
         ' file throws part-way through the label updates.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 96" Then
             If System.IO.File.Exists("Radio Stations/RadioStream96.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream96.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream96.msf", System.Text.Encoding.UTF8)
                 Dim rt96 As New RichTextBox
-                rt96.Text = DirectoryScan
+                rt96.Text = streamText
                 If rt96.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt96.Lines(0).ToString
                 Label12.Text = rt96.Lines(1).ToString
                 Label17.Text = rt96.Lines(2).ToString
@@ -1776,9 +1776,9 @@ Partial Public Class MainForm
         ' afresh.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 97" Then
             If System.IO.File.Exists("Radio Stations/RadioStream97.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream97.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream97.msf", System.Text.Encoding.UTF8)
                 Dim rt97 As New RichTextBox
-                rt97.Text = DirectoryScan
+                rt97.Text = streamText
                 If rt97.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt97.Lines(0).ToString
                 Label12.Text = rt97.Lines(1).ToString
                 Label17.Text = rt97.Lines(2).ToString
@@ -1794,9 +1794,9 @@ Partial Public Class MainForm
         ' does not select this file.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 98" Then
             If System.IO.File.Exists("Radio Stations/RadioStream98.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream98.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream98.msf", System.Text.Encoding.UTF8)
                 Dim rt98 As New RichTextBox
-                rt98.Text = DirectoryScan
+                rt98.Text = streamText
                 If rt98.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt98.Lines(0).ToString
                 Label12.Text = rt98.Lines(1).ToString
                 Label17.Text = rt98.Lines(2).ToString
@@ -1812,9 +1812,9 @@ Partial Public Class MainForm
         ' "FavoriteStation7 == 99".
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 99" Then
             If System.IO.File.Exists("Radio Stations/RadioStream99.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream99.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream99.msf", System.Text.Encoding.UTF8)
                 Dim rt99 As New RichTextBox
-                rt99.Text = DirectoryScan
+                rt99.Text = streamText
                 If rt99.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt99.Lines(0).ToString
                 Label12.Text = rt99.Lines(1).ToString
                 Label17.Text = rt99.Lines(2).ToString
@@ -1830,9 +1830,9 @@ Partial Public Class MainForm
         ' as it was before the click.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 100" Then
             If System.IO.File.Exists("Radio Stations/RadioStream100.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream100.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream100.msf", System.Text.Encoding.UTF8)
                 Dim rt100 As New RichTextBox
-                rt100.Text = DirectoryScan
+                rt100.Text = streamText
                 If rt100.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt100.Lines(0).ToString
                 Label12.Text = rt100.Lines(1).ToString
                 Label17.Text = rt100.Lines(2).ToString
@@ -1848,9 +1848,9 @@ Partial Public Class MainForm
         ' file throws part-way through the label updates.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 101" Then
             If System.IO.File.Exists("Radio Stations/RadioStream101.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream101.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream101.msf", System.Text.Encoding.UTF8)
                 Dim rt101 As New RichTextBox
-                rt101.Text = DirectoryScan
+                rt101.Text = streamText
                 If rt101.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt101.Lines(0).ToString
                 Label12.Text = rt101.Lines(1).ToString
                 Label17.Text = rt101.Lines(2).ToString
@@ -1866,9 +1866,9 @@ Partial Public Class MainForm
         ' line afresh.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 102" Then
             If System.IO.File.Exists("Radio Stations/RadioStream102.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream102.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream102.msf", System.Text.Encoding.UTF8)
                 Dim rt102 As New RichTextBox
-                rt102.Text = DirectoryScan
+                rt102.Text = streamText
                 If rt102.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt102.Lines(0).ToString
                 Label12.Text = rt102.Lines(1).ToString
                 Label17.Text = rt102.Lines(2).ToString
@@ -1884,9 +1884,9 @@ Partial Public Class MainForm
         ' space, does not select this file.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 103" Then
             If System.IO.File.Exists("Radio Stations/RadioStream103.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream103.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream103.msf", System.Text.Encoding.UTF8)
                 Dim rt103 As New RichTextBox
-                rt103.Text = DirectoryScan
+                rt103.Text = streamText
                 If rt103.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt103.Lines(0).ToString
                 Label12.Text = rt103.Lines(1).ToString
                 Label17.Text = rt103.Lines(2).ToString
@@ -1902,9 +1902,9 @@ Partial Public Class MainForm
         ' "FavoriteStation7 == 104".
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 104" Then
             If System.IO.File.Exists("Radio Stations/RadioStream104.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream104.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream104.msf", System.Text.Encoding.UTF8)
                 Dim rt104 As New RichTextBox
-                rt104.Text = DirectoryScan
+                rt104.Text = streamText
                 If rt104.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt104.Lines(0).ToString
                 Label12.Text = rt104.Lines(1).ToString
                 Label17.Text = rt104.Lines(2).ToString
@@ -1920,9 +1920,9 @@ Partial Public Class MainForm
         ' as it was before the click.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 105" Then
             If System.IO.File.Exists("Radio Stations/RadioStream105.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream105.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream105.msf", System.Text.Encoding.UTF8)
                 Dim rt105 As New RichTextBox
-                rt105.Text = DirectoryScan
+                rt105.Text = streamText
                 If rt105.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt105.Lines(0).ToString
                 Label12.Text = rt105.Lines(1).ToString
                 Label17.Text = rt105.Lines(2).ToString
@@ -1938,9 +1938,9 @@ Partial Public Class MainForm
         ' file throws part-way through the label updates.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 106" Then
             If System.IO.File.Exists("Radio Stations/RadioStream106.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream106.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream106.msf", System.Text.Encoding.UTF8)
                 Dim rt106 As New RichTextBox
-                rt106.Text = DirectoryScan
+                rt106.Text = streamText
                 If rt106.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt106.Lines(0).ToString
                 Label12.Text = rt106.Lines(1).ToString
                 Label17.Text = rt106.Lines(2).ToString
@@ -1956,9 +1956,9 @@ Partial Public Class MainForm
         ' line afresh.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 107" Then
             If System.IO.File.Exists("Radio Stations/RadioStream107.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream107.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream107.msf", System.Text.Encoding.UTF8)
                 Dim rt107 As New RichTextBox
-                rt107.Text = DirectoryScan
+                rt107.Text = streamText
                 If rt107.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt107.Lines(0).ToString
                 Label12.Text = rt107.Lines(1).ToString
                 Label17.Text = rt107.Lines(2).ToString
@@ -1974,9 +1974,9 @@ Partial Public Class MainForm
         ' space, does not select this file.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 108" Then
             If System.IO.File.Exists("Radio Stations/RadioStream108.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream108.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream108.msf", System.Text.Encoding.UTF8)
                 Dim rt108 As New RichTextBox
-                rt108.Text = DirectoryScan
+                rt108.Text = streamText
                 If rt108.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt108.Lines(0).ToString
                 Label12.Text = rt108.Lines(1).ToString
                 Label17.Text = rt108.Lines(2).ToString
@@ -1992,9 +1992,9 @@ Partial Public Class MainForm
         ' "FavoriteStation7 == 109".
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 109" Then
             If System.IO.File.Exists("Radio Stations/RadioStream109.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream109.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream109.msf", System.Text.Encoding.UTF8)
                 Dim rt109 As New RichTextBox
-                rt109.Text = DirectoryScan
+                rt109.Text = streamText
                 If rt109.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt109.Lines(0).ToString
                 Label12.Text = rt109.Lines(1).ToString
                 Label17.Text = rt109.Lines(2).ToString
@@ -2010,9 +2010,9 @@ Partial Public Class MainForm
         ' as it was before the click.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 110" Then
             If System.IO.File.Exists("Radio Stations/RadioStream110.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream110.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream110.msf", System.Text.Encoding.UTF8)
                 Dim rt110 As New RichTextBox
-                rt110.Text = DirectoryScan
+                rt110.Text = streamText
                 If rt110.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt110.Lines(0).ToString
                 Label12.Text = rt110.Lines(1).ToString
                 Label17.Text = rt110.Lines(2).ToString
@@ -2028,9 +2028,9 @@ Partial Public Class MainForm
         ' file throws part-way through the label updates.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 111" Then
             If System.IO.File.Exists("Radio Stations/RadioStream111.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream111.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream111.msf", System.Text.Encoding.UTF8)
                 Dim rt111 As New RichTextBox
-                rt111.Text = DirectoryScan
+                rt111.Text = streamText
                 If rt111.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt111.Lines(0).ToString
                 Label12.Text = rt111.Lines(1).ToString
                 Label17.Text = rt111.Lines(2).ToString
@@ -2046,9 +2046,9 @@ Partial Public Class MainForm
         ' line afresh.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 112" Then
             If System.IO.File.Exists("Radio Stations/RadioStream112.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream112.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream112.msf", System.Text.Encoding.UTF8)
                 Dim rt112 As New RichTextBox
-                rt112.Text = DirectoryScan
+                rt112.Text = streamText
                 If rt112.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt112.Lines(0).ToString
                 Label12.Text = rt112.Lines(1).ToString
                 Label17.Text = rt112.Lines(2).ToString
@@ -2064,9 +2064,9 @@ Partial Public Class MainForm
         ' space, does not select this file.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 113" Then
             If System.IO.File.Exists("Radio Stations/RadioStream113.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream113.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream113.msf", System.Text.Encoding.UTF8)
                 Dim rt113 As New RichTextBox
-                rt113.Text = DirectoryScan
+                rt113.Text = streamText
                 If rt113.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt113.Lines(0).ToString
                 Label12.Text = rt113.Lines(1).ToString
                 Label17.Text = rt113.Lines(2).ToString
@@ -2082,9 +2082,9 @@ Partial Public Class MainForm
         ' "FavoriteStation7 == 114".
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 114" Then
             If System.IO.File.Exists("Radio Stations/RadioStream114.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream114.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream114.msf", System.Text.Encoding.UTF8)
                 Dim rt114 As New RichTextBox
-                rt114.Text = DirectoryScan
+                rt114.Text = streamText
                 If rt114.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt114.Lines(0).ToString
                 Label12.Text = rt114.Lines(1).ToString
                 Label17.Text = rt114.Lines(2).ToString
@@ -2100,9 +2100,9 @@ Partial Public Class MainForm
         ' as it was before the click.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 115" Then
             If System.IO.File.Exists("Radio Stations/RadioStream115.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream115.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream115.msf", System.Text.Encoding.UTF8)
                 Dim rt115 As New RichTextBox
-                rt115.Text = DirectoryScan
+                rt115.Text = streamText
                 If rt115.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt115.Lines(0).ToString
                 Label12.Text = rt115.Lines(1).ToString
                 Label17.Text = rt115.Lines(2).ToString
@@ -2118,9 +2118,9 @@ Partial Public Class MainForm
         ' file throws part-way through the label updates.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 116" Then
             If System.IO.File.Exists("Radio Stations/RadioStream116.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream116.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream116.msf", System.Text.Encoding.UTF8)
                 Dim rt116 As New RichTextBox
-                rt116.Text = DirectoryScan
+                rt116.Text = streamText
                 If rt116.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt116.Lines(0).ToString
                 Label12.Text = rt116.Lines(1).ToString
                 Label17.Text = rt116.Lines(2).ToString
@@ -2136,9 +2136,9 @@ Partial Public Class MainForm
         ' line afresh.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 117" Then
             If System.IO.File.Exists("Radio Stations/RadioStream117.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream117.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream117.msf", System.Text.Encoding.UTF8)
                 Dim rt117 As New RichTextBox
-                rt117.Text = DirectoryScan
+                rt117.Text = streamText
                 If rt117.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt117.Lines(0).ToString
                 Label12.Text = rt117.Lines(1).ToString
                 Label17.Text = rt117.Lines(2).ToString
@@ -2154,9 +2154,9 @@ Partial Public Class MainForm
         ' space, does not select this file.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 118" Then
             If System.IO.File.Exists("Radio Stations/RadioStream118.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream118.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream118.msf", System.Text.Encoding.UTF8)
                 Dim rt118 As New RichTextBox
-                rt118.Text = DirectoryScan
+                rt118.Text = streamText
                 If rt118.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt118.Lines(0).ToString
                 Label12.Text = rt118.Lines(1).ToString
                 Label17.Text = rt118.Lines(2).ToString
@@ -2172,9 +2172,9 @@ Partial Public Class MainForm
         ' "FavoriteStation7 == 119".
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 119" Then
             If System.IO.File.Exists("Radio Stations/RadioStream119.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream119.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream119.msf", System.Text.Encoding.UTF8)
                 Dim rt119 As New RichTextBox
-                rt119.Text = DirectoryScan
+                rt119.Text = streamText
                 If rt119.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt119.Lines(0).ToString
                 Label12.Text = rt119.Lines(1).ToString
                 Label17.Text = rt119.Lines(2).ToString
@@ -2190,9 +2190,9 @@ Partial Public Class MainForm
         ' as it was before the click.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 120" Then
             If System.IO.File.Exists("Radio Stations/RadioStream120.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream120.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream120.msf", System.Text.Encoding.UTF8)
                 Dim rt120 As New RichTextBox
-                rt120.Text = DirectoryScan
+                rt120.Text = streamText
                 If rt120.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt120.Lines(0).ToString
                 Label12.Text = rt120.Lines(1).ToString
                 Label17.Text = rt120.Lines(2).ToString
@@ -2208,9 +2208,9 @@ Partial Public Class MainForm
         ' file throws part-way through the label updates.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 121" Then
             If System.IO.File.Exists("Radio Stations/RadioStream121.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream121.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream121.msf", System.Text.Encoding.UTF8)
                 Dim rt121 As New RichTextBox
-                rt121.Text = DirectoryScan
+                rt121.Text = streamText
                 If rt121.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt121.Lines(0).ToString
                 Label12.Text = rt121.Lines(1).ToString
                 Label17.Text = rt121.Lines(2).ToString
@@ -2226,9 +2226,9 @@ Partial Public Class MainForm
         ' line afresh.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 122" Then
             If System.IO.File.Exists("Radio Stations/RadioStream122.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream122.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream122.msf", System.Text.Encoding.UTF8)
                 Dim rt122 As New RichTextBox
-                rt122.Text = DirectoryScan
+                rt122.Text = streamText
                 If rt122.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt122.Lines(0).ToString
                 Label12.Text = rt122.Lines(1).ToString
                 Label17.Text = rt122.Lines(2).ToString
@@ -2244,9 +2244,9 @@ Partial Public Class MainForm
         ' space, does not select this file.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 123" Then
             If System.IO.File.Exists("Radio Stations/RadioStream123.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream123.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream123.msf", System.Text.Encoding.UTF8)
                 Dim rt123 As New RichTextBox
-                rt123.Text = DirectoryScan
+                rt123.Text = streamText
                 If rt123.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt123.Lines(0).ToString
                 Label12.Text = rt123.Lines(1).ToString
                 Label17.Text = rt123.Lines(2).ToString
@@ -2262,9 +2262,9 @@ Partial Public Class MainForm
         ' "FavoriteStation7 == 124".
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 124" Then
             If System.IO.File.Exists("Radio Stations/RadioStream124.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream124.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream124.msf", System.Text.Encoding.UTF8)
                 Dim rt124 As New RichTextBox
-                rt124.Text = DirectoryScan
+                rt124.Text = streamText
                 If rt124.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt124.Lines(0).ToString
                 Label12.Text = rt124.Lines(1).ToString
                 Label17.Text = rt124.Lines(2).ToString
@@ -2280,9 +2280,9 @@ Partial Public Class MainForm
         ' as it was before the click.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 125" Then
             If System.IO.File.Exists("Radio Stations/RadioStream125.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream125.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream125.msf", System.Text.Encoding.UTF8)
                 Dim rt125 As New RichTextBox
-                rt125.Text = DirectoryScan
+                rt125.Text = streamText
                 If rt125.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt125.Lines(0).ToString
                 Label12.Text = rt125.Lines(1).ToString
                 Label17.Text = rt125.Lines(2).ToString
@@ -2298,9 +2298,9 @@ Partial Public Class MainForm
         ' file throws part-way through the label updates.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 126" Then
             If System.IO.File.Exists("Radio Stations/RadioStream126.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream126.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream126.msf", System.Text.Encoding.UTF8)
                 Dim rt126 As New RichTextBox
-                rt126.Text = DirectoryScan
+                rt126.Text = streamText
                 If rt126.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt126.Lines(0).ToString
                 Label12.Text = rt126.Lines(1).ToString
                 Label17.Text = rt126.Lines(2).ToString
@@ -2316,9 +2316,9 @@ Partial Public Class MainForm
         ' line afresh.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 127" Then
             If System.IO.File.Exists("Radio Stations/RadioStream127.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream127.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream127.msf", System.Text.Encoding.UTF8)
                 Dim rt127 As New RichTextBox
-                rt127.Text = DirectoryScan
+                rt127.Text = streamText
                 If rt127.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt127.Lines(0).ToString
                 Label12.Text = rt127.Lines(1).ToString
                 Label17.Text = rt127.Lines(2).ToString
@@ -2334,9 +2334,9 @@ Partial Public Class MainForm
         ' space, does not select this file.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 128" Then
             If System.IO.File.Exists("Radio Stations/RadioStream128.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream128.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream128.msf", System.Text.Encoding.UTF8)
                 Dim rt128 As New RichTextBox
-                rt128.Text = DirectoryScan
+                rt128.Text = streamText
                 If rt128.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt128.Lines(0).ToString
                 Label12.Text = rt128.Lines(1).ToString
                 Label17.Text = rt128.Lines(2).ToString
@@ -2352,9 +2352,9 @@ Partial Public Class MainForm
         ' "FavoriteStation7 == 129".
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 129" Then
             If System.IO.File.Exists("Radio Stations/RadioStream129.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream129.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream129.msf", System.Text.Encoding.UTF8)
                 Dim rt129 As New RichTextBox
-                rt129.Text = DirectoryScan
+                rt129.Text = streamText
                 If rt129.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt129.Lines(0).ToString
                 Label12.Text = rt129.Lines(1).ToString
                 Label17.Text = rt129.Lines(2).ToString
@@ -2370,9 +2370,9 @@ Partial Public Class MainForm
         ' as it was before the click.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 130" Then
             If System.IO.File.Exists("Radio Stations/RadioStream130.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream130.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream130.msf", System.Text.Encoding.UTF8)
                 Dim rt130 As New RichTextBox
-                rt130.Text = DirectoryScan
+                rt130.Text = streamText
                 If rt130.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt130.Lines(0).ToString
                 Label12.Text = rt130.Lines(1).ToString
                 Label17.Text = rt130.Lines(2).ToString
@@ -2388,9 +2388,9 @@ Partial Public Class MainForm
         ' file throws part-way through the label updates.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 131" Then
             If System.IO.File.Exists("Radio Stations/RadioStream131.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream131.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream131.msf", System.Text.Encoding.UTF8)
                 Dim rt131 As New RichTextBox
-                rt131.Text = DirectoryScan
+                rt131.Text = streamText
                 If rt131.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt131.Lines(0).ToString
                 Label12.Text = rt131.Lines(1).ToString
                 Label17.Text = rt131.Lines(2).ToString
@@ -2406,9 +2406,9 @@ Partial Public Class MainForm
         ' line afresh.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 132" Then
             If System.IO.File.Exists("Radio Stations/RadioStream132.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream132.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream132.msf", System.Text.Encoding.UTF8)
                 Dim rt132 As New RichTextBox
-                rt132.Text = DirectoryScan
+                rt132.Text = streamText
                 If rt132.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt132.Lines(0).ToString
                 Label12.Text = rt132.Lines(1).ToString
                 Label17.Text = rt132.Lines(2).ToString
@@ -2424,9 +2424,9 @@ Partial Public Class MainForm
         ' space, does not select this file.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 133" Then
             If System.IO.File.Exists("Radio Stations/RadioStream133.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream133.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream133.msf", System.Text.Encoding.UTF8)
                 Dim rt133 As New RichTextBox
-                rt133.Text = DirectoryScan
+                rt133.Text = streamText
                 If rt133.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt133.Lines(0).ToString
                 Label12.Text = rt133.Lines(1).ToString
                 Label17.Text = rt133.Lines(2).ToString
@@ -2442,9 +2442,9 @@ Partial Public Class MainForm
         ' "FavoriteStation7 == 134".
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 134" Then
             If System.IO.File.Exists("Radio Stations/RadioStream134.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream134.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream134.msf", System.Text.Encoding.UTF8)
                 Dim rt134 As New RichTextBox
-                rt134.Text = DirectoryScan
+                rt134.Text = streamText
                 If rt134.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt134.Lines(0).ToString
                 Label12.Text = rt134.Lines(1).ToString
                 Label17.Text = rt134.Lines(2).ToString
@@ -2460,9 +2460,9 @@ Partial Public Class MainForm
         ' as it was before the click.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 135" Then
             If System.IO.File.Exists("Radio Stations/RadioStream135.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream135.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream135.msf", System.Text.Encoding.UTF8)
                 Dim rt135 As New RichTextBox
-                rt135.Text = DirectoryScan
+                rt135.Text = streamText
                 If rt135.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt135.Lines(0).ToString
                 Label12.Text = rt135.Lines(1).ToString
                 Label17.Text = rt135.Lines(2).ToString
@@ -2478,9 +2478,9 @@ Partial Public Class MainForm
         ' file throws part-way through the label updates.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 136" Then
             If System.IO.File.Exists("Radio Stations/RadioStream136.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream136.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream136.msf", System.Text.Encoding.UTF8)
                 Dim rt136 As New RichTextBox
-                rt136.Text = DirectoryScan
+                rt136.Text = streamText
                 If rt136.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt136.Lines(0).ToString
                 Label12.Text = rt136.Lines(1).ToString
                 Label17.Text = rt136.Lines(2).ToString
@@ -2496,9 +2496,9 @@ Partial Public Class MainForm
         ' line afresh.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 137" Then
             If System.IO.File.Exists("Radio Stations/RadioStream137.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream137.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream137.msf", System.Text.Encoding.UTF8)
                 Dim rt137 As New RichTextBox
-                rt137.Text = DirectoryScan
+                rt137.Text = streamText
                 If rt137.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt137.Lines(0).ToString
                 Label12.Text = rt137.Lines(1).ToString
                 Label17.Text = rt137.Lines(2).ToString
@@ -2514,9 +2514,9 @@ Partial Public Class MainForm
         ' nothing, although Button20 has already been clicked at the top.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 138" Then
             If System.IO.File.Exists("Radio Stations/RadioStream138.msf") Then
-                Dim DirectoryScan As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream138.msf", System.Text.Encoding.UTF8)
+                Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream138.msf", System.Text.Encoding.UTF8)
                 Dim rt138 As New RichTextBox
-                rt138.Text = DirectoryScan
+                rt138.Text = streamText
                 If rt138.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt138.Lines(0).ToString
                 Label12.Text = rt138.Lines(1).ToString
                 Label17.Text = rt138.Lines(2).ToString
