@@ -29,35 +29,35 @@ Partial Public Class MainForm
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream1.msf", System.Text.Encoding.UTF8)
                 ' This RichTextBox is not added to any form. It is used only to split the file
                 ' text into the Lines array.
-                Dim RichTextBox2 As New RichTextBox
-                ' From here on, RichTextBox2.Lines holds one entry per line of the file. An empty
+                Dim streamLines As New RichTextBox
+                ' From here on, streamLines.Lines holds one entry per line of the file. An empty
                 ' file gives a zero-length array, so the Lines(0) read below throws
                 ' IndexOutOfRangeException.
-                RichTextBox2.Text = mystring
+                streamLines.Text = mystring
                 ' File layout by zero-based index: 0 goes to Label2; 1 to 6 go to Label12,
                 ' Label17, Label11, Label19, Label7 and Label21 in that order; 7 is not read here;
                 ' 8 is passed to Navigate. A file therefore needs at least nine lines. Only a
                 ' truly empty first line gets the fallback text; a line of spaces is shown as it
                 ' stands.
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
                 ' Labels are set one at a time, so a short file leaves a partial update. A
                 ' five-line file changes Label2, Label12, Label17, Label11 and Label19, then
                 ' Lines(5) throws. Label7 and Label21 keep their previous text, the stream is
                 ' unchanged and the favourites list stays shown.
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
                 ' Index 8 is the ninth line of the file; index 7 is skipped. The address goes to
                 ' WebBrowser1 on decoder, so the stream starts in that window, not this one. An
                 ' eight-line file throws here after all seven labels have already been updated.
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 ' Hiding comes last, so the list stays open if any step above throws. It is hidden
                 ' only after the address has been handed to Navigate.
                 Favorites.Hide()
@@ -68,20 +68,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 2") Then
             If (IO.file.Exists("Radio Stations/RadioStream2.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream2.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -90,20 +90,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 3") Then
             If (IO.file.Exists("Radio Stations/RadioStream3.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream3.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -112,20 +112,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 4") Then
             If (IO.file.Exists("Radio Stations/RadioStream4.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream4.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -134,20 +134,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 5") Then
             If (IO.file.Exists("Radio Stations/RadioStream5.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream5.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -156,20 +156,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 6") Then
             If (IO.file.Exists("Radio Stations/RadioStream6.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream6.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -178,20 +178,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 7") Then
             If (IO.file.Exists("Radio Stations/RadioStream7.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream7.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -200,20 +200,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 8") Then
             If (IO.file.Exists("Radio Stations/RadioStream8.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream8.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -222,20 +222,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 9") Then
             If (IO.file.Exists("Radio Stations/RadioStream9.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream9.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -244,20 +244,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 10") Then
             If (IO.file.Exists("Radio Stations/RadioStream10.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream10.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -266,20 +266,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 11") Then
             If (IO.file.Exists("Radio Stations/RadioStream11.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream11.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -288,20 +288,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 12") Then
             If (IO.file.Exists("Radio Stations/RadioStream12.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream12.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -310,20 +310,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 13") Then
             If (IO.file.Exists("Radio Stations/RadioStream13.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream13.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -332,20 +332,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 14") Then
             If (IO.file.Exists("Radio Stations/RadioStream14.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream14.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -354,20 +354,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 15") Then
             If (IO.file.Exists("Radio Stations/RadioStream15.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream15.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -376,20 +376,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 16") Then
             If (IO.file.Exists("Radio Stations/RadioStream16.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream16.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -398,20 +398,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 17") Then
             If (IO.file.Exists("Radio Stations/RadioStream17.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream17.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -420,20 +420,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 18") Then
             If (IO.file.Exists("Radio Stations/RadioStream18.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream18.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -442,20 +442,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 19") Then
             If (IO.file.Exists("Radio Stations/RadioStream19.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream19.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -464,20 +464,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 20") Then
             If (IO.file.Exists("Radio Stations/RadioStream20.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream20.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -486,20 +486,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 21") Then
             If (IO.file.Exists("Radio Stations/RadioStream21.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream21.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -508,20 +508,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 22") Then
             If (IO.file.Exists("Radio Stations/RadioStream22.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream22.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -530,20 +530,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 23") Then
             If (IO.file.Exists("Radio Stations/RadioStream23.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream23.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -552,20 +552,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 24") Then
             If (IO.file.Exists("Radio Stations/RadioStream24.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream24.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -574,20 +574,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 25") Then
             If (IO.file.Exists("Radio Stations/RadioStream25.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream25.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -596,20 +596,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 26") Then
             If (IO.file.Exists("Radio Stations/RadioStream26.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream26.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -618,20 +618,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 27") Then
             If (IO.file.Exists("Radio Stations/RadioStream27.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream27.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -640,20 +640,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 28") Then
             If (IO.file.Exists("Radio Stations/RadioStream28.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream28.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -662,20 +662,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 29") Then
             If (IO.file.Exists("Radio Stations/RadioStream29.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream29.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -684,20 +684,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 30") Then
             If (IO.file.Exists("Radio Stations/RadioStream30.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream30.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -706,20 +706,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 31") Then
             If (IO.file.Exists("Radio Stations/RadioStream31.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream31.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -728,20 +728,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 32") Then
             If (IO.file.Exists("Radio Stations/RadioStream32.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream32.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -750,20 +750,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 33") Then
             If (IO.file.Exists("Radio Stations/RadioStream33.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream33.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -772,20 +772,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 34") Then
             If (IO.file.Exists("Radio Stations/RadioStream34.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream34.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -794,20 +794,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 35") Then
             If (IO.file.Exists("Radio Stations/RadioStream35.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream35.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -816,20 +816,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 36") Then
             If (IO.file.Exists("Radio Stations/RadioStream36.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream36.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -838,20 +838,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 37") Then
             If (IO.file.Exists("Radio Stations/RadioStream37.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream37.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -860,20 +860,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 38") Then
             If (IO.file.Exists("Radio Stations/RadioStream38.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream38.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -882,20 +882,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 39") Then
             If (IO.file.Exists("Radio Stations/RadioStream39.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream39.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -904,20 +904,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 40") Then
             If (IO.file.Exists("Radio Stations/RadioStream40.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream40.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -926,20 +926,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 41") Then
             If (IO.file.Exists("Radio Stations/RadioStream41.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream41.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -948,20 +948,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 42") Then
             If (IO.file.Exists("Radio Stations/RadioStream42.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream42.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -970,20 +970,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 43") Then
             If (IO.file.Exists("Radio Stations/RadioStream43.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream43.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -992,20 +992,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 44") Then
             If (IO.file.Exists("Radio Stations/RadioStream44.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream44.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -1014,20 +1014,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 45") Then
             If (IO.file.Exists("Radio Stations/RadioStream45.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream45.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -1036,20 +1036,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 46") Then
             If (IO.file.Exists("Radio Stations/RadioStream46.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream46.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -1057,20 +1057,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 47") Then
             If (IO.file.Exists("Radio Stations/RadioStream47.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream47.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -1079,20 +1079,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 48") Then
             If (IO.file.Exists("Radio Stations/RadioStream48.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream48.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -1101,20 +1101,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 49") Then
             If (IO.file.Exists("Radio Stations/RadioStream49.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream49.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -1123,20 +1123,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 50") Then
             If (IO.file.Exists("Radio Stations/RadioStream50.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream50.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -1145,20 +1145,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 51") Then
             If (IO.file.Exists("Radio Stations/RadioStream51.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream51.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -1167,20 +1167,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 52") Then
             If (IO.file.Exists("Radio Stations/RadioStream52.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream52.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -1189,20 +1189,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 53") Then
             If (IO.file.Exists("Radio Stations/RadioStream53.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream53.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -1211,20 +1211,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 54") Then
             If (IO.file.Exists("Radio Stations/RadioStream54.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream54.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -1233,20 +1233,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 55") Then
             If (IO.file.Exists("Radio Stations/RadioStream55.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream55.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -1255,20 +1255,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 56") Then
             If (IO.file.Exists("Radio Stations/RadioStream56.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream56.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -1277,20 +1277,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 57") Then
             If (IO.file.Exists("Radio Stations/RadioStream57.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream57.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -1299,20 +1299,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 58") Then
             If (IO.file.Exists("Radio Stations/RadioStream58.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream58.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -1321,20 +1321,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 59") Then
             If (IO.file.Exists("Radio Stations/RadioStream59.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream59.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -1343,20 +1343,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 60") Then
             If (IO.file.Exists("Radio Stations/RadioStream60.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream60.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -1365,20 +1365,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 61") Then
             If (IO.file.Exists("Radio Stations/RadioStream61.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream61.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -1387,20 +1387,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 62") Then
             If (IO.file.Exists("Radio Stations/RadioStream62.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream62.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -1408,20 +1408,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 63") Then
             If (IO.file.Exists("Radio Stations/RadioStream63.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream63.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -1430,20 +1430,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 64") Then
             If (IO.file.Exists("Radio Stations/RadioStream64.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream64.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -1452,20 +1452,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 65") Then
             If (IO.file.Exists("Radio Stations/RadioStream65.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream65.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -1474,20 +1474,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 66") Then
             If (IO.file.Exists("Radio Stations/RadioStream66.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream66.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -1496,20 +1496,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 67") Then
             If (IO.file.Exists("Radio Stations/RadioStream67.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream67.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -1518,20 +1518,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 68") Then
             If (IO.file.Exists("Radio Stations/RadioStream68.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream68.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -1540,20 +1540,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 69") Then
             If (IO.file.Exists("Radio Stations/RadioStream69.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream69.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -1562,20 +1562,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 70") Then
             If (IO.file.Exists("Radio Stations/RadioStream70.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream70.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -1584,20 +1584,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 71") Then
             If (IO.file.Exists("Radio Stations/RadioStream71.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream71.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -1606,20 +1606,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 72") Then
             If (IO.file.Exists("Radio Stations/RadioStream72.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream72.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -1628,20 +1628,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 73") Then
             If (IO.file.Exists("Radio Stations/RadioStream73.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream73.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -1650,20 +1650,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 74") Then
             If (IO.file.Exists("Radio Stations/RadioStream74.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream74.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -1672,20 +1672,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 75") Then
             If (IO.file.Exists("Radio Stations/RadioStream75.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream75.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -1694,20 +1694,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 76") Then
             If (IO.file.Exists("Radio Stations/RadioStream76.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream76.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -1716,20 +1716,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 77") Then
             If (IO.file.Exists("Radio Stations/RadioStream77.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream77.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -1738,20 +1738,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 78") Then
             If (IO.file.Exists("Radio Stations/RadioStream78.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream78.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -1759,20 +1759,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 79") Then
             If (IO.file.Exists("Radio Stations/RadioStream79.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream79.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -1781,20 +1781,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 80") Then
             If (IO.file.Exists("Radio Stations/RadioStream80.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream80.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -1803,20 +1803,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 81") Then
             If (IO.file.Exists("Radio Stations/RadioStream81.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream81.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -1825,20 +1825,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 82") Then
             If (IO.file.Exists("Radio Stations/RadioStream82.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream82.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -1847,20 +1847,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 83") Then
             If (IO.file.Exists("Radio Stations/RadioStream83.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream83.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -1869,20 +1869,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 84") Then
             If (IO.file.Exists("Radio Stations/RadioStream84.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream84.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -1891,20 +1891,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 85") Then
             If (IO.file.Exists("Radio Stations/RadioStream85.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream85.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -1913,20 +1913,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 86") Then
             If (IO.file.Exists("Radio Stations/RadioStream86.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream86.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -1935,20 +1935,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 87") Then
             If (IO.file.Exists("Radio Stations/RadioStream87.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream87.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -1957,20 +1957,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 88") Then
             If (IO.file.Exists("Radio Stations/RadioStream88.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream88.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -1979,20 +1979,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 89") Then
             If (IO.file.Exists("Radio Stations/RadioStream89.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream89.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -2001,20 +2001,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 90") Then
             If (IO.file.Exists("Radio Stations/RadioStream90.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream90.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -2023,20 +2023,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 91") Then
             If (IO.file.Exists("Radio Stations/RadioStream91.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream91.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -2045,20 +2045,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 92") Then
             If (IO.file.Exists("Radio Stations/RadioStream92.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream92.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -2067,20 +2067,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 93") Then
             If (IO.file.Exists("Radio Stations/RadioStream93.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream93.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -2088,20 +2088,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 94") Then
             If (IO.file.Exists("Radio Stations/RadioStream94.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream94.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -2110,20 +2110,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 95") Then
             If (IO.file.Exists("Radio Stations/RadioStream95.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream95.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -2132,20 +2132,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 96") Then
             If (IO.file.Exists("Radio Stations/RadioStream96.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream96.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -2154,20 +2154,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 97") Then
             If (IO.file.Exists("Radio Stations/RadioStream97.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream97.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -2176,20 +2176,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 98") Then
             If (IO.file.Exists("Radio Stations/RadioStream98.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream98.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -2198,20 +2198,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 99") Then
             If (IO.file.Exists("Radio Stations/RadioStream99.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream99.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -2220,20 +2220,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 100") Then
             If (IO.file.Exists("Radio Stations/RadioStream100.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream100.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -2242,20 +2242,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 101") Then
             If (IO.file.Exists("Radio Stations/RadioStream101.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream101.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -2264,20 +2264,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 102") Then
             If (IO.file.Exists("Radio Stations/RadioStream102.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream102.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -2286,20 +2286,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 103") Then
             If (IO.file.Exists("Radio Stations/RadioStream103.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream103.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -2308,20 +2308,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 104") Then
             If (IO.file.Exists("Radio Stations/RadioStream104.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream104.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -2330,20 +2330,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 105") Then
             If (IO.file.Exists("Radio Stations/RadioStream105.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream105.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -2352,20 +2352,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 106") Then
             If (IO.file.Exists("Radio Stations/RadioStream106.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream106.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -2374,20 +2374,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 107") Then
             If (IO.file.Exists("Radio Stations/RadioStream107.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream107.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -2396,20 +2396,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 108") Then
             If (IO.file.Exists("Radio Stations/RadioStream108.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream108.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -2418,20 +2418,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 109") Then
             If (IO.file.Exists("Radio Stations/RadioStream109.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream109.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -2440,20 +2440,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 110") Then
             If (IO.file.Exists("Radio Stations/RadioStream110.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream110.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -2462,20 +2462,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 111") Then
             If (IO.file.Exists("Radio Stations/RadioStream111.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream111.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -2484,20 +2484,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 112") Then
             If (IO.file.Exists("Radio Stations/RadioStream112.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream112.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -2506,20 +2506,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 113") Then
             If (IO.file.Exists("Radio Stations/RadioStream113.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream113.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -2528,20 +2528,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 114") Then
             If (IO.file.Exists("Radio Stations/RadioStream114.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream114.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -2550,20 +2550,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 115") Then
             If (IO.file.Exists("Radio Stations/RadioStream115.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream115.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -2572,20 +2572,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 116") Then
             If (IO.file.Exists("Radio Stations/RadioStream116.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream116.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -2594,20 +2594,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 117") Then
             If (IO.file.Exists("Radio Stations/RadioStream117.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream117.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -2616,20 +2616,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 118") Then
             If (IO.file.Exists("Radio Stations/RadioStream118.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream118.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -2638,20 +2638,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 119") Then
             If (IO.file.Exists("Radio Stations/RadioStream119.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream119.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -2660,20 +2660,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 120") Then
             If (IO.file.Exists("Radio Stations/RadioStream120.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream120.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -2682,20 +2682,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 121") Then
             If (IO.file.Exists("Radio Stations/RadioStream121.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream121.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -2704,20 +2704,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 122") Then
             If (IO.file.Exists("Radio Stations/RadioStream122.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream122.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -2726,20 +2726,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 123") Then
             If (IO.file.Exists("Radio Stations/RadioStream123.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream123.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -2748,20 +2748,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 124") Then
             If (IO.file.Exists("Radio Stations/RadioStream124.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream124.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -2770,20 +2770,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 125") Then
             If (IO.file.Exists("Radio Stations/RadioStream125.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream125.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -2792,20 +2792,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 126") Then
             If (IO.file.Exists("Radio Stations/RadioStream126.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream126.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -2814,20 +2814,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 127") Then
             If (IO.file.Exists("Radio Stations/RadioStream127.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream127.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -2836,20 +2836,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 128") Then
             If (IO.file.Exists("Radio Stations/RadioStream128.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream128.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -2858,20 +2858,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 129") Then
             If (IO.file.Exists("Radio Stations/RadioStream129.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream129.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -2880,20 +2880,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 130") Then
             If (IO.file.Exists("Radio Stations/RadioStream130.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream130.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -2902,20 +2902,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 131") Then
             If (IO.file.Exists("Radio Stations/RadioStream131.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream131.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -2924,20 +2924,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 132") Then
             If (IO.file.Exists("Radio Stations/RadioStream132.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream132.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -2946,20 +2946,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 133") Then
             If (IO.file.Exists("Radio Stations/RadioStream133.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream133.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -2968,20 +2968,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 134") Then
             If (IO.file.Exists("Radio Stations/RadioStream134.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream134.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -2990,20 +2990,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 135") Then
             If (IO.file.Exists("Radio Stations/RadioStream135.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream135.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -3012,20 +3012,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 136") Then
             If (IO.file.Exists("Radio Stations/RadioStream136.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream136.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -3034,20 +3034,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 137") Then
             If (IO.file.Exists("Radio Stations/RadioStream137.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream137.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
@@ -3057,20 +3057,20 @@ Partial Public Class MainForm
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 138") Then
             If (IO.file.Exists("Radio Stations/RadioStream138.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream138.msf", System.Text.Encoding.UTF8)
-                Dim RichTextBox2 As New RichTextBox
-                RichTextBox2.Text = mystring
-                If (RichTextBox2.Lines(0).ToString = "") Then
+                Dim streamLines As New RichTextBox
+                streamLines.Text = mystring
+                If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
-                    Label2.Text = RichTextBox2.Lines(0).ToString
+                    Label2.Text = streamLines.Lines(0).ToString
                 End If
-                Label12.Text = RichTextBox2.Lines(1).ToString
-                Label17.Text = RichTextBox2.Lines(2).ToString
-                Label11.Text = RichTextBox2.Lines(3).ToString
-                Label19.Text = RichTextBox2.Lines(4).ToString
-                Label7.Text = RichTextBox2.Lines(5).ToString
-                Label21.Text = RichTextBox2.Lines(6).ToString
-                decoder.WebBrowser1.Navigate(RichTextBox2.Lines(8).ToString)
+                Label12.Text = streamLines.Lines(1).ToString
+                Label17.Text = streamLines.Lines(2).ToString
+                Label11.Text = streamLines.Lines(3).ToString
+                Label19.Text = streamLines.Lines(4).ToString
+                Label7.Text = streamLines.Lines(5).ToString
+                Label21.Text = streamLines.Lines(6).ToString
+                decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 Favorites.Hide()
             End If
         End If
