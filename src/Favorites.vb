@@ -25,7 +25,7 @@ Partial Public Class Favorites
     Protected Overrides Function ProcessCmdKey(ByRef msg As System.Windows.Forms.Message, keyData As System.Windows.Forms.Keys) As Boolean
         ' WParam holds the bare key code without modifiers, so Shift, Ctrl or Alt with F1 also
         ' opens the help page.
-        If msg.WParam.ToInt32() = CInt(Keys.F1) Then
+        If msg.WParam.ToInt32() = Keys.F1 Then
 
             Process.Start("http://help.example/how-to-configure-favorites-function.html")
 

@@ -26,7 +26,7 @@ Public Class UpdateCheck
     Protected Overrides Function ProcessCmdKey(ByRef msg As System.Windows.Forms.Message, ByVal keyData As System.Windows.Forms.Keys) As Boolean
         ' WParam carries only the key code, so F1 with Shift or Ctrl also opens the page;
         ' returning True stops further handling of the key.
-        If msg.WParam.ToInt32 = CInt(Keys.F1) Then
+        If msg.WParam.ToInt32 = Keys.F1 Then
 
             Process.Start("http://updates.example/updates.html")
             Return True
