@@ -24,8 +24,6 @@ Module modFuncAndProced
                 smtp.Credentials = New System.Net.NetworkCredential(PstrFromAdd, PstrPass)
                 smtp.Port = PstrSMTP_Port
                 smtp.Host = PstrSMTP_Host
-                Mail.Dispose()
-                Mail = New MailMessage()
                 Mail.From = New MailAddress(PstrFromAdd, "QuameRix User")
                 ' A blank or malformed recipient throws here and ends in the failure branch.
                 Mail.To.Add(PstrRecip)
