@@ -55,9 +55,9 @@ Partial Public Class Form1
             ' Navigate returns before the page finishes loading, so the label writes that follow
             ' do not wait for the stream. No-signal blocks make no Navigate call of their own;
             ' the check at the end of this handler sends decoder.WebBrowser1 to a blank page
-            ' instead. While the slider is dragged,
-            ' Scroll fires for intermediate values too, so passing over a station value also
-            ' starts its page. A later station or a later no-signal value replaces that page.
+            ' instead. While the slider is dragged, Scroll fires for intermediate values too, so
+            ' passing over a station value also starts its page. A later station or a later
+            ' no-signal value replaces that page.
             decoder.WebBrowser1.Navigate("http://radiomap.eu/ba/play/nes.htm")
             ' Station blocks repeat the frequency here, so Label12 matches Label1 only while a
             ' station is tuned.
