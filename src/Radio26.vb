@@ -11,6 +11,6 @@ Public Class Radio26
         Label17.Text = "Duhovna"
         Label19.Text = "Vrlo Dobar - 3.6"
         Label21.Text = "Vrlo Dobar - 3.5"
-        Label23.Text = "http://radiomap.eu/ba/play/osm"
+        Label23.Text = "http://radiomap.eu/ba/play/mir-medugorje"
     End Sub
 End Class

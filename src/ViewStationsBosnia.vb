@@ -173,7 +173,7 @@ Public Class ViewStationsBosnia
         MainForm.Label1.Text = "96.10 MHz"
         MainForm.Label2.Text = "Radiopostaja Mir Međugorje"
 
-        decoder.WebBrowser1.Navigate("http://radiomap.eu/ba/play/osm")
+        decoder.WebBrowser1.Navigate("http://radiomap.eu/ba/play/mir-medugorje")
 
         MainForm.Label12.Text = "96.10 MHz"
         MainForm.Label7.Text = "Bosna i Hercegovina(Sarajevo)"

@@ -21,6 +21,10 @@ Public Class StationListTests
         Assert.Equal({"88.70 MHz", "88.70 MHz", "Radio RTRS", "Bosna i Hercegovina(Sarajevo)", "Narodna", "Vrlo Dobar - 3.7", "Vrlo Dobar - 3.8"},
                      Ui.Get(Function() {f.Label1.Text, f.Label12.Text, f.Label2.Text, f.Label7.Text, f.Label17.Text, f.Label19.Text, f.Label21.Text}))
         Assert.Equal("http://radiomap.eu/ba/play/rtrs_radio", Address())
+        ' The row below OSM Radio plays its own station, not OSM Radio's.
+        Ui.Run(Sub() Links.Click(MyProject.Forms.ViewStationsBosnia.LinkLabel24))
+        Assert.Equal("Radiopostaja Mir Međugorje", Ui.Get(Function() f.Label2.Text))
+        Assert.Equal("http://radiomap.eu/ba/play/mir-medugorje", Address())
     End Sub
 
     <Fact>
