@@ -4,10 +4,17 @@ Partial Public Class InitialForm
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
 
+        ' An absent or empty configuration has no lines to check, as in MainForm's Button20.
+        If RichTextBox1.Text = "" Then
+            InitialError.ShowDialog()
+            Exit Sub
+        End If
+
         If RichTextBox1.Lines(0).Contains("Null") Then
             ' ShowDialog is modal, so nothing below runs until the Startup window is dismissed.
             Startup.ShowDialog()
             Me.Close()
+            Exit Sub
         End If
 
         If Not RichTextBox1.Lines(2).Contains("FavoriteStation1 ==") Then
@@ -103,11 +110,16 @@ Partial Public Class InitialForm
                 ' is the ninth line.
                 RadioStream.Text = File.ReadAllText("Radio Stations\RadioStream1.msf")
 
-                ' The stream file must have at least nine lines. With fewer, Lines(8) throws
-                ' IndexOutOfRangeException at this check, before any label on MainForm changes.
+                ' The stream file must have at least nine lines, the ninth not empty. Otherwise the
+                ' message is shown and nothing else runs, before any label on MainForm changes.
                 ' Index 8 holds the address passed to Navigate below, and index 7 is never read.
+                If RadioStream.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 ' Every station block relies on this file layout: index 0 to Label2, 1 to Label12,
@@ -139,9 +151,14 @@ Partial Public Class InitialForm
                 RadioStream1.Text = File.ReadAllText("Radio Stations\RadioStream2.msf")
 
                 ' This has the same nine-line minimum as station 1: if RadioStream2.msf is
-                ' shorter, RadioStream1.Lines(8) throws here.
+                ' shorter, it is refused here.
+                If RadioStream1.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream1.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream1.Lines(0).ToString
@@ -162,8 +179,13 @@ Partial Public Class InitialForm
                 Dim RadioStream2 As New RichTextBox
                 RadioStream2.Text = File.ReadAllText("Radio Stations\RadioStream3.msf")
 
+                If RadioStream2.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream2.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream2.Lines(0).ToString
@@ -185,8 +207,13 @@ Partial Public Class InitialForm
                 Dim RadioStream3 As New RichTextBox
                 RadioStream3.Text = File.ReadAllText("Radio Stations\RadioStream4.msf")
 
+                If RadioStream3.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream3.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream3.Lines(0).ToString
@@ -209,8 +236,13 @@ Partial Public Class InitialForm
                 Dim RadioStream4 As New RichTextBox
                 RadioStream4.Text = File.ReadAllText("Radio Stations\RadioStream5.msf")
 
+                If RadioStream4.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream4.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream4.Lines(0).ToString
@@ -232,8 +264,13 @@ Partial Public Class InitialForm
                 Dim RadioStream5 As New RichTextBox
                 RadioStream5.Text = File.ReadAllText("Radio Stations\RadioStream6.msf")
 
+                If RadioStream5.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream5.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream5.Lines(0).ToString
@@ -255,8 +292,13 @@ Partial Public Class InitialForm
                 Dim RadioStream6 As New RichTextBox
                 RadioStream6.Text = File.ReadAllText("Radio Stations\RadioStream7.msf")
 
+                If RadioStream6.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream6.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream6.Lines(0).ToString
@@ -278,8 +320,13 @@ Partial Public Class InitialForm
                 Dim RadioStream7 As New RichTextBox
                 RadioStream7.Text = File.ReadAllText("Radio Stations\RadioStream8.msf")
 
+                If RadioStream7.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream7.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream7.Lines(0).ToString
@@ -302,8 +349,13 @@ Partial Public Class InitialForm
                 Dim RadioStream8 As New RichTextBox
                 RadioStream8.Text = File.ReadAllText("Radio Stations\RadioStream9.msf")
 
+                If RadioStream8.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream8.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream8.Lines(0).ToString
@@ -324,8 +376,13 @@ Partial Public Class InitialForm
                 Dim RadioStream9 As New RichTextBox
                 RadioStream9.Text = File.ReadAllText("Radio Stations\RadioStream10.msf")
 
+                If RadioStream9.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream9.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream9.Lines(0).ToString
@@ -349,8 +406,13 @@ Partial Public Class InitialForm
                 Dim RadioStream10 As New RichTextBox
                 RadioStream10.Text = File.ReadAllText("Radio Stations\RadioStream11.msf")
 
+                If RadioStream10.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream10.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream10.Lines(0).ToString
@@ -372,8 +434,13 @@ Partial Public Class InitialForm
                 Dim RadioStream11 As New RichTextBox
                 RadioStream11.Text = File.ReadAllText("Radio Stations\RadioStream12.msf")
 
+                If RadioStream11.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream11.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream11.Lines(0).ToString
@@ -395,8 +462,13 @@ Partial Public Class InitialForm
                 Dim RadioStream12 As New RichTextBox
                 RadioStream12.Text = File.ReadAllText("Radio Stations\RadioStream13.msf")
 
+                If RadioStream12.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream12.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream12.Lines(0).ToString
@@ -418,8 +490,13 @@ Partial Public Class InitialForm
                 Dim RadioStream13 As New RichTextBox
                 RadioStream13.Text = File.ReadAllText("Radio Stations\RadioStream14.msf")
 
+                If RadioStream13.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream13.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream13.Lines(0).ToString
@@ -441,8 +518,13 @@ Partial Public Class InitialForm
                 Dim RadioStream14 As New RichTextBox
                 RadioStream14.Text = File.ReadAllText("Radio Stations\RadioStream15.msf")
 
+                If RadioStream14.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream14.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream14.Lines(0).ToString
@@ -464,8 +546,13 @@ Partial Public Class InitialForm
                 Dim RadioStream15 As New RichTextBox
                 RadioStream15.Text = File.ReadAllText("Radio Stations\RadioStream16.msf")
 
+                If RadioStream15.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream15.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream15.Lines(0).ToString
@@ -487,8 +574,13 @@ Partial Public Class InitialForm
                 Dim RadioStream16 As New RichTextBox
                 RadioStream16.Text = File.ReadAllText("Radio Stations\RadioStream17.msf")
 
+                If RadioStream16.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream16.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream16.Lines(0).ToString
@@ -510,8 +602,13 @@ Partial Public Class InitialForm
                 Dim RadioStream17 As New RichTextBox
                 RadioStream17.Text = File.ReadAllText("Radio Stations\RadioStream18.msf")
 
+                If RadioStream17.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream17.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream17.Lines(0).ToString
@@ -533,8 +630,13 @@ Partial Public Class InitialForm
                 Dim RadioStream18 As New RichTextBox
                 RadioStream18.Text = File.ReadAllText("Radio Stations\RadioStream19.msf")
 
+                If RadioStream18.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream18.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream18.Lines(0).ToString
@@ -556,8 +658,13 @@ Partial Public Class InitialForm
                 Dim RadioStream19 As New RichTextBox
                 RadioStream19.Text = File.ReadAllText("Radio Stations\RadioStream20.msf")
 
+                If RadioStream19.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream19.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream19.Lines(0).ToString
@@ -579,8 +686,13 @@ Partial Public Class InitialForm
                 Dim RadioStream20 As New RichTextBox
                 RadioStream20.Text = File.ReadAllText("Radio Stations\RadioStream21.msf")
 
+                If RadioStream20.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream20.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream20.Lines(0).ToString
@@ -602,8 +714,13 @@ Partial Public Class InitialForm
                 Dim RadioStream21 As New RichTextBox
                 RadioStream21.Text = File.ReadAllText("Radio Stations\RadioStream22.msf")
 
+                If RadioStream21.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream21.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream21.Lines(0).ToString
@@ -625,8 +742,13 @@ Partial Public Class InitialForm
                 Dim RadioStream22 As New RichTextBox
                 RadioStream22.Text = File.ReadAllText("Radio Stations\RadioStream23.msf")
 
+                If RadioStream22.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream22.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream22.Lines(0).ToString
@@ -648,8 +770,13 @@ Partial Public Class InitialForm
                 Dim RadioStream23 As New RichTextBox
                 RadioStream23.Text = File.ReadAllText("Radio Stations\RadioStream24.msf")
 
+                If RadioStream23.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream23.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream23.Lines(0).ToString
@@ -671,8 +798,13 @@ Partial Public Class InitialForm
                 Dim RadioStream24 As New RichTextBox
                 RadioStream24.Text = File.ReadAllText("Radio Stations\RadioStream25.msf")
 
+                If RadioStream24.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream24.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream24.Lines(0).ToString
@@ -694,8 +826,13 @@ Partial Public Class InitialForm
                 Dim RadioStream25 As New RichTextBox
                 RadioStream25.Text = File.ReadAllText("Radio Stations\RadioStream26.msf")
 
+                If RadioStream25.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream25.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream25.Lines(0).ToString
@@ -717,8 +854,13 @@ Partial Public Class InitialForm
                 Dim RadioStream26 As New RichTextBox
                 RadioStream26.Text = File.ReadAllText("Radio Stations\RadioStream27.msf")
 
+                If RadioStream26.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream26.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream26.Lines(0).ToString
@@ -740,8 +882,13 @@ Partial Public Class InitialForm
                 Dim RadioStream27 As New RichTextBox
                 RadioStream27.Text = File.ReadAllText("Radio Stations\RadioStream28.msf")
 
+                If RadioStream27.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream27.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream27.Lines(0).ToString
@@ -763,8 +910,13 @@ Partial Public Class InitialForm
                 Dim RadioStream28 As New RichTextBox
                 RadioStream28.Text = File.ReadAllText("Radio Stations\RadioStream29.msf")
 
+                If RadioStream28.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream28.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream28.Lines(0).ToString
@@ -786,8 +938,13 @@ Partial Public Class InitialForm
                 Dim RadioStream29 As New RichTextBox
                 RadioStream29.Text = File.ReadAllText("Radio Stations\RadioStream30.msf")
 
+                If RadioStream29.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream29.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream29.Lines(0).ToString
@@ -809,8 +966,13 @@ Partial Public Class InitialForm
                 Dim RadioStream30 As New RichTextBox
                 RadioStream30.Text = File.ReadAllText("Radio Stations\RadioStream31.msf")
 
+                If RadioStream30.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream30.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream30.Lines(0).ToString
@@ -832,8 +994,13 @@ Partial Public Class InitialForm
                 Dim RadioStream31 As New RichTextBox
                 RadioStream31.Text = File.ReadAllText("Radio Stations\RadioStream32.msf")
 
+                If RadioStream31.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream31.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream31.Lines(0).ToString
@@ -855,8 +1022,13 @@ Partial Public Class InitialForm
                 Dim RadioStream32 As New RichTextBox
                 RadioStream32.Text = File.ReadAllText("Radio Stations\RadioStream33.msf")
 
+                If RadioStream32.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream32.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream32.Lines(0).ToString
@@ -878,8 +1050,13 @@ Partial Public Class InitialForm
                 Dim RadioStream33 As New RichTextBox
                 RadioStream33.Text = File.ReadAllText("Radio Stations\RadioStream34.msf")
 
+                If RadioStream33.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream33.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream33.Lines(0).ToString
@@ -901,8 +1078,13 @@ Partial Public Class InitialForm
                 Dim RadioStream34 As New RichTextBox
                 RadioStream34.Text = File.ReadAllText("Radio Stations\RadioStream35.msf")
 
+                If RadioStream34.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream34.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream34.Lines(0).ToString
@@ -924,8 +1106,13 @@ Partial Public Class InitialForm
                 Dim RadioStream35 As New RichTextBox
                 RadioStream35.Text = File.ReadAllText("Radio Stations\RadioStream36.msf")
 
+                If RadioStream35.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream35.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream35.Lines(0).ToString
@@ -947,8 +1134,13 @@ Partial Public Class InitialForm
                 Dim RadioStream36 As New RichTextBox
                 RadioStream36.Text = File.ReadAllText("Radio Stations\RadioStream37.msf")
 
+                If RadioStream36.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream36.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream36.Lines(0).ToString
@@ -970,8 +1162,13 @@ Partial Public Class InitialForm
                 Dim RadioStream37 As New RichTextBox
                 RadioStream37.Text = File.ReadAllText("Radio Stations\RadioStream38.msf")
 
+                If RadioStream37.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream37.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream37.Lines(0).ToString
@@ -993,8 +1190,13 @@ Partial Public Class InitialForm
                 Dim RadioStream38 As New RichTextBox
                 RadioStream38.Text = File.ReadAllText("Radio Stations\RadioStream39.msf")
 
+                If RadioStream38.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream38.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream38.Lines(0).ToString
@@ -1016,8 +1218,13 @@ Partial Public Class InitialForm
                 Dim RadioStream39 As New RichTextBox
                 RadioStream39.Text = File.ReadAllText("Radio Stations\RadioStream40.msf")
 
+                If RadioStream39.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream39.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream39.Lines(0).ToString
@@ -1039,8 +1246,13 @@ Partial Public Class InitialForm
                 Dim RadioStream40 As New RichTextBox
                 RadioStream40.Text = File.ReadAllText("Radio Stations\RadioStream41.msf")
 
+                If RadioStream40.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream40.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream40.Lines(0).ToString
@@ -1062,8 +1274,13 @@ Partial Public Class InitialForm
                 Dim RadioStream41 As New RichTextBox
                 RadioStream41.Text = File.ReadAllText("Radio Stations\RadioStream42.msf")
 
+                If RadioStream41.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream41.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream41.Lines(0).ToString
@@ -1085,8 +1302,13 @@ Partial Public Class InitialForm
                 Dim RadioStream42 As New RichTextBox
                 RadioStream42.Text = File.ReadAllText("Radio Stations\RadioStream43.msf")
 
+                If RadioStream42.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream42.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream42.Lines(0).ToString
@@ -1108,8 +1330,13 @@ Partial Public Class InitialForm
                 Dim RadioStream43 As New RichTextBox
                 RadioStream43.Text = File.ReadAllText("Radio Stations\RadioStream44.msf")
 
+                If RadioStream43.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream43.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream43.Lines(0).ToString
@@ -1131,8 +1358,13 @@ Partial Public Class InitialForm
                 Dim RadioStream44 As New RichTextBox
                 RadioStream44.Text = File.ReadAllText("Radio Stations\RadioStream45.msf")
 
+                If RadioStream44.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream44.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream44.Lines(0).ToString
@@ -1154,8 +1386,13 @@ Partial Public Class InitialForm
                 Dim RadioStream45 As New RichTextBox
                 RadioStream45.Text = File.ReadAllText("Radio Stations\RadioStream46.msf")
 
+                If RadioStream45.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream45.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream45.Lines(0).ToString
@@ -1177,8 +1414,13 @@ Partial Public Class InitialForm
                 Dim RadioStream46 As New RichTextBox
                 RadioStream46.Text = File.ReadAllText("Radio Stations\RadioStream47.msf")
 
+                If RadioStream46.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream46.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream46.Lines(0).ToString
@@ -1200,8 +1442,13 @@ Partial Public Class InitialForm
                 Dim RadioStream47 As New RichTextBox
                 RadioStream47.Text = File.ReadAllText("Radio Stations\RadioStream48.msf")
 
+                If RadioStream47.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream47.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream47.Lines(0).ToString
@@ -1223,8 +1470,13 @@ Partial Public Class InitialForm
                 Dim RadioStream48 As New RichTextBox
                 RadioStream48.Text = File.ReadAllText("Radio Stations\RadioStream49.msf")
 
+                If RadioStream48.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream48.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream48.Lines(0).ToString
@@ -1246,8 +1498,13 @@ Partial Public Class InitialForm
                 Dim RadioStream49 As New RichTextBox
                 RadioStream49.Text = File.ReadAllText("Radio Stations\RadioStream50.msf")
 
+                If RadioStream49.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream49.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream49.Lines(0).ToString
@@ -1269,8 +1526,13 @@ Partial Public Class InitialForm
                 Dim RadioStream50 As New RichTextBox
                 RadioStream50.Text = File.ReadAllText("Radio Stations\RadioStream51.msf")
 
+                If RadioStream50.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream50.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream50.Lines(0).ToString
@@ -1292,8 +1554,13 @@ Partial Public Class InitialForm
                 Dim RadioStream51 As New RichTextBox
                 RadioStream51.Text = File.ReadAllText("Radio Stations\RadioStream52.msf")
 
+                If RadioStream51.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream51.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream51.Lines(0).ToString
@@ -1315,8 +1582,13 @@ Partial Public Class InitialForm
                 Dim RadioStream52 As New RichTextBox
                 RadioStream52.Text = File.ReadAllText("Radio Stations\RadioStream53.msf")
 
+                If RadioStream52.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream52.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream52.Lines(0).ToString
@@ -1338,8 +1610,13 @@ Partial Public Class InitialForm
                 Dim RadioStream53 As New RichTextBox
                 RadioStream53.Text = File.ReadAllText("Radio Stations\RadioStream54.msf")
 
+                If RadioStream53.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream53.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream53.Lines(0).ToString
@@ -1361,8 +1638,13 @@ Partial Public Class InitialForm
                 Dim RadioStream54 As New RichTextBox
                 RadioStream54.Text = File.ReadAllText("Radio Stations\RadioStream55.msf")
 
+                If RadioStream54.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream54.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream54.Lines(0).ToString
@@ -1384,8 +1666,13 @@ Partial Public Class InitialForm
                 Dim RadioStream55 As New RichTextBox
                 RadioStream55.Text = File.ReadAllText("Radio Stations\RadioStream56.msf")
 
+                If RadioStream55.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream55.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream55.Lines(0).ToString
@@ -1407,8 +1694,13 @@ Partial Public Class InitialForm
                 Dim RadioStream56 As New RichTextBox
                 RadioStream56.Text = File.ReadAllText("Radio Stations\RadioStream57.msf")
 
+                If RadioStream56.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream56.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream56.Lines(0).ToString
@@ -1430,8 +1722,13 @@ Partial Public Class InitialForm
                 Dim RadioStream57 As New RichTextBox
                 RadioStream57.Text = File.ReadAllText("Radio Stations\RadioStream58.msf")
 
+                If RadioStream57.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream57.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream57.Lines(0).ToString
@@ -1453,8 +1750,13 @@ Partial Public Class InitialForm
                 Dim RadioStream58 As New RichTextBox
                 RadioStream58.Text = File.ReadAllText("Radio Stations\RadioStream59.msf")
 
+                If RadioStream58.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream58.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream58.Lines(0).ToString
@@ -1476,8 +1778,13 @@ Partial Public Class InitialForm
                 Dim RadioStream59 As New RichTextBox
                 RadioStream59.Text = File.ReadAllText("Radio Stations\RadioStream60.msf")
 
+                If RadioStream59.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream59.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream59.Lines(0).ToString
@@ -1499,8 +1806,13 @@ Partial Public Class InitialForm
                 Dim RadioStream60 As New RichTextBox
                 RadioStream60.Text = File.ReadAllText("Radio Stations\RadioStream61.msf")
 
+                If RadioStream60.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream60.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream60.Lines(0).ToString
@@ -1522,8 +1834,13 @@ Partial Public Class InitialForm
                 Dim RadioStream61 As New RichTextBox
                 RadioStream61.Text = File.ReadAllText("Radio Stations\RadioStream62.msf")
 
+                If RadioStream61.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream61.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream61.Lines(0).ToString
@@ -1545,8 +1862,13 @@ Partial Public Class InitialForm
                 Dim RadioStream62 As New RichTextBox
                 RadioStream62.Text = File.ReadAllText("Radio Stations\RadioStream63.msf")
 
+                If RadioStream62.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream62.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream62.Lines(0).ToString
@@ -1568,8 +1890,13 @@ Partial Public Class InitialForm
                 Dim RadioStream63 As New RichTextBox
                 RadioStream63.Text = File.ReadAllText("Radio Stations\RadioStream64.msf")
 
+                If RadioStream63.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream63.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream63.Lines(0).ToString
@@ -1591,8 +1918,13 @@ Partial Public Class InitialForm
                 Dim RadioStream64 As New RichTextBox
                 RadioStream64.Text = File.ReadAllText("Radio Stations\RadioStream65.msf")
 
+                If RadioStream64.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream64.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream64.Lines(0).ToString
@@ -1614,8 +1946,13 @@ Partial Public Class InitialForm
                 Dim RadioStream65 As New RichTextBox
                 RadioStream65.Text = File.ReadAllText("Radio Stations\RadioStream66.msf")
 
+                If RadioStream65.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream65.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream65.Lines(0).ToString
@@ -1637,8 +1974,13 @@ Partial Public Class InitialForm
                 Dim RadioStream66 As New RichTextBox
                 RadioStream66.Text = File.ReadAllText("Radio Stations\RadioStream67.msf")
 
+                If RadioStream66.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream66.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream66.Lines(0).ToString
@@ -1660,8 +2002,13 @@ Partial Public Class InitialForm
                 Dim RadioStream67 As New RichTextBox
                 RadioStream67.Text = File.ReadAllText("Radio Stations\RadioStream68.msf")
 
+                If RadioStream67.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream67.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream67.Lines(0).ToString
@@ -1683,8 +2030,13 @@ Partial Public Class InitialForm
                 Dim RadioStream68 As New RichTextBox
                 RadioStream68.Text = File.ReadAllText("Radio Stations\RadioStream69.msf")
 
+                If RadioStream68.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream68.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream68.Lines(0).ToString
@@ -1706,8 +2058,13 @@ Partial Public Class InitialForm
                 Dim RadioStream69 As New RichTextBox
                 RadioStream69.Text = File.ReadAllText("Radio Stations\RadioStream70.msf")
 
+                If RadioStream69.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream69.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream69.Lines(0).ToString
@@ -1729,8 +2086,13 @@ Partial Public Class InitialForm
                 Dim RadioStream70 As New RichTextBox
                 RadioStream70.Text = File.ReadAllText("Radio Stations\RadioStream71.msf")
 
+                If RadioStream70.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream70.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream70.Lines(0).ToString
@@ -1752,8 +2114,13 @@ Partial Public Class InitialForm
                 Dim RadioStream71 As New RichTextBox
                 RadioStream71.Text = File.ReadAllText("Radio Stations\RadioStream72.msf")
 
+                If RadioStream71.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream71.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream71.Lines(0).ToString
@@ -1775,8 +2142,13 @@ Partial Public Class InitialForm
                 Dim RadioStream72 As New RichTextBox
                 RadioStream72.Text = File.ReadAllText("Radio Stations\RadioStream73.msf")
 
+                If RadioStream72.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream72.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream72.Lines(0).ToString
@@ -1798,8 +2170,13 @@ Partial Public Class InitialForm
                 Dim RadioStream73 As New RichTextBox
                 RadioStream73.Text = File.ReadAllText("Radio Stations\RadioStream74.msf")
 
+                If RadioStream73.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream73.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream73.Lines(0).ToString
@@ -1821,8 +2198,13 @@ Partial Public Class InitialForm
                 Dim RadioStream74 As New RichTextBox
                 RadioStream74.Text = File.ReadAllText("Radio Stations\RadioStream75.msf")
 
+                If RadioStream74.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream74.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream74.Lines(0).ToString
@@ -1844,8 +2226,13 @@ Partial Public Class InitialForm
                 Dim RadioStream75 As New RichTextBox
                 RadioStream75.Text = File.ReadAllText("Radio Stations\RadioStream76.msf")
 
+                If RadioStream75.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream75.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream75.Lines(0).ToString
@@ -1867,8 +2254,13 @@ Partial Public Class InitialForm
                 Dim RadioStream76 As New RichTextBox
                 RadioStream76.Text = File.ReadAllText("Radio Stations\RadioStream77.msf")
 
+                If RadioStream76.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream76.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream76.Lines(0).ToString
@@ -1890,8 +2282,13 @@ Partial Public Class InitialForm
                 Dim RadioStream77 As New RichTextBox
                 RadioStream77.Text = File.ReadAllText("Radio Stations\RadioStream78.msf")
 
+                If RadioStream77.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream77.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream77.Lines(0).ToString
@@ -1913,8 +2310,13 @@ Partial Public Class InitialForm
                 Dim RadioStream78 As New RichTextBox
                 RadioStream78.Text = File.ReadAllText("Radio Stations\RadioStream79.msf")
 
+                If RadioStream78.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream78.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream78.Lines(0).ToString
@@ -1936,8 +2338,13 @@ Partial Public Class InitialForm
                 Dim RadioStream79 As New RichTextBox
                 RadioStream79.Text = File.ReadAllText("Radio Stations\RadioStream80.msf")
 
+                If RadioStream79.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream79.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream79.Lines(0).ToString
@@ -1959,8 +2366,13 @@ Partial Public Class InitialForm
                 Dim RadioStream80 As New RichTextBox
                 RadioStream80.Text = File.ReadAllText("Radio Stations\RadioStream81.msf")
 
+                If RadioStream80.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream80.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream80.Lines(0).ToString
@@ -1982,8 +2394,13 @@ Partial Public Class InitialForm
                 Dim RadioStream81 As New RichTextBox
                 RadioStream81.Text = File.ReadAllText("Radio Stations\RadioStream82.msf")
 
+                If RadioStream81.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream81.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream81.Lines(0).ToString
@@ -2005,8 +2422,13 @@ Partial Public Class InitialForm
                 Dim RadioStream82 As New RichTextBox
                 RadioStream82.Text = File.ReadAllText("Radio Stations\RadioStream83.msf")
 
+                If RadioStream82.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream82.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream82.Lines(0).ToString
@@ -2028,8 +2450,13 @@ Partial Public Class InitialForm
                 Dim RadioStream83 As New RichTextBox
                 RadioStream83.Text = File.ReadAllText("Radio Stations\RadioStream84.msf")
 
+                If RadioStream83.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream83.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream83.Lines(0).ToString
@@ -2051,8 +2478,13 @@ Partial Public Class InitialForm
                 Dim RadioStream84 As New RichTextBox
                 RadioStream84.Text = File.ReadAllText("Radio Stations\RadioStream85.msf")
 
+                If RadioStream84.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream84.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream84.Lines(0).ToString
@@ -2074,8 +2506,13 @@ Partial Public Class InitialForm
                 Dim RadioStream85 As New RichTextBox
                 RadioStream85.Text = File.ReadAllText("Radio Stations\RadioStream86.msf")
 
+                If RadioStream85.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream85.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream85.Lines(0).ToString
@@ -2097,8 +2534,13 @@ Partial Public Class InitialForm
                 Dim RadioStream86 As New RichTextBox
                 RadioStream86.Text = File.ReadAllText("Radio Stations\RadioStream87.msf")
 
+                If RadioStream86.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream86.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream86.Lines(0).ToString
@@ -2120,8 +2562,13 @@ Partial Public Class InitialForm
                 Dim RadioStream87 As New RichTextBox
                 RadioStream87.Text = File.ReadAllText("Radio Stations\RadioStream88.msf")
 
+                If RadioStream87.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream87.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream87.Lines(0).ToString
@@ -2143,8 +2590,13 @@ Partial Public Class InitialForm
                 Dim RadioStream88 As New RichTextBox
                 RadioStream88.Text = File.ReadAllText("Radio Stations\RadioStream89.msf")
 
+                If RadioStream88.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream88.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream88.Lines(0).ToString
@@ -2166,8 +2618,13 @@ Partial Public Class InitialForm
                 Dim RadioStream89 As New RichTextBox
                 RadioStream89.Text = File.ReadAllText("Radio Stations\RadioStream90.msf")
 
+                If RadioStream89.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream89.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream89.Lines(0).ToString
@@ -2189,8 +2646,13 @@ Partial Public Class InitialForm
                 Dim RadioStream90 As New RichTextBox
                 RadioStream90.Text = File.ReadAllText("Radio Stations\RadioStream91.msf")
 
+                If RadioStream90.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream90.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream90.Lines(0).ToString
@@ -2212,8 +2674,13 @@ Partial Public Class InitialForm
                 Dim RadioStream91 As New RichTextBox
                 RadioStream91.Text = File.ReadAllText("Radio Stations\RadioStream92.msf")
 
+                If RadioStream91.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream91.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream91.Lines(0).ToString
@@ -2235,8 +2702,13 @@ Partial Public Class InitialForm
                 Dim RadioStream92 As New RichTextBox
                 RadioStream92.Text = File.ReadAllText("Radio Stations\RadioStream93.msf")
 
+                If RadioStream92.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream92.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream92.Lines(0).ToString
@@ -2258,8 +2730,13 @@ Partial Public Class InitialForm
                 Dim RadioStream93 As New RichTextBox
                 RadioStream93.Text = File.ReadAllText("Radio Stations\RadioStream94.msf")
 
+                If RadioStream93.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream93.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream93.Lines(0).ToString
@@ -2281,8 +2758,13 @@ Partial Public Class InitialForm
                 Dim RadioStream94 As New RichTextBox
                 RadioStream94.Text = File.ReadAllText("Radio Stations\RadioStream95.msf")
 
+                If RadioStream94.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream94.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream94.Lines(0).ToString
@@ -2304,8 +2786,13 @@ Partial Public Class InitialForm
                 Dim RadioStream95 As New RichTextBox
                 RadioStream95.Text = File.ReadAllText("Radio Stations\RadioStream96.msf")
 
+                If RadioStream95.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream95.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream95.Lines(0).ToString
@@ -2327,8 +2814,13 @@ Partial Public Class InitialForm
                 Dim RadioStream96 As New RichTextBox
                 RadioStream96.Text = File.ReadAllText("Radio Stations\RadioStream97.msf")
 
+                If RadioStream96.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream96.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream96.Lines(0).ToString
@@ -2350,8 +2842,13 @@ Partial Public Class InitialForm
                 Dim RadioStream97 As New RichTextBox
                 RadioStream97.Text = File.ReadAllText("Radio Stations\RadioStream98.msf")
 
+                If RadioStream97.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream97.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream97.Lines(0).ToString
@@ -2374,8 +2871,13 @@ Partial Public Class InitialForm
                 Dim RadioStream98 As New RichTextBox
                 RadioStream98.Text = File.ReadAllText("Radio Stations\RadioStream99.msf")
 
+                If RadioStream98.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream98.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream98.Lines(0).ToString
@@ -2396,8 +2898,13 @@ Partial Public Class InitialForm
                 Dim RadioStream99 As New RichTextBox
                 RadioStream99.Text = File.ReadAllText("Radio Stations\RadioStream100.msf")
 
+                If RadioStream99.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream99.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream99.Lines(0).ToString
@@ -2419,8 +2926,13 @@ Partial Public Class InitialForm
                 Dim RadioStream100 As New RichTextBox
                 RadioStream100.Text = File.ReadAllText("Radio Stations\RadioStream101.msf")
 
+                If RadioStream100.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream100.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream100.Lines(0).ToString
@@ -2442,8 +2954,13 @@ Partial Public Class InitialForm
                 Dim RadioStream101 As New RichTextBox
                 RadioStream101.Text = File.ReadAllText("Radio Stations\RadioStream102.msf")
 
+                If RadioStream101.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream101.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream101.Lines(0).ToString
@@ -2465,8 +2982,13 @@ Partial Public Class InitialForm
                 Dim RadioStream102 As New RichTextBox
                 RadioStream102.Text = File.ReadAllText("Radio Stations\RadioStream103.msf")
 
+                If RadioStream102.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream102.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream102.Lines(0).ToString
@@ -2488,8 +3010,13 @@ Partial Public Class InitialForm
                 Dim RadioStream103 As New RichTextBox
                 RadioStream103.Text = File.ReadAllText("Radio Stations\RadioStream104.msf")
 
+                If RadioStream103.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream103.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream103.Lines(0).ToString
@@ -2511,8 +3038,13 @@ Partial Public Class InitialForm
                 Dim RadioStream104 As New RichTextBox
                 RadioStream104.Text = File.ReadAllText("Radio Stations\RadioStream105.msf")
 
+                If RadioStream104.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream104.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream104.Lines(0).ToString
@@ -2534,8 +3066,13 @@ Partial Public Class InitialForm
                 Dim RadioStream105 As New RichTextBox
                 RadioStream105.Text = File.ReadAllText("Radio Stations\RadioStream106.msf")
 
+                If RadioStream105.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream105.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream105.Lines(0).ToString
@@ -2557,8 +3094,13 @@ Partial Public Class InitialForm
                 Dim RadioStream106 As New RichTextBox
                 RadioStream106.Text = File.ReadAllText("Radio Stations\RadioStream107.msf")
 
+                If RadioStream106.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream106.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream106.Lines(0).ToString
@@ -2580,8 +3122,13 @@ Partial Public Class InitialForm
                 Dim RadioStream107 As New RichTextBox
                 RadioStream107.Text = File.ReadAllText("Radio Stations\RadioStream108.msf")
 
+                If RadioStream107.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream107.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream107.Lines(0).ToString
@@ -2603,8 +3150,13 @@ Partial Public Class InitialForm
                 Dim RadioStream108 As New RichTextBox
                 RadioStream108.Text = File.ReadAllText("Radio Stations\RadioStream109.msf")
 
+                If RadioStream108.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream108.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream108.Lines(0).ToString
@@ -2626,8 +3178,13 @@ Partial Public Class InitialForm
                 Dim RadioStream109 As New RichTextBox
                 RadioStream109.Text = File.ReadAllText("Radio Stations\RadioStream110.msf")
 
+                If RadioStream109.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream109.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream109.Lines(0).ToString
@@ -2649,8 +3206,13 @@ Partial Public Class InitialForm
                 Dim RadioStream110 As New RichTextBox
                 RadioStream110.Text = File.ReadAllText("Radio Stations\RadioStream111.msf")
 
+                If RadioStream110.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream110.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream110.Lines(0).ToString
@@ -2672,8 +3234,13 @@ Partial Public Class InitialForm
                 Dim RadioStream111 As New RichTextBox
                 RadioStream111.Text = File.ReadAllText("Radio Stations\RadioStream112.msf")
 
+                If RadioStream111.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream111.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream111.Lines(0).ToString
@@ -2695,8 +3262,13 @@ Partial Public Class InitialForm
                 Dim RadioStream112 As New RichTextBox
                 RadioStream112.Text = File.ReadAllText("Radio Stations\RadioStream113.msf")
 
+                If RadioStream112.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream112.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream112.Lines(0).ToString
@@ -2718,8 +3290,13 @@ Partial Public Class InitialForm
                 Dim RadioStream113 As New RichTextBox
                 RadioStream113.Text = File.ReadAllText("Radio Stations\RadioStream114.msf")
 
+                If RadioStream113.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream113.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream113.Lines(0).ToString
@@ -2741,8 +3318,13 @@ Partial Public Class InitialForm
                 Dim RadioStream114 As New RichTextBox
                 RadioStream114.Text = File.ReadAllText("Radio Stations\RadioStream115.msf")
 
+                If RadioStream114.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream114.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream114.Lines(0).ToString
@@ -2764,8 +3346,13 @@ Partial Public Class InitialForm
                 Dim RadioStream115 As New RichTextBox
                 RadioStream115.Text = File.ReadAllText("Radio Stations\RadioStream116.msf")
 
+                If RadioStream115.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream115.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream115.Lines(0).ToString
@@ -2787,8 +3374,13 @@ Partial Public Class InitialForm
                 Dim RadioStream116 As New RichTextBox
                 RadioStream116.Text = File.ReadAllText("Radio Stations\RadioStream117.msf")
 
+                If RadioStream116.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream116.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream116.Lines(0).ToString
@@ -2810,8 +3402,13 @@ Partial Public Class InitialForm
                 Dim RadioStream117 As New RichTextBox
                 RadioStream117.Text = File.ReadAllText("Radio Stations\RadioStream118.msf")
 
+                If RadioStream117.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream117.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream117.Lines(0).ToString
@@ -2833,8 +3430,13 @@ Partial Public Class InitialForm
                 Dim RadioStream118 As New RichTextBox
                 RadioStream118.Text = File.ReadAllText("Radio Stations\RadioStream119.msf")
 
+                If RadioStream118.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream118.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream118.Lines(0).ToString
@@ -2856,8 +3458,13 @@ Partial Public Class InitialForm
                 Dim RadioStream119 As New RichTextBox
                 RadioStream119.Text = File.ReadAllText("Radio Stations\RadioStream120.msf")
 
+                If RadioStream119.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream119.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream119.Lines(0).ToString
@@ -2879,8 +3486,13 @@ Partial Public Class InitialForm
                 Dim RadioStream120 As New RichTextBox
                 RadioStream120.Text = File.ReadAllText("Radio Stations\RadioStream121.msf")
 
+                If RadioStream120.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream120.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream120.Lines(0).ToString
@@ -2902,8 +3514,13 @@ Partial Public Class InitialForm
                 Dim RadioStream121 As New RichTextBox
                 RadioStream121.Text = File.ReadAllText("Radio Stations\RadioStream122.msf")
 
+                If RadioStream121.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream121.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream121.Lines(0).ToString
@@ -2925,8 +3542,13 @@ Partial Public Class InitialForm
                 Dim RadioStream122 As New RichTextBox
                 RadioStream122.Text = File.ReadAllText("Radio Stations\RadioStream123.msf")
 
+                If RadioStream122.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream122.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream122.Lines(0).ToString
@@ -2948,8 +3570,13 @@ Partial Public Class InitialForm
                 Dim RadioStream123 As New RichTextBox
                 RadioStream123.Text = File.ReadAllText("Radio Stations\RadioStream124.msf")
 
+                If RadioStream123.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream123.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream123.Lines(0).ToString
@@ -2971,8 +3598,13 @@ Partial Public Class InitialForm
                 Dim RadioStream124 As New RichTextBox
                 RadioStream124.Text = File.ReadAllText("Radio Stations\RadioStream125.msf")
 
+                If RadioStream124.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream124.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream124.Lines(0).ToString
@@ -2994,8 +3626,13 @@ Partial Public Class InitialForm
                 Dim RadioStream125 As New RichTextBox
                 RadioStream125.Text = File.ReadAllText("Radio Stations\RadioStream126.msf")
 
+                If RadioStream125.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream125.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream125.Lines(0).ToString
@@ -3017,8 +3654,13 @@ Partial Public Class InitialForm
                 Dim RadioStream126 As New RichTextBox
                 RadioStream126.Text = File.ReadAllText("Radio Stations\RadioStream127.msf")
 
+                If RadioStream126.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream126.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream126.Lines(0).ToString
@@ -3040,8 +3682,13 @@ Partial Public Class InitialForm
                 Dim RadioStream127 As New RichTextBox
                 RadioStream127.Text = File.ReadAllText("Radio Stations\RadioStream128.msf")
 
+                If RadioStream127.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream127.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream127.Lines(0).ToString
@@ -3063,8 +3710,13 @@ Partial Public Class InitialForm
                 Dim RadioStream128 As New RichTextBox
                 RadioStream128.Text = File.ReadAllText("Radio Stations\RadioStream129.msf")
 
+                If RadioStream128.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream128.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream128.Lines(0).ToString
@@ -3086,8 +3738,13 @@ Partial Public Class InitialForm
                 Dim RadioStream129 As New RichTextBox
                 RadioStream129.Text = File.ReadAllText("Radio Stations\RadioStream130.msf")
 
+                If RadioStream129.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream129.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream129.Lines(0).ToString
@@ -3109,8 +3766,13 @@ Partial Public Class InitialForm
                 Dim RadioStream130 As New RichTextBox
                 RadioStream130.Text = File.ReadAllText("Radio Stations\RadioStream131.msf")
 
+                If RadioStream130.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream130.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream130.Lines(0).ToString
@@ -3132,8 +3794,13 @@ Partial Public Class InitialForm
                 Dim RadioStream131 As New RichTextBox
                 RadioStream131.Text = File.ReadAllText("Radio Stations\RadioStream132.msf")
 
+                If RadioStream131.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream131.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream131.Lines(0).ToString
@@ -3155,8 +3822,13 @@ Partial Public Class InitialForm
                 Dim RadioStream132 As New RichTextBox
                 RadioStream132.Text = File.ReadAllText("Radio Stations\RadioStream133.msf")
 
+                If RadioStream132.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream132.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream132.Lines(0).ToString
@@ -3178,8 +3850,13 @@ Partial Public Class InitialForm
                 Dim RadioStream133 As New RichTextBox
                 RadioStream133.Text = File.ReadAllText("Radio Stations\RadioStream134.msf")
 
+                If RadioStream133.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream133.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream133.Lines(0).ToString
@@ -3201,8 +3878,13 @@ Partial Public Class InitialForm
                 Dim RadioStream134 As New RichTextBox
                 RadioStream134.Text = File.ReadAllText("Radio Stations\RadioStream135.msf")
 
+                If RadioStream134.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream134.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream134.Lines(0).ToString
@@ -3224,8 +3906,13 @@ Partial Public Class InitialForm
                 Dim RadioStream135 As New RichTextBox
                 RadioStream135.Text = File.ReadAllText("Radio Stations\RadioStream136.msf")
 
+                If RadioStream135.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream135.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream135.Lines(0).ToString
@@ -3247,8 +3934,13 @@ Partial Public Class InitialForm
                 Dim RadioStream136 As New RichTextBox
                 RadioStream136.Text = File.ReadAllText("Radio Stations\RadioStream137.msf")
 
+                If RadioStream136.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream136.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream136.Lines(0).ToString
@@ -3269,8 +3961,13 @@ Partial Public Class InitialForm
                 Dim RadioStream137 As New RichTextBox
                 RadioStream137.Text = File.ReadAllText("Radio Stations\RadioStream138.msf")
 
+                If RadioStream137.Lines.Length < 9 Then
+                    MsgBox("Invalid stream file")
+                    Exit Sub
+                End If
                 If RadioStream137.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
+                    Exit Sub
                 End If
 
                 MainForm.Label2.Text = RadioStream137.Lines(0).ToString

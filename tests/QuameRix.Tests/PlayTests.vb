@@ -68,6 +68,18 @@ Public Class PlayTests
         Ui.Run(Sub() f.Button14.PerformClick())
         Assert.Equal("OSM Radio", Ui.Get(Function() f.Label2.Text))
         Assert.Equal("http://radiomap.eu/ba/play/osm", Address())
+        ' A station file that ends before the address line is refused, and changes nothing.
+        Dim shortFile = Path.Combine(Folder, "Radio Stations", "RadioStream100.msf")
+        IO.File.WriteAllText(shortFile, "Radio Z" & vbLf & "99.20 MHz")
+        Try
+            WriteConfig(Config(autoStart:="AutoStartStation == 100"))
+            Program.Main()
+            Assert.Equal({"MessageBoxForm"}, Ui.Run(Sub() f.Button14.PerformClick()))
+            Assert.Equal("OSM Radio", Ui.Get(Function() f.Label2.Text))
+            Assert.Equal("http://radiomap.eu/ba/play/osm", Address())
+        Finally
+            IO.File.Delete(shortFile)
+        End Try
     End Sub
 
     <Fact>
@@ -133,6 +145,8 @@ Public Class PlayTests
         IO.File.Delete(ConfigFile)
         Try
             Assert.Equal({"InitialError"}, Ui.Run(Sub() f.Button20.PerformClick()))
+            ' The start's own check, which MainForm's Load runs through Button14.
+            Assert.Equal({"InitialError"}, Ui.Run(Sub() f.Button14.PerformClick()))
         Finally
             WriteConfig(Config())
         End Try

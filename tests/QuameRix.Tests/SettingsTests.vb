@@ -54,7 +54,12 @@ Public Class SettingsTests
     <Fact>
     Sub FirstRunShowsStartup()
         Dim f = Program.Main()
-        WriteConfig(Config(autoStart:="Null"))
+        Dim lines = Config(autoStart:="Null")
+        WriteConfig(lines)
+        Assert.Equal({"Startup"}, Ui.Run(Sub() f.Button14.PerformClick()))
+        ' After Startup closes the window, no further line is checked.
+        lines(6) = "FavoriteStaton5 == 5"
+        WriteConfig(lines)
         Assert.Equal({"Startup"}, Ui.Run(Sub() f.Button14.PerformClick()))
     End Sub
 
