@@ -11,8 +11,8 @@ Module AssociateExtensionForm
             End If
 
             If MainForm.RichTextBox2.Lines(8).ToString = "" Then
-                ' When all lines are present, the warning does not stop loading; the remaining lines are still applied.
                 MsgBox("Invalid stream file")
+                Exit Sub
             End If
 
             If MainForm.RichTextBox2.Lines(0).ToString = "" Then

@@ -429,6 +429,7 @@ Partial Public Class MainForm
             End If
             If RichTextBox2.Lines(8).ToString = "" Then
                 MsgBox("Invalid stream file")
+                Exit Sub
             End If
             ' An empty first line shows a generic title in place of a blank label.
             If RichTextBox2.Lines(0).ToString = "" Then
@@ -512,6 +513,7 @@ Partial Public Class MainForm
             End If
             If RichTextBox2.Lines(8).ToString = "" Then
                 MsgBox("Invalid stream file")
+                Exit Sub
             End If
             If RichTextBox2.Lines(0).ToString = "" Then
                 Label2.Text = "QuameRix Compatible Stream File"

@@ -116,7 +116,6 @@ Public Class PlayTests
     Sub StreamFileWithoutAnAddressIsInvalid()
         Dim f = Program.Main()
         Dim file = Path.Combine(Folder, "invalid.msf")
-        IO.File.WriteAllText(file, "Radio X" & vbLf & "99.00 MHz" & vbLf & vbLf & vbLf & vbLf & vbLf & vbLf & vbLf & vbLf)
         Dim openAtStart = Sub()
                               Ui.CommandLine(file)
                               Try
@@ -125,18 +124,24 @@ Public Class PlayTests
                                   Ui.CommandLine()
                               End Try
                           End Sub
-        Assert.Equal({"MessageBoxForm"}, Ui.Run(openAtStart))
-        Assert.Equal("Radio X", Ui.Get(Function() f.Label2.Text))
-        ' A file that ends before the address line is refused too, and changes nothing.
-        IO.File.WriteAllText(file, "Radio Y" & vbLf & "99.10 MHz")
-        Assert.Equal({"MessageBoxForm"}, Ui.Run(openAtStart))
-        Ui.Answer = Function(dialog) dialog.Text = "Select Stream File" AndAlso Links.OpenFile(dialog, file)
-        Try
-            Assert.Contains("MessageBoxForm", Ui.Run(Sub() f.Button4.PerformClick()))
-        Finally
-            Ui.Answer = Nothing
-        End Try
-        Assert.Equal("Radio X", Ui.Get(Function() f.Label2.Text))
+        WriteConfig(Config())
+        Ui.Run(Sub() f.Button11.PerformClick())
+        Dim before = Ui.Get(Function() Labels(f))
+        Dim address = Program.Address()
+        ' An empty address line, and a file that ends before it, are refused and change nothing.
+        For Each content In {"Radio X" & vbLf & "99.00 MHz" & vbLf & vbLf & vbLf & vbLf & vbLf & vbLf & vbLf & vbLf, "Radio Y" & vbLf & "99.10 MHz"}
+            IO.File.WriteAllText(file, content)
+            Assert.Equal({"MessageBoxForm"}, Ui.Run(openAtStart))
+            Ui.Answer = Function(dialog) dialog.Text = "Select Stream File" AndAlso Links.OpenFile(dialog, file)
+            Try
+                Assert.Contains("MessageBoxForm", Ui.Run(Sub() f.Button4.PerformClick()))
+                Assert.Contains("MessageBoxForm", Ui.Run(Sub() f.OpenStreamFileToolStripMenuItem2.PerformClick()))
+            Finally
+                Ui.Answer = Nothing
+            End Try
+            Assert.Equal(before, Ui.Get(Function() Labels(f)))
+            Assert.Equal(address, Program.Address())
+        Next
     End Sub
 
     <Fact>
