@@ -34,9 +34,10 @@ Partial Public Class MainForm
                 Dim lines As New RichTextBox
                 lines.Text = file
                 ' The file needs at least nine lines, indexes 0 to 8. An empty file gives no lines
-                ' at all, so Lines(0) throws IndexOutOfRangeException here and the default title
+                ' at all, so the length check below refuses it and the default title
                 ' is never used. The default covers only a first line that exists but is blank. A
                 ' first line of spaces is not blank by this test and is shown as it is.
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     ' Default title, used when the first line of the stream file is blank.
                     Label2.Text = "QuameRix Compatible Stream File"
@@ -69,6 +70,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream2.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -94,6 +96,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream3.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -119,6 +122,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream4.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -144,6 +148,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream5.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -169,6 +174,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream6.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -194,6 +200,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream7.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -218,6 +225,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream8.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -243,6 +251,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream9.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -269,6 +278,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream10.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -293,6 +303,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream11.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -317,6 +328,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream12.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -341,6 +353,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream13.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -365,6 +378,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream14.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -389,6 +403,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream15.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -413,6 +428,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream16.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -437,6 +453,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream17.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -461,6 +478,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream18.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -485,6 +503,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream19.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -509,6 +528,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream20.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -533,6 +553,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream21.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -557,6 +578,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream22.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -581,6 +603,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream23.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -605,6 +628,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream24.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -629,6 +653,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream25.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -653,6 +678,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream26.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -677,6 +703,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream27.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -701,6 +728,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream28.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -725,6 +753,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream29.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -749,6 +778,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream30.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -773,6 +803,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream31.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -797,6 +828,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream32.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -821,6 +853,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream33.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -845,6 +878,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream34.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -869,6 +903,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream35.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -893,6 +928,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream36.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -917,6 +953,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream37.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -941,6 +978,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream38.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -965,6 +1003,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream39.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -989,6 +1028,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream40.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1013,6 +1053,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream41.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1037,6 +1078,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream42.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1061,6 +1103,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream43.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1085,6 +1128,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream44.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1109,6 +1153,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream45.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1133,6 +1178,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream46.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1157,6 +1203,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream47.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1181,6 +1228,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream48.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1205,6 +1253,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream49.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1229,6 +1278,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream50.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1253,6 +1303,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream51.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1277,6 +1328,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream52.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1301,6 +1353,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream53.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1325,6 +1378,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream54.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1349,6 +1403,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream55.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1373,6 +1428,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream56.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1397,6 +1453,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream57.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1421,6 +1478,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream58.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1445,6 +1503,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream59.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1469,6 +1528,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream60.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1493,6 +1553,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream61.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1517,6 +1578,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream62.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1541,6 +1603,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream63.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1565,6 +1628,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream64.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1589,6 +1653,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream65.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1613,6 +1678,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream66.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1637,6 +1703,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream67.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1661,6 +1728,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream68.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1685,6 +1753,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream69.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1709,6 +1778,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream70.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1733,6 +1803,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream71.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1757,6 +1828,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream72.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1782,6 +1854,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream73.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1807,6 +1880,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream74.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1832,6 +1906,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream75.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1857,6 +1932,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream76.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1882,6 +1958,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream77.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1907,6 +1984,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream78.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1932,6 +2010,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream79.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1957,6 +2036,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream80.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1982,6 +2062,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream81.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2007,6 +2088,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream82.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2032,6 +2114,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream83.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2057,6 +2140,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream84.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2082,6 +2166,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream85.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2107,6 +2192,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream86.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2132,6 +2218,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream87.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2157,6 +2244,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream88.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2182,6 +2270,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream89.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2207,6 +2296,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream90.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2232,6 +2322,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream91.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2257,6 +2348,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream92.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2282,6 +2374,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream93.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2307,6 +2400,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream94.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2332,6 +2426,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream95.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2357,6 +2452,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream96.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2382,6 +2478,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream97.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2407,6 +2504,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream98.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2432,6 +2530,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream99.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2458,6 +2557,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream100.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2483,6 +2583,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream101.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2508,6 +2609,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream102.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2533,6 +2635,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream103.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2558,6 +2661,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream104.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2583,6 +2687,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream105.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2608,6 +2713,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream106.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2633,6 +2739,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream107.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2658,6 +2765,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream108.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2683,6 +2791,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream109.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2708,6 +2817,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream110.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2733,6 +2843,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream111.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2758,6 +2869,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream112.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2783,6 +2895,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream113.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2808,6 +2921,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream114.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2833,6 +2947,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream115.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2858,6 +2973,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream116.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2883,6 +2999,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream117.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2908,6 +3025,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream118.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2933,6 +3051,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream119.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2958,6 +3077,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream120.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2983,6 +3103,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream121.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -3008,6 +3129,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream122.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -3033,6 +3155,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream123.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -3058,6 +3181,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream124.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -3083,6 +3207,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream125.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -3108,6 +3233,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream126.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -3133,6 +3259,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream127.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -3158,6 +3285,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream128.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -3183,6 +3311,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream129.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -3208,6 +3337,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream130.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -3233,6 +3363,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream131.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -3258,6 +3389,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream132.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -3283,6 +3415,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream133.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -3308,6 +3441,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream134.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -3333,6 +3467,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream135.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -3358,6 +3493,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream136.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -3383,6 +3519,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream137.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -3409,6 +3546,7 @@ Partial Public Class MainForm
                 Dim file As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream138.msf", System.Text.Encoding.UTF8)
                 Dim lines As New RichTextBox
                 lines.Text = file
+                If lines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If lines.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else

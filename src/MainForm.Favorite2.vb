@@ -31,7 +31,7 @@ Partial Public Class MainForm
                 ' text into the Lines array.
                 Dim streamLines As New RichTextBox
                 ' From here on, streamLines.Lines holds one entry per line of the file. An empty
-                ' file gives a zero-length array, so the Lines(0) read below throws
+                ' file gives a zero-length array, so the length check below refuses it without an
                 ' IndexOutOfRangeException.
                 streamLines.Text = mystring
                 ' File layout by zero-based index: 0 goes to Label2; 1 to 6 go to Label12,
@@ -39,14 +39,15 @@ Partial Public Class MainForm
                 ' 8 is passed to Navigate. A file therefore needs at least nine lines. Only a
                 ' truly empty first line gets the fallback text; a line of spaces is shown as it
                 ' stands.
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
                     Label2.Text = streamLines.Lines(0).ToString
                 End If
-                ' Labels are set one at a time, so a short file leaves a partial update. A
+                ' Labels are set one at a time, so the length check above matters: without it, a
                 ' five-line file changes Label2, Label12, Label17, Label11 and Label19, then
-                ' Lines(5) throws. Label7 and Label21 keep their previous text, the stream is
+                ' Lines(5) throws. With it, a message is shown, no label changes, the stream is
                 ' unchanged and the favourites list stays shown.
                 Label12.Text = streamLines.Lines(1).ToString
                 Label17.Text = streamLines.Lines(2).ToString
@@ -56,7 +57,7 @@ Partial Public Class MainForm
                 Label21.Text = streamLines.Lines(6).ToString
                 ' Index 8 is the ninth line of the file; index 7 is skipped. The address goes to
                 ' WebBrowser1 on decoder, so the stream starts in that window, not this one. An
-                ' eight-line file throws here after all seven labels have already been updated.
+                ' eight-line file is refused above, before any of the seven labels is updated.
                 decoder.WebBrowser1.Navigate(streamLines.Lines(8).ToString)
                 ' Hiding comes last, so the list stays open if any step above throws. It is hidden
                 ' only after the address has been handed to Navigate.
@@ -70,6 +71,7 @@ Partial Public Class MainForm
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream2.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -92,6 +94,7 @@ Partial Public Class MainForm
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream3.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -114,6 +117,7 @@ Partial Public Class MainForm
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream4.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -136,6 +140,7 @@ Partial Public Class MainForm
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream5.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -158,6 +163,7 @@ Partial Public Class MainForm
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream6.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -180,6 +186,7 @@ Partial Public Class MainForm
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream7.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -202,6 +209,7 @@ Partial Public Class MainForm
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream8.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -224,6 +232,7 @@ Partial Public Class MainForm
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream9.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -246,6 +255,7 @@ Partial Public Class MainForm
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream10.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -268,6 +278,7 @@ Partial Public Class MainForm
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream11.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -284,12 +295,13 @@ Partial Public Class MainForm
             End If
         End If
         ' Selection 12: "FavoriteStation2 == 12" loads RadioStream12.msf. A file with fewer than
-        ' nine lines throws partway through and leaves some labels updated.
+        ' nine lines is refused before any label changes.
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 12") Then
             If (IO.file.Exists("Radio Stations/RadioStream12.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream12.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -312,6 +324,7 @@ Partial Public Class MainForm
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream13.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -327,13 +340,14 @@ Partial Public Class MainForm
                 Favorites.Hide()
             End If
         End If
-        ' Selection 14: "FavoriteStation2 == 14" loads RadioStream14.msf. An empty file throws at
+        ' Selection 14: "FavoriteStation2 == 14" loads RadioStream14.msf. An empty file never hits
         ' the Lines(0) read, before any label changes.
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 14") Then
             If (IO.file.Exists("Radio Stations/RadioStream14.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream14.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -356,6 +370,7 @@ Partial Public Class MainForm
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream15.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -378,6 +393,7 @@ Partial Public Class MainForm
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream16.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -400,6 +416,7 @@ Partial Public Class MainForm
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream17.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -422,6 +439,7 @@ Partial Public Class MainForm
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream18.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -444,6 +462,7 @@ Partial Public Class MainForm
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream19.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -466,6 +485,7 @@ Partial Public Class MainForm
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream20.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -488,6 +508,7 @@ Partial Public Class MainForm
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream21.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -510,6 +531,7 @@ Partial Public Class MainForm
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream22.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -532,6 +554,7 @@ Partial Public Class MainForm
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream23.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -554,6 +577,7 @@ Partial Public Class MainForm
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream24.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -576,6 +600,7 @@ Partial Public Class MainForm
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream25.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -598,6 +623,7 @@ Partial Public Class MainForm
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream26.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -620,6 +646,7 @@ Partial Public Class MainForm
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream27.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -642,6 +669,7 @@ Partial Public Class MainForm
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream28.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -658,12 +686,13 @@ Partial Public Class MainForm
             End If
         End If
         ' Selection 29: "FavoriteStation2 == 29" loads RadioStream29.msf. A short file gives a
-        ' partial label update, as in selection 1.
+        ' message and no label update, as in selection 1.
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 29") Then
             If (IO.file.Exists("Radio Stations/RadioStream29.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream29.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -686,6 +715,7 @@ Partial Public Class MainForm
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream30.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -708,6 +738,7 @@ Partial Public Class MainForm
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream31.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -723,13 +754,14 @@ Partial Public Class MainForm
                 Favorites.Hide()
             End If
         End If
-        ' Selection 32: "FavoriteStation2 == 32" loads RadioStream32.msf. An empty file throws at
+        ' Selection 32: "FavoriteStation2 == 32" loads RadioStream32.msf. An empty file never hits
         ' Lines(0).
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 32") Then
             If (IO.file.Exists("Radio Stations/RadioStream32.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream32.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -752,6 +784,7 @@ Partial Public Class MainForm
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream33.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -774,6 +807,7 @@ Partial Public Class MainForm
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream34.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -796,6 +830,7 @@ Partial Public Class MainForm
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream35.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -818,6 +853,7 @@ Partial Public Class MainForm
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream36.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -840,6 +876,7 @@ Partial Public Class MainForm
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream37.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -862,6 +899,7 @@ Partial Public Class MainForm
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream38.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -884,6 +922,7 @@ Partial Public Class MainForm
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream39.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -906,6 +945,7 @@ Partial Public Class MainForm
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream40.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -928,6 +968,7 @@ Partial Public Class MainForm
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream41.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -950,6 +991,7 @@ Partial Public Class MainForm
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream42.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -972,6 +1014,7 @@ Partial Public Class MainForm
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream43.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -994,6 +1037,7 @@ Partial Public Class MainForm
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream44.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1016,6 +1060,7 @@ Partial Public Class MainForm
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream45.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1032,12 +1077,13 @@ Partial Public Class MainForm
             End If
         End If
         ' Selection 46: "FavoriteStation2 == 46" loads RadioStream46.msf. A short file gives a
-        ' partial update.
+        ' message and no label update.
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 46") Then
             If (IO.file.Exists("Radio Stations/RadioStream46.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream46.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1059,6 +1105,7 @@ Partial Public Class MainForm
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream47.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1081,6 +1128,7 @@ Partial Public Class MainForm
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream48.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1096,13 +1144,14 @@ Partial Public Class MainForm
                 Favorites.Hide()
             End If
         End If
-        ' Selection 49: "FavoriteStation2 == 49" loads RadioStream49.msf. An empty file throws at
+        ' Selection 49: "FavoriteStation2 == 49" loads RadioStream49.msf. An empty file never hits
         ' Lines(0).
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 49") Then
             If (IO.file.Exists("Radio Stations/RadioStream49.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream49.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1125,6 +1174,7 @@ Partial Public Class MainForm
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream50.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1147,6 +1197,7 @@ Partial Public Class MainForm
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream51.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1169,6 +1220,7 @@ Partial Public Class MainForm
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream52.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1191,6 +1243,7 @@ Partial Public Class MainForm
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream53.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1213,6 +1266,7 @@ Partial Public Class MainForm
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream54.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1235,6 +1289,7 @@ Partial Public Class MainForm
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream55.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1257,6 +1312,7 @@ Partial Public Class MainForm
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream56.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1279,6 +1335,7 @@ Partial Public Class MainForm
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream57.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1295,12 +1352,13 @@ Partial Public Class MainForm
             End If
         End If
         ' Selection 58: "FavoriteStation2 == 58" loads RadioStream58.msf. A short file gives a
-        ' partial update.
+        ' message and no label update.
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 58") Then
             If (IO.file.Exists("Radio Stations/RadioStream58.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream58.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1323,6 +1381,7 @@ Partial Public Class MainForm
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream59.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1345,6 +1404,7 @@ Partial Public Class MainForm
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream60.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1367,6 +1427,7 @@ Partial Public Class MainForm
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream61.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1389,6 +1450,7 @@ Partial Public Class MainForm
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream62.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1410,6 +1472,7 @@ Partial Public Class MainForm
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream63.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1432,6 +1495,7 @@ Partial Public Class MainForm
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream64.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1454,6 +1518,7 @@ Partial Public Class MainForm
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream65.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1476,6 +1541,7 @@ Partial Public Class MainForm
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream66.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1498,6 +1564,7 @@ Partial Public Class MainForm
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream67.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1514,12 +1581,13 @@ Partial Public Class MainForm
             End If
         End If
         ' Selection 68: "FavoriteStation2 == 68" loads RadioStream68.msf. A short file gives a
-        ' partial update.
+        ' message and no label update.
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 68") Then
             If (IO.file.Exists("Radio Stations/RadioStream68.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream68.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1542,6 +1610,7 @@ Partial Public Class MainForm
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream69.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1564,6 +1633,7 @@ Partial Public Class MainForm
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream70.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1586,6 +1656,7 @@ Partial Public Class MainForm
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream71.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1608,6 +1679,7 @@ Partial Public Class MainForm
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream72.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1630,6 +1702,7 @@ Partial Public Class MainForm
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream73.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1652,6 +1725,7 @@ Partial Public Class MainForm
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream74.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1674,6 +1748,7 @@ Partial Public Class MainForm
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream75.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1696,6 +1771,7 @@ Partial Public Class MainForm
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream76.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1712,12 +1788,13 @@ Partial Public Class MainForm
             End If
         End If
         ' Selection 77: "FavoriteStation2 == 77" loads RadioStream77.msf. A short file gives a
-        ' partial update.
+        ' message and no label update.
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 77") Then
             If (IO.file.Exists("Radio Stations/RadioStream77.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream77.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1740,6 +1817,7 @@ Partial Public Class MainForm
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream78.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1761,6 +1839,7 @@ Partial Public Class MainForm
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream79.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1783,6 +1862,7 @@ Partial Public Class MainForm
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream80.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1805,6 +1885,7 @@ Partial Public Class MainForm
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream81.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1827,6 +1908,7 @@ Partial Public Class MainForm
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream82.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1849,6 +1931,7 @@ Partial Public Class MainForm
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream83.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1871,6 +1954,7 @@ Partial Public Class MainForm
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream84.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1893,6 +1977,7 @@ Partial Public Class MainForm
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream85.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1909,12 +1994,13 @@ Partial Public Class MainForm
             End If
         End If
         ' Selection 86: "FavoriteStation2 == 86" loads RadioStream86.msf. A short file gives a
-        ' partial update.
+        ' message and no label update.
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 86") Then
             If (IO.file.Exists("Radio Stations/RadioStream86.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream86.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1937,6 +2023,7 @@ Partial Public Class MainForm
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream87.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1959,6 +2046,7 @@ Partial Public Class MainForm
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream88.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1981,6 +2069,7 @@ Partial Public Class MainForm
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream89.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2003,6 +2092,7 @@ Partial Public Class MainForm
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream90.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2025,6 +2115,7 @@ Partial Public Class MainForm
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream91.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2047,6 +2138,7 @@ Partial Public Class MainForm
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream92.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2069,6 +2161,7 @@ Partial Public Class MainForm
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream93.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2090,6 +2183,7 @@ Partial Public Class MainForm
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream94.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2112,6 +2206,7 @@ Partial Public Class MainForm
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream95.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2128,12 +2223,13 @@ Partial Public Class MainForm
             End If
         End If
         ' Selection 96: "FavoriteStation2 == 96" loads RadioStream96.msf. A short file gives a
-        ' partial update.
+        ' message and no label update.
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 96") Then
             If (IO.file.Exists("Radio Stations/RadioStream96.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream96.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2156,6 +2252,7 @@ Partial Public Class MainForm
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream97.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2178,6 +2275,7 @@ Partial Public Class MainForm
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream98.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2200,6 +2298,7 @@ Partial Public Class MainForm
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream99.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2222,6 +2321,7 @@ Partial Public Class MainForm
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream100.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2244,6 +2344,7 @@ Partial Public Class MainForm
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream101.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2266,6 +2367,7 @@ Partial Public Class MainForm
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream102.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2288,6 +2390,7 @@ Partial Public Class MainForm
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream103.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2310,6 +2413,7 @@ Partial Public Class MainForm
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream104.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2332,6 +2436,7 @@ Partial Public Class MainForm
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream105.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2348,12 +2453,13 @@ Partial Public Class MainForm
             End If
         End If
         ' Selection 106: "FavoriteStation2 == 106" loads RadioStream106.msf. A short file gives a
-        ' partial update.
+        ' message and no label update.
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 106") Then
             If (IO.file.Exists("Radio Stations/RadioStream106.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream106.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2376,6 +2482,7 @@ Partial Public Class MainForm
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream107.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2398,6 +2505,7 @@ Partial Public Class MainForm
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream108.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2420,6 +2528,7 @@ Partial Public Class MainForm
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream109.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2442,6 +2551,7 @@ Partial Public Class MainForm
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream110.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2464,6 +2574,7 @@ Partial Public Class MainForm
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream111.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2486,6 +2597,7 @@ Partial Public Class MainForm
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream112.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2508,6 +2620,7 @@ Partial Public Class MainForm
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream113.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2530,6 +2643,7 @@ Partial Public Class MainForm
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream114.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2546,12 +2660,13 @@ Partial Public Class MainForm
             End If
         End If
         ' Selection 115: "FavoriteStation2 == 115" loads RadioStream115.msf. A short file gives a
-        ' partial update.
+        ' message and no label update.
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 115") Then
             If (IO.file.Exists("Radio Stations/RadioStream115.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream115.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2574,6 +2689,7 @@ Partial Public Class MainForm
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream116.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2596,6 +2712,7 @@ Partial Public Class MainForm
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream117.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2618,6 +2735,7 @@ Partial Public Class MainForm
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream118.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2640,6 +2758,7 @@ Partial Public Class MainForm
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream119.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2662,6 +2781,7 @@ Partial Public Class MainForm
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream120.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2684,6 +2804,7 @@ Partial Public Class MainForm
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream121.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2706,6 +2827,7 @@ Partial Public Class MainForm
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream122.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2728,6 +2850,7 @@ Partial Public Class MainForm
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream123.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2750,6 +2873,7 @@ Partial Public Class MainForm
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream124.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2766,12 +2890,13 @@ Partial Public Class MainForm
             End If
         End If
         ' Selection 125: "FavoriteStation2 == 125" loads RadioStream125.msf. A short file gives a
-        ' partial update.
+        ' message and no label update.
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 125") Then
             If (IO.file.Exists("Radio Stations/RadioStream125.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream125.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2794,6 +2919,7 @@ Partial Public Class MainForm
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream126.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2816,6 +2942,7 @@ Partial Public Class MainForm
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream127.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2838,6 +2965,7 @@ Partial Public Class MainForm
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream128.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2860,6 +2988,7 @@ Partial Public Class MainForm
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream129.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2882,6 +3011,7 @@ Partial Public Class MainForm
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream130.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2904,6 +3034,7 @@ Partial Public Class MainForm
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream131.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2926,6 +3057,7 @@ Partial Public Class MainForm
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream132.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2948,6 +3080,7 @@ Partial Public Class MainForm
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream133.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2970,6 +3103,7 @@ Partial Public Class MainForm
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream134.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2986,12 +3120,13 @@ Partial Public Class MainForm
             End If
         End If
         ' Selection 135: "FavoriteStation2 == 135" loads RadioStream135.msf. A short file gives a
-        ' partial update.
+        ' message and no label update.
         If (RichTextBox1.Lines(3).ToString = "FavoriteStation2 == 135") Then
             If (IO.file.Exists("Radio Stations/RadioStream135.msf") = True) Then
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream135.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -3014,6 +3149,7 @@ Partial Public Class MainForm
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream136.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -3036,6 +3172,7 @@ Partial Public Class MainForm
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream137.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -3059,6 +3196,7 @@ Partial Public Class MainForm
                 Dim mystring As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream138.msf", System.Text.Encoding.UTF8)
                 Dim streamLines As New RichTextBox
                 streamLines.Text = mystring
+                If streamLines.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If (streamLines.Lines(0).ToString = "") Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else

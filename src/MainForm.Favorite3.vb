@@ -30,9 +30,10 @@ Partial Public Class MainForm
                 ' gives an empty array. A line break at the very end of the file adds one empty
                 ' last entry.
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
-                ' An empty file throws here, because Lines(0) does not exist. The fallback title
+                ' An empty file is refused here, before Lines(0) is read. The fallback title
                 ' is used only when the file has a first line and that line is blank. A file that
                 ' starts with the station name shows that name instead.
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -44,8 +45,8 @@ Partial Public Class MainForm
                 Label19.Text = msfCount.Lines(4).ToString
                 Label7.Text = msfCount.Lines(5).ToString
                 Label21.Text = msfCount.Lines(6).ToString
-                ' The file needs at least nine lines, indexes 0 to 8, or this throws. The labels
-                ' above have already changed by then, so they show the new station while the old
+                ' The file needs at least nine lines, indexes 0 to 8, or it is refused. The labels
+                ' above are then never set, so they keep their old text, the old
                 ' stream keeps playing and the favourites list stays open. Navigate returns before
                 ' the page has loaded.
                 decoder.WebBrowser1.Navigate(msfCount.Lines(8).ToString) 'Station0
@@ -62,6 +63,7 @@ Partial Public Class MainForm
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream2.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -85,6 +87,7 @@ Partial Public Class MainForm
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream3.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -108,6 +111,7 @@ Partial Public Class MainForm
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream4.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -131,6 +135,7 @@ Partial Public Class MainForm
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream5.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -154,6 +159,7 @@ Partial Public Class MainForm
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream6.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -170,13 +176,14 @@ Partial Public Class MainForm
             End If
         End If
         ' Slot 7 needs "FavoriteStation3 == 7" exactly. Texts from "== 70" to "== 79" are their
-        ' own slots. RadioStream7.msf must hold at least nine lines, or the Navigate step throws
-        ' after the labels change.
+        ' own slots. RadioStream7.msf must hold at least nine lines, or it is refused
+        ' before the labels change.
         If RichTextBox1.Lines(4).ToString = "FavoriteStation3 == 7" Then 'If Favorite Stream #7 Assigned to Status Button
             If IO.File.Exists("Radio Stations/RadioStream7.msf") = True Then 'If Favorite Stream #7 Exists
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream7.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -200,6 +207,7 @@ Partial Public Class MainForm
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream8.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -222,6 +230,7 @@ Partial Public Class MainForm
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream9.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -245,6 +254,7 @@ Partial Public Class MainForm
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream10.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -268,6 +278,7 @@ Partial Public Class MainForm
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream11.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -291,6 +302,7 @@ Partial Public Class MainForm
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream12.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -313,6 +325,7 @@ Partial Public Class MainForm
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream13.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -336,6 +349,7 @@ Partial Public Class MainForm
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream14.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -359,6 +373,7 @@ Partial Public Class MainForm
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream15.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -375,13 +390,14 @@ Partial Public Class MainForm
             End If
         End If
         ' Slot 16 reads RadioStream16.msf. The fifth line of RichTextBox1 has to equal
-        ' "FavoriteStation3 == 16" in full. An empty or shorter file throws
+        ' "FavoriteStation3 == 16" in full. An empty or shorter file is refused, with no
         ' IndexOutOfRangeException at the first Lines lookup below.
         If RichTextBox1.Lines(4).ToString = "FavoriteStation3 == 16" Then 'If Favorite Stream #16 Assigned to Status Button
             If IO.File.Exists("Radio Stations/RadioStream16.msf") = True Then 'If Favorite Stream #16 Exists
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream16.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -405,6 +421,7 @@ Partial Public Class MainForm
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream17.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -428,6 +445,7 @@ Partial Public Class MainForm
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream18.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -450,6 +468,7 @@ Partial Public Class MainForm
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream19.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -473,6 +492,7 @@ Partial Public Class MainForm
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream20.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -489,13 +509,14 @@ Partial Public Class MainForm
             End If
         End If
         ' Slot 21 needs "FavoriteStation3 == 21" exactly and reads RadioStream21.msf. A blank
-        ' first line in that file shows the fallback title. An empty file throws before any label
+        ' first line there shows the fallback title. An empty file is refused before any label
         ' changes.
         If RichTextBox1.Lines(4).ToString = "FavoriteStation3 == 21" Then 'If Favorite Stream #21 Assigned to Status Button
             If IO.File.Exists("Radio Stations/RadioStream21.msf") = True Then 'If Favorite Stream #21 Exists
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream21.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -519,6 +540,7 @@ Partial Public Class MainForm
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream22.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -541,6 +563,7 @@ Partial Public Class MainForm
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream23.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -557,12 +580,13 @@ Partial Public Class MainForm
             End If
         End If
         ' Slot 24 matches only "FavoriteStation3 == 24". Its file RadioStream24.msf needs at least
-        ' nine lines, or Navigate's argument lookup throws after the six labels have been set.
+        ' nine lines, or it is refused before any label is set.
         If RichTextBox1.Lines(4).ToString = "FavoriteStation3 == 24" Then 'If Favorite Stream #24 Assigned to Status Button
             If IO.File.Exists("Radio Stations/RadioStream24.msf") = True Then 'If Favorite Stream #24 Exists
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream24.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -585,6 +609,7 @@ Partial Public Class MainForm
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream25.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -605,6 +630,7 @@ Partial Public Class MainForm
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream26.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -627,6 +653,7 @@ Partial Public Class MainForm
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream27.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -649,6 +676,7 @@ Partial Public Class MainForm
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream28.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -671,6 +699,7 @@ Partial Public Class MainForm
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream29.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -693,6 +722,7 @@ Partial Public Class MainForm
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream30.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -715,6 +745,7 @@ Partial Public Class MainForm
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream31.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -737,6 +768,7 @@ Partial Public Class MainForm
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream32.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -759,6 +791,7 @@ Partial Public Class MainForm
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream33.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -782,6 +815,7 @@ Partial Public Class MainForm
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream34.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -798,12 +832,13 @@ Partial Public Class MainForm
             End If
         End If
         ' Slot 35 loads RadioStream35.msf when the text is exactly "FavoriteStation3 == 35". An
-        ' empty file throws at the first-line check, before any label changes.
+        ' empty file is refused ahead of the first-line check, before any label changes.
         If RichTextBox1.Lines(4).ToString = "FavoriteStation3 == 35" Then 'If Favorite Stream #35 Assigned to Status Button
             If IO.File.Exists("Radio Stations/RadioStream35.msf") = True Then 'If Favorite Stream #35 Exists
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream35.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -826,6 +861,7 @@ Partial Public Class MainForm
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream36.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -842,12 +878,13 @@ Partial Public Class MainForm
             End If
         End If
         ' Slot 37 matches only "FavoriteStation3 == 37" and reads RadioStream37.msf. A file with
-        ' fewer than nine lines throws after the labels are set, leaving the old stream playing.
+        ' fewer than nine lines is refused; no label is set and the old stream keeps playing.
         If RichTextBox1.Lines(4).ToString = "FavoriteStation3 == 37" Then 'If Favorite Stream #37 Assigned to Status Button
             If IO.File.Exists("Radio Stations/RadioStream37.msf") = True Then 'If Favorite Stream #37 Exists
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream37.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -870,6 +907,7 @@ Partial Public Class MainForm
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream38.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -892,6 +930,7 @@ Partial Public Class MainForm
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream39.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -914,6 +953,7 @@ Partial Public Class MainForm
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream40.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -936,6 +976,7 @@ Partial Public Class MainForm
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream41.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -958,6 +999,7 @@ Partial Public Class MainForm
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream42.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -980,6 +1022,7 @@ Partial Public Class MainForm
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream43.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -1002,6 +1045,7 @@ Partial Public Class MainForm
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream44.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -1024,6 +1068,7 @@ Partial Public Class MainForm
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream45.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -1046,6 +1091,7 @@ Partial Public Class MainForm
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream46.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -1068,6 +1114,7 @@ Partial Public Class MainForm
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream47.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -1084,12 +1131,13 @@ Partial Public Class MainForm
             End If
         End If
         ' Slot 48 matches "FavoriteStation3 == 48" exactly and reads RadioStream48.msf. Fewer than
-        ' nine lines throw at the Navigate step.
+        ' nine lines are refused before the labels are set.
         If RichTextBox1.Lines(4).ToString = "FavoriteStation3 == 48" Then 'If Favorite Stream #48 Assigned to Status Button
             If IO.File.Exists("Radio Stations/RadioStream48.msf") = True Then 'If Favorite Stream #48 Exists
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream48.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -1112,6 +1160,7 @@ Partial Public Class MainForm
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream49.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -1134,6 +1183,7 @@ Partial Public Class MainForm
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream50.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -1150,12 +1200,13 @@ Partial Public Class MainForm
             End If
         End If
         ' Slot 51 needs "FavoriteStation3 == 51" exactly and reads RadioStream51.msf. An empty
-        ' file throws before Label2 changes.
+        ' file is refused before Label2 changes.
         If RichTextBox1.Lines(4).ToString = "FavoriteStation3 == 51" Then 'If Favorite Stream #51 Assigned to Status Button
             If IO.File.Exists("Radio Stations/RadioStream51.msf") = True Then 'If Favorite Stream #51 Exists
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream51.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -1178,6 +1229,7 @@ Partial Public Class MainForm
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream52.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -1200,6 +1252,7 @@ Partial Public Class MainForm
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream53.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -1216,12 +1269,13 @@ Partial Public Class MainForm
             End If
         End If
         ' Slot 54 matches only "FavoriteStation3 == 54". RadioStream54.msf needs indexes 0 to 8
-        ' present, or the block throws partway.
+        ' present, or the file is refused before any label changes.
         If RichTextBox1.Lines(4).ToString = "FavoriteStation3 == 54" Then 'If Favorite Stream #54 Assigned to Status Button
             If IO.File.Exists("Radio Stations/RadioStream54.msf") = True Then 'If Favorite Stream #54 Exists
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream54.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -1244,6 +1298,7 @@ Partial Public Class MainForm
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream55.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -1266,6 +1321,7 @@ Partial Public Class MainForm
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream56.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -1288,6 +1344,7 @@ Partial Public Class MainForm
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream57.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -1310,6 +1367,7 @@ Partial Public Class MainForm
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream58.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -1326,12 +1384,13 @@ Partial Public Class MainForm
             End If
         End If
         ' Slot 59 reads RadioStream59.msf when the text equals "FavoriteStation3 == 59". A short
-        ' file throws after the labels have been set.
+        ' file is refused before the labels are set.
         If RichTextBox1.Lines(4).ToString = "FavoriteStation3 == 59" Then 'If Favorite Stream #59 Assigned to Status Button
             If IO.File.Exists("Radio Stations/RadioStream59.msf") = True Then 'If Favorite Stream #59 Exists
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream59.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -1355,6 +1414,7 @@ Partial Public Class MainForm
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream60.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -1377,6 +1437,7 @@ Partial Public Class MainForm
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream61.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -1399,6 +1460,7 @@ Partial Public Class MainForm
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream62.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -1414,13 +1476,14 @@ Partial Public Class MainForm
                 Favorites.Hide()
             End If
         End If
-        ' Slot 63 is selected only by "FavoriteStation3 == 63". An empty RadioStream63.msf throws
-        ' at the first-line check.
+        ' Slot 63 is selected only by "FavoriteStation3 == 63". An empty RadioStream63.msf
+        ' is refused before the first-line check.
         If RichTextBox1.Lines(4).ToString = "FavoriteStation3 == 63" Then 'If Favorite Stream #63 Assigned to Status Button
             If IO.File.Exists("Radio Stations/RadioStream63.msf") = True Then 'If Favorite Stream #63 Exists
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream63.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -1443,6 +1506,7 @@ Partial Public Class MainForm
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream64.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -1465,6 +1529,7 @@ Partial Public Class MainForm
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream65.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -1485,6 +1550,7 @@ Partial Public Class MainForm
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream66.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -1507,6 +1573,7 @@ Partial Public Class MainForm
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream67.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -1529,6 +1596,7 @@ Partial Public Class MainForm
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream68.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -1551,6 +1619,7 @@ Partial Public Class MainForm
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream69.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -1573,6 +1642,7 @@ Partial Public Class MainForm
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream70.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -1595,6 +1665,7 @@ Partial Public Class MainForm
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream71.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -1617,6 +1688,7 @@ Partial Public Class MainForm
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream72.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -1633,12 +1705,13 @@ Partial Public Class MainForm
             End If
         End If
         ' Slot 73 loads RadioStream73.msf on the whole text "FavoriteStation3 == 73". An empty
-        ' file throws before any label changes.
+        ' file is refused before any label changes.
         If RichTextBox1.Lines(4).ToString = "FavoriteStation3 == 73" Then 'If Favorite Stream #73 Assigned to Status Button
             If IO.File.Exists("Radio Stations/RadioStream73.msf") = True Then 'If Favorite Stream #73 Exists
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream73.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -1655,12 +1728,13 @@ Partial Public Class MainForm
             End If
         End If
         ' Slot 74 matches "FavoriteStation3 == 74" exactly. RadioStream74.msf with fewer than nine
-        ' lines throws at the Navigate step.
+        ' lines is refused before any label changes.
         If RichTextBox1.Lines(4).ToString = "FavoriteStation3 == 74" Then 'If Favorite Stream #74 Assigned to Status Button
             If IO.File.Exists("Radio Stations/RadioStream74.msf") = True Then 'If Favorite Stream #74 Exists
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream74.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -1683,6 +1757,7 @@ Partial Public Class MainForm
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream75.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -1705,6 +1780,7 @@ Partial Public Class MainForm
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream76.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -1727,6 +1803,7 @@ Partial Public Class MainForm
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream77.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -1749,6 +1826,7 @@ Partial Public Class MainForm
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream78.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -1771,6 +1849,7 @@ Partial Public Class MainForm
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream79.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -1793,6 +1872,7 @@ Partial Public Class MainForm
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream80.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -1815,6 +1895,7 @@ Partial Public Class MainForm
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream81.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -1831,12 +1912,13 @@ Partial Public Class MainForm
             End If
         End If
         ' Slot 82 loads RadioStream82.msf when the text is exactly "FavoriteStation3 == 82". A
-        ' short file leaves the labels changed but the stream unchanged.
+        ' short file leaves the labels and the stream unchanged.
         If RichTextBox1.Lines(4).ToString = "FavoriteStation3 == 82" Then 'If Favorite Stream #82 Assigned to Status Button
             If IO.File.Exists("Radio Stations/RadioStream82.msf") = True Then 'If Favorite Stream #82 Exists
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream82.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -1859,6 +1941,7 @@ Partial Public Class MainForm
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream83.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -1881,6 +1964,7 @@ Partial Public Class MainForm
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream84.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -1896,13 +1980,14 @@ Partial Public Class MainForm
                 Favorites.Hide()
             End If
         End If
-        ' Slot 85 needs "FavoriteStation3 == 85" in full. An empty RadioStream85.msf throws at the
-        ' title check.
+        ' Slot 85 needs "FavoriteStation3 == 85" in full. An empty RadioStream85.msf is refused
+        ' before the title check.
         If RichTextBox1.Lines(4).ToString = "FavoriteStation3 == 85" Then 'If Favorite Stream #85 Assigned to Status Button
             If IO.File.Exists("Radio Stations/RadioStream85.msf") = True Then 'If Favorite Stream #85 Exists
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream85.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -1925,6 +2010,7 @@ Partial Public Class MainForm
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream86.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -1947,6 +2033,7 @@ Partial Public Class MainForm
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream87.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -1969,6 +2056,7 @@ Partial Public Class MainForm
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream88.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -1991,6 +2079,7 @@ Partial Public Class MainForm
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream89.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -2013,6 +2102,7 @@ Partial Public Class MainForm
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream90.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -2035,6 +2125,7 @@ Partial Public Class MainForm
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream91.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -2057,6 +2148,7 @@ Partial Public Class MainForm
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream92.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -2079,6 +2171,7 @@ Partial Public Class MainForm
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream93.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -2101,6 +2194,7 @@ Partial Public Class MainForm
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream94.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -2116,13 +2210,14 @@ Partial Public Class MainForm
                 Favorites.Hide()
             End If
         End If
-        ' Slot 95 matches "FavoriteStation3 == 95" exactly. An empty RadioStream95.msf throws
+        ' Slot 95 matches "FavoriteStation3 == 95" exactly. An empty RadioStream95.msf is refused
         ' before any label changes.
         If RichTextBox1.Lines(4).ToString = "FavoriteStation3 == 95" Then 'If Favorite Stream #95 Assigned to Status Button
             If IO.File.Exists("Radio Stations/RadioStream95.msf") = True Then 'If Favorite Stream #95 Exists
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream95.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -2145,6 +2240,7 @@ Partial Public Class MainForm
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream96.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -2161,12 +2257,13 @@ Partial Public Class MainForm
             End If
         End If
         ' Slot 97 needs the whole text "FavoriteStation3 == 97". A file shorter than nine lines
-        ' throws after the labels are set.
+        ' is refused before the labels are set.
         If RichTextBox1.Lines(4).ToString = "FavoriteStation3 == 97" Then 'If Favorite Stream #97 Assigned to Status Button
             If IO.File.Exists("Radio Stations/RadioStream97.msf") = True Then 'If Favorite Stream #97 Exists
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream97.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -2189,6 +2286,7 @@ Partial Public Class MainForm
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream98.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -2211,6 +2309,7 @@ Partial Public Class MainForm
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream99.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -2234,6 +2333,7 @@ Partial Public Class MainForm
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream100.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -2256,6 +2356,7 @@ Partial Public Class MainForm
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream101.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -2278,6 +2379,7 @@ Partial Public Class MainForm
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream102.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -2294,12 +2396,13 @@ Partial Public Class MainForm
             End If
         End If
         ' Slot 103 matches "FavoriteStation3 == 103" only and reads RadioStream103.msf. An empty
-        ' file throws at the title check.
+        ' file is refused before the title check.
         If RichTextBox1.Lines(4).ToString = "FavoriteStation3 == 103" Then 'If Favorite Stream #103 Assigned to Status Button
             If IO.File.Exists("Radio Stations/RadioStream103.msf") = True Then 'If Favorite Stream #103 Exists
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream103.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -2322,6 +2425,7 @@ Partial Public Class MainForm
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream104.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -2344,6 +2448,7 @@ Partial Public Class MainForm
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream105.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -2366,6 +2471,7 @@ Partial Public Class MainForm
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream106.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -2381,13 +2487,14 @@ Partial Public Class MainForm
                 Favorites.Hide()
             End If
         End If
-        ' Slot 107 needs "FavoriteStation3 == 107" exactly. A short RadioStream107.msf throws
-        ' after the labels change.
+        ' Slot 107 needs "FavoriteStation3 == 107" exactly. A short RadioStream107.msf is refused
+        ' before the labels change.
         If RichTextBox1.Lines(4).ToString = "FavoriteStation3 == 107" Then 'If Favorite Stream #107 Assigned to Status Button
             If IO.File.Exists("Radio Stations/RadioStream107.msf") = True Then 'If Favorite Stream #107 Exists
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream107.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -2410,6 +2517,7 @@ Partial Public Class MainForm
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream108.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -2432,6 +2540,7 @@ Partial Public Class MainForm
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream109.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -2454,6 +2563,7 @@ Partial Public Class MainForm
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream110.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -2476,6 +2586,7 @@ Partial Public Class MainForm
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream111.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -2498,6 +2609,7 @@ Partial Public Class MainForm
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream112.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -2514,12 +2626,13 @@ Partial Public Class MainForm
             End If
         End If
         ' Slot 113 loads RadioStream113.msf on an exact match of "FavoriteStation3 == 113". An
-        ' empty file throws before any label changes.
+        ' empty file is refused before any label changes.
         If RichTextBox1.Lines(4).ToString = "FavoriteStation3 == 113" Then 'If Favorite Stream #113 Assigned to Status Button
             If IO.File.Exists("Radio Stations/RadioStream113.msf") = True Then 'If Favorite Stream #113 Exists
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream113.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -2542,6 +2655,7 @@ Partial Public Class MainForm
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream114.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -2564,6 +2678,7 @@ Partial Public Class MainForm
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream115.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -2584,6 +2699,7 @@ Partial Public Class MainForm
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream116.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -2606,6 +2722,7 @@ Partial Public Class MainForm
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream117.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -2622,12 +2739,13 @@ Partial Public Class MainForm
             End If
         End If
         ' Slot 118 needs the whole text "FavoriteStation3 == 118" and reads RadioStream118.msf. A
-        ' file with fewer than nine lines throws at Navigate.
+        ' file with fewer than nine lines is refused before any label changes.
         If RichTextBox1.Lines(4).ToString = "FavoriteStation3 == 118" Then 'If Favorite Stream #118 Assigned to Status Button
             If IO.File.Exists("Radio Stations/RadioStream118.msf") = True Then 'If Favorite Stream #118 Exists
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream118.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -2650,6 +2768,7 @@ Partial Public Class MainForm
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream119.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -2672,6 +2791,7 @@ Partial Public Class MainForm
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream120.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -2694,6 +2814,7 @@ Partial Public Class MainForm
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream121.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -2716,6 +2837,7 @@ Partial Public Class MainForm
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream122.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -2731,13 +2853,14 @@ Partial Public Class MainForm
                 Favorites.Hide()
             End If
         End If
-        ' Slot 123 is chosen only by "FavoriteStation3 == 123". An empty RadioStream123.msf throws
-        ' at the title check.
+        ' Slot 123 is chosen only by "FavoriteStation3 == 123". An empty RadioStream123.msf
+        ' is refused before the title check.
         If RichTextBox1.Lines(4).ToString = "FavoriteStation3 == 123" Then 'If Favorite Stream #123 Assigned to Status Button
             If IO.File.Exists("Radio Stations/RadioStream123.msf") = True Then 'If Favorite Stream #123 Exists
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream123.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -2760,6 +2883,7 @@ Partial Public Class MainForm
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream124.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -2782,6 +2906,7 @@ Partial Public Class MainForm
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream125.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -2798,12 +2923,13 @@ Partial Public Class MainForm
             End If
         End If
         ' Slot 126 reads RadioStream126.msf on the exact text "FavoriteStation3 == 126". A short
-        ' file leaves the labels changed and the stream unchanged.
+        ' file leaves the labels and the stream unchanged.
         If RichTextBox1.Lines(4).ToString = "FavoriteStation3 == 126" Then 'If Favorite Stream #126 Assigned to Status Button
             If IO.File.Exists("Radio Stations/RadioStream126.msf") = True Then 'If Favorite Stream #126 Exists
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream126.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -2826,6 +2952,7 @@ Partial Public Class MainForm
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream127.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -2848,6 +2975,7 @@ Partial Public Class MainForm
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream128.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -2870,6 +2998,7 @@ Partial Public Class MainForm
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream129.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -2892,6 +3021,7 @@ Partial Public Class MainForm
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream130.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -2914,6 +3044,7 @@ Partial Public Class MainForm
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream131.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -2930,12 +3061,13 @@ Partial Public Class MainForm
             End If
         End If
         ' Slot 132 matches only "FavoriteStation3 == 132" and reads RadioStream132.msf. An empty
-        ' file throws before Label2 changes.
+        ' file is refused before Label2 changes.
         If RichTextBox1.Lines(4).ToString = "FavoriteStation3 == 132" Then 'If Favorite Stream #132 Assigned to Status Button
             If IO.File.Exists("Radio Stations/RadioStream132.msf") = True Then 'If Favorite Stream #132 Exists
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream132.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -2958,6 +3090,7 @@ Partial Public Class MainForm
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream133.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -2980,6 +3113,7 @@ Partial Public Class MainForm
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream134.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -3002,6 +3136,7 @@ Partial Public Class MainForm
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream135.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -3017,13 +3152,14 @@ Partial Public Class MainForm
                 Favorites.Hide()
             End If
         End If
-        ' Slot 136 needs "FavoriteStation3 == 136" exactly. A short RadioStream136.msf throws
-        ' after the labels are set.
+        ' Slot 136 needs "FavoriteStation3 == 136" exactly. A short RadioStream136.msf is refused
+        ' before the labels are set.
         If RichTextBox1.Lines(4).ToString = "FavoriteStation3 == 136" Then 'If Favorite Stream #136 Assigned to Status Button
             If IO.File.Exists("Radio Stations/RadioStream136.msf") = True Then 'If Favorite Stream #136 Exists
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream136.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -3046,6 +3182,7 @@ Partial Public Class MainForm
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream137.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else
@@ -3069,6 +3206,7 @@ Partial Public Class MainForm
                 Dim msfDoc As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream138.msf", System.Text.Encoding.UTF8) 'Assign MSF Document to String
                 Dim msfCount As New RichTextBox 'Declare RichTextBox
                 msfCount.Text = msfDoc 'Add Document Lines to RichTextBox
+                If msfCount.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If msfCount.Lines(0).ToString = "" Then 'If Stream Doesn't Contain Metadata
                     Label2.Text = ("QuameRix Compatible Stream File")
                 Else

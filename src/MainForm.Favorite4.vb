@@ -36,7 +36,8 @@ Partial Public Class MainForm
 
                 ' An empty first line gets a fixed caption so Label2 is not blank. A line of
                 ' spaces is not empty and is shown as it is. A completely empty file has no lines,
-                ' so Lines(0) throws here instead.
+                ' so the check below refuses it instead.
+                If FavoriteArray1.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray1.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -44,9 +45,9 @@ Partial Public Class MainForm
                 End If
 
                 ' The file needs at least nine lines (indices 0 to 8). With fewer, the first index
-                ' past the end throws IndexOutOfRangeException. Labels set before that keep the
+                ' past the end is never read: the check above exits before any label gets the
                 ' new station's text, while the stream and the list stay as they were. Example: a
-                ' seven-line file updates Label2 through Label21, then fails at the Navigate line.
+                ' seven-line file shows "Invalid stream file" and leaves every label unchanged.
                 Label12.Text = FavoriteArray1.Lines(1).ToString
                 Label17.Text = FavoriteArray1.Lines(2).ToString
                 Label11.Text = FavoriteArray1.Lines(3).ToString
@@ -75,6 +76,7 @@ Partial Public Class MainForm
 
                 ' A blank first line in RadioStream2.msf gets the fallback caption; a line of
                 ' spaces alone does not.
+                If FavoriteArray2.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray2.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -102,13 +104,14 @@ Partial Public Class MainForm
                 Dim FavoriteArray3 As New RichTextBox
                 FavoriteArray3.Text = Loaddata3
 
+                If FavoriteArray3.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray3.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
                     Label2.Text = FavoriteArray3.Lines(0).ToString
                 End If
 
-                ' If RadioStream3.msf has fewer than nine lines, labels set so far keep the new
+                ' If RadioStream3.msf has fewer than nine lines, it is refused: no label gets new
                 ' text and the stream is unchanged.
                 Label12.Text = FavoriteArray3.Lines(1).ToString
                 Label17.Text = FavoriteArray3.Lines(2).ToString
@@ -132,6 +135,7 @@ Partial Public Class MainForm
                 Dim FavoriteArray4 As New RichTextBox
                 FavoriteArray4.Text = Loaddata4
 
+                If FavoriteArray4.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray4.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -160,6 +164,7 @@ Partial Public Class MainForm
                 Dim FavoriteArray5 As New RichTextBox
                 FavoriteArray5.Text = Loaddata5
 
+                If FavoriteArray5.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray5.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -190,6 +195,7 @@ Partial Public Class MainForm
                 Dim FavoriteArray6 As New RichTextBox
                 FavoriteArray6.Text = Loaddata6
 
+                If FavoriteArray6.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray6.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -220,6 +226,7 @@ Partial Public Class MainForm
                 Dim FavoriteArray7 As New RichTextBox
                 FavoriteArray7.Text = Loaddata7
 
+                If FavoriteArray7.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray7.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -249,6 +256,7 @@ Partial Public Class MainForm
 
                 ' A blank first line in RadioStream8.msf gets the fallback caption; a line of
                 ' spaces alone does not.
+                If FavoriteArray8.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray8.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -276,13 +284,14 @@ Partial Public Class MainForm
                 Dim FavoriteArray9 As New RichTextBox
                 FavoriteArray9.Text = Loaddata9
 
+                If FavoriteArray9.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray9.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
                     Label2.Text = FavoriteArray9.Lines(0).ToString
                 End If
 
-                ' If RadioStream9.msf has fewer than nine lines, labels set so far keep the new
+                ' If RadioStream9.msf has fewer than nine lines, it is refused: no label gets new
                 ' text and the stream is unchanged.
                 Label12.Text = FavoriteArray9.Lines(1).ToString
                 Label17.Text = FavoriteArray9.Lines(2).ToString
@@ -306,6 +315,7 @@ Partial Public Class MainForm
                 Dim FavoriteArray10 As New RichTextBox
                 FavoriteArray10.Text = Loaddata10
 
+                If FavoriteArray10.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray10.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -334,6 +344,7 @@ Partial Public Class MainForm
                 Dim FavoriteArray11 As New RichTextBox
                 FavoriteArray11.Text = Loaddata11
 
+                If FavoriteArray11.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray11.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -364,6 +375,7 @@ Partial Public Class MainForm
                 Dim FavoriteArray12 As New RichTextBox
                 FavoriteArray12.Text = Loaddata12
 
+                If FavoriteArray12.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray12.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -394,6 +406,7 @@ Partial Public Class MainForm
                 Dim FavoriteArray13 As New RichTextBox
                 FavoriteArray13.Text = Loaddata13
 
+                If FavoriteArray13.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray13.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -423,6 +436,7 @@ Partial Public Class MainForm
 
                 ' A blank first line in RadioStream14.msf gets the fallback caption; a line of
                 ' spaces alone does not.
+                If FavoriteArray14.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray14.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -450,13 +464,14 @@ Partial Public Class MainForm
                 Dim FavoriteArray15 As New RichTextBox
                 FavoriteArray15.Text = Loaddata15
 
+                If FavoriteArray15.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray15.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
                     Label2.Text = FavoriteArray15.Lines(0).ToString
                 End If
 
-                ' If RadioStream15.msf has fewer than nine lines, labels set so far keep the new
+                ' If RadioStream15.msf has fewer than nine lines, it is refused: no label gets new
                 ' text and the stream is unchanged.
                 Label12.Text = FavoriteArray15.Lines(1).ToString
                 Label17.Text = FavoriteArray15.Lines(2).ToString
@@ -480,6 +495,7 @@ Partial Public Class MainForm
                 Dim FavoriteArray16 As New RichTextBox
                 FavoriteArray16.Text = Loaddata16
 
+                If FavoriteArray16.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray16.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -508,6 +524,7 @@ Partial Public Class MainForm
                 Dim FavoriteArray17 As New RichTextBox
                 FavoriteArray17.Text = Loaddata17
 
+                If FavoriteArray17.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray17.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -538,6 +555,7 @@ Partial Public Class MainForm
                 Dim FavoriteArray18 As New RichTextBox
                 FavoriteArray18.Text = Loaddata18
 
+                If FavoriteArray18.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray18.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -568,6 +586,7 @@ Partial Public Class MainForm
                 Dim FavoriteArray19 As New RichTextBox
                 FavoriteArray19.Text = Loaddata19
 
+                If FavoriteArray19.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray19.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -597,6 +616,7 @@ Partial Public Class MainForm
 
                 ' A blank first line in RadioStream20.msf gets the fallback caption; a line of
                 ' spaces alone does not.
+                If FavoriteArray20.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray20.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -624,13 +644,14 @@ Partial Public Class MainForm
                 Dim FavoriteArray21 As New RichTextBox
                 FavoriteArray21.Text = Loaddata21
 
+                If FavoriteArray21.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray21.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
                     Label2.Text = FavoriteArray21.Lines(0).ToString
                 End If
 
-                ' If RadioStream21.msf has fewer than nine lines, labels set so far keep the new
+                ' If RadioStream21.msf has fewer than nine lines, it is refused: no label gets new
                 ' text and the stream is unchanged.
                 Label12.Text = FavoriteArray21.Lines(1).ToString
                 Label17.Text = FavoriteArray21.Lines(2).ToString
@@ -654,6 +675,7 @@ Partial Public Class MainForm
                 Dim FavoriteArray22 As New RichTextBox
                 FavoriteArray22.Text = Loaddata22
 
+                If FavoriteArray22.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray22.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -682,6 +704,7 @@ Partial Public Class MainForm
                 Dim FavoriteArray23 As New RichTextBox
                 FavoriteArray23.Text = Loaddata23
 
+                If FavoriteArray23.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray23.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -712,6 +735,7 @@ Partial Public Class MainForm
                 Dim FavoriteArray24 As New RichTextBox
                 FavoriteArray24.Text = Loaddata24
 
+                If FavoriteArray24.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray24.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -742,6 +766,7 @@ Partial Public Class MainForm
                 Dim FavoriteArray25 As New RichTextBox
                 FavoriteArray25.Text = Loaddata25
 
+                If FavoriteArray25.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray25.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -771,6 +796,7 @@ Partial Public Class MainForm
 
                 ' A blank first line in RadioStream26.msf gets the fallback caption; a line of
                 ' spaces alone does not.
+                If FavoriteArray26.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray26.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -798,13 +824,14 @@ Partial Public Class MainForm
                 Dim FavoriteArray27 As New RichTextBox
                 FavoriteArray27.Text = Loaddata27
 
+                If FavoriteArray27.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray27.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
                     Label2.Text = FavoriteArray27.Lines(0).ToString
                 End If
 
-                ' If RadioStream27.msf has fewer than nine lines, labels set so far keep the new
+                ' If RadioStream27.msf has fewer than nine lines, it is refused: no label gets new
                 ' text and the stream is unchanged.
                 Label12.Text = FavoriteArray27.Lines(1).ToString
                 Label17.Text = FavoriteArray27.Lines(2).ToString
@@ -828,6 +855,7 @@ Partial Public Class MainForm
                 Dim FavoriteArray28 As New RichTextBox
                 FavoriteArray28.Text = Loaddata28
 
+                If FavoriteArray28.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray28.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -856,6 +884,7 @@ Partial Public Class MainForm
                 Dim FavoriteArray29 As New RichTextBox
                 FavoriteArray29.Text = Loaddata29
 
+                If FavoriteArray29.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray29.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -886,6 +915,7 @@ Partial Public Class MainForm
                 Dim FavoriteArray30 As New RichTextBox
                 FavoriteArray30.Text = Loaddata30
 
+                If FavoriteArray30.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray30.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -916,6 +946,7 @@ Partial Public Class MainForm
                 Dim FavoriteArray31 As New RichTextBox
                 FavoriteArray31.Text = Loaddata31
 
+                If FavoriteArray31.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray31.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -945,6 +976,7 @@ Partial Public Class MainForm
 
                 ' A blank first line in RadioStream32.msf gets the fallback caption; a line of
                 ' spaces alone does not.
+                If FavoriteArray32.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray32.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -972,13 +1004,14 @@ Partial Public Class MainForm
                 Dim FavoriteArray33 As New RichTextBox
                 FavoriteArray33.Text = Loaddata33
 
+                If FavoriteArray33.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray33.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
                     Label2.Text = FavoriteArray33.Lines(0).ToString
                 End If
 
-                ' If RadioStream33.msf has fewer than nine lines, labels set so far keep the new
+                ' If RadioStream33.msf has fewer than nine lines, it is refused: no label gets new
                 ' text and the stream is unchanged.
                 Label12.Text = FavoriteArray33.Lines(1).ToString
                 Label17.Text = FavoriteArray33.Lines(2).ToString
@@ -1002,6 +1035,7 @@ Partial Public Class MainForm
                 Dim FavoriteArray34 As New RichTextBox
                 FavoriteArray34.Text = Loaddata34
 
+                If FavoriteArray34.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray34.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1030,6 +1064,7 @@ Partial Public Class MainForm
                 Dim FavoriteArray35 As New RichTextBox
                 FavoriteArray35.Text = Loaddata35
 
+                If FavoriteArray35.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray35.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1060,6 +1095,7 @@ Partial Public Class MainForm
                 Dim FavoriteArray36 As New RichTextBox
                 FavoriteArray36.Text = Loaddata36
 
+                If FavoriteArray36.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray36.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1090,6 +1126,7 @@ Partial Public Class MainForm
                 Dim FavoriteArray37 As New RichTextBox
                 FavoriteArray37.Text = Loaddata37
 
+                If FavoriteArray37.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray37.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1119,6 +1156,7 @@ Partial Public Class MainForm
 
                 ' A blank first line in RadioStream38.msf gets the fallback caption; a line of
                 ' spaces alone does not.
+                If FavoriteArray38.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray38.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1146,13 +1184,14 @@ Partial Public Class MainForm
                 Dim FavoriteArray39 As New RichTextBox
                 FavoriteArray39.Text = Loaddata39
 
+                If FavoriteArray39.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray39.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
                     Label2.Text = FavoriteArray39.Lines(0).ToString
                 End If
 
-                ' If RadioStream39.msf has fewer than nine lines, labels set so far keep the new
+                ' If RadioStream39.msf has fewer than nine lines, it is refused: no label gets new
                 ' text and the stream is unchanged.
                 Label12.Text = FavoriteArray39.Lines(1).ToString
                 Label17.Text = FavoriteArray39.Lines(2).ToString
@@ -1176,6 +1215,7 @@ Partial Public Class MainForm
                 Dim FavoriteArray40 As New RichTextBox
                 FavoriteArray40.Text = Loaddata40
 
+                If FavoriteArray40.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray40.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1204,6 +1244,7 @@ Partial Public Class MainForm
                 Dim FavoriteArray41 As New RichTextBox
                 FavoriteArray41.Text = Loaddata41
 
+                If FavoriteArray41.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray41.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1234,6 +1275,7 @@ Partial Public Class MainForm
                 Dim FavoriteArray42 As New RichTextBox
                 FavoriteArray42.Text = Loaddata42
 
+                If FavoriteArray42.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray42.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1264,6 +1306,7 @@ Partial Public Class MainForm
                 Dim FavoriteArray43 As New RichTextBox
                 FavoriteArray43.Text = Loaddata43
 
+                If FavoriteArray43.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray43.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1293,6 +1336,7 @@ Partial Public Class MainForm
 
                 ' A blank first line in RadioStream44.msf gets the fallback caption; a line of
                 ' spaces alone does not.
+                If FavoriteArray44.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray44.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1320,13 +1364,14 @@ Partial Public Class MainForm
                 Dim FavoriteArray45 As New RichTextBox
                 FavoriteArray45.Text = Loaddata45
 
+                If FavoriteArray45.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray45.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
                     Label2.Text = FavoriteArray45.Lines(0).ToString
                 End If
 
-                ' If RadioStream45.msf has fewer than nine lines, labels set so far keep the new
+                ' If RadioStream45.msf has fewer than nine lines, it is refused: no label gets new
                 ' text and the stream is unchanged.
                 Label12.Text = FavoriteArray45.Lines(1).ToString
                 Label17.Text = FavoriteArray45.Lines(2).ToString
@@ -1350,6 +1395,7 @@ Partial Public Class MainForm
                 Dim FavoriteArray46 As New RichTextBox
                 FavoriteArray46.Text = Loaddata46
 
+                If FavoriteArray46.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray46.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1378,6 +1424,7 @@ Partial Public Class MainForm
                 Dim FavoriteArray47 As New RichTextBox
                 FavoriteArray47.Text = Loaddata47
 
+                If FavoriteArray47.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray47.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1408,6 +1455,7 @@ Partial Public Class MainForm
                 Dim FavoriteArray48 As New RichTextBox
                 FavoriteArray48.Text = Loaddata48
 
+                If FavoriteArray48.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray48.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1438,6 +1486,7 @@ Partial Public Class MainForm
                 Dim FavoriteArray49 As New RichTextBox
                 FavoriteArray49.Text = Loaddata49
 
+                If FavoriteArray49.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray49.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1467,6 +1516,7 @@ Partial Public Class MainForm
 
                 ' A blank first line in RadioStream50.msf gets the fallback caption; a line of
                 ' spaces alone does not.
+                If FavoriteArray50.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray50.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1494,13 +1544,14 @@ Partial Public Class MainForm
                 Dim FavoriteArray51 As New RichTextBox
                 FavoriteArray51.Text = Loaddata51
 
+                If FavoriteArray51.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray51.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
                     Label2.Text = FavoriteArray51.Lines(0).ToString
                 End If
 
-                ' If RadioStream51.msf has fewer than nine lines, labels set so far keep the new
+                ' If RadioStream51.msf has fewer than nine lines, it is refused: no label gets new
                 ' text and the stream is unchanged.
                 Label12.Text = FavoriteArray51.Lines(1).ToString
                 Label17.Text = FavoriteArray51.Lines(2).ToString
@@ -1524,6 +1575,7 @@ Partial Public Class MainForm
                 Dim FavoriteArray52 As New RichTextBox
                 FavoriteArray52.Text = Loaddata52
 
+                If FavoriteArray52.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray52.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1552,6 +1604,7 @@ Partial Public Class MainForm
                 Dim FavoriteArray53 As New RichTextBox
                 FavoriteArray53.Text = Loaddata53
 
+                If FavoriteArray53.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray53.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1582,6 +1635,7 @@ Partial Public Class MainForm
                 Dim FavoriteArray54 As New RichTextBox
                 FavoriteArray54.Text = Loaddata54
 
+                If FavoriteArray54.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray54.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1612,6 +1666,7 @@ Partial Public Class MainForm
                 Dim FavoriteArray55 As New RichTextBox
                 FavoriteArray55.Text = Loaddata55
 
+                If FavoriteArray55.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray55.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1641,6 +1696,7 @@ Partial Public Class MainForm
 
                 ' A blank first line in RadioStream56.msf gets the fallback caption; a line of
                 ' spaces alone does not.
+                If FavoriteArray56.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray56.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1668,13 +1724,14 @@ Partial Public Class MainForm
                 Dim FavoriteArray57 As New RichTextBox
                 FavoriteArray57.Text = Loaddata57
 
+                If FavoriteArray57.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray57.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
                     Label2.Text = FavoriteArray57.Lines(0).ToString
                 End If
 
-                ' If RadioStream57.msf has fewer than nine lines, labels set so far keep the new
+                ' If RadioStream57.msf has fewer than nine lines, it is refused: no label gets new
                 ' text and the stream is unchanged.
                 Label12.Text = FavoriteArray57.Lines(1).ToString
                 Label17.Text = FavoriteArray57.Lines(2).ToString
@@ -1698,6 +1755,7 @@ Partial Public Class MainForm
                 Dim FavoriteArray58 As New RichTextBox
                 FavoriteArray58.Text = Loaddata58
 
+                If FavoriteArray58.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray58.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1726,6 +1784,7 @@ Partial Public Class MainForm
                 Dim FavoriteArray59 As New RichTextBox
                 FavoriteArray59.Text = Loaddata59
 
+                If FavoriteArray59.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray59.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1756,6 +1815,7 @@ Partial Public Class MainForm
                 Dim FavoriteArray60 As New RichTextBox
                 FavoriteArray60.Text = Loaddata60
 
+                If FavoriteArray60.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray60.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1786,6 +1846,7 @@ Partial Public Class MainForm
                 Dim FavoriteArray61 As New RichTextBox
                 FavoriteArray61.Text = Loaddata61
 
+                If FavoriteArray61.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray61.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1815,6 +1876,7 @@ Partial Public Class MainForm
 
                 ' A blank first line in RadioStream62.msf gets the fallback caption; a line of
                 ' spaces alone does not.
+                If FavoriteArray62.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray62.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1842,13 +1904,14 @@ Partial Public Class MainForm
                 Dim FavoriteArray63 As New RichTextBox
                 FavoriteArray63.Text = Loaddata63
 
+                If FavoriteArray63.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray63.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
                     Label2.Text = FavoriteArray63.Lines(0).ToString
                 End If
 
-                ' If RadioStream63.msf has fewer than nine lines, labels set so far keep the new
+                ' If RadioStream63.msf has fewer than nine lines, it is refused: no label gets new
                 ' text and the stream is unchanged.
                 Label12.Text = FavoriteArray63.Lines(1).ToString
                 Label17.Text = FavoriteArray63.Lines(2).ToString
@@ -1872,6 +1935,7 @@ Partial Public Class MainForm
                 Dim FavoriteArray64 As New RichTextBox
                 FavoriteArray64.Text = Loaddata64
 
+                If FavoriteArray64.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray64.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1900,6 +1964,7 @@ Partial Public Class MainForm
                 Dim FavoriteArray65 As New RichTextBox
                 FavoriteArray65.Text = Loaddata65
 
+                If FavoriteArray65.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray65.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1930,6 +1995,7 @@ Partial Public Class MainForm
                 Dim FavoriteArray66 As New RichTextBox
                 FavoriteArray66.Text = Loaddata66
 
+                If FavoriteArray66.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray66.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1960,6 +2026,7 @@ Partial Public Class MainForm
                 Dim FavoriteArray67 As New RichTextBox
                 FavoriteArray67.Text = Loaddata67
 
+                If FavoriteArray67.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray67.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1989,6 +2056,7 @@ Partial Public Class MainForm
 
                 ' A blank first line in RadioStream68.msf gets the fallback caption; a line of
                 ' spaces alone does not.
+                If FavoriteArray68.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray68.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2016,13 +2084,14 @@ Partial Public Class MainForm
                 Dim FavoriteArray69 As New RichTextBox
                 FavoriteArray69.Text = Loaddata69
 
+                If FavoriteArray69.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray69.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
                     Label2.Text = FavoriteArray69.Lines(0).ToString
                 End If
 
-                ' If RadioStream69.msf has fewer than nine lines, labels set so far keep the new
+                ' If RadioStream69.msf has fewer than nine lines, it is refused: no label gets new
                 ' text and the stream is unchanged.
                 Label12.Text = FavoriteArray69.Lines(1).ToString
                 Label17.Text = FavoriteArray69.Lines(2).ToString
@@ -2046,6 +2115,7 @@ Partial Public Class MainForm
                 Dim FavoriteArray70 As New RichTextBox
                 FavoriteArray70.Text = Loaddata70
 
+                If FavoriteArray70.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray70.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2074,6 +2144,7 @@ Partial Public Class MainForm
                 Dim FavoriteArray71 As New RichTextBox
                 FavoriteArray71.Text = Loaddata71
 
+                If FavoriteArray71.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray71.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2104,6 +2175,7 @@ Partial Public Class MainForm
                 Dim FavoriteArray72 As New RichTextBox
                 FavoriteArray72.Text = Loaddata72
 
+                If FavoriteArray72.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray72.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2134,6 +2206,7 @@ Partial Public Class MainForm
                 Dim FavoriteArray73 As New RichTextBox
                 FavoriteArray73.Text = Loaddata73
 
+                If FavoriteArray73.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray73.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2163,6 +2236,7 @@ Partial Public Class MainForm
 
                 ' A blank first line in RadioStream74.msf gets the fallback caption; a line of
                 ' spaces alone does not.
+                If FavoriteArray74.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray74.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2190,13 +2264,14 @@ Partial Public Class MainForm
                 Dim FavoriteArray75 As New RichTextBox
                 FavoriteArray75.Text = Loaddata75
 
+                If FavoriteArray75.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray75.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
                     Label2.Text = FavoriteArray75.Lines(0).ToString
                 End If
 
-                ' If RadioStream75.msf has fewer than nine lines, labels set so far keep the new
+                ' If RadioStream75.msf has fewer than nine lines, it is refused: no label gets new
                 ' text and the stream is unchanged.
                 Label12.Text = FavoriteArray75.Lines(1).ToString
                 Label17.Text = FavoriteArray75.Lines(2).ToString
@@ -2220,6 +2295,7 @@ Partial Public Class MainForm
                 Dim FavoriteArray76 As New RichTextBox
                 FavoriteArray76.Text = Loaddata76
 
+                If FavoriteArray76.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray76.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2248,6 +2324,7 @@ Partial Public Class MainForm
                 Dim FavoriteArray77 As New RichTextBox
                 FavoriteArray77.Text = Loaddata77
 
+                If FavoriteArray77.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray77.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2278,6 +2355,7 @@ Partial Public Class MainForm
                 Dim FavoriteArray78 As New RichTextBox
                 FavoriteArray78.Text = Loaddata78
 
+                If FavoriteArray78.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray78.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2308,6 +2386,7 @@ Partial Public Class MainForm
                 Dim FavoriteArray79 As New RichTextBox
                 FavoriteArray79.Text = Loaddata79
 
+                If FavoriteArray79.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray79.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2337,6 +2416,7 @@ Partial Public Class MainForm
 
                 ' A blank first line in RadioStream80.msf gets the fallback caption; a line of
                 ' spaces alone does not.
+                If FavoriteArray80.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray80.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2364,13 +2444,14 @@ Partial Public Class MainForm
                 Dim FavoriteArray81 As New RichTextBox
                 FavoriteArray81.Text = Loaddata81
 
+                If FavoriteArray81.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray81.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
                     Label2.Text = FavoriteArray81.Lines(0).ToString
                 End If
 
-                ' If RadioStream81.msf has fewer than nine lines, labels set so far keep the new
+                ' If RadioStream81.msf has fewer than nine lines, it is refused: no label gets new
                 ' text and the stream is unchanged.
                 Label12.Text = FavoriteArray81.Lines(1).ToString
                 Label17.Text = FavoriteArray81.Lines(2).ToString
@@ -2394,6 +2475,7 @@ Partial Public Class MainForm
                 Dim FavoriteArray82 As New RichTextBox
                 FavoriteArray82.Text = Loaddata82
 
+                If FavoriteArray82.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray82.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2422,6 +2504,7 @@ Partial Public Class MainForm
                 Dim FavoriteArray83 As New RichTextBox
                 FavoriteArray83.Text = Loaddata83
 
+                If FavoriteArray83.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray83.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2452,6 +2535,7 @@ Partial Public Class MainForm
                 Dim FavoriteArray84 As New RichTextBox
                 FavoriteArray84.Text = Loaddata84
 
+                If FavoriteArray84.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray84.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2482,6 +2566,7 @@ Partial Public Class MainForm
                 Dim FavoriteArray85 As New RichTextBox
                 FavoriteArray85.Text = Loaddata85
 
+                If FavoriteArray85.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray85.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2511,6 +2596,7 @@ Partial Public Class MainForm
 
                 ' A blank first line in RadioStream86.msf gets the fallback caption; a line of
                 ' spaces alone does not.
+                If FavoriteArray86.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray86.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2538,13 +2624,14 @@ Partial Public Class MainForm
                 Dim FavoriteArray87 As New RichTextBox
                 FavoriteArray87.Text = Loaddata87
 
+                If FavoriteArray87.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray87.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
                     Label2.Text = FavoriteArray87.Lines(0).ToString
                 End If
 
-                ' If RadioStream87.msf has fewer than nine lines, labels set so far keep the new
+                ' If RadioStream87.msf has fewer than nine lines, it is refused: no label gets new
                 ' text and the stream is unchanged.
                 Label12.Text = FavoriteArray87.Lines(1).ToString
                 Label17.Text = FavoriteArray87.Lines(2).ToString
@@ -2568,6 +2655,7 @@ Partial Public Class MainForm
                 Dim FavoriteArray88 As New RichTextBox
                 FavoriteArray88.Text = Loaddata88
 
+                If FavoriteArray88.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray88.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2596,6 +2684,7 @@ Partial Public Class MainForm
                 Dim FavoriteArray89 As New RichTextBox
                 FavoriteArray89.Text = Loaddata89
 
+                If FavoriteArray89.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray89.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2626,6 +2715,7 @@ Partial Public Class MainForm
                 Dim FavoriteArray90 As New RichTextBox
                 FavoriteArray90.Text = Loaddata90
 
+                If FavoriteArray90.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray90.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2656,6 +2746,7 @@ Partial Public Class MainForm
                 Dim FavoriteArray91 As New RichTextBox
                 FavoriteArray91.Text = Loaddata91
 
+                If FavoriteArray91.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray91.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2685,6 +2776,7 @@ Partial Public Class MainForm
 
                 ' A blank first line in RadioStream92.msf gets the fallback caption; a line of
                 ' spaces alone does not.
+                If FavoriteArray92.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray92.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2712,13 +2804,14 @@ Partial Public Class MainForm
                 Dim FavoriteArray93 As New RichTextBox
                 FavoriteArray93.Text = Loaddata93
 
+                If FavoriteArray93.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray93.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
                     Label2.Text = FavoriteArray93.Lines(0).ToString
                 End If
 
-                ' If RadioStream93.msf has fewer than nine lines, labels set so far keep the new
+                ' If RadioStream93.msf has fewer than nine lines, it is refused: no label gets new
                 ' text and the stream is unchanged.
                 Label12.Text = FavoriteArray93.Lines(1).ToString
                 Label17.Text = FavoriteArray93.Lines(2).ToString
@@ -2742,6 +2835,7 @@ Partial Public Class MainForm
                 Dim FavoriteArray94 As New RichTextBox
                 FavoriteArray94.Text = Loaddata94
 
+                If FavoriteArray94.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray94.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2770,6 +2864,7 @@ Partial Public Class MainForm
                 Dim FavoriteArray95 As New RichTextBox
                 FavoriteArray95.Text = Loaddata95
 
+                If FavoriteArray95.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray95.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2800,6 +2895,7 @@ Partial Public Class MainForm
                 Dim FavoriteArray96 As New RichTextBox
                 FavoriteArray96.Text = Loaddata96
 
+                If FavoriteArray96.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray96.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2830,6 +2926,7 @@ Partial Public Class MainForm
                 Dim FavoriteArray97 As New RichTextBox
                 FavoriteArray97.Text = Loaddata97
 
+                If FavoriteArray97.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray97.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2859,6 +2956,7 @@ Partial Public Class MainForm
 
                 ' A blank first line in RadioStream98.msf gets the fallback caption; a line of
                 ' spaces alone does not.
+                If FavoriteArray98.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray98.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2886,13 +2984,14 @@ Partial Public Class MainForm
                 Dim FavoriteArray99 As New RichTextBox
                 FavoriteArray99.Text = Loaddata99
 
+                If FavoriteArray99.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray99.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
                     Label2.Text = FavoriteArray99.Lines(0).ToString
                 End If
 
-                ' If RadioStream99.msf has fewer than nine lines, labels set so far keep the new
+                ' If RadioStream99.msf has fewer than nine lines, it is refused: no label gets new
                 ' text and the stream is unchanged.
                 Label12.Text = FavoriteArray99.Lines(1).ToString
                 Label17.Text = FavoriteArray99.Lines(2).ToString
@@ -2916,6 +3015,7 @@ Partial Public Class MainForm
                 Dim FavoriteArray100 As New RichTextBox
                 FavoriteArray100.Text = Loaddata100
 
+                If FavoriteArray100.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray100.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2945,6 +3045,7 @@ Partial Public Class MainForm
                 Dim FavoriteArray101 As New RichTextBox
                 FavoriteArray101.Text = Loaddata101
 
+                If FavoriteArray101.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray101.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2975,6 +3076,7 @@ Partial Public Class MainForm
                 Dim FavoriteArray102 As New RichTextBox
                 FavoriteArray102.Text = Loaddata102
 
+                If FavoriteArray102.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray102.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -3005,6 +3107,7 @@ Partial Public Class MainForm
                 Dim FavoriteArray103 As New RichTextBox
                 FavoriteArray103.Text = Loaddata103
 
+                If FavoriteArray103.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray103.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -3034,6 +3137,7 @@ Partial Public Class MainForm
 
                 ' A blank first line in RadioStream104.msf gets the fallback caption; a line of
                 ' spaces alone does not.
+                If FavoriteArray104.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray104.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -3061,13 +3165,14 @@ Partial Public Class MainForm
                 Dim FavoriteArray105 As New RichTextBox
                 FavoriteArray105.Text = Loaddata105
 
+                If FavoriteArray105.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray105.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
                     Label2.Text = FavoriteArray105.Lines(0).ToString
                 End If
 
-                ' If RadioStream105.msf has fewer than nine lines, labels set so far keep the new
+                ' If RadioStream105.msf has fewer than nine lines, it is refused: no label gets new
                 ' text and the stream is unchanged.
                 Label12.Text = FavoriteArray105.Lines(1).ToString
                 Label17.Text = FavoriteArray105.Lines(2).ToString
@@ -3091,6 +3196,7 @@ Partial Public Class MainForm
                 Dim FavoriteArray106 As New RichTextBox
                 FavoriteArray106.Text = Loaddata106
 
+                If FavoriteArray106.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray106.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -3120,6 +3226,7 @@ Partial Public Class MainForm
                 Dim FavoriteArray107 As New RichTextBox
                 FavoriteArray107.Text = Loaddata107
 
+                If FavoriteArray107.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray107.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -3150,6 +3257,7 @@ Partial Public Class MainForm
                 Dim FavoriteArray108 As New RichTextBox
                 FavoriteArray108.Text = Loaddata108
 
+                If FavoriteArray108.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray108.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -3180,6 +3288,7 @@ Partial Public Class MainForm
                 Dim FavoriteArray109 As New RichTextBox
                 FavoriteArray109.Text = Loaddata109
 
+                If FavoriteArray109.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray109.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -3209,6 +3318,7 @@ Partial Public Class MainForm
 
                 ' A blank first line in RadioStream110.msf gets the fallback caption; a line of
                 ' spaces alone does not.
+                If FavoriteArray110.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray110.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -3236,13 +3346,14 @@ Partial Public Class MainForm
                 Dim FavoriteArray111 As New RichTextBox
                 FavoriteArray111.Text = Loaddata111
 
+                If FavoriteArray111.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray111.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
                     Label2.Text = FavoriteArray111.Lines(0).ToString
                 End If
 
-                ' If RadioStream111.msf has fewer than nine lines, labels set so far keep the new
+                ' If RadioStream111.msf has fewer than nine lines, it is refused: no label gets new
                 ' text and the stream is unchanged.
                 Label12.Text = FavoriteArray111.Lines(1).ToString
                 Label17.Text = FavoriteArray111.Lines(2).ToString
@@ -3266,6 +3377,7 @@ Partial Public Class MainForm
                 Dim FavoriteArray112 As New RichTextBox
                 FavoriteArray112.Text = Loaddata112
 
+                If FavoriteArray112.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray112.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -3295,6 +3407,7 @@ Partial Public Class MainForm
                 Dim FavoriteArray113 As New RichTextBox
                 FavoriteArray113.Text = Loaddata113
 
+                If FavoriteArray113.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray113.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -3325,6 +3438,7 @@ Partial Public Class MainForm
                 Dim FavoriteArray114 As New RichTextBox
                 FavoriteArray114.Text = Loaddata114
 
+                If FavoriteArray114.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray114.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -3355,6 +3469,7 @@ Partial Public Class MainForm
                 Dim FavoriteArray115 As New RichTextBox
                 FavoriteArray115.Text = Loaddata115
 
+                If FavoriteArray115.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray115.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -3384,6 +3499,7 @@ Partial Public Class MainForm
 
                 ' A blank first line in RadioStream116.msf gets the fallback caption; a line of
                 ' spaces alone does not.
+                If FavoriteArray116.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray116.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -3411,13 +3527,14 @@ Partial Public Class MainForm
                 Dim FavoriteArray117 As New RichTextBox
                 FavoriteArray117.Text = Loaddata117
 
+                If FavoriteArray117.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray117.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
                     Label2.Text = FavoriteArray117.Lines(0).ToString
                 End If
 
-                ' If RadioStream117.msf has fewer than nine lines, labels set so far keep the new
+                ' If RadioStream117.msf has fewer than nine lines, it is refused: no label gets new
                 ' text and the stream is unchanged.
                 Label12.Text = FavoriteArray117.Lines(1).ToString
                 Label17.Text = FavoriteArray117.Lines(2).ToString
@@ -3441,6 +3558,7 @@ Partial Public Class MainForm
                 Dim FavoriteArray118 As New RichTextBox
                 FavoriteArray118.Text = Loaddata118
 
+                If FavoriteArray118.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray118.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -3470,6 +3588,7 @@ Partial Public Class MainForm
                 Dim FavoriteArray119 As New RichTextBox
                 FavoriteArray119.Text = Loaddata119
 
+                If FavoriteArray119.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray119.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -3500,6 +3619,7 @@ Partial Public Class MainForm
                 Dim FavoriteArray120 As New RichTextBox
                 FavoriteArray120.Text = Loaddata120
 
+                If FavoriteArray120.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray120.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -3530,6 +3650,7 @@ Partial Public Class MainForm
                 Dim FavoriteArray121 As New RichTextBox
                 FavoriteArray121.Text = Loaddata121
 
+                If FavoriteArray121.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray121.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -3559,6 +3680,7 @@ Partial Public Class MainForm
 
                 ' A blank first line in RadioStream122.msf gets the fallback caption; a line of
                 ' spaces alone does not.
+                If FavoriteArray122.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray122.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -3586,13 +3708,14 @@ Partial Public Class MainForm
                 Dim FavoriteArray123 As New RichTextBox
                 FavoriteArray123.Text = Loaddata123
 
+                If FavoriteArray123.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray123.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
                     Label2.Text = FavoriteArray123.Lines(0).ToString
                 End If
 
-                ' If RadioStream123.msf has fewer than nine lines, labels set so far keep the new
+                ' If RadioStream123.msf has fewer than nine lines, it is refused: no label gets new
                 ' text and the stream is unchanged.
                 Label12.Text = FavoriteArray123.Lines(1).ToString
                 Label17.Text = FavoriteArray123.Lines(2).ToString
@@ -3616,6 +3739,7 @@ Partial Public Class MainForm
                 Dim FavoriteArray124 As New RichTextBox
                 FavoriteArray124.Text = Loaddata124
 
+                If FavoriteArray124.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray124.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -3645,6 +3769,7 @@ Partial Public Class MainForm
                 Dim FavoriteArray125 As New RichTextBox
                 FavoriteArray125.Text = Loaddata125
 
+                If FavoriteArray125.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray125.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -3675,6 +3800,7 @@ Partial Public Class MainForm
                 Dim FavoriteArray126 As New RichTextBox
                 FavoriteArray126.Text = Loaddata126
 
+                If FavoriteArray126.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray126.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -3705,6 +3831,7 @@ Partial Public Class MainForm
                 Dim FavoriteArray127 As New RichTextBox
                 FavoriteArray127.Text = Loaddata127
 
+                If FavoriteArray127.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray127.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -3734,6 +3861,7 @@ Partial Public Class MainForm
 
                 ' A blank first line in RadioStream128.msf gets the fallback caption; a line of
                 ' spaces alone does not.
+                If FavoriteArray128.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray128.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -3761,13 +3889,14 @@ Partial Public Class MainForm
                 Dim FavoriteArray129 As New RichTextBox
                 FavoriteArray129.Text = Loaddata129
 
+                If FavoriteArray129.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray129.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
                     Label2.Text = FavoriteArray129.Lines(0).ToString
                 End If
 
-                ' If RadioStream129.msf has fewer than nine lines, labels set so far keep the new
+                ' If RadioStream129.msf has fewer than nine lines, it is refused: no label gets new
                 ' text and the stream is unchanged.
                 Label12.Text = FavoriteArray129.Lines(1).ToString
                 Label17.Text = FavoriteArray129.Lines(2).ToString
@@ -3791,6 +3920,7 @@ Partial Public Class MainForm
                 Dim FavoriteArray130 As New RichTextBox
                 FavoriteArray130.Text = Loaddata130
 
+                If FavoriteArray130.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray130.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -3820,6 +3950,7 @@ Partial Public Class MainForm
                 Dim FavoriteArray131 As New RichTextBox
                 FavoriteArray131.Text = Loaddata131
 
+                If FavoriteArray131.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray131.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -3850,6 +3981,7 @@ Partial Public Class MainForm
                 Dim FavoriteArray132 As New RichTextBox
                 FavoriteArray132.Text = Loaddata132
 
+                If FavoriteArray132.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray132.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -3880,6 +4012,7 @@ Partial Public Class MainForm
                 Dim FavoriteArray133 As New RichTextBox
                 FavoriteArray133.Text = Loaddata133
 
+                If FavoriteArray133.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray133.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -3909,6 +4042,7 @@ Partial Public Class MainForm
 
                 ' A blank first line in RadioStream134.msf gets the fallback caption; a line of
                 ' spaces alone does not.
+                If FavoriteArray134.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray134.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -3936,13 +4070,14 @@ Partial Public Class MainForm
                 Dim FavoriteArray135 As New RichTextBox
                 FavoriteArray135.Text = Loaddata135
 
+                If FavoriteArray135.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray135.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
                     Label2.Text = FavoriteArray135.Lines(0).ToString
                 End If
 
-                ' If RadioStream135.msf has fewer than nine lines, labels set so far keep the new
+                ' If RadioStream135.msf has fewer than nine lines, it is refused: no label gets new
                 ' text and the stream is unchanged.
                 Label12.Text = FavoriteArray135.Lines(1).ToString
                 Label17.Text = FavoriteArray135.Lines(2).ToString
@@ -3966,6 +4101,7 @@ Partial Public Class MainForm
                 Dim FavoriteArray136 As New RichTextBox
                 FavoriteArray136.Text = Loaddata136
 
+                If FavoriteArray136.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray136.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -3995,6 +4131,7 @@ Partial Public Class MainForm
                 Dim FavoriteArray137 As New RichTextBox
                 FavoriteArray137.Text = Loaddata137
 
+                If FavoriteArray137.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray137.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -4026,6 +4163,7 @@ Partial Public Class MainForm
                 Dim FavoriteArray138 As New RichTextBox
                 FavoriteArray138.Text = Loaddata138
 
+                If FavoriteArray138.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If FavoriteArray138.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else

@@ -7,7 +7,7 @@ Partial Public Class MainForm
     ''' decoder.WebBrowser1 at the stream address stored in that file, and hides Favorites. Any
     ''' other value, or a missing file, leaves the labels, the browser and Favorites untouched,
     ''' apart from whatever Button20's handler changed. Nothing here catches exceptions. A
-    ''' RichTextBox1 with fewer than seven lines, or a station file with fewer than nine, ends the
+    ''' RichTextBox1 with fewer than seven lines, or a station file that cannot be read, ends the
     ''' handler with an unhandled exception.
     ''' </summary>
     Private Sub Button16_Click(sender As System.Object, e As System.EventArgs) Handles Button16.Click
@@ -42,12 +42,13 @@ Partial Public Class MainForm
                 ' File layout: index 0 is the title, indexes 1 to 6 fill six labels, index 7 is
                 ' not read here, and index 8 is the stream address. A blank first line shows the
                 ' fixed fallback text instead. A completely empty file yields zero lines, so
-                ' Lines(0) throws before the fallback can apply.
+                ' the check below refuses it before the fallback can apply.
+                If rtb3.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb3.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb3.Lines(0).ToString
-                ' The labels are filled one at a time. A file that runs out of lines throws
+                ' The labels are filled one at a time. The check above means this never stops
                 ' part-way and leaves a mix of old and new station details on screen. Navigation
-                ' and hiding are then skipped. Example: a five-line file sets Label2, Label12,
-                ' Label17, Label11 and Label19, then throws at Lines(5).
+                ' and hiding come after all labels. Example: a five-line file changes no label;
+                ' it only shows the message "Invalid stream file".
                 Label12.Text = rtb3.Lines(1).ToString
                 Label17.Text = rtb3.Lines(2).ToString
                 Label11.Text = rtb3.Lines(3).ToString
@@ -74,6 +75,7 @@ Partial Public Class MainForm
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream2.msf", System.Text.Encoding.UTF8)
                 Dim rtb19 As New RichTextBox
                 rtb19.Text = stream
+                If rtb19.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb19.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb19.Lines(0).ToString
                 Label12.Text = rtb19.Lines(1).ToString
                 Label17.Text = rtb19.Lines(2).ToString
@@ -93,6 +95,7 @@ Partial Public Class MainForm
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream3.msf", System.Text.Encoding.UTF8)
                 Dim rtb21 As New RichTextBox
                 rtb21.Text = stream
+                If rtb21.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb21.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb21.Lines(0).ToString
                 Label12.Text = rtb21.Lines(1).ToString
                 Label17.Text = rtb21.Lines(2).ToString
@@ -111,6 +114,7 @@ Partial Public Class MainForm
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream4.msf", System.Text.Encoding.UTF8)
                 Dim rtb23 As New RichTextBox
                 rtb23.Text = stream
+                If rtb23.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb23.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb23.Lines(0).ToString
                 Label12.Text = rtb23.Lines(1).ToString
                 Label17.Text = rtb23.Lines(2).ToString
@@ -122,13 +126,14 @@ Partial Public Class MainForm
                 Favorites.Hide()
             End If
         End If
-        ' If RadioStream5.msf has fewer than nine lines, this block throws part-way, after some
+        ' If RadioStream5.msf has fewer than nine lines, this block exits at a point where no
         ' labels already show its details.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 5" Then
             If IO.File.Exists("Radio Stations/RadioStream5.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream5.msf", System.Text.Encoding.UTF8)
                 Dim rtb25 As New RichTextBox
                 rtb25.Text = stream
+                If rtb25.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb25.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb25.Lines(0).ToString
                 Label12.Text = rtb25.Lines(1).ToString
                 Label17.Text = rtb25.Lines(2).ToString
@@ -147,6 +152,7 @@ Partial Public Class MainForm
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream6.msf", System.Text.Encoding.UTF8)
                 Dim rtb27 As New RichTextBox
                 rtb27.Text = stream
+                If rtb27.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb27.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb27.Lines(0).ToString
                 Label12.Text = rtb27.Lines(1).ToString
                 Label17.Text = rtb27.Lines(2).ToString
@@ -165,6 +171,7 @@ Partial Public Class MainForm
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream7.msf", System.Text.Encoding.UTF8)
                 Dim rtb29 As New RichTextBox
                 rtb29.Text = stream
+                If rtb29.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb29.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb29.Lines(0).ToString
                 Label12.Text = rtb29.Lines(1).ToString
                 Label17.Text = rtb29.Lines(2).ToString
@@ -183,6 +190,7 @@ Partial Public Class MainForm
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream8.msf", System.Text.Encoding.UTF8)
                 Dim rtb31 As New RichTextBox
                 rtb31.Text = stream
+                If rtb31.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb31.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb31.Lines(0).ToString
                 Label12.Text = rtb31.Lines(1).ToString
                 Label17.Text = rtb31.Lines(2).ToString
@@ -194,12 +202,13 @@ Partial Public Class MainForm
                 Favorites.Hide()
             End If
         End If
-        ' If RadioStream9.msf is empty, Lines(0) throws before the fallback title can apply.
+        ' If RadioStream9.msf is empty, it is refused before the fallback title can apply.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 9" Then
             If IO.File.Exists("Radio Stations/RadioStream9.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream9.msf", System.Text.Encoding.UTF8)
                 Dim rtb33 As New RichTextBox
                 rtb33.Text = stream
+                If rtb33.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb33.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb33.Lines(0).ToString
                 Label12.Text = rtb33.Lines(1).ToString
                 Label17.Text = rtb33.Lines(2).ToString
@@ -218,6 +227,7 @@ Partial Public Class MainForm
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream10.msf", System.Text.Encoding.UTF8)
                 Dim rtb35 As New RichTextBox
                 rtb35.Text = stream
+                If rtb35.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb35.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb35.Lines(0).ToString
                 Label12.Text = rtb35.Lines(1).ToString
                 Label17.Text = rtb35.Lines(2).ToString
@@ -236,6 +246,7 @@ Partial Public Class MainForm
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream11.msf", System.Text.Encoding.UTF8)
                 Dim rtb37 As New RichTextBox
                 rtb37.Text = stream
+                If rtb37.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb37.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb37.Lines(0).ToString
                 Label12.Text = rtb37.Lines(1).ToString
                 Label17.Text = rtb37.Lines(2).ToString
@@ -254,6 +265,7 @@ Partial Public Class MainForm
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream12.msf", System.Text.Encoding.UTF8)
                 Dim rtb39 As New RichTextBox
                 rtb39.Text = stream
+                If rtb39.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb39.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb39.Lines(0).ToString
                 Label12.Text = rtb39.Lines(1).ToString
                 Label17.Text = rtb39.Lines(2).ToString
@@ -272,6 +284,7 @@ Partial Public Class MainForm
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream13.msf", System.Text.Encoding.UTF8)
                 Dim rtb41 As New RichTextBox
                 rtb41.Text = stream
+                If rtb41.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb41.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb41.Lines(0).ToString
                 Label12.Text = rtb41.Lines(1).ToString
                 Label17.Text = rtb41.Lines(2).ToString
@@ -290,6 +303,7 @@ Partial Public Class MainForm
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream14.msf", System.Text.Encoding.UTF8)
                 Dim rtb43 As New RichTextBox
                 rtb43.Text = stream
+                If rtb43.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb43.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb43.Lines(0).ToString
                 Label12.Text = rtb43.Lines(1).ToString
                 Label17.Text = rtb43.Lines(2).ToString
@@ -307,6 +321,7 @@ Partial Public Class MainForm
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream15.msf", System.Text.Encoding.UTF8)
                 Dim rtb45 As New RichTextBox
                 rtb45.Text = stream
+                If rtb45.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb45.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb45.Lines(0).ToString
                 Label12.Text = rtb45.Lines(1).ToString
                 Label17.Text = rtb45.Lines(2).ToString
@@ -325,6 +340,7 @@ Partial Public Class MainForm
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream16.msf", System.Text.Encoding.UTF8)
                 Dim rtb47 As New RichTextBox
                 rtb47.Text = stream
+                If rtb47.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb47.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb47.Lines(0).ToString
                 Label12.Text = rtb47.Lines(1).ToString
                 Label17.Text = rtb47.Lines(2).ToString
@@ -336,13 +352,14 @@ Partial Public Class MainForm
                 Favorites.Hide()
             End If
         End If
-        ' For value 17, a RadioStream17.msf with fewer than nine lines leaves partial details on
+        ' For value 17, a RadioStream17.msf with fewer than nine lines leaves the old details on
         ' screen and Favorites still open.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 17" Then
             If IO.File.Exists("Radio Stations/RadioStream17.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream17.msf", System.Text.Encoding.UTF8)
                 Dim rtb49 As New RichTextBox
                 rtb49.Text = stream
+                If rtb49.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb49.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb49.Lines(0).ToString
                 Label12.Text = rtb49.Lines(1).ToString
                 Label17.Text = rtb49.Lines(2).ToString
@@ -361,6 +378,7 @@ Partial Public Class MainForm
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream18.msf", System.Text.Encoding.UTF8)
                 Dim rtb51 As New RichTextBox
                 rtb51.Text = stream
+                If rtb51.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb51.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb51.Lines(0).ToString
                 Label12.Text = rtb51.Lines(1).ToString
                 Label17.Text = rtb51.Lines(2).ToString
@@ -378,6 +396,7 @@ Partial Public Class MainForm
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream19.msf", System.Text.Encoding.UTF8)
                 Dim rtb53 As New RichTextBox
                 rtb53.Text = stream
+                If rtb53.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb53.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb53.Lines(0).ToString
                 Label12.Text = rtb53.Lines(1).ToString
                 Label17.Text = rtb53.Lines(2).ToString
@@ -395,6 +414,7 @@ Partial Public Class MainForm
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream20.msf", System.Text.Encoding.UTF8)
                 Dim rtb55 As New RichTextBox
                 rtb55.Text = stream
+                If rtb55.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb55.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb55.Lines(0).ToString
                 Label12.Text = rtb55.Lines(1).ToString
                 Label17.Text = rtb55.Lines(2).ToString
@@ -413,6 +433,7 @@ Partial Public Class MainForm
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream21.msf", System.Text.Encoding.UTF8)
                 Dim rtb57 As New RichTextBox
                 rtb57.Text = stream
+                If rtb57.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb57.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb57.Lines(0).ToString
                 Label12.Text = rtb57.Lines(1).ToString
                 Label17.Text = rtb57.Lines(2).ToString
@@ -431,6 +452,7 @@ Partial Public Class MainForm
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream22.msf", System.Text.Encoding.UTF8)
                 Dim rtb59 As New RichTextBox
                 rtb59.Text = stream
+                If rtb59.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb59.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb59.Lines(0).ToString
                 Label12.Text = rtb59.Lines(1).ToString
                 Label17.Text = rtb59.Lines(2).ToString
@@ -442,13 +464,14 @@ Partial Public Class MainForm
                 Favorites.Hide()
             End If
         End If
-        ' Value 23 loads "Radio Stations\RadioStream23.msf". If it is too short, the exception
+        ' Value 23 loads "Radio Stations\RadioStream23.msf". If it is too short, no exception
         ' escapes this handler.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 23" Then
             If IO.File.Exists("Radio Stations/RadioStream23.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream23.msf", System.Text.Encoding.UTF8)
                 Dim rtb61 As New RichTextBox
                 rtb61.Text = stream
+                If rtb61.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb61.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb61.Lines(0).ToString
                 Label12.Text = rtb61.Lines(1).ToString
                 Label17.Text = rtb61.Lines(2).ToString
@@ -467,6 +490,7 @@ Partial Public Class MainForm
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream24.msf", System.Text.Encoding.UTF8)
                 Dim rtb63 As New RichTextBox
                 rtb63.Text = stream
+                If rtb63.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb63.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb63.Lines(0).ToString
                 Label12.Text = rtb63.Lines(1).ToString
                 Label17.Text = rtb63.Lines(2).ToString
@@ -484,6 +508,7 @@ Partial Public Class MainForm
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream25.msf", System.Text.Encoding.UTF8)
                 Dim rtb65 As New RichTextBox
                 rtb65.Text = stream
+                If rtb65.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb65.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb65.Lines(0).ToString
                 Label12.Text = rtb65.Lines(1).ToString
                 Label17.Text = rtb65.Lines(2).ToString
@@ -502,6 +527,7 @@ Partial Public Class MainForm
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream26.msf", System.Text.Encoding.UTF8)
                 Dim rtb67 As New RichTextBox
                 rtb67.Text = stream
+                If rtb67.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb67.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb67.Lines(0).ToString
                 Label12.Text = rtb67.Lines(1).ToString
                 Label17.Text = rtb67.Lines(2).ToString
@@ -513,13 +539,14 @@ Partial Public Class MainForm
                 Favorites.Hide()
             End If
         End If
-        ' For value 27, an empty RadioStream27.msf throws at Lines(0) and leaves the labels
+        ' For value 27, an empty RadioStream27.msf is refused with a message and leaves the labels
         ' unchanged.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 27" Then
             If IO.File.Exists("Radio Stations/RadioStream27.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream27.msf", System.Text.Encoding.UTF8)
                 Dim rtb69 As New RichTextBox
                 rtb69.Text = stream
+                If rtb69.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb69.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb69.Lines(0).ToString
                 Label12.Text = rtb69.Lines(1).ToString
                 Label17.Text = rtb69.Lines(2).ToString
@@ -537,6 +564,7 @@ Partial Public Class MainForm
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream28.msf", System.Text.Encoding.UTF8)
                 Dim rtb71 As New RichTextBox
                 rtb71.Text = stream
+                If rtb71.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb71.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb71.Lines(0).ToString
                 Label12.Text = rtb71.Lines(1).ToString
                 Label17.Text = rtb71.Lines(2).ToString
@@ -555,6 +583,7 @@ Partial Public Class MainForm
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream29.msf", System.Text.Encoding.UTF8)
                 Dim rtb73 As New RichTextBox
                 rtb73.Text = stream
+                If rtb73.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb73.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb73.Lines(0).ToString
                 Label12.Text = rtb73.Lines(1).ToString
                 Label17.Text = rtb73.Lines(2).ToString
@@ -572,6 +601,7 @@ Partial Public Class MainForm
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream30.msf", System.Text.Encoding.UTF8)
                 Dim rtb75 As New RichTextBox
                 rtb75.Text = stream
+                If rtb75.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb75.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb75.Lines(0).ToString
                 Label12.Text = rtb75.Lines(1).ToString
                 Label17.Text = rtb75.Lines(2).ToString
@@ -590,6 +620,7 @@ Partial Public Class MainForm
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream31.msf", System.Text.Encoding.UTF8)
                 Dim rtb77 As New RichTextBox
                 rtb77.Text = stream
+                If rtb77.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb77.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb77.Lines(0).ToString
                 Label12.Text = rtb77.Lines(1).ToString
                 Label17.Text = rtb77.Lines(2).ToString
@@ -607,6 +638,7 @@ Partial Public Class MainForm
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream32.msf", System.Text.Encoding.UTF8)
                 Dim rtb79 As New RichTextBox
                 rtb79.Text = stream
+                If rtb79.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb79.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb79.Lines(0).ToString
                 Label12.Text = rtb79.Lines(1).ToString
                 Label17.Text = rtb79.Lines(2).ToString
@@ -618,13 +650,14 @@ Partial Public Class MainForm
                 Favorites.Hide()
             End If
         End If
-        ' For value 33, a RadioStream33.msf with fewer than nine lines throws after some labels
+        ' For value 33, a RadioStream33.msf with fewer than nine lines is refused while no labels
         ' are already updated.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 33" Then
             If IO.File.Exists("Radio Stations/RadioStream33.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream33.msf", System.Text.Encoding.UTF8)
                 Dim rtb81 As New RichTextBox
                 rtb81.Text = stream
+                If rtb81.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb81.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb81.Lines(0).ToString
                 Label12.Text = rtb81.Lines(1).ToString
                 Label17.Text = rtb81.Lines(2).ToString
@@ -642,6 +675,7 @@ Partial Public Class MainForm
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream34.msf", System.Text.Encoding.UTF8)
                 Dim rtb83 As New RichTextBox
                 rtb83.Text = stream
+                If rtb83.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb83.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb83.Lines(0).ToString
                 Label12.Text = rtb83.Lines(1).ToString
                 Label17.Text = rtb83.Lines(2).ToString
@@ -660,6 +694,7 @@ Partial Public Class MainForm
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream35.msf", System.Text.Encoding.UTF8)
                 Dim rtb85 As New RichTextBox
                 rtb85.Text = stream
+                If rtb85.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb85.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb85.Lines(0).ToString
                 Label12.Text = rtb85.Lines(1).ToString
                 Label17.Text = rtb85.Lines(2).ToString
@@ -678,6 +713,7 @@ Partial Public Class MainForm
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream36.msf", System.Text.Encoding.UTF8)
                 Dim rtb87 As New RichTextBox
                 rtb87.Text = stream
+                If rtb87.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb87.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb87.Lines(0).ToString
                 Label12.Text = rtb87.Lines(1).ToString
                 Label17.Text = rtb87.Lines(2).ToString
@@ -695,6 +731,7 @@ Partial Public Class MainForm
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream37.msf", System.Text.Encoding.UTF8)
                 Dim rtb89 As New RichTextBox
                 rtb89.Text = stream
+                If rtb89.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb89.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb89.Lines(0).ToString
                 Label12.Text = rtb89.Lines(1).ToString
                 Label17.Text = rtb89.Lines(2).ToString
@@ -712,6 +749,7 @@ Partial Public Class MainForm
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream38.msf", System.Text.Encoding.UTF8)
                 Dim rtb91 As New RichTextBox
                 rtb91.Text = stream
+                If rtb91.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb91.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb91.Lines(0).ToString
                 Label12.Text = rtb91.Lines(1).ToString
                 Label17.Text = rtb91.Lines(2).ToString
@@ -729,6 +767,7 @@ Partial Public Class MainForm
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream39.msf", System.Text.Encoding.UTF8)
                 Dim rtb93 As New RichTextBox
                 rtb93.Text = stream
+                If rtb93.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb93.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb93.Lines(0).ToString
                 Label12.Text = rtb93.Lines(1).ToString
                 Label17.Text = rtb93.Lines(2).ToString
@@ -746,6 +785,7 @@ Partial Public Class MainForm
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream40.msf", System.Text.Encoding.UTF8)
                 Dim rtb95 As New RichTextBox
                 rtb95.Text = stream
+                If rtb95.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb95.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb95.Lines(0).ToString
                 Label12.Text = rtb95.Lines(1).ToString
                 Label17.Text = rtb95.Lines(2).ToString
@@ -763,6 +803,7 @@ Partial Public Class MainForm
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream41.msf", System.Text.Encoding.UTF8)
                 Dim rtb97 As New RichTextBox
                 rtb97.Text = stream
+                If rtb97.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb97.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb97.Lines(0).ToString
                 Label12.Text = rtb97.Lines(1).ToString
                 Label17.Text = rtb97.Lines(2).ToString
@@ -781,6 +822,7 @@ Partial Public Class MainForm
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream42.msf", System.Text.Encoding.UTF8)
                 Dim rtb99 As New RichTextBox
                 rtb99.Text = stream
+                If rtb99.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb99.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb99.Lines(0).ToString
                 Label12.Text = rtb99.Lines(1).ToString
                 Label17.Text = rtb99.Lines(2).ToString
@@ -798,6 +840,7 @@ Partial Public Class MainForm
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream43.msf", System.Text.Encoding.UTF8)
                 Dim rtb101 As New RichTextBox
                 rtb101.Text = stream
+                If rtb101.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb101.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb101.Lines(0).ToString
                 Label12.Text = rtb101.Lines(1).ToString
                 Label17.Text = rtb101.Lines(2).ToString
@@ -815,6 +858,7 @@ Partial Public Class MainForm
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream44.msf", System.Text.Encoding.UTF8)
                 Dim rtb103 As New RichTextBox
                 rtb103.Text = stream
+                If rtb103.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb103.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb103.Lines(0).ToString
                 Label12.Text = rtb103.Lines(1).ToString
                 Label17.Text = rtb103.Lines(2).ToString
@@ -833,6 +877,7 @@ Partial Public Class MainForm
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream45.msf", System.Text.Encoding.UTF8)
                 Dim rtb105 As New RichTextBox
                 rtb105.Text = stream
+                If rtb105.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb105.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb105.Lines(0).ToString
                 Label12.Text = rtb105.Lines(1).ToString
                 Label17.Text = rtb105.Lines(2).ToString
@@ -850,6 +895,7 @@ Partial Public Class MainForm
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream46.msf", System.Text.Encoding.UTF8)
                 Dim rtb107 As New RichTextBox
                 rtb107.Text = stream
+                If rtb107.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb107.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb107.Lines(0).ToString
                 Label12.Text = rtb107.Lines(1).ToString
                 Label17.Text = rtb107.Lines(2).ToString
@@ -868,6 +914,7 @@ Partial Public Class MainForm
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream47.msf", System.Text.Encoding.UTF8)
                 Dim rtb109 As New RichTextBox
                 rtb109.Text = stream
+                If rtb109.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb109.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb109.Lines(0).ToString
                 Label12.Text = rtb109.Lines(1).ToString
                 Label17.Text = rtb109.Lines(2).ToString
@@ -885,6 +932,7 @@ Partial Public Class MainForm
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream48.msf", System.Text.Encoding.UTF8)
                 Dim rtb111 As New RichTextBox
                 rtb111.Text = stream
+                If rtb111.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb111.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb111.Lines(0).ToString
                 Label12.Text = rtb111.Lines(1).ToString
                 Label17.Text = rtb111.Lines(2).ToString
@@ -902,6 +950,7 @@ Partial Public Class MainForm
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream49.msf", System.Text.Encoding.UTF8)
                 Dim rtb113 As New RichTextBox
                 rtb113.Text = stream
+                If rtb113.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb113.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb113.Lines(0).ToString
                 Label12.Text = rtb113.Lines(1).ToString
                 Label17.Text = rtb113.Lines(2).ToString
@@ -913,13 +962,14 @@ Partial Public Class MainForm
                 Favorites.Hide()
             End If
         End If
-        ' Value 50 opens RadioStream50.msf. A file with fewer than nine lines throws part-way
+        ' Value 50 opens RadioStream50.msf. A file with fewer than nine lines never stops part-way
         ' through the labels or at the address line.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 50" Then
             If IO.File.Exists("Radio Stations/RadioStream50.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream50.msf", System.Text.Encoding.UTF8)
                 Dim rtb115 As New RichTextBox
                 rtb115.Text = stream
+                If rtb115.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb115.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb115.Lines(0).ToString
                 Label12.Text = rtb115.Lines(1).ToString
                 Label17.Text = rtb115.Lines(2).ToString
@@ -937,6 +987,7 @@ Partial Public Class MainForm
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream51.msf", System.Text.Encoding.UTF8)
                 Dim rtb117 As New RichTextBox
                 rtb117.Text = stream
+                If rtb117.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb117.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb117.Lines(0).ToString
                 Label12.Text = rtb117.Lines(1).ToString
                 Label17.Text = rtb117.Lines(2).ToString
@@ -954,6 +1005,7 @@ Partial Public Class MainForm
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream52.msf", System.Text.Encoding.UTF8)
                 Dim rtb119 As New RichTextBox
                 rtb119.Text = stream
+                If rtb119.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb119.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb119.Lines(0).ToString
                 Label12.Text = rtb119.Lines(1).ToString
                 Label17.Text = rtb119.Lines(2).ToString
@@ -971,6 +1023,7 @@ Partial Public Class MainForm
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream53.msf", System.Text.Encoding.UTF8)
                 Dim rtb121 As New RichTextBox
                 rtb121.Text = stream
+                If rtb121.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb121.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb121.Lines(0).ToString
                 Label12.Text = rtb121.Lines(1).ToString
                 Label17.Text = rtb121.Lines(2).ToString
@@ -982,12 +1035,13 @@ Partial Public Class MainForm
                 Favorites.Hide()
             End If
         End If
-        ' For value 54, an empty RadioStream54.msf throws before any label changes.
+        ' For value 54, an empty RadioStream54.msf is refused before any label changes.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 54" Then
             If IO.File.Exists("Radio Stations/RadioStream54.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream54.msf", System.Text.Encoding.UTF8)
                 Dim rtb123 As New RichTextBox
                 rtb123.Text = stream
+                If rtb123.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb123.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb123.Lines(0).ToString
                 Label12.Text = rtb123.Lines(1).ToString
                 Label17.Text = rtb123.Lines(2).ToString
@@ -1005,6 +1059,7 @@ Partial Public Class MainForm
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream55.msf", System.Text.Encoding.UTF8)
                 Dim rtb125 As New RichTextBox
                 rtb125.Text = stream
+                If rtb125.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb125.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb125.Lines(0).ToString
                 Label12.Text = rtb125.Lines(1).ToString
                 Label17.Text = rtb125.Lines(2).ToString
@@ -1022,6 +1077,7 @@ Partial Public Class MainForm
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream56.msf", System.Text.Encoding.UTF8)
                 Dim rtb127 As New RichTextBox
                 rtb127.Text = stream
+                If rtb127.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb127.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb127.Lines(0).ToString
                 Label12.Text = rtb127.Lines(1).ToString
                 Label17.Text = rtb127.Lines(2).ToString
@@ -1040,6 +1096,7 @@ Partial Public Class MainForm
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream57.msf", System.Text.Encoding.UTF8)
                 Dim rtb129 As New RichTextBox
                 rtb129.Text = stream
+                If rtb129.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb129.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb129.Lines(0).ToString
                 Label12.Text = rtb129.Lines(1).ToString
                 Label17.Text = rtb129.Lines(2).ToString
@@ -1057,6 +1114,7 @@ Partial Public Class MainForm
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream58.msf", System.Text.Encoding.UTF8)
                 Dim rtb131 As New RichTextBox
                 rtb131.Text = stream
+                If rtb131.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb131.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb131.Lines(0).ToString
                 Label12.Text = rtb131.Lines(1).ToString
                 Label17.Text = rtb131.Lines(2).ToString
@@ -1075,6 +1133,7 @@ Partial Public Class MainForm
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream59.msf", System.Text.Encoding.UTF8)
                 Dim rtb133 As New RichTextBox
                 rtb133.Text = stream
+                If rtb133.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb133.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb133.Lines(0).ToString
                 Label12.Text = rtb133.Lines(1).ToString
                 Label17.Text = rtb133.Lines(2).ToString
@@ -1086,13 +1145,14 @@ Partial Public Class MainForm
                 Favorites.Hide()
             End If
         End If
-        ' For value 60, a short RadioStream60.msf leaves earlier labels changed and the browser
+        ' For value 60, a short RadioStream60.msf leaves every label unchanged and the browser
         ' untouched.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 60" Then
             If IO.File.Exists("Radio Stations/RadioStream60.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream60.msf", System.Text.Encoding.UTF8)
                 Dim rtb135 As New RichTextBox
                 rtb135.Text = stream
+                If rtb135.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb135.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb135.Lines(0).ToString
                 Label12.Text = rtb135.Lines(1).ToString
                 Label17.Text = rtb135.Lines(2).ToString
@@ -1110,6 +1170,7 @@ Partial Public Class MainForm
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream61.msf", System.Text.Encoding.UTF8)
                 Dim rtb137 As New RichTextBox
                 rtb137.Text = stream
+                If rtb137.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb137.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb137.Lines(0).ToString
                 Label12.Text = rtb137.Lines(1).ToString
                 Label17.Text = rtb137.Lines(2).ToString
@@ -1127,6 +1188,7 @@ Partial Public Class MainForm
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream62.msf", System.Text.Encoding.UTF8)
                 Dim rtb139 As New RichTextBox
                 rtb139.Text = stream
+                If rtb139.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb139.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb139.Lines(0).ToString
                 Label12.Text = rtb139.Lines(1).ToString
                 Label17.Text = rtb139.Lines(2).ToString
@@ -1145,6 +1207,7 @@ Partial Public Class MainForm
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream63.msf", System.Text.Encoding.UTF8)
                 Dim rtb141 As New RichTextBox
                 rtb141.Text = stream
+                If rtb141.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb141.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb141.Lines(0).ToString
                 Label12.Text = rtb141.Lines(1).ToString
                 Label17.Text = rtb141.Lines(2).ToString
@@ -1162,6 +1225,7 @@ Partial Public Class MainForm
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream64.msf", System.Text.Encoding.UTF8)
                 Dim rtb143 As New RichTextBox
                 rtb143.Text = stream
+                If rtb143.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb143.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb143.Lines(0).ToString
                 Label12.Text = rtb143.Lines(1).ToString
                 Label17.Text = rtb143.Lines(2).ToString
@@ -1180,6 +1244,7 @@ Partial Public Class MainForm
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream65.msf", System.Text.Encoding.UTF8)
                 Dim rtb145 As New RichTextBox
                 rtb145.Text = stream
+                If rtb145.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb145.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb145.Lines(0).ToString
                 Label12.Text = rtb145.Lines(1).ToString
                 Label17.Text = rtb145.Lines(2).ToString
@@ -1191,12 +1256,13 @@ Partial Public Class MainForm
                 Favorites.Hide()
             End If
         End If
-        ' For value 66, RadioStream66.msf needs nine lines. Eight lines would throw at Lines(8).
+        ' For value 66, RadioStream66.msf needs nine lines. Eight lines would be refused.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 66" Then
             If IO.File.Exists("Radio Stations/RadioStream66.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream66.msf", System.Text.Encoding.UTF8)
                 Dim rtb147 As New RichTextBox
                 rtb147.Text = stream
+                If rtb147.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb147.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb147.Lines(0).ToString
                 Label12.Text = rtb147.Lines(1).ToString
                 Label17.Text = rtb147.Lines(2).ToString
@@ -1214,6 +1280,7 @@ Partial Public Class MainForm
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream67.msf", System.Text.Encoding.UTF8)
                 Dim rtb149 As New RichTextBox
                 rtb149.Text = stream
+                If rtb149.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb149.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb149.Lines(0).ToString
                 Label12.Text = rtb149.Lines(1).ToString
                 Label17.Text = rtb149.Lines(2).ToString
@@ -1231,6 +1298,7 @@ Partial Public Class MainForm
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream68.msf", System.Text.Encoding.UTF8)
                 Dim rtb151 As New RichTextBox
                 rtb151.Text = stream
+                If rtb151.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb151.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb151.Lines(0).ToString
                 Label12.Text = rtb151.Lines(1).ToString
                 Label17.Text = rtb151.Lines(2).ToString
@@ -1249,6 +1317,7 @@ Partial Public Class MainForm
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream69.msf", System.Text.Encoding.UTF8)
                 Dim rtb153 As New RichTextBox
                 rtb153.Text = stream
+                If rtb153.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb153.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb153.Lines(0).ToString
                 Label12.Text = rtb153.Lines(1).ToString
                 Label17.Text = rtb153.Lines(2).ToString
@@ -1266,6 +1335,7 @@ Partial Public Class MainForm
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream70.msf", System.Text.Encoding.UTF8)
                 Dim rtb155 As New RichTextBox
                 rtb155.Text = stream
+                If rtb155.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb155.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb155.Lines(0).ToString
                 Label12.Text = rtb155.Lines(1).ToString
                 Label17.Text = rtb155.Lines(2).ToString
@@ -1283,6 +1353,7 @@ Partial Public Class MainForm
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream71.msf", System.Text.Encoding.UTF8)
                 Dim rtb157 As New RichTextBox
                 rtb157.Text = stream
+                If rtb157.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb157.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb157.Lines(0).ToString
                 Label12.Text = rtb157.Lines(1).ToString
                 Label17.Text = rtb157.Lines(2).ToString
@@ -1300,6 +1371,7 @@ Partial Public Class MainForm
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream72.msf", System.Text.Encoding.UTF8)
                 Dim rtb159 As New RichTextBox
                 rtb159.Text = stream
+                If rtb159.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb159.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb159.Lines(0).ToString
                 Label12.Text = rtb159.Lines(1).ToString
                 Label17.Text = rtb159.Lines(2).ToString
@@ -1317,6 +1389,7 @@ Partial Public Class MainForm
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream73.msf", System.Text.Encoding.UTF8)
                 Dim rtb161 As New RichTextBox
                 rtb161.Text = stream
+                If rtb161.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb161.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb161.Lines(0).ToString
                 Label12.Text = rtb161.Lines(1).ToString
                 Label17.Text = rtb161.Lines(2).ToString
@@ -1335,6 +1408,7 @@ Partial Public Class MainForm
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream74.msf", System.Text.Encoding.UTF8)
                 Dim rtb163 As New RichTextBox
                 rtb163.Text = stream
+                If rtb163.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb163.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb163.Lines(0).ToString
                 Label12.Text = rtb163.Lines(1).ToString
                 Label17.Text = rtb163.Lines(2).ToString
@@ -1346,12 +1420,13 @@ Partial Public Class MainForm
                 Favorites.Hide()
             End If
         End If
-        ' For value 75, an empty RadioStream75.msf throws at Lines(0).
+        ' For value 75, an empty RadioStream75.msf is refused by the line-count check.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 75" Then
             If IO.File.Exists("Radio Stations/RadioStream75.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream75.msf", System.Text.Encoding.UTF8)
                 Dim rtb165 As New RichTextBox
                 rtb165.Text = stream
+                If rtb165.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb165.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb165.Lines(0).ToString
                 Label12.Text = rtb165.Lines(1).ToString
                 Label17.Text = rtb165.Lines(2).ToString
@@ -1369,6 +1444,7 @@ Partial Public Class MainForm
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream76.msf", System.Text.Encoding.UTF8)
                 Dim rtb167 As New RichTextBox
                 rtb167.Text = stream
+                If rtb167.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb167.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb167.Lines(0).ToString
                 Label12.Text = rtb167.Lines(1).ToString
                 Label17.Text = rtb167.Lines(2).ToString
@@ -1386,6 +1462,7 @@ Partial Public Class MainForm
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream77.msf", System.Text.Encoding.UTF8)
                 Dim rtb169 As New RichTextBox
                 rtb169.Text = stream
+                If rtb169.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb169.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb169.Lines(0).ToString
                 Label12.Text = rtb169.Lines(1).ToString
                 Label17.Text = rtb169.Lines(2).ToString
@@ -1403,6 +1480,7 @@ Partial Public Class MainForm
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream78.msf", System.Text.Encoding.UTF8)
                 Dim rtb171 As New RichTextBox
                 rtb171.Text = stream
+                If rtb171.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb171.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb171.Lines(0).ToString
                 Label12.Text = rtb171.Lines(1).ToString
                 Label17.Text = rtb171.Lines(2).ToString
@@ -1420,6 +1498,7 @@ Partial Public Class MainForm
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream79.msf", System.Text.Encoding.UTF8)
                 Dim rtb173 As New RichTextBox
                 rtb173.Text = stream
+                If rtb173.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb173.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb173.Lines(0).ToString
                 Label12.Text = rtb173.Lines(1).ToString
                 Label17.Text = rtb173.Lines(2).ToString
@@ -1437,6 +1516,7 @@ Partial Public Class MainForm
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream80.msf", System.Text.Encoding.UTF8)
                 Dim rtb175 As New RichTextBox
                 rtb175.Text = stream
+                If rtb175.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb175.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb175.Lines(0).ToString
                 Label12.Text = rtb175.Lines(1).ToString
                 Label17.Text = rtb175.Lines(2).ToString
@@ -1448,13 +1528,14 @@ Partial Public Class MainForm
                 Favorites.Hide()
             End If
         End If
-        ' For value 81, RadioStream81.msf with fewer than nine lines throws after partial label
+        ' For value 81, RadioStream81.msf with fewer than nine lines is refused without any label
         ' updates.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 81" Then
             If IO.File.Exists("Radio Stations/RadioStream81.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream81.msf", System.Text.Encoding.UTF8)
                 Dim rtb177 As New RichTextBox
                 rtb177.Text = stream
+                If rtb177.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb177.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb177.Lines(0).ToString
                 Label12.Text = rtb177.Lines(1).ToString
                 Label17.Text = rtb177.Lines(2).ToString
@@ -1472,6 +1553,7 @@ Partial Public Class MainForm
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream82.msf", System.Text.Encoding.UTF8)
                 Dim rtb179 As New RichTextBox
                 rtb179.Text = stream
+                If rtb179.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb179.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb179.Lines(0).ToString
                 Label12.Text = rtb179.Lines(1).ToString
                 Label17.Text = rtb179.Lines(2).ToString
@@ -1489,6 +1571,7 @@ Partial Public Class MainForm
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream83.msf", System.Text.Encoding.UTF8)
                 Dim rtb181 As New RichTextBox
                 rtb181.Text = stream
+                If rtb181.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb181.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb181.Lines(0).ToString
                 Label12.Text = rtb181.Lines(1).ToString
                 Label17.Text = rtb181.Lines(2).ToString
@@ -1506,6 +1589,7 @@ Partial Public Class MainForm
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream84.msf", System.Text.Encoding.UTF8)
                 Dim rtb183 As New RichTextBox
                 rtb183.Text = stream
+                If rtb183.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb183.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb183.Lines(0).ToString
                 Label12.Text = rtb183.Lines(1).ToString
                 Label17.Text = rtb183.Lines(2).ToString
@@ -1523,6 +1607,7 @@ Partial Public Class MainForm
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream85.msf", System.Text.Encoding.UTF8)
                 Dim rtb185 As New RichTextBox
                 rtb185.Text = stream
+                If rtb185.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb185.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb185.Lines(0).ToString
                 Label12.Text = rtb185.Lines(1).ToString
                 Label17.Text = rtb185.Lines(2).ToString
@@ -1540,6 +1625,7 @@ Partial Public Class MainForm
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream86.msf", System.Text.Encoding.UTF8)
                 Dim rtb187 As New RichTextBox
                 rtb187.Text = stream
+                If rtb187.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb187.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb187.Lines(0).ToString
                 Label12.Text = rtb187.Lines(1).ToString
                 Label17.Text = rtb187.Lines(2).ToString
@@ -1557,6 +1643,7 @@ Partial Public Class MainForm
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream87.msf", System.Text.Encoding.UTF8)
                 Dim rtb189 As New RichTextBox
                 rtb189.Text = stream
+                If rtb189.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb189.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb189.Lines(0).ToString
                 Label12.Text = rtb189.Lines(1).ToString
                 Label17.Text = rtb189.Lines(2).ToString
@@ -1574,6 +1661,7 @@ Partial Public Class MainForm
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream88.msf", System.Text.Encoding.UTF8)
                 Dim rtb191 As New RichTextBox
                 rtb191.Text = stream
+                If rtb191.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb191.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb191.Lines(0).ToString
                 Label12.Text = rtb191.Lines(1).ToString
                 Label17.Text = rtb191.Lines(2).ToString
@@ -1591,6 +1679,7 @@ Partial Public Class MainForm
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream89.msf", System.Text.Encoding.UTF8)
                 Dim rtb193 As New RichTextBox
                 rtb193.Text = stream
+                If rtb193.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb193.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb193.Lines(0).ToString
                 Label12.Text = rtb193.Lines(1).ToString
                 Label17.Text = rtb193.Lines(2).ToString
@@ -1608,6 +1697,7 @@ Partial Public Class MainForm
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream90.msf", System.Text.Encoding.UTF8)
                 Dim rtb195 As New RichTextBox
                 rtb195.Text = stream
+                If rtb195.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb195.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb195.Lines(0).ToString
                 Label12.Text = rtb195.Lines(1).ToString
                 Label17.Text = rtb195.Lines(2).ToString
@@ -1625,6 +1715,7 @@ Partial Public Class MainForm
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream91.msf", System.Text.Encoding.UTF8)
                 Dim rtb197 As New RichTextBox
                 rtb197.Text = stream
+                If rtb197.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb197.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb197.Lines(0).ToString
                 Label12.Text = rtb197.Lines(1).ToString
                 Label17.Text = rtb197.Lines(2).ToString
@@ -1642,6 +1733,7 @@ Partial Public Class MainForm
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream92.msf", System.Text.Encoding.UTF8)
                 Dim rtb199 As New RichTextBox
                 rtb199.Text = stream
+                If rtb199.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb199.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb199.Lines(0).ToString
                 Label12.Text = rtb199.Lines(1).ToString
                 Label17.Text = rtb199.Lines(2).ToString
@@ -1653,12 +1745,13 @@ Partial Public Class MainForm
                 Favorites.Hide()
             End If
         End If
-        ' For value 93, an empty RadioStream93.msf throws before the fallback title applies.
+        ' For value 93, an empty RadioStream93.msf is refused before the fallback title applies.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 93" Then
             If IO.File.Exists("Radio Stations/RadioStream93.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream93.msf", System.Text.Encoding.UTF8)
                 Dim rtb201 As New RichTextBox
                 rtb201.Text = stream
+                If rtb201.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb201.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb201.Lines(0).ToString
                 Label12.Text = rtb201.Lines(1).ToString
                 Label17.Text = rtb201.Lines(2).ToString
@@ -1676,6 +1769,7 @@ Partial Public Class MainForm
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream94.msf", System.Text.Encoding.UTF8)
                 Dim rtb203 As New RichTextBox
                 rtb203.Text = stream
+                If rtb203.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb203.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb203.Lines(0).ToString
                 Label12.Text = rtb203.Lines(1).ToString
                 Label17.Text = rtb203.Lines(2).ToString
@@ -1693,6 +1787,7 @@ Partial Public Class MainForm
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream95.msf", System.Text.Encoding.UTF8)
                 Dim rtb205 As New RichTextBox
                 rtb205.Text = stream
+                If rtb205.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb205.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb205.Lines(0).ToString
                 Label12.Text = rtb205.Lines(1).ToString
                 Label17.Text = rtb205.Lines(2).ToString
@@ -1710,6 +1805,7 @@ Partial Public Class MainForm
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream96.msf", System.Text.Encoding.UTF8)
                 Dim rtb207 As New RichTextBox
                 rtb207.Text = stream
+                If rtb207.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb207.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb207.Lines(0).ToString
                 Label12.Text = rtb207.Lines(1).ToString
                 Label17.Text = rtb207.Lines(2).ToString
@@ -1727,6 +1823,7 @@ Partial Public Class MainForm
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream97.msf", System.Text.Encoding.UTF8)
                 Dim rtb209 As New RichTextBox
                 rtb209.Text = stream
+                If rtb209.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb209.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb209.Lines(0).ToString
                 Label12.Text = rtb209.Lines(1).ToString
                 Label17.Text = rtb209.Lines(2).ToString
@@ -1744,6 +1841,7 @@ Partial Public Class MainForm
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream98.msf", System.Text.Encoding.UTF8)
                 Dim rtb211 As New RichTextBox
                 rtb211.Text = stream
+                If rtb211.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb211.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb211.Lines(0).ToString
                 Label12.Text = rtb211.Lines(1).ToString
                 Label17.Text = rtb211.Lines(2).ToString
@@ -1755,13 +1853,14 @@ Partial Public Class MainForm
                 Favorites.Hide()
             End If
         End If
-        ' For value 99, RadioStream99.msf with eight or fewer lines throws at or before the
+        ' For value 99, RadioStream99.msf with eight or fewer lines is refused well before the
         ' address line.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 99" Then
             If IO.File.Exists("Radio Stations/RadioStream99.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream99.msf", System.Text.Encoding.UTF8)
                 Dim rtb213 As New RichTextBox
                 rtb213.Text = stream
+                If rtb213.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb213.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb213.Lines(0).ToString
                 Label12.Text = rtb213.Lines(1).ToString
                 Label17.Text = rtb213.Lines(2).ToString
@@ -1780,6 +1879,7 @@ Partial Public Class MainForm
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream100.msf", System.Text.Encoding.UTF8)
                 Dim rtb215 As New RichTextBox
                 rtb215.Text = stream
+                If rtb215.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb215.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb215.Lines(0).ToString
                 Label12.Text = rtb215.Lines(1).ToString
                 Label17.Text = rtb215.Lines(2).ToString
@@ -1797,6 +1897,7 @@ Partial Public Class MainForm
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream101.msf", System.Text.Encoding.UTF8)
                 Dim rtb217 As New RichTextBox
                 rtb217.Text = stream
+                If rtb217.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb217.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb217.Lines(0).ToString
                 Label12.Text = rtb217.Lines(1).ToString
                 Label17.Text = rtb217.Lines(2).ToString
@@ -1814,6 +1915,7 @@ Partial Public Class MainForm
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream102.msf", System.Text.Encoding.UTF8)
                 Dim rtb219 As New RichTextBox
                 rtb219.Text = stream
+                If rtb219.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb219.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb219.Lines(0).ToString
                 Label12.Text = rtb219.Lines(1).ToString
                 Label17.Text = rtb219.Lines(2).ToString
@@ -1831,6 +1933,7 @@ Partial Public Class MainForm
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream103.msf", System.Text.Encoding.UTF8)
                 Dim rtb221 As New RichTextBox
                 rtb221.Text = stream
+                If rtb221.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb221.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb221.Lines(0).ToString
                 Label12.Text = rtb221.Lines(1).ToString
                 Label17.Text = rtb221.Lines(2).ToString
@@ -1848,6 +1951,7 @@ Partial Public Class MainForm
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream104.msf", System.Text.Encoding.UTF8)
                 Dim rtb223 As New RichTextBox
                 rtb223.Text = stream
+                If rtb223.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb223.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb223.Lines(0).ToString
                 Label12.Text = rtb223.Lines(1).ToString
                 Label17.Text = rtb223.Lines(2).ToString
@@ -1865,6 +1969,7 @@ Partial Public Class MainForm
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream105.msf", System.Text.Encoding.UTF8)
                 Dim rtb225 As New RichTextBox
                 rtb225.Text = stream
+                If rtb225.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb225.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb225.Lines(0).ToString
                 Label12.Text = rtb225.Lines(1).ToString
                 Label17.Text = rtb225.Lines(2).ToString
@@ -1882,6 +1987,7 @@ Partial Public Class MainForm
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream106.msf", System.Text.Encoding.UTF8)
                 Dim rtb227 As New RichTextBox
                 rtb227.Text = stream
+                If rtb227.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb227.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb227.Lines(0).ToString
                 Label12.Text = rtb227.Lines(1).ToString
                 Label17.Text = rtb227.Lines(2).ToString
@@ -1899,6 +2005,7 @@ Partial Public Class MainForm
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream107.msf", System.Text.Encoding.UTF8)
                 Dim rtb229 As New RichTextBox
                 rtb229.Text = stream
+                If rtb229.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb229.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb229.Lines(0).ToString
                 Label12.Text = rtb229.Lines(1).ToString
                 Label17.Text = rtb229.Lines(2).ToString
@@ -1916,6 +2023,7 @@ Partial Public Class MainForm
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream108.msf", System.Text.Encoding.UTF8)
                 Dim rtb231 As New RichTextBox
                 rtb231.Text = stream
+                If rtb231.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb231.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb231.Lines(0).ToString
                 Label12.Text = rtb231.Lines(1).ToString
                 Label17.Text = rtb231.Lines(2).ToString
@@ -1927,12 +2035,13 @@ Partial Public Class MainForm
                 Favorites.Hide()
             End If
         End If
-        ' For value 109, an empty RadioStream109.msf throws at Lines(0).
+        ' For value 109, an empty RadioStream109.msf is refused with a message.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 109" Then
             If IO.File.Exists("Radio Stations/RadioStream109.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream109.msf", System.Text.Encoding.UTF8)
                 Dim rtb233 As New RichTextBox
                 rtb233.Text = stream
+                If rtb233.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb233.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb233.Lines(0).ToString
                 Label12.Text = rtb233.Lines(1).ToString
                 Label17.Text = rtb233.Lines(2).ToString
@@ -1950,6 +2059,7 @@ Partial Public Class MainForm
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream110.msf", System.Text.Encoding.UTF8)
                 Dim rtb235 As New RichTextBox
                 rtb235.Text = stream
+                If rtb235.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb235.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb235.Lines(0).ToString
                 Label12.Text = rtb235.Lines(1).ToString
                 Label17.Text = rtb235.Lines(2).ToString
@@ -1967,6 +2077,7 @@ Partial Public Class MainForm
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream111.msf", System.Text.Encoding.UTF8)
                 Dim rtb237 As New RichTextBox
                 rtb237.Text = stream
+                If rtb237.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb237.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb237.Lines(0).ToString
                 Label12.Text = rtb237.Lines(1).ToString
                 Label17.Text = rtb237.Lines(2).ToString
@@ -1978,13 +2089,14 @@ Partial Public Class MainForm
                 Favorites.Hide()
             End If
         End If
-        ' For value 112, a short RadioStream112.msf leaves partial details shown and Favorites
+        ' For value 112, a short RadioStream112.msf leaves the old details shown and Favorites
         ' open.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 112" Then
             If IO.File.Exists("Radio Stations/RadioStream112.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream112.msf", System.Text.Encoding.UTF8)
                 Dim rtb239 As New RichTextBox
                 rtb239.Text = stream
+                If rtb239.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb239.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb239.Lines(0).ToString
                 Label12.Text = rtb239.Lines(1).ToString
                 Label17.Text = rtb239.Lines(2).ToString
@@ -2002,6 +2114,7 @@ Partial Public Class MainForm
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream113.msf", System.Text.Encoding.UTF8)
                 Dim rtb241 As New RichTextBox
                 rtb241.Text = stream
+                If rtb241.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb241.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb241.Lines(0).ToString
                 Label12.Text = rtb241.Lines(1).ToString
                 Label17.Text = rtb241.Lines(2).ToString
@@ -2019,6 +2132,7 @@ Partial Public Class MainForm
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream114.msf", System.Text.Encoding.UTF8)
                 Dim rtb243 As New RichTextBox
                 rtb243.Text = stream
+                If rtb243.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb243.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb243.Lines(0).ToString
                 Label12.Text = rtb243.Lines(1).ToString
                 Label17.Text = rtb243.Lines(2).ToString
@@ -2036,6 +2150,7 @@ Partial Public Class MainForm
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream115.msf", System.Text.Encoding.UTF8)
                 Dim rtb245 As New RichTextBox
                 rtb245.Text = stream
+                If rtb245.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb245.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb245.Lines(0).ToString
                 Label12.Text = rtb245.Lines(1).ToString
                 Label17.Text = rtb245.Lines(2).ToString
@@ -2053,6 +2168,7 @@ Partial Public Class MainForm
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream116.msf", System.Text.Encoding.UTF8)
                 Dim rtb247 As New RichTextBox
                 rtb247.Text = stream
+                If rtb247.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb247.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb247.Lines(0).ToString
                 Label12.Text = rtb247.Lines(1).ToString
                 Label17.Text = rtb247.Lines(2).ToString
@@ -2070,6 +2186,7 @@ Partial Public Class MainForm
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream117.msf", System.Text.Encoding.UTF8)
                 Dim rtb249 As New RichTextBox
                 rtb249.Text = stream
+                If rtb249.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb249.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb249.Lines(0).ToString
                 Label12.Text = rtb249.Lines(1).ToString
                 Label17.Text = rtb249.Lines(2).ToString
@@ -2087,6 +2204,7 @@ Partial Public Class MainForm
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream118.msf", System.Text.Encoding.UTF8)
                 Dim rtb251 As New RichTextBox
                 rtb251.Text = stream
+                If rtb251.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb251.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb251.Lines(0).ToString
                 Label12.Text = rtb251.Lines(1).ToString
                 Label17.Text = rtb251.Lines(2).ToString
@@ -2105,6 +2223,7 @@ Partial Public Class MainForm
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream119.msf", System.Text.Encoding.UTF8)
                 Dim rtb253 As New RichTextBox
                 rtb253.Text = stream
+                If rtb253.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb253.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb253.Lines(0).ToString
                 Label12.Text = rtb253.Lines(1).ToString
                 Label17.Text = rtb253.Lines(2).ToString
@@ -2122,6 +2241,7 @@ Partial Public Class MainForm
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream120.msf", System.Text.Encoding.UTF8)
                 Dim rtb255 As New RichTextBox
                 rtb255.Text = stream
+                If rtb255.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb255.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb255.Lines(0).ToString
                 Label12.Text = rtb255.Lines(1).ToString
                 Label17.Text = rtb255.Lines(2).ToString
@@ -2139,6 +2259,7 @@ Partial Public Class MainForm
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream121.msf", System.Text.Encoding.UTF8)
                 Dim rtb257 As New RichTextBox
                 rtb257.Text = stream
+                If rtb257.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb257.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb257.Lines(0).ToString
                 Label12.Text = rtb257.Lines(1).ToString
                 Label17.Text = rtb257.Lines(2).ToString
@@ -2156,6 +2277,7 @@ Partial Public Class MainForm
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream122.msf", System.Text.Encoding.UTF8)
                 Dim rtb259 As New RichTextBox
                 rtb259.Text = stream
+                If rtb259.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb259.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb259.Lines(0).ToString
                 Label12.Text = rtb259.Lines(1).ToString
                 Label17.Text = rtb259.Lines(2).ToString
@@ -2173,6 +2295,7 @@ Partial Public Class MainForm
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream123.msf", System.Text.Encoding.UTF8)
                 Dim rtb261 As New RichTextBox
                 rtb261.Text = stream
+                If rtb261.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb261.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb261.Lines(0).ToString
                 Label12.Text = rtb261.Lines(1).ToString
                 Label17.Text = rtb261.Lines(2).ToString
@@ -2184,12 +2307,13 @@ Partial Public Class MainForm
                 Favorites.Hide()
             End If
         End If
-        ' For value 124, an empty RadioStream124.msf throws before any label changes.
+        ' For value 124, an empty RadioStream124.msf is refused before any label changes.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 124" Then
             If IO.File.Exists("Radio Stations/RadioStream124.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream124.msf", System.Text.Encoding.UTF8)
                 Dim rtb263 As New RichTextBox
                 rtb263.Text = stream
+                If rtb263.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb263.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb263.Lines(0).ToString
                 Label12.Text = rtb263.Lines(1).ToString
                 Label17.Text = rtb263.Lines(2).ToString
@@ -2207,6 +2331,7 @@ Partial Public Class MainForm
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream125.msf", System.Text.Encoding.UTF8)
                 Dim rtb265 As New RichTextBox
                 rtb265.Text = stream
+                If rtb265.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb265.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb265.Lines(0).ToString
                 Label12.Text = rtb265.Lines(1).ToString
                 Label17.Text = rtb265.Lines(2).ToString
@@ -2224,6 +2349,7 @@ Partial Public Class MainForm
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream126.msf", System.Text.Encoding.UTF8)
                 Dim rtb267 As New RichTextBox
                 rtb267.Text = stream
+                If rtb267.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb267.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb267.Lines(0).ToString
                 Label12.Text = rtb267.Lines(1).ToString
                 Label17.Text = rtb267.Lines(2).ToString
@@ -2241,6 +2367,7 @@ Partial Public Class MainForm
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream127.msf", System.Text.Encoding.UTF8)
                 Dim rtb269 As New RichTextBox
                 rtb269.Text = stream
+                If rtb269.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb269.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb269.Lines(0).ToString
                 Label12.Text = rtb269.Lines(1).ToString
                 Label17.Text = rtb269.Lines(2).ToString
@@ -2258,6 +2385,7 @@ Partial Public Class MainForm
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream128.msf", System.Text.Encoding.UTF8)
                 Dim rtb271 As New RichTextBox
                 rtb271.Text = stream
+                If rtb271.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb271.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb271.Lines(0).ToString
                 Label12.Text = rtb271.Lines(1).ToString
                 Label17.Text = rtb271.Lines(2).ToString
@@ -2275,6 +2403,7 @@ Partial Public Class MainForm
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream129.msf", System.Text.Encoding.UTF8)
                 Dim rtb273 As New RichTextBox
                 rtb273.Text = stream
+                If rtb273.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb273.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb273.Lines(0).ToString
                 Label12.Text = rtb273.Lines(1).ToString
                 Label17.Text = rtb273.Lines(2).ToString
@@ -2286,12 +2415,13 @@ Partial Public Class MainForm
                 Favorites.Hide()
             End If
         End If
-        ' For value 130, RadioStream130.msf with fewer than nine lines throws part-way.
+        ' For value 130, RadioStream130.msf with fewer than nine lines is refused up front.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 130" Then
             If IO.File.Exists("Radio Stations/RadioStream130.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream130.msf", System.Text.Encoding.UTF8)
                 Dim rtb275 As New RichTextBox
                 rtb275.Text = stream
+                If rtb275.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb275.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb275.Lines(0).ToString
                 Label12.Text = rtb275.Lines(1).ToString
                 Label17.Text = rtb275.Lines(2).ToString
@@ -2309,6 +2439,7 @@ Partial Public Class MainForm
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream131.msf", System.Text.Encoding.UTF8)
                 Dim rtb277 As New RichTextBox
                 rtb277.Text = stream
+                If rtb277.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb277.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb277.Lines(0).ToString
                 Label12.Text = rtb277.Lines(1).ToString
                 Label17.Text = rtb277.Lines(2).ToString
@@ -2326,6 +2457,7 @@ Partial Public Class MainForm
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream132.msf", System.Text.Encoding.UTF8)
                 Dim rtb279 As New RichTextBox
                 rtb279.Text = stream
+                If rtb279.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb279.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb279.Lines(0).ToString
                 Label12.Text = rtb279.Lines(1).ToString
                 Label17.Text = rtb279.Lines(2).ToString
@@ -2344,6 +2476,7 @@ Partial Public Class MainForm
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream133.msf", System.Text.Encoding.UTF8)
                 Dim rtb281 As New RichTextBox
                 rtb281.Text = stream
+                If rtb281.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb281.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb281.Lines(0).ToString
                 Label12.Text = rtb281.Lines(1).ToString
                 Label17.Text = rtb281.Lines(2).ToString
@@ -2361,6 +2494,7 @@ Partial Public Class MainForm
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream134.msf", System.Text.Encoding.UTF8)
                 Dim rtb283 As New RichTextBox
                 rtb283.Text = stream
+                If rtb283.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb283.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb283.Lines(0).ToString
                 Label12.Text = rtb283.Lines(1).ToString
                 Label17.Text = rtb283.Lines(2).ToString
@@ -2378,6 +2512,7 @@ Partial Public Class MainForm
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream135.msf", System.Text.Encoding.UTF8)
                 Dim rtb285 As New RichTextBox
                 rtb285.Text = stream
+                If rtb285.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb285.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb285.Lines(0).ToString
                 Label12.Text = rtb285.Lines(1).ToString
                 Label17.Text = rtb285.Lines(2).ToString
@@ -2389,12 +2524,13 @@ Partial Public Class MainForm
                 Favorites.Hide()
             End If
         End If
-        ' For value 136, an empty RadioStream136.msf throws at Lines(0).
+        ' For value 136, an empty RadioStream136.msf is refused with a message.
         If RichTextBox1.Lines(6).ToString = "FavoriteStation5 == 136" Then
             If IO.File.Exists("Radio Stations/RadioStream136.msf") Then
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream136.msf", System.Text.Encoding.UTF8)
                 Dim rtb287 As New RichTextBox
                 rtb287.Text = stream
+                If rtb287.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb287.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb287.Lines(0).ToString
                 Label12.Text = rtb287.Lines(1).ToString
                 Label17.Text = rtb287.Lines(2).ToString
@@ -2412,6 +2548,7 @@ Partial Public Class MainForm
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream137.msf", System.Text.Encoding.UTF8)
                 Dim rtb289 As New RichTextBox
                 rtb289.Text = stream
+                If rtb289.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb289.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb289.Lines(0).ToString
                 Label12.Text = rtb289.Lines(1).ToString
                 Label17.Text = rtb289.Lines(2).ToString
@@ -2431,6 +2568,7 @@ Partial Public Class MainForm
                 Dim stream As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream138.msf", System.Text.Encoding.UTF8)
                 Dim rtb291 As New RichTextBox
                 rtb291.Text = stream
+                If rtb291.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rtb291.Lines(0).ToString = ("") Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rtb291.Lines(0).ToString
                 Label12.Text = rtb291.Lines(1).ToString
                 Label17.Text = rtb291.Lines(2).ToString

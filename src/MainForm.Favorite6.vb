@@ -33,6 +33,7 @@ Partial Public Class MainForm
                 rich1.Text = text1
                 ' Only an empty first line falls back to the generic caption, so Label2 is never
                 ' blank. A line holding only spaces is not empty and is shown as it is.
+                If rich1.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich1.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -49,7 +50,7 @@ Partial Public Class MainForm
                 Label7.Text = rich1.Lines(5).ToString
                 Label21.Text = rich1.Lines(6).ToString
                 ' The stream address sits at index 8, so a station file needs at least nine lines.
-                ' With fewer, Lines(8) throws IndexOutOfRangeException after the labels above have
+                ' With fewer, the check above ends the handler at a point where no label has
                 ' already changed, and the stream and Favorites stay as they were. Index 7 of the
                 ' station file is not read by this handler.
                 decoder.WebBrowser1.Navigate(rich1.Lines(8).ToString)
@@ -67,6 +68,7 @@ Partial Public Class MainForm
                 Dim text2 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream2.msf", System.Text.Encoding.UTF8)
                 Dim rich2 As New RichTextBox
                 rich2.Text = text2
+                If rich2.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich2.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -91,6 +93,7 @@ Partial Public Class MainForm
                 Dim text3 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream3.msf", System.Text.Encoding.UTF8)
                 Dim rich3 As New RichTextBox
                 rich3.Text = text3
+                If rich3.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich3.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -115,6 +118,7 @@ Partial Public Class MainForm
                 Dim text4 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream4.msf", System.Text.Encoding.UTF8)
                 Dim rich4 As New RichTextBox
                 rich4.Text = text4
+                If rich4.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich4.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -139,6 +143,7 @@ Partial Public Class MainForm
                 Dim text5 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream5.msf", System.Text.Encoding.UTF8)
                 Dim rich5 As New RichTextBox
                 rich5.Text = text5
+                If rich5.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich5.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -163,6 +168,7 @@ Partial Public Class MainForm
                 Dim text6 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream6.msf", System.Text.Encoding.UTF8)
                 Dim rich6 As New RichTextBox
                 rich6.Text = text6
+                If rich6.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich6.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -187,6 +193,7 @@ Partial Public Class MainForm
                 Dim text7 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream7.msf", System.Text.Encoding.UTF8)
                 Dim rich7 As New RichTextBox
                 rich7.Text = text7
+                If rich7.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich7.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -211,6 +218,7 @@ Partial Public Class MainForm
                 Dim text8 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream8.msf", System.Text.Encoding.UTF8)
                 Dim rich8 As New RichTextBox
                 rich8.Text = text8
+                If rich8.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich8.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -235,6 +243,7 @@ Partial Public Class MainForm
                 Dim text9 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream9.msf", System.Text.Encoding.UTF8)
                 Dim rich9 As New RichTextBox
                 rich9.Text = text9
+                If rich9.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich9.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -259,6 +268,7 @@ Partial Public Class MainForm
                 Dim text10 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream10.msf", System.Text.Encoding.UTF8)
                 Dim rich10 As New RichTextBox
                 rich10.Text = text10
+                If rich10.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich10.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -283,6 +293,7 @@ Partial Public Class MainForm
                 Dim text11 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream11.msf", System.Text.Encoding.UTF8)
                 Dim rich11 As New RichTextBox
                 rich11.Text = text11
+                If rich11.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich11.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -307,6 +318,7 @@ Partial Public Class MainForm
                 Dim text12 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream12.msf", System.Text.Encoding.UTF8)
                 Dim rich12 As New RichTextBox
                 rich12.Text = text12
+                If rich12.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich12.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -331,6 +343,7 @@ Partial Public Class MainForm
                 Dim text13 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream13.msf", System.Text.Encoding.UTF8)
                 Dim rich13 As New RichTextBox
                 rich13.Text = text13
+                If rich13.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich13.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -355,6 +368,7 @@ Partial Public Class MainForm
                 Dim text14 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream14.msf", System.Text.Encoding.UTF8)
                 Dim rich14 As New RichTextBox
                 rich14.Text = text14
+                If rich14.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich14.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -379,6 +393,7 @@ Partial Public Class MainForm
                 Dim text15 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream15.msf", System.Text.Encoding.UTF8)
                 Dim rich15 As New RichTextBox
                 rich15.Text = text15
+                If rich15.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich15.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -403,6 +418,7 @@ Partial Public Class MainForm
                 Dim text16 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream16.msf", System.Text.Encoding.UTF8)
                 Dim rich16 As New RichTextBox
                 rich16.Text = text16
+                If rich16.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich16.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -427,6 +443,7 @@ Partial Public Class MainForm
                 Dim text17 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream17.msf", System.Text.Encoding.UTF8)
                 Dim rich17 As New RichTextBox
                 rich17.Text = text17
+                If rich17.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich17.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -451,6 +468,7 @@ Partial Public Class MainForm
                 Dim text18 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream18.msf", System.Text.Encoding.UTF8)
                 Dim rich18 As New RichTextBox
                 rich18.Text = text18
+                If rich18.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich18.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -475,6 +493,7 @@ Partial Public Class MainForm
                 Dim text19 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream19.msf", System.Text.Encoding.UTF8)
                 Dim rich19 As New RichTextBox
                 rich19.Text = text19
+                If rich19.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich19.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -499,6 +518,7 @@ Partial Public Class MainForm
                 Dim text20 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream20.msf", System.Text.Encoding.UTF8)
                 Dim rich20 As New RichTextBox
                 rich20.Text = text20
+                If rich20.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich20.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -523,6 +543,7 @@ Partial Public Class MainForm
                 Dim text21 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream21.msf", System.Text.Encoding.UTF8)
                 Dim rich21 As New RichTextBox
                 rich21.Text = text21
+                If rich21.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich21.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -547,6 +568,7 @@ Partial Public Class MainForm
                 Dim text22 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream22.msf", System.Text.Encoding.UTF8)
                 Dim rich22 As New RichTextBox
                 rich22.Text = text22
+                If rich22.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich22.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -571,6 +593,7 @@ Partial Public Class MainForm
                 Dim text23 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream23.msf", System.Text.Encoding.UTF8)
                 Dim rich23 As New RichTextBox
                 rich23.Text = text23
+                If rich23.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich23.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -595,6 +618,7 @@ Partial Public Class MainForm
                 Dim text24 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream24.msf", System.Text.Encoding.UTF8)
                 Dim rich24 As New RichTextBox
                 rich24.Text = text24
+                If rich24.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich24.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -619,6 +643,7 @@ Partial Public Class MainForm
                 Dim text25 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream25.msf", System.Text.Encoding.UTF8)
                 Dim rich25 As New RichTextBox
                 rich25.Text = text25
+                If rich25.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich25.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -643,6 +668,7 @@ Partial Public Class MainForm
                 Dim text26 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream26.msf", System.Text.Encoding.UTF8)
                 Dim rich26 As New RichTextBox
                 rich26.Text = text26
+                If rich26.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich26.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -667,6 +693,7 @@ Partial Public Class MainForm
                 Dim text27 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream27.msf", System.Text.Encoding.UTF8)
                 Dim rich27 As New RichTextBox
                 rich27.Text = text27
+                If rich27.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich27.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -691,6 +718,7 @@ Partial Public Class MainForm
                 Dim text28 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream28.msf", System.Text.Encoding.UTF8)
                 Dim rich28 As New RichTextBox
                 rich28.Text = text28
+                If rich28.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich28.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -715,6 +743,7 @@ Partial Public Class MainForm
                 Dim text29 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream29.msf", System.Text.Encoding.UTF8)
                 Dim rich29 As New RichTextBox
                 rich29.Text = text29
+                If rich29.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich29.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -739,6 +768,7 @@ Partial Public Class MainForm
                 Dim text30 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream30.msf", System.Text.Encoding.UTF8)
                 Dim rich30 As New RichTextBox
                 rich30.Text = text30
+                If rich30.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich30.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -763,6 +793,7 @@ Partial Public Class MainForm
                 Dim text31 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream31.msf", System.Text.Encoding.UTF8)
                 Dim rich31 As New RichTextBox
                 rich31.Text = text31
+                If rich31.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich31.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -787,6 +818,7 @@ Partial Public Class MainForm
                 Dim text32 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream32.msf", System.Text.Encoding.UTF8)
                 Dim rich32 As New RichTextBox
                 rich32.Text = text32
+                If rich32.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich32.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -811,6 +843,7 @@ Partial Public Class MainForm
                 Dim text33 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream33.msf", System.Text.Encoding.UTF8)
                 Dim rich33 As New RichTextBox
                 rich33.Text = text33
+                If rich33.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich33.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -835,6 +868,7 @@ Partial Public Class MainForm
                 Dim text34 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream34.msf", System.Text.Encoding.UTF8)
                 Dim rich34 As New RichTextBox
                 rich34.Text = text34
+                If rich34.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich34.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -859,6 +893,7 @@ Partial Public Class MainForm
                 Dim text35 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream35.msf", System.Text.Encoding.UTF8)
                 Dim rich35 As New RichTextBox
                 rich35.Text = text35
+                If rich35.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich35.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -883,6 +918,7 @@ Partial Public Class MainForm
                 Dim text36 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream36.msf", System.Text.Encoding.UTF8)
                 Dim rich36 As New RichTextBox
                 rich36.Text = text36
+                If rich36.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich36.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -907,6 +943,7 @@ Partial Public Class MainForm
                 Dim text37 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream37.msf", System.Text.Encoding.UTF8)
                 Dim rich37 As New RichTextBox
                 rich37.Text = text37
+                If rich37.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich37.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -931,6 +968,7 @@ Partial Public Class MainForm
                 Dim text38 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream38.msf", System.Text.Encoding.UTF8)
                 Dim rich38 As New RichTextBox
                 rich38.Text = text38
+                If rich38.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich38.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -955,6 +993,7 @@ Partial Public Class MainForm
                 Dim text39 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream39.msf", System.Text.Encoding.UTF8)
                 Dim rich39 As New RichTextBox
                 rich39.Text = text39
+                If rich39.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich39.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -979,6 +1018,7 @@ Partial Public Class MainForm
                 Dim text40 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream40.msf", System.Text.Encoding.UTF8)
                 Dim rich40 As New RichTextBox
                 rich40.Text = text40
+                If rich40.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich40.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1003,6 +1043,7 @@ Partial Public Class MainForm
                 Dim text41 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream41.msf", System.Text.Encoding.UTF8)
                 Dim rich41 As New RichTextBox
                 rich41.Text = text41
+                If rich41.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich41.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1027,6 +1068,7 @@ Partial Public Class MainForm
                 Dim text42 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream42.msf", System.Text.Encoding.UTF8)
                 Dim rich42 As New RichTextBox
                 rich42.Text = text42
+                If rich42.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich42.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1051,6 +1093,7 @@ Partial Public Class MainForm
                 Dim text43 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream43.msf", System.Text.Encoding.UTF8)
                 Dim rich43 As New RichTextBox
                 rich43.Text = text43
+                If rich43.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich43.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1075,6 +1118,7 @@ Partial Public Class MainForm
                 Dim text44 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream44.msf", System.Text.Encoding.UTF8)
                 Dim rich44 As New RichTextBox
                 rich44.Text = text44
+                If rich44.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich44.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1099,6 +1143,7 @@ Partial Public Class MainForm
                 Dim text45 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream45.msf", System.Text.Encoding.UTF8)
                 Dim rich45 As New RichTextBox
                 rich45.Text = text45
+                If rich45.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich45.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1123,6 +1168,7 @@ Partial Public Class MainForm
                 Dim text46 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream46.msf", System.Text.Encoding.UTF8)
                 Dim rich46 As New RichTextBox
                 rich46.Text = text46
+                If rich46.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich46.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1147,6 +1193,7 @@ Partial Public Class MainForm
                 Dim text47 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream47.msf", System.Text.Encoding.UTF8)
                 Dim rich47 As New RichTextBox
                 rich47.Text = text47
+                If rich47.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich47.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1171,6 +1218,7 @@ Partial Public Class MainForm
                 Dim text48 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream48.msf", System.Text.Encoding.UTF8)
                 Dim rich48 As New RichTextBox
                 rich48.Text = text48
+                If rich48.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich48.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1195,6 +1243,7 @@ Partial Public Class MainForm
                 Dim text49 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream49.msf", System.Text.Encoding.UTF8)
                 Dim rich49 As New RichTextBox
                 rich49.Text = text49
+                If rich49.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich49.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1219,6 +1268,7 @@ Partial Public Class MainForm
                 Dim text50 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream50.msf", System.Text.Encoding.UTF8)
                 Dim rich50 As New RichTextBox
                 rich50.Text = text50
+                If rich50.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich50.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1243,6 +1293,7 @@ Partial Public Class MainForm
                 Dim text51 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream51.msf", System.Text.Encoding.UTF8)
                 Dim rich51 As New RichTextBox
                 rich51.Text = text51
+                If rich51.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich51.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1267,6 +1318,7 @@ Partial Public Class MainForm
                 Dim text52 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream52.msf", System.Text.Encoding.UTF8)
                 Dim rich52 As New RichTextBox
                 rich52.Text = text52
+                If rich52.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich52.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1291,6 +1343,7 @@ Partial Public Class MainForm
                 Dim text53 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream53.msf", System.Text.Encoding.UTF8)
                 Dim rich53 As New RichTextBox
                 rich53.Text = text53
+                If rich53.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich53.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1315,6 +1368,7 @@ Partial Public Class MainForm
                 Dim text54 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream54.msf", System.Text.Encoding.UTF8)
                 Dim rich54 As New RichTextBox
                 rich54.Text = text54
+                If rich54.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich54.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1339,6 +1393,7 @@ Partial Public Class MainForm
                 Dim text55 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream55.msf", System.Text.Encoding.UTF8)
                 Dim rich55 As New RichTextBox
                 rich55.Text = text55
+                If rich55.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich55.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1363,6 +1418,7 @@ Partial Public Class MainForm
                 Dim text56 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream56.msf", System.Text.Encoding.UTF8)
                 Dim rich56 As New RichTextBox
                 rich56.Text = text56
+                If rich56.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich56.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1387,6 +1443,7 @@ Partial Public Class MainForm
                 Dim text57 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream57.msf", System.Text.Encoding.UTF8)
                 Dim rich57 As New RichTextBox
                 rich57.Text = text57
+                If rich57.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich57.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1411,6 +1468,7 @@ Partial Public Class MainForm
                 Dim text58 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream58.msf", System.Text.Encoding.UTF8)
                 Dim rich58 As New RichTextBox
                 rich58.Text = text58
+                If rich58.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich58.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1435,6 +1493,7 @@ Partial Public Class MainForm
                 Dim text59 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream59.msf", System.Text.Encoding.UTF8)
                 Dim rich59 As New RichTextBox
                 rich59.Text = text59
+                If rich59.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich59.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1459,6 +1518,7 @@ Partial Public Class MainForm
                 Dim text60 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream60.msf", System.Text.Encoding.UTF8)
                 Dim rich60 As New RichTextBox
                 rich60.Text = text60
+                If rich60.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich60.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1483,6 +1543,7 @@ Partial Public Class MainForm
                 Dim text61 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream61.msf", System.Text.Encoding.UTF8)
                 Dim rich61 As New RichTextBox
                 rich61.Text = text61
+                If rich61.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich61.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1507,6 +1568,7 @@ Partial Public Class MainForm
                 Dim text62 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream62.msf", System.Text.Encoding.UTF8)
                 Dim rich62 As New RichTextBox
                 rich62.Text = text62
+                If rich62.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich62.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1531,6 +1593,7 @@ Partial Public Class MainForm
                 Dim text63 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream63.msf", System.Text.Encoding.UTF8)
                 Dim rich63 As New RichTextBox
                 rich63.Text = text63
+                If rich63.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich63.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1555,6 +1618,7 @@ Partial Public Class MainForm
                 Dim text64 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream64.msf", System.Text.Encoding.UTF8)
                 Dim rich64 As New RichTextBox
                 rich64.Text = text64
+                If rich64.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich64.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1579,6 +1643,7 @@ Partial Public Class MainForm
                 Dim text65 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream65.msf", System.Text.Encoding.UTF8)
                 Dim rich65 As New RichTextBox
                 rich65.Text = text65
+                If rich65.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich65.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1603,6 +1668,7 @@ Partial Public Class MainForm
                 Dim text66 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream66.msf", System.Text.Encoding.UTF8)
                 Dim rich66 As New RichTextBox
                 rich66.Text = text66
+                If rich66.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich66.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1627,6 +1693,7 @@ Partial Public Class MainForm
                 Dim text67 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream67.msf", System.Text.Encoding.UTF8)
                 Dim rich67 As New RichTextBox
                 rich67.Text = text67
+                If rich67.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich67.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1651,6 +1718,7 @@ Partial Public Class MainForm
                 Dim text68 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream68.msf", System.Text.Encoding.UTF8)
                 Dim rich68 As New RichTextBox
                 rich68.Text = text68
+                If rich68.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich68.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1675,6 +1743,7 @@ Partial Public Class MainForm
                 Dim text69 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream69.msf", System.Text.Encoding.UTF8)
                 Dim rich69 As New RichTextBox
                 rich69.Text = text69
+                If rich69.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich69.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1699,6 +1768,7 @@ Partial Public Class MainForm
                 Dim text70 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream70.msf", System.Text.Encoding.UTF8)
                 Dim rich70 As New RichTextBox
                 rich70.Text = text70
+                If rich70.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich70.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1723,6 +1793,7 @@ Partial Public Class MainForm
                 Dim text71 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream71.msf", System.Text.Encoding.UTF8)
                 Dim rich71 As New RichTextBox
                 rich71.Text = text71
+                If rich71.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich71.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1747,6 +1818,7 @@ Partial Public Class MainForm
                 Dim text72 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream72.msf", System.Text.Encoding.UTF8)
                 Dim rich72 As New RichTextBox
                 rich72.Text = text72
+                If rich72.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich72.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1771,6 +1843,7 @@ Partial Public Class MainForm
                 Dim text73 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream73.msf", System.Text.Encoding.UTF8)
                 Dim rich73 As New RichTextBox
                 rich73.Text = text73
+                If rich73.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich73.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1795,6 +1868,7 @@ Partial Public Class MainForm
                 Dim text74 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream74.msf", System.Text.Encoding.UTF8)
                 Dim rich74 As New RichTextBox
                 rich74.Text = text74
+                If rich74.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich74.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1819,6 +1893,7 @@ Partial Public Class MainForm
                 Dim text75 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream75.msf", System.Text.Encoding.UTF8)
                 Dim rich75 As New RichTextBox
                 rich75.Text = text75
+                If rich75.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich75.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1843,6 +1918,7 @@ Partial Public Class MainForm
                 Dim text76 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream76.msf", System.Text.Encoding.UTF8)
                 Dim rich76 As New RichTextBox
                 rich76.Text = text76
+                If rich76.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich76.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1867,6 +1943,7 @@ Partial Public Class MainForm
                 Dim text77 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream77.msf", System.Text.Encoding.UTF8)
                 Dim rich77 As New RichTextBox
                 rich77.Text = text77
+                If rich77.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich77.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1891,6 +1968,7 @@ Partial Public Class MainForm
                 Dim text78 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream78.msf", System.Text.Encoding.UTF8)
                 Dim rich78 As New RichTextBox
                 rich78.Text = text78
+                If rich78.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich78.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1915,6 +1993,7 @@ Partial Public Class MainForm
                 Dim text79 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream79.msf", System.Text.Encoding.UTF8)
                 Dim rich79 As New RichTextBox
                 rich79.Text = text79
+                If rich79.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich79.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1939,6 +2018,7 @@ Partial Public Class MainForm
                 Dim text80 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream80.msf", System.Text.Encoding.UTF8)
                 Dim rich80 As New RichTextBox
                 rich80.Text = text80
+                If rich80.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich80.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1963,6 +2043,7 @@ Partial Public Class MainForm
                 Dim text81 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream81.msf", System.Text.Encoding.UTF8)
                 Dim rich81 As New RichTextBox
                 rich81.Text = text81
+                If rich81.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich81.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1987,6 +2068,7 @@ Partial Public Class MainForm
                 Dim text82 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream82.msf", System.Text.Encoding.UTF8)
                 Dim rich82 As New RichTextBox
                 rich82.Text = text82
+                If rich82.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich82.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2011,6 +2093,7 @@ Partial Public Class MainForm
                 Dim text83 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream83.msf", System.Text.Encoding.UTF8)
                 Dim rich83 As New RichTextBox
                 rich83.Text = text83
+                If rich83.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich83.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2035,6 +2118,7 @@ Partial Public Class MainForm
                 Dim text84 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream84.msf", System.Text.Encoding.UTF8)
                 Dim rich84 As New RichTextBox
                 rich84.Text = text84
+                If rich84.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich84.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2059,6 +2143,7 @@ Partial Public Class MainForm
                 Dim text85 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream85.msf", System.Text.Encoding.UTF8)
                 Dim rich85 As New RichTextBox
                 rich85.Text = text85
+                If rich85.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich85.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2083,6 +2168,7 @@ Partial Public Class MainForm
                 Dim text86 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream86.msf", System.Text.Encoding.UTF8)
                 Dim rich86 As New RichTextBox
                 rich86.Text = text86
+                If rich86.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich86.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2107,6 +2193,7 @@ Partial Public Class MainForm
                 Dim text87 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream87.msf", System.Text.Encoding.UTF8)
                 Dim rich87 As New RichTextBox
                 rich87.Text = text87
+                If rich87.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich87.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2131,6 +2218,7 @@ Partial Public Class MainForm
                 Dim text88 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream88.msf", System.Text.Encoding.UTF8)
                 Dim rich88 As New RichTextBox
                 rich88.Text = text88
+                If rich88.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich88.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2155,6 +2243,7 @@ Partial Public Class MainForm
                 Dim text89 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream89.msf", System.Text.Encoding.UTF8)
                 Dim rich89 As New RichTextBox
                 rich89.Text = text89
+                If rich89.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich89.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2179,6 +2268,7 @@ Partial Public Class MainForm
                 Dim text90 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream90.msf", System.Text.Encoding.UTF8)
                 Dim rich90 As New RichTextBox
                 rich90.Text = text90
+                If rich90.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich90.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2203,6 +2293,7 @@ Partial Public Class MainForm
                 Dim text91 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream91.msf", System.Text.Encoding.UTF8)
                 Dim rich91 As New RichTextBox
                 rich91.Text = text91
+                If rich91.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich91.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2227,6 +2318,7 @@ Partial Public Class MainForm
                 Dim text92 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream92.msf", System.Text.Encoding.UTF8)
                 Dim rich92 As New RichTextBox
                 rich92.Text = text92
+                If rich92.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich92.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2251,6 +2343,7 @@ Partial Public Class MainForm
                 Dim text93 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream93.msf", System.Text.Encoding.UTF8)
                 Dim rich93 As New RichTextBox
                 rich93.Text = text93
+                If rich93.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich93.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2275,6 +2368,7 @@ Partial Public Class MainForm
                 Dim text94 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream94.msf", System.Text.Encoding.UTF8)
                 Dim rich94 As New RichTextBox
                 rich94.Text = text94
+                If rich94.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich94.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2299,6 +2393,7 @@ Partial Public Class MainForm
                 Dim text95 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream95.msf", System.Text.Encoding.UTF8)
                 Dim rich95 As New RichTextBox
                 rich95.Text = text95
+                If rich95.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich95.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2323,6 +2418,7 @@ Partial Public Class MainForm
                 Dim text96 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream96.msf", System.Text.Encoding.UTF8)
                 Dim rich96 As New RichTextBox
                 rich96.Text = text96
+                If rich96.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich96.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2347,6 +2443,7 @@ Partial Public Class MainForm
                 Dim text97 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream97.msf", System.Text.Encoding.UTF8)
                 Dim rich97 As New RichTextBox
                 rich97.Text = text97
+                If rich97.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich97.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2371,6 +2468,7 @@ Partial Public Class MainForm
                 Dim text98 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream98.msf", System.Text.Encoding.UTF8)
                 Dim rich98 As New RichTextBox
                 rich98.Text = text98
+                If rich98.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich98.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2395,6 +2493,7 @@ Partial Public Class MainForm
                 Dim text99 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream99.msf", System.Text.Encoding.UTF8)
                 Dim rich99 As New RichTextBox
                 rich99.Text = text99
+                If rich99.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich99.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2419,6 +2518,7 @@ Partial Public Class MainForm
                 Dim text100 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream100.msf", System.Text.Encoding.UTF8)
                 Dim rich100 As New RichTextBox
                 rich100.Text = text100
+                If rich100.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich100.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2443,6 +2543,7 @@ Partial Public Class MainForm
                 Dim text101 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream101.msf", System.Text.Encoding.UTF8)
                 Dim rich101 As New RichTextBox
                 rich101.Text = text101
+                If rich101.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich101.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2467,6 +2568,7 @@ Partial Public Class MainForm
                 Dim text102 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream102.msf", System.Text.Encoding.UTF8)
                 Dim rich102 As New RichTextBox
                 rich102.Text = text102
+                If rich102.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich102.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2491,6 +2593,7 @@ Partial Public Class MainForm
                 Dim text103 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream103.msf", System.Text.Encoding.UTF8)
                 Dim rich103 As New RichTextBox
                 rich103.Text = text103
+                If rich103.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich103.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2515,6 +2618,7 @@ Partial Public Class MainForm
                 Dim text104 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream104.msf", System.Text.Encoding.UTF8)
                 Dim rich104 As New RichTextBox
                 rich104.Text = text104
+                If rich104.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich104.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2539,6 +2643,7 @@ Partial Public Class MainForm
                 Dim text105 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream105.msf", System.Text.Encoding.UTF8)
                 Dim rich105 As New RichTextBox
                 rich105.Text = text105
+                If rich105.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich105.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2563,6 +2668,7 @@ Partial Public Class MainForm
                 Dim text106 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream106.msf", System.Text.Encoding.UTF8)
                 Dim rich106 As New RichTextBox
                 rich106.Text = text106
+                If rich106.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich106.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2587,6 +2693,7 @@ Partial Public Class MainForm
                 Dim text107 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream107.msf", System.Text.Encoding.UTF8)
                 Dim rich107 As New RichTextBox
                 rich107.Text = text107
+                If rich107.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich107.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2611,6 +2718,7 @@ Partial Public Class MainForm
                 Dim text108 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream108.msf", System.Text.Encoding.UTF8)
                 Dim rich108 As New RichTextBox
                 rich108.Text = text108
+                If rich108.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich108.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2635,6 +2743,7 @@ Partial Public Class MainForm
                 Dim text109 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream109.msf", System.Text.Encoding.UTF8)
                 Dim rich109 As New RichTextBox
                 rich109.Text = text109
+                If rich109.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich109.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2659,6 +2768,7 @@ Partial Public Class MainForm
                 Dim text110 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream110.msf", System.Text.Encoding.UTF8)
                 Dim rich110 As New RichTextBox
                 rich110.Text = text110
+                If rich110.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich110.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2683,6 +2793,7 @@ Partial Public Class MainForm
                 Dim text111 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream111.msf", System.Text.Encoding.UTF8)
                 Dim rich111 As New RichTextBox
                 rich111.Text = text111
+                If rich111.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich111.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2707,6 +2818,7 @@ Partial Public Class MainForm
                 Dim text112 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream112.msf", System.Text.Encoding.UTF8)
                 Dim rich112 As New RichTextBox
                 rich112.Text = text112
+                If rich112.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich112.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2731,6 +2843,7 @@ Partial Public Class MainForm
                 Dim text113 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream113.msf", System.Text.Encoding.UTF8)
                 Dim rich113 As New RichTextBox
                 rich113.Text = text113
+                If rich113.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich113.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2755,6 +2868,7 @@ Partial Public Class MainForm
                 Dim text114 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream114.msf", System.Text.Encoding.UTF8)
                 Dim rich114 As New RichTextBox
                 rich114.Text = text114
+                If rich114.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich114.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2779,6 +2893,7 @@ Partial Public Class MainForm
                 Dim text115 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream115.msf", System.Text.Encoding.UTF8)
                 Dim rich115 As New RichTextBox
                 rich115.Text = text115
+                If rich115.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich115.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2803,6 +2918,7 @@ Partial Public Class MainForm
                 Dim text116 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream116.msf", System.Text.Encoding.UTF8)
                 Dim rich116 As New RichTextBox
                 rich116.Text = text116
+                If rich116.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich116.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2827,6 +2943,7 @@ Partial Public Class MainForm
                 Dim text117 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream117.msf", System.Text.Encoding.UTF8)
                 Dim rich117 As New RichTextBox
                 rich117.Text = text117
+                If rich117.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich117.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2851,6 +2968,7 @@ Partial Public Class MainForm
                 Dim text118 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream118.msf", System.Text.Encoding.UTF8)
                 Dim rich118 As New RichTextBox
                 rich118.Text = text118
+                If rich118.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich118.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2875,6 +2993,7 @@ Partial Public Class MainForm
                 Dim text119 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream119.msf", System.Text.Encoding.UTF8)
                 Dim rich119 As New RichTextBox
                 rich119.Text = text119
+                If rich119.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich119.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2899,6 +3018,7 @@ Partial Public Class MainForm
                 Dim text120 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream120.msf", System.Text.Encoding.UTF8)
                 Dim rich120 As New RichTextBox
                 rich120.Text = text120
+                If rich120.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich120.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2923,6 +3043,7 @@ Partial Public Class MainForm
                 Dim text121 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream121.msf", System.Text.Encoding.UTF8)
                 Dim rich121 As New RichTextBox
                 rich121.Text = text121
+                If rich121.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich121.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2947,6 +3068,7 @@ Partial Public Class MainForm
                 Dim text122 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream122.msf", System.Text.Encoding.UTF8)
                 Dim rich122 As New RichTextBox
                 rich122.Text = text122
+                If rich122.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich122.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2971,6 +3093,7 @@ Partial Public Class MainForm
                 Dim text123 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream123.msf", System.Text.Encoding.UTF8)
                 Dim rich123 As New RichTextBox
                 rich123.Text = text123
+                If rich123.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich123.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2995,6 +3118,7 @@ Partial Public Class MainForm
                 Dim text124 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream124.msf", System.Text.Encoding.UTF8)
                 Dim rich124 As New RichTextBox
                 rich124.Text = text124
+                If rich124.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich124.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -3019,6 +3143,7 @@ Partial Public Class MainForm
                 Dim text125 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream125.msf", System.Text.Encoding.UTF8)
                 Dim rich125 As New RichTextBox
                 rich125.Text = text125
+                If rich125.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich125.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -3043,6 +3168,7 @@ Partial Public Class MainForm
                 Dim text126 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream126.msf", System.Text.Encoding.UTF8)
                 Dim rich126 As New RichTextBox
                 rich126.Text = text126
+                If rich126.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich126.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -3067,6 +3193,7 @@ Partial Public Class MainForm
                 Dim text127 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream127.msf", System.Text.Encoding.UTF8)
                 Dim rich127 As New RichTextBox
                 rich127.Text = text127
+                If rich127.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich127.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -3091,6 +3218,7 @@ Partial Public Class MainForm
                 Dim text128 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream128.msf", System.Text.Encoding.UTF8)
                 Dim rich128 As New RichTextBox
                 rich128.Text = text128
+                If rich128.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich128.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -3115,6 +3243,7 @@ Partial Public Class MainForm
                 Dim text129 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream129.msf", System.Text.Encoding.UTF8)
                 Dim rich129 As New RichTextBox
                 rich129.Text = text129
+                If rich129.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich129.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -3139,6 +3268,7 @@ Partial Public Class MainForm
                 Dim text130 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream130.msf", System.Text.Encoding.UTF8)
                 Dim rich130 As New RichTextBox
                 rich130.Text = text130
+                If rich130.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich130.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -3163,6 +3293,7 @@ Partial Public Class MainForm
                 Dim text131 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream131.msf", System.Text.Encoding.UTF8)
                 Dim rich131 As New RichTextBox
                 rich131.Text = text131
+                If rich131.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich131.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -3187,6 +3318,7 @@ Partial Public Class MainForm
                 Dim text132 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream132.msf", System.Text.Encoding.UTF8)
                 Dim rich132 As New RichTextBox
                 rich132.Text = text132
+                If rich132.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich132.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -3211,6 +3343,7 @@ Partial Public Class MainForm
                 Dim text133 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream133.msf", System.Text.Encoding.UTF8)
                 Dim rich133 As New RichTextBox
                 rich133.Text = text133
+                If rich133.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich133.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -3235,6 +3368,7 @@ Partial Public Class MainForm
                 Dim text134 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream134.msf", System.Text.Encoding.UTF8)
                 Dim rich134 As New RichTextBox
                 rich134.Text = text134
+                If rich134.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich134.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -3259,6 +3393,7 @@ Partial Public Class MainForm
                 Dim text135 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream135.msf", System.Text.Encoding.UTF8)
                 Dim rich135 As New RichTextBox
                 rich135.Text = text135
+                If rich135.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich135.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -3283,6 +3418,7 @@ Partial Public Class MainForm
                 Dim text136 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream136.msf", System.Text.Encoding.UTF8)
                 Dim rich136 As New RichTextBox
                 rich136.Text = text136
+                If rich136.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich136.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -3307,6 +3443,7 @@ Partial Public Class MainForm
                 Dim text137 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream137.msf", System.Text.Encoding.UTF8)
                 Dim rich137 As New RichTextBox
                 rich137.Text = text137
+                If rich137.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich137.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -3331,6 +3468,7 @@ Partial Public Class MainForm
                 Dim text138 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream138.msf", System.Text.Encoding.UTF8)
                 Dim rich138 As New RichTextBox
                 rich138.Text = text138
+                If rich138.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rich138.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else

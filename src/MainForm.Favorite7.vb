@@ -37,13 +37,14 @@ Partial Public Class MainForm
                 ' the name, 1 to 6 for the detail labels, 7 not read here, and 8 for the URL
                 ' passed to Navigate.
                 rt1.Text = streamText
-                ' An empty file has no lines at all, so Lines(0) throws here. Only an exactly
+                ' An empty file has no lines at all, so the check refuses it. Only an exactly
                 ' empty first line gets the fallback title; a line of spaces is shown as it is.
-                ' The reads below need at least nine lines and throw IndexOutOfRangeException on a
-                ' shorter file. The labels are set one at a time, so a failure leaves part of the
-                ' form updated. For example, a seven-line file fills Label2 through Label21 and
-                ' then fails at Lines(8), so the old stream stays in the browser and the
+                ' The reads below need at least nine lines, so a shorter file shows the message
+                ' "Invalid stream file" and the handler ends before any label is set. For example,
+                ' a seven-line file changes none of Label2 through Label21 and never reaches
+                ' Lines(8) or Navigate, so the old stream stays in the browser and the
                 ' favourites list stays open.
+                If rt1.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt1.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt1.Lines(0).ToString
                 ' Indices 1 to 6 are copied as they stand, with no fallback, so an empty line in
                 ' the file blanks the matching label.
@@ -69,6 +70,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream2.msf", System.Text.Encoding.UTF8)
                 Dim rt2 As New RichTextBox
                 rt2.Text = streamText
+                If rt2.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt2.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt2.Lines(0).ToString
                 Label12.Text = rt2.Lines(1).ToString
                 Label17.Text = rt2.Lines(2).ToString
@@ -87,6 +89,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream3.msf", System.Text.Encoding.UTF8)
                 Dim rt3 As New RichTextBox
                 rt3.Text = streamText
+                If rt3.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt3.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt3.Lines(0).ToString
                 Label12.Text = rt3.Lines(1).ToString
                 Label17.Text = rt3.Lines(2).ToString
@@ -105,6 +108,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream4.msf", System.Text.Encoding.UTF8)
                 Dim rt4 As New RichTextBox
                 rt4.Text = streamText
+                If rt4.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt4.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt4.Lines(0).ToString
                 Label12.Text = rt4.Lines(1).ToString
                 Label17.Text = rt4.Lines(2).ToString
@@ -123,6 +127,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream5.msf", System.Text.Encoding.UTF8)
                 Dim rt5 As New RichTextBox
                 rt5.Text = streamText
+                If rt5.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt5.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt5.Lines(0).ToString
                 Label12.Text = rt5.Lines(1).ToString
                 Label17.Text = rt5.Lines(2).ToString
@@ -141,6 +146,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream6.msf", System.Text.Encoding.UTF8)
                 Dim rt6 As New RichTextBox
                 rt6.Text = streamText
+                If rt6.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt6.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt6.Lines(0).ToString
                 Label12.Text = rt6.Lines(1).ToString
                 Label17.Text = rt6.Lines(2).ToString
@@ -159,6 +165,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream7.msf", System.Text.Encoding.UTF8)
                 Dim rt7 As New RichTextBox
                 rt7.Text = streamText
+                If rt7.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt7.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt7.Lines(0).ToString
                 Label12.Text = rt7.Lines(1).ToString
                 Label17.Text = rt7.Lines(2).ToString
@@ -177,6 +184,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream8.msf", System.Text.Encoding.UTF8)
                 Dim rt8 As New RichTextBox
                 rt8.Text = streamText
+                If rt8.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt8.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt8.Lines(0).ToString
                 Label12.Text = rt8.Lines(1).ToString
                 Label17.Text = rt8.Lines(2).ToString
@@ -195,6 +203,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream9.msf", System.Text.Encoding.UTF8)
                 Dim rt9 As New RichTextBox
                 rt9.Text = streamText
+                If rt9.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt9.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt9.Lines(0).ToString
                 Label12.Text = rt9.Lines(1).ToString
                 Label17.Text = rt9.Lines(2).ToString
@@ -213,6 +222,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream10.msf", System.Text.Encoding.UTF8)
                 Dim rt10 As New RichTextBox
                 rt10.Text = streamText
+                If rt10.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt10.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt10.Lines(0).ToString
                 Label12.Text = rt10.Lines(1).ToString
                 Label17.Text = rt10.Lines(2).ToString
@@ -231,6 +241,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream11.msf", System.Text.Encoding.UTF8)
                 Dim rt11 As New RichTextBox
                 rt11.Text = streamText
+                If rt11.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt11.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt11.Lines(0).ToString
                 Label12.Text = rt11.Lines(1).ToString
                 Label17.Text = rt11.Lines(2).ToString
@@ -249,6 +260,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream12.msf", System.Text.Encoding.UTF8)
                 Dim rt12 As New RichTextBox
                 rt12.Text = streamText
+                If rt12.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt12.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt12.Lines(0).ToString
                 Label12.Text = rt12.Lines(1).ToString
                 Label17.Text = rt12.Lines(2).ToString
@@ -267,6 +279,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream13.msf", System.Text.Encoding.UTF8)
                 Dim rt13 As New RichTextBox
                 rt13.Text = streamText
+                If rt13.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt13.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt13.Lines(0).ToString
                 Label12.Text = rt13.Lines(1).ToString
                 Label17.Text = rt13.Lines(2).ToString
@@ -285,6 +298,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream14.msf", System.Text.Encoding.UTF8)
                 Dim rt14 As New RichTextBox
                 rt14.Text = streamText
+                If rt14.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt14.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt14.Lines(0).ToString
                 Label12.Text = rt14.Lines(1).ToString
                 Label17.Text = rt14.Lines(2).ToString
@@ -303,6 +317,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream15.msf", System.Text.Encoding.UTF8)
                 Dim rt15 As New RichTextBox
                 rt15.Text = streamText
+                If rt15.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt15.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt15.Lines(0).ToString
                 Label12.Text = rt15.Lines(1).ToString
                 Label17.Text = rt15.Lines(2).ToString
@@ -315,12 +330,13 @@ Partial Public Class MainForm
             End If
         End If
         ' Slot 16 reads RadioStream16.msf with the same nine-line layout as slot 1, so a shorter
-        ' file throws part-way through the label updates.
+        ' file is refused with a message before the label updates.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 16" Then
             If System.IO.File.Exists("Radio Stations/RadioStream16.msf") Then
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream16.msf", System.Text.Encoding.UTF8)
                 Dim rt16 As New RichTextBox
                 rt16.Text = streamText
+                If rt16.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt16.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt16.Lines(0).ToString
                 Label12.Text = rt16.Lines(1).ToString
                 Label17.Text = rt16.Lines(2).ToString
@@ -339,6 +355,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream17.msf", System.Text.Encoding.UTF8)
                 Dim rt17 As New RichTextBox
                 rt17.Text = streamText
+                If rt17.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt17.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt17.Lines(0).ToString
                 Label12.Text = rt17.Lines(1).ToString
                 Label17.Text = rt17.Lines(2).ToString
@@ -357,6 +374,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream18.msf", System.Text.Encoding.UTF8)
                 Dim rt18 As New RichTextBox
                 rt18.Text = streamText
+                If rt18.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt18.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt18.Lines(0).ToString
                 Label12.Text = rt18.Lines(1).ToString
                 Label17.Text = rt18.Lines(2).ToString
@@ -375,6 +393,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream19.msf", System.Text.Encoding.UTF8)
                 Dim rt19 As New RichTextBox
                 rt19.Text = streamText
+                If rt19.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt19.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt19.Lines(0).ToString
                 Label12.Text = rt19.Lines(1).ToString
                 Label17.Text = rt19.Lines(2).ToString
@@ -393,6 +412,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream20.msf", System.Text.Encoding.UTF8)
                 Dim rt20 As New RichTextBox
                 rt20.Text = streamText
+                If rt20.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt20.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt20.Lines(0).ToString
                 Label12.Text = rt20.Lines(1).ToString
                 Label17.Text = rt20.Lines(2).ToString
@@ -405,12 +425,13 @@ Partial Public Class MainForm
             End If
         End If
         ' Slot 21 reads RadioStream21.msf with the same nine-line layout as slot 1, so a shorter
-        ' file throws part-way through the label updates.
+        ' file is refused with a message before the label updates.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 21" Then
             If System.IO.File.Exists("Radio Stations/RadioStream21.msf") Then
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream21.msf", System.Text.Encoding.UTF8)
                 Dim rt21 As New RichTextBox
                 rt21.Text = streamText
+                If rt21.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt21.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt21.Lines(0).ToString
                 Label12.Text = rt21.Lines(1).ToString
                 Label17.Text = rt21.Lines(2).ToString
@@ -429,6 +450,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream22.msf", System.Text.Encoding.UTF8)
                 Dim rt22 As New RichTextBox
                 rt22.Text = streamText
+                If rt22.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt22.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt22.Lines(0).ToString
                 Label12.Text = rt22.Lines(1).ToString
                 Label17.Text = rt22.Lines(2).ToString
@@ -447,6 +469,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream23.msf", System.Text.Encoding.UTF8)
                 Dim rt23 As New RichTextBox
                 rt23.Text = streamText
+                If rt23.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt23.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt23.Lines(0).ToString
                 Label12.Text = rt23.Lines(1).ToString
                 Label17.Text = rt23.Lines(2).ToString
@@ -465,6 +488,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream24.msf", System.Text.Encoding.UTF8)
                 Dim rt24 As New RichTextBox
                 rt24.Text = streamText
+                If rt24.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt24.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt24.Lines(0).ToString
                 Label12.Text = rt24.Lines(1).ToString
                 Label17.Text = rt24.Lines(2).ToString
@@ -483,6 +507,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream25.msf", System.Text.Encoding.UTF8)
                 Dim rt25 As New RichTextBox
                 rt25.Text = streamText
+                If rt25.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt25.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt25.Lines(0).ToString
                 Label12.Text = rt25.Lines(1).ToString
                 Label17.Text = rt25.Lines(2).ToString
@@ -495,12 +520,13 @@ Partial Public Class MainForm
             End If
         End If
         ' Slot 26 reads RadioStream26.msf with the same nine-line layout as slot 1, so a shorter
-        ' file throws part-way through the label updates.
+        ' file is refused with a message before the label updates.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 26" Then
             If System.IO.File.Exists("Radio Stations/RadioStream26.msf") Then
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream26.msf", System.Text.Encoding.UTF8)
                 Dim rt26 As New RichTextBox
                 rt26.Text = streamText
+                If rt26.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt26.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt26.Lines(0).ToString
                 Label12.Text = rt26.Lines(1).ToString
                 Label17.Text = rt26.Lines(2).ToString
@@ -519,6 +545,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream27.msf", System.Text.Encoding.UTF8)
                 Dim rt27 As New RichTextBox
                 rt27.Text = streamText
+                If rt27.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt27.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt27.Lines(0).ToString
                 Label12.Text = rt27.Lines(1).ToString
                 Label17.Text = rt27.Lines(2).ToString
@@ -537,6 +564,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream28.msf", System.Text.Encoding.UTF8)
                 Dim rt28 As New RichTextBox
                 rt28.Text = streamText
+                If rt28.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt28.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt28.Lines(0).ToString
                 Label12.Text = rt28.Lines(1).ToString
                 Label17.Text = rt28.Lines(2).ToString
@@ -555,6 +583,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream29.msf", System.Text.Encoding.UTF8)
                 Dim rt29 As New RichTextBox
                 rt29.Text = streamText
+                If rt29.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt29.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt29.Lines(0).ToString
                 Label12.Text = rt29.Lines(1).ToString
                 Label17.Text = rt29.Lines(2).ToString
@@ -573,6 +602,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream30.msf", System.Text.Encoding.UTF8)
                 Dim rt30 As New RichTextBox
                 rt30.Text = streamText
+                If rt30.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt30.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt30.Lines(0).ToString
                 Label12.Text = rt30.Lines(1).ToString
                 Label17.Text = rt30.Lines(2).ToString
@@ -585,12 +615,13 @@ Partial Public Class MainForm
             End If
         End If
         ' Slot 31 reads RadioStream31.msf with the same nine-line layout as slot 1, so a shorter
-        ' file throws part-way through the label updates.
+        ' file is refused with a message before the label updates.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 31" Then
             If System.IO.File.Exists("Radio Stations/RadioStream31.msf") Then
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream31.msf", System.Text.Encoding.UTF8)
                 Dim rt31 As New RichTextBox
                 rt31.Text = streamText
+                If rt31.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt31.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt31.Lines(0).ToString
                 Label12.Text = rt31.Lines(1).ToString
                 Label17.Text = rt31.Lines(2).ToString
@@ -609,6 +640,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream32.msf", System.Text.Encoding.UTF8)
                 Dim rt32 As New RichTextBox
                 rt32.Text = streamText
+                If rt32.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt32.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt32.Lines(0).ToString
                 Label12.Text = rt32.Lines(1).ToString
                 Label17.Text = rt32.Lines(2).ToString
@@ -627,6 +659,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream33.msf", System.Text.Encoding.UTF8)
                 Dim rt33 As New RichTextBox
                 rt33.Text = streamText
+                If rt33.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt33.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt33.Lines(0).ToString
                 Label12.Text = rt33.Lines(1).ToString
                 Label17.Text = rt33.Lines(2).ToString
@@ -645,6 +678,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream34.msf", System.Text.Encoding.UTF8)
                 Dim rt34 As New RichTextBox
                 rt34.Text = streamText
+                If rt34.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt34.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt34.Lines(0).ToString
                 Label12.Text = rt34.Lines(1).ToString
                 Label17.Text = rt34.Lines(2).ToString
@@ -663,6 +697,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream35.msf", System.Text.Encoding.UTF8)
                 Dim rt35 As New RichTextBox
                 rt35.Text = streamText
+                If rt35.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt35.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt35.Lines(0).ToString
                 Label12.Text = rt35.Lines(1).ToString
                 Label17.Text = rt35.Lines(2).ToString
@@ -675,12 +710,13 @@ Partial Public Class MainForm
             End If
         End If
         ' Slot 36 reads RadioStream36.msf with the same nine-line layout as slot 1, so a shorter
-        ' file throws part-way through the label updates.
+        ' file is refused with a message before the label updates.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 36" Then
             If System.IO.File.Exists("Radio Stations/RadioStream36.msf") Then
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream36.msf", System.Text.Encoding.UTF8)
                 Dim rt36 As New RichTextBox
                 rt36.Text = streamText
+                If rt36.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt36.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt36.Lines(0).ToString
                 Label12.Text = rt36.Lines(1).ToString
                 Label17.Text = rt36.Lines(2).ToString
@@ -699,6 +735,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream37.msf", System.Text.Encoding.UTF8)
                 Dim rt37 As New RichTextBox
                 rt37.Text = streamText
+                If rt37.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt37.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt37.Lines(0).ToString
                 Label12.Text = rt37.Lines(1).ToString
                 Label17.Text = rt37.Lines(2).ToString
@@ -717,6 +754,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream38.msf", System.Text.Encoding.UTF8)
                 Dim rt38 As New RichTextBox
                 rt38.Text = streamText
+                If rt38.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt38.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt38.Lines(0).ToString
                 Label12.Text = rt38.Lines(1).ToString
                 Label17.Text = rt38.Lines(2).ToString
@@ -735,6 +773,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream39.msf", System.Text.Encoding.UTF8)
                 Dim rt39 As New RichTextBox
                 rt39.Text = streamText
+                If rt39.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt39.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt39.Lines(0).ToString
                 Label12.Text = rt39.Lines(1).ToString
                 Label17.Text = rt39.Lines(2).ToString
@@ -753,6 +792,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream40.msf", System.Text.Encoding.UTF8)
                 Dim rt40 As New RichTextBox
                 rt40.Text = streamText
+                If rt40.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt40.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt40.Lines(0).ToString
                 Label12.Text = rt40.Lines(1).ToString
                 Label17.Text = rt40.Lines(2).ToString
@@ -765,12 +805,13 @@ Partial Public Class MainForm
             End If
         End If
         ' Slot 41 reads RadioStream41.msf with the same nine-line layout as slot 1, so a shorter
-        ' file throws part-way through the label updates.
+        ' file is refused with a message before the label updates.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 41" Then
             If System.IO.File.Exists("Radio Stations/RadioStream41.msf") Then
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream41.msf", System.Text.Encoding.UTF8)
                 Dim rt41 As New RichTextBox
                 rt41.Text = streamText
+                If rt41.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt41.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt41.Lines(0).ToString
                 Label12.Text = rt41.Lines(1).ToString
                 Label17.Text = rt41.Lines(2).ToString
@@ -789,6 +830,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream42.msf", System.Text.Encoding.UTF8)
                 Dim rt42 As New RichTextBox
                 rt42.Text = streamText
+                If rt42.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt42.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt42.Lines(0).ToString
                 Label12.Text = rt42.Lines(1).ToString
                 Label17.Text = rt42.Lines(2).ToString
@@ -807,6 +849,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream43.msf", System.Text.Encoding.UTF8)
                 Dim rt43 As New RichTextBox
                 rt43.Text = streamText
+                If rt43.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt43.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt43.Lines(0).ToString
                 Label12.Text = rt43.Lines(1).ToString
                 Label17.Text = rt43.Lines(2).ToString
@@ -825,6 +868,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream44.msf", System.Text.Encoding.UTF8)
                 Dim rt44 As New RichTextBox
                 rt44.Text = streamText
+                If rt44.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt44.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt44.Lines(0).ToString
                 Label12.Text = rt44.Lines(1).ToString
                 Label17.Text = rt44.Lines(2).ToString
@@ -843,6 +887,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream45.msf", System.Text.Encoding.UTF8)
                 Dim rt45 As New RichTextBox
                 rt45.Text = streamText
+                If rt45.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt45.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt45.Lines(0).ToString
                 Label12.Text = rt45.Lines(1).ToString
                 Label17.Text = rt45.Lines(2).ToString
@@ -855,12 +900,13 @@ Partial Public Class MainForm
             End If
         End If
         ' Slot 46 reads RadioStream46.msf with the same nine-line layout as slot 1, so a shorter
-        ' file throws part-way through the label updates.
+        ' file is refused with a message before the label updates.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 46" Then
             If System.IO.File.Exists("Radio Stations/RadioStream46.msf") Then
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream46.msf", System.Text.Encoding.UTF8)
                 Dim rt46 As New RichTextBox
                 rt46.Text = streamText
+                If rt46.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt46.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt46.Lines(0).ToString
                 Label12.Text = rt46.Lines(1).ToString
                 Label17.Text = rt46.Lines(2).ToString
@@ -879,6 +925,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream47.msf", System.Text.Encoding.UTF8)
                 Dim rt47 As New RichTextBox
                 rt47.Text = streamText
+                If rt47.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt47.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt47.Lines(0).ToString
                 Label12.Text = rt47.Lines(1).ToString
                 Label17.Text = rt47.Lines(2).ToString
@@ -897,6 +944,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream48.msf", System.Text.Encoding.UTF8)
                 Dim rt48 As New RichTextBox
                 rt48.Text = streamText
+                If rt48.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt48.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt48.Lines(0).ToString
                 Label12.Text = rt48.Lines(1).ToString
                 Label17.Text = rt48.Lines(2).ToString
@@ -915,6 +963,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream49.msf", System.Text.Encoding.UTF8)
                 Dim rt49 As New RichTextBox
                 rt49.Text = streamText
+                If rt49.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt49.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt49.Lines(0).ToString
                 Label12.Text = rt49.Lines(1).ToString
                 Label17.Text = rt49.Lines(2).ToString
@@ -933,6 +982,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream50.msf", System.Text.Encoding.UTF8)
                 Dim rt50 As New RichTextBox
                 rt50.Text = streamText
+                If rt50.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt50.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt50.Lines(0).ToString
                 Label12.Text = rt50.Lines(1).ToString
                 Label17.Text = rt50.Lines(2).ToString
@@ -945,12 +995,13 @@ Partial Public Class MainForm
             End If
         End If
         ' Slot 51 reads RadioStream51.msf with the same nine-line layout as slot 1, so a shorter
-        ' file throws part-way through the label updates.
+        ' file is refused with a message before the label updates.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 51" Then
             If System.IO.File.Exists("Radio Stations/RadioStream51.msf") Then
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream51.msf", System.Text.Encoding.UTF8)
                 Dim rt51 As New RichTextBox
                 rt51.Text = streamText
+                If rt51.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt51.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt51.Lines(0).ToString
                 Label12.Text = rt51.Lines(1).ToString
                 Label17.Text = rt51.Lines(2).ToString
@@ -969,6 +1020,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream52.msf", System.Text.Encoding.UTF8)
                 Dim rt52 As New RichTextBox
                 rt52.Text = streamText
+                If rt52.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt52.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt52.Lines(0).ToString
                 Label12.Text = rt52.Lines(1).ToString
                 Label17.Text = rt52.Lines(2).ToString
@@ -987,6 +1039,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream53.msf", System.Text.Encoding.UTF8)
                 Dim rt53 As New RichTextBox
                 rt53.Text = streamText
+                If rt53.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt53.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt53.Lines(0).ToString
                 Label12.Text = rt53.Lines(1).ToString
                 Label17.Text = rt53.Lines(2).ToString
@@ -1005,6 +1058,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream54.msf", System.Text.Encoding.UTF8)
                 Dim rt54 As New RichTextBox
                 rt54.Text = streamText
+                If rt54.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt54.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt54.Lines(0).ToString
                 Label12.Text = rt54.Lines(1).ToString
                 Label17.Text = rt54.Lines(2).ToString
@@ -1023,6 +1077,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream55.msf", System.Text.Encoding.UTF8)
                 Dim rt55 As New RichTextBox
                 rt55.Text = streamText
+                If rt55.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt55.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt55.Lines(0).ToString
                 Label12.Text = rt55.Lines(1).ToString
                 Label17.Text = rt55.Lines(2).ToString
@@ -1035,12 +1090,13 @@ Partial Public Class MainForm
             End If
         End If
         ' Slot 56 reads RadioStream56.msf with the same nine-line layout as slot 1, so a shorter
-        ' file throws part-way through the label updates.
+        ' file is refused with a message before the label updates.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 56" Then
             If System.IO.File.Exists("Radio Stations/RadioStream56.msf") Then
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream56.msf", System.Text.Encoding.UTF8)
                 Dim rt56 As New RichTextBox
                 rt56.Text = streamText
+                If rt56.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt56.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt56.Lines(0).ToString
                 Label12.Text = rt56.Lines(1).ToString
                 Label17.Text = rt56.Lines(2).ToString
@@ -1059,6 +1115,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream57.msf", System.Text.Encoding.UTF8)
                 Dim rt57 As New RichTextBox
                 rt57.Text = streamText
+                If rt57.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt57.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt57.Lines(0).ToString
                 Label12.Text = rt57.Lines(1).ToString
                 Label17.Text = rt57.Lines(2).ToString
@@ -1077,6 +1134,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream58.msf", System.Text.Encoding.UTF8)
                 Dim rt58 As New RichTextBox
                 rt58.Text = streamText
+                If rt58.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt58.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt58.Lines(0).ToString
                 Label12.Text = rt58.Lines(1).ToString
                 Label17.Text = rt58.Lines(2).ToString
@@ -1095,6 +1153,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream59.msf", System.Text.Encoding.UTF8)
                 Dim rt59 As New RichTextBox
                 rt59.Text = streamText
+                If rt59.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt59.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt59.Lines(0).ToString
                 Label12.Text = rt59.Lines(1).ToString
                 Label17.Text = rt59.Lines(2).ToString
@@ -1113,6 +1172,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream60.msf", System.Text.Encoding.UTF8)
                 Dim rt60 As New RichTextBox
                 rt60.Text = streamText
+                If rt60.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt60.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt60.Lines(0).ToString
                 Label12.Text = rt60.Lines(1).ToString
                 Label17.Text = rt60.Lines(2).ToString
@@ -1125,12 +1185,13 @@ Partial Public Class MainForm
             End If
         End If
         ' Slot 61 reads RadioStream61.msf with the same nine-line layout as slot 1, so a shorter
-        ' file throws part-way through the label updates.
+        ' file is refused with a message before the label updates.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 61" Then
             If System.IO.File.Exists("Radio Stations/RadioStream61.msf") Then
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream61.msf", System.Text.Encoding.UTF8)
                 Dim rt61 As New RichTextBox
                 rt61.Text = streamText
+                If rt61.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt61.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt61.Lines(0).ToString
                 Label12.Text = rt61.Lines(1).ToString
                 Label17.Text = rt61.Lines(2).ToString
@@ -1149,6 +1210,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream62.msf", System.Text.Encoding.UTF8)
                 Dim rt62 As New RichTextBox
                 rt62.Text = streamText
+                If rt62.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt62.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt62.Lines(0).ToString
                 Label12.Text = rt62.Lines(1).ToString
                 Label17.Text = rt62.Lines(2).ToString
@@ -1167,6 +1229,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream63.msf", System.Text.Encoding.UTF8)
                 Dim rt63 As New RichTextBox
                 rt63.Text = streamText
+                If rt63.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt63.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt63.Lines(0).ToString
                 Label12.Text = rt63.Lines(1).ToString
                 Label17.Text = rt63.Lines(2).ToString
@@ -1185,6 +1248,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream64.msf", System.Text.Encoding.UTF8)
                 Dim rt64 As New RichTextBox
                 rt64.Text = streamText
+                If rt64.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt64.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt64.Lines(0).ToString
                 Label12.Text = rt64.Lines(1).ToString
                 Label17.Text = rt64.Lines(2).ToString
@@ -1203,6 +1267,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream65.msf", System.Text.Encoding.UTF8)
                 Dim rt65 As New RichTextBox
                 rt65.Text = streamText
+                If rt65.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt65.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt65.Lines(0).ToString
                 Label12.Text = rt65.Lines(1).ToString
                 Label17.Text = rt65.Lines(2).ToString
@@ -1215,12 +1280,13 @@ Partial Public Class MainForm
             End If
         End If
         ' Slot 66 reads RadioStream66.msf with the same nine-line layout as slot 1, so a shorter
-        ' file throws part-way through the label updates.
+        ' file is refused with a message before the label updates.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 66" Then
             If System.IO.File.Exists("Radio Stations/RadioStream66.msf") Then
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream66.msf", System.Text.Encoding.UTF8)
                 Dim rt66 As New RichTextBox
                 rt66.Text = streamText
+                If rt66.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt66.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt66.Lines(0).ToString
                 Label12.Text = rt66.Lines(1).ToString
                 Label17.Text = rt66.Lines(2).ToString
@@ -1239,6 +1305,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream67.msf", System.Text.Encoding.UTF8)
                 Dim rt67 As New RichTextBox
                 rt67.Text = streamText
+                If rt67.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt67.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt67.Lines(0).ToString
                 Label12.Text = rt67.Lines(1).ToString
                 Label17.Text = rt67.Lines(2).ToString
@@ -1257,6 +1324,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream68.msf", System.Text.Encoding.UTF8)
                 Dim rt68 As New RichTextBox
                 rt68.Text = streamText
+                If rt68.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt68.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt68.Lines(0).ToString
                 Label12.Text = rt68.Lines(1).ToString
                 Label17.Text = rt68.Lines(2).ToString
@@ -1275,6 +1343,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream69.msf", System.Text.Encoding.UTF8)
                 Dim rt69 As New RichTextBox
                 rt69.Text = streamText
+                If rt69.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt69.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt69.Lines(0).ToString
                 Label12.Text = rt69.Lines(1).ToString
                 Label17.Text = rt69.Lines(2).ToString
@@ -1293,6 +1362,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream70.msf", System.Text.Encoding.UTF8)
                 Dim rt70 As New RichTextBox
                 rt70.Text = streamText
+                If rt70.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt70.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt70.Lines(0).ToString
                 Label12.Text = rt70.Lines(1).ToString
                 Label17.Text = rt70.Lines(2).ToString
@@ -1305,12 +1375,13 @@ Partial Public Class MainForm
             End If
         End If
         ' Slot 71 reads RadioStream71.msf with the same nine-line layout as slot 1, so a shorter
-        ' file throws part-way through the label updates.
+        ' file is refused with a message before the label updates.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 71" Then
             If System.IO.File.Exists("Radio Stations/RadioStream71.msf") Then
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream71.msf", System.Text.Encoding.UTF8)
                 Dim rt71 As New RichTextBox
                 rt71.Text = streamText
+                If rt71.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt71.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt71.Lines(0).ToString
                 Label12.Text = rt71.Lines(1).ToString
                 Label17.Text = rt71.Lines(2).ToString
@@ -1329,6 +1400,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream72.msf", System.Text.Encoding.UTF8)
                 Dim rt72 As New RichTextBox
                 rt72.Text = streamText
+                If rt72.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt72.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt72.Lines(0).ToString
                 Label12.Text = rt72.Lines(1).ToString
                 Label17.Text = rt72.Lines(2).ToString
@@ -1347,6 +1419,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream73.msf", System.Text.Encoding.UTF8)
                 Dim rt73 As New RichTextBox
                 rt73.Text = streamText
+                If rt73.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt73.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt73.Lines(0).ToString
                 Label12.Text = rt73.Lines(1).ToString
                 Label17.Text = rt73.Lines(2).ToString
@@ -1365,6 +1438,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream74.msf", System.Text.Encoding.UTF8)
                 Dim rt74 As New RichTextBox
                 rt74.Text = streamText
+                If rt74.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt74.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt74.Lines(0).ToString
                 Label12.Text = rt74.Lines(1).ToString
                 Label17.Text = rt74.Lines(2).ToString
@@ -1383,6 +1457,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream75.msf", System.Text.Encoding.UTF8)
                 Dim rt75 As New RichTextBox
                 rt75.Text = streamText
+                If rt75.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt75.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt75.Lines(0).ToString
                 Label12.Text = rt75.Lines(1).ToString
                 Label17.Text = rt75.Lines(2).ToString
@@ -1395,12 +1470,13 @@ Partial Public Class MainForm
             End If
         End If
         ' Slot 76 reads RadioStream76.msf with the same nine-line layout as slot 1, so a shorter
-        ' file throws part-way through the label updates.
+        ' file is refused with a message before the label updates.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 76" Then
             If System.IO.File.Exists("Radio Stations/RadioStream76.msf") Then
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream76.msf", System.Text.Encoding.UTF8)
                 Dim rt76 As New RichTextBox
                 rt76.Text = streamText
+                If rt76.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt76.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt76.Lines(0).ToString
                 Label12.Text = rt76.Lines(1).ToString
                 Label17.Text = rt76.Lines(2).ToString
@@ -1419,6 +1495,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream77.msf", System.Text.Encoding.UTF8)
                 Dim rt77 As New RichTextBox
                 rt77.Text = streamText
+                If rt77.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt77.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt77.Lines(0).ToString
                 Label12.Text = rt77.Lines(1).ToString
                 Label17.Text = rt77.Lines(2).ToString
@@ -1437,6 +1514,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream78.msf", System.Text.Encoding.UTF8)
                 Dim rt78 As New RichTextBox
                 rt78.Text = streamText
+                If rt78.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt78.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt78.Lines(0).ToString
                 Label12.Text = rt78.Lines(1).ToString
                 Label17.Text = rt78.Lines(2).ToString
@@ -1455,6 +1533,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream79.msf", System.Text.Encoding.UTF8)
                 Dim rt79 As New RichTextBox
                 rt79.Text = streamText
+                If rt79.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt79.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt79.Lines(0).ToString
                 Label12.Text = rt79.Lines(1).ToString
                 Label17.Text = rt79.Lines(2).ToString
@@ -1473,6 +1552,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream80.msf", System.Text.Encoding.UTF8)
                 Dim rt80 As New RichTextBox
                 rt80.Text = streamText
+                If rt80.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt80.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt80.Lines(0).ToString
                 Label12.Text = rt80.Lines(1).ToString
                 Label17.Text = rt80.Lines(2).ToString
@@ -1485,12 +1565,13 @@ Partial Public Class MainForm
             End If
         End If
         ' Slot 81 reads RadioStream81.msf with the same nine-line layout as slot 1, so a shorter
-        ' file throws part-way through the label updates.
+        ' file is refused with a message before the label updates.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 81" Then
             If System.IO.File.Exists("Radio Stations/RadioStream81.msf") Then
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream81.msf", System.Text.Encoding.UTF8)
                 Dim rt81 As New RichTextBox
                 rt81.Text = streamText
+                If rt81.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt81.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt81.Lines(0).ToString
                 Label12.Text = rt81.Lines(1).ToString
                 Label17.Text = rt81.Lines(2).ToString
@@ -1509,6 +1590,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream82.msf", System.Text.Encoding.UTF8)
                 Dim rt82 As New RichTextBox
                 rt82.Text = streamText
+                If rt82.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt82.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt82.Lines(0).ToString
                 Label12.Text = rt82.Lines(1).ToString
                 Label17.Text = rt82.Lines(2).ToString
@@ -1527,6 +1609,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream83.msf", System.Text.Encoding.UTF8)
                 Dim rt83 As New RichTextBox
                 rt83.Text = streamText
+                If rt83.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt83.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt83.Lines(0).ToString
                 Label12.Text = rt83.Lines(1).ToString
                 Label17.Text = rt83.Lines(2).ToString
@@ -1545,6 +1628,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream84.msf", System.Text.Encoding.UTF8)
                 Dim rt84 As New RichTextBox
                 rt84.Text = streamText
+                If rt84.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt84.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt84.Lines(0).ToString
                 Label12.Text = rt84.Lines(1).ToString
                 Label17.Text = rt84.Lines(2).ToString
@@ -1563,6 +1647,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream85.msf", System.Text.Encoding.UTF8)
                 Dim rt85 As New RichTextBox
                 rt85.Text = streamText
+                If rt85.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt85.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt85.Lines(0).ToString
                 Label12.Text = rt85.Lines(1).ToString
                 Label17.Text = rt85.Lines(2).ToString
@@ -1575,12 +1660,13 @@ Partial Public Class MainForm
             End If
         End If
         ' Slot 86 reads RadioStream86.msf with the same nine-line layout as slot 1, so a shorter
-        ' file throws part-way through the label updates.
+        ' file is refused with a message before the label updates.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 86" Then
             If System.IO.File.Exists("Radio Stations/RadioStream86.msf") Then
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream86.msf", System.Text.Encoding.UTF8)
                 Dim rt86 As New RichTextBox
                 rt86.Text = streamText
+                If rt86.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt86.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt86.Lines(0).ToString
                 Label12.Text = rt86.Lines(1).ToString
                 Label17.Text = rt86.Lines(2).ToString
@@ -1599,6 +1685,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream87.msf", System.Text.Encoding.UTF8)
                 Dim rt87 As New RichTextBox
                 rt87.Text = streamText
+                If rt87.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt87.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt87.Lines(0).ToString
                 Label12.Text = rt87.Lines(1).ToString
                 Label17.Text = rt87.Lines(2).ToString
@@ -1617,6 +1704,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream88.msf", System.Text.Encoding.UTF8)
                 Dim rt88 As New RichTextBox
                 rt88.Text = streamText
+                If rt88.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt88.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt88.Lines(0).ToString
                 Label12.Text = rt88.Lines(1).ToString
                 Label17.Text = rt88.Lines(2).ToString
@@ -1635,6 +1723,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream89.msf", System.Text.Encoding.UTF8)
                 Dim rt89 As New RichTextBox
                 rt89.Text = streamText
+                If rt89.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt89.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt89.Lines(0).ToString
                 Label12.Text = rt89.Lines(1).ToString
                 Label17.Text = rt89.Lines(2).ToString
@@ -1653,6 +1742,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream90.msf", System.Text.Encoding.UTF8)
                 Dim rt90 As New RichTextBox
                 rt90.Text = streamText
+                If rt90.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt90.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt90.Lines(0).ToString
                 Label12.Text = rt90.Lines(1).ToString
                 Label17.Text = rt90.Lines(2).ToString
@@ -1665,12 +1755,13 @@ Partial Public Class MainForm
             End If
         End If
         ' Slot 91 reads RadioStream91.msf with the same nine-line layout as slot 1, so a shorter
-        ' file throws part-way through the label updates.
+        ' file is refused with a message before the label updates.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 91" Then
             If System.IO.File.Exists("Radio Stations/RadioStream91.msf") Then
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream91.msf", System.Text.Encoding.UTF8)
                 Dim rt91 As New RichTextBox
                 rt91.Text = streamText
+                If rt91.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt91.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt91.Lines(0).ToString
                 Label12.Text = rt91.Lines(1).ToString
                 Label17.Text = rt91.Lines(2).ToString
@@ -1689,6 +1780,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream92.msf", System.Text.Encoding.UTF8)
                 Dim rt92 As New RichTextBox
                 rt92.Text = streamText
+                If rt92.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt92.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt92.Lines(0).ToString
                 Label12.Text = rt92.Lines(1).ToString
                 Label17.Text = rt92.Lines(2).ToString
@@ -1707,6 +1799,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream93.msf", System.Text.Encoding.UTF8)
                 Dim rt93 As New RichTextBox
                 rt93.Text = streamText
+                If rt93.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt93.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt93.Lines(0).ToString
                 Label12.Text = rt93.Lines(1).ToString
                 Label17.Text = rt93.Lines(2).ToString
@@ -1725,6 +1818,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream94.msf", System.Text.Encoding.UTF8)
                 Dim rt94 As New RichTextBox
                 rt94.Text = streamText
+                If rt94.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt94.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt94.Lines(0).ToString
                 Label12.Text = rt94.Lines(1).ToString
                 Label17.Text = rt94.Lines(2).ToString
@@ -1743,6 +1837,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream95.msf", System.Text.Encoding.UTF8)
                 Dim rt95 As New RichTextBox
                 rt95.Text = streamText
+                If rt95.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt95.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt95.Lines(0).ToString
                 Label12.Text = rt95.Lines(1).ToString
                 Label17.Text = rt95.Lines(2).ToString
@@ -1755,12 +1850,13 @@ Partial Public Class MainForm
             End If
         End If
         ' Slot 96 reads RadioStream96.msf with the same nine-line layout as slot 1, so a shorter
-        ' file throws part-way through the label updates.
+        ' file is refused with a message before the label updates.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 96" Then
             If System.IO.File.Exists("Radio Stations/RadioStream96.msf") Then
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream96.msf", System.Text.Encoding.UTF8)
                 Dim rt96 As New RichTextBox
                 rt96.Text = streamText
+                If rt96.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt96.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt96.Lines(0).ToString
                 Label12.Text = rt96.Lines(1).ToString
                 Label17.Text = rt96.Lines(2).ToString
@@ -1779,6 +1875,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream97.msf", System.Text.Encoding.UTF8)
                 Dim rt97 As New RichTextBox
                 rt97.Text = streamText
+                If rt97.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt97.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt97.Lines(0).ToString
                 Label12.Text = rt97.Lines(1).ToString
                 Label17.Text = rt97.Lines(2).ToString
@@ -1797,6 +1894,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream98.msf", System.Text.Encoding.UTF8)
                 Dim rt98 As New RichTextBox
                 rt98.Text = streamText
+                If rt98.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt98.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt98.Lines(0).ToString
                 Label12.Text = rt98.Lines(1).ToString
                 Label17.Text = rt98.Lines(2).ToString
@@ -1815,6 +1913,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream99.msf", System.Text.Encoding.UTF8)
                 Dim rt99 As New RichTextBox
                 rt99.Text = streamText
+                If rt99.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt99.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt99.Lines(0).ToString
                 Label12.Text = rt99.Lines(1).ToString
                 Label17.Text = rt99.Lines(2).ToString
@@ -1833,6 +1932,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream100.msf", System.Text.Encoding.UTF8)
                 Dim rt100 As New RichTextBox
                 rt100.Text = streamText
+                If rt100.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt100.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt100.Lines(0).ToString
                 Label12.Text = rt100.Lines(1).ToString
                 Label17.Text = rt100.Lines(2).ToString
@@ -1845,12 +1945,13 @@ Partial Public Class MainForm
             End If
         End If
         ' Slot 101 reads RadioStream101.msf with the same nine-line layout as slot 1, so a shorter
-        ' file throws part-way through the label updates.
+        ' file is refused with a message before the label updates.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 101" Then
             If System.IO.File.Exists("Radio Stations/RadioStream101.msf") Then
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream101.msf", System.Text.Encoding.UTF8)
                 Dim rt101 As New RichTextBox
                 rt101.Text = streamText
+                If rt101.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt101.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt101.Lines(0).ToString
                 Label12.Text = rt101.Lines(1).ToString
                 Label17.Text = rt101.Lines(2).ToString
@@ -1869,6 +1970,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream102.msf", System.Text.Encoding.UTF8)
                 Dim rt102 As New RichTextBox
                 rt102.Text = streamText
+                If rt102.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt102.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt102.Lines(0).ToString
                 Label12.Text = rt102.Lines(1).ToString
                 Label17.Text = rt102.Lines(2).ToString
@@ -1887,6 +1989,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream103.msf", System.Text.Encoding.UTF8)
                 Dim rt103 As New RichTextBox
                 rt103.Text = streamText
+                If rt103.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt103.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt103.Lines(0).ToString
                 Label12.Text = rt103.Lines(1).ToString
                 Label17.Text = rt103.Lines(2).ToString
@@ -1905,6 +2008,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream104.msf", System.Text.Encoding.UTF8)
                 Dim rt104 As New RichTextBox
                 rt104.Text = streamText
+                If rt104.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt104.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt104.Lines(0).ToString
                 Label12.Text = rt104.Lines(1).ToString
                 Label17.Text = rt104.Lines(2).ToString
@@ -1923,6 +2027,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream105.msf", System.Text.Encoding.UTF8)
                 Dim rt105 As New RichTextBox
                 rt105.Text = streamText
+                If rt105.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt105.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt105.Lines(0).ToString
                 Label12.Text = rt105.Lines(1).ToString
                 Label17.Text = rt105.Lines(2).ToString
@@ -1935,12 +2040,13 @@ Partial Public Class MainForm
             End If
         End If
         ' Slot 106 reads RadioStream106.msf with the same nine-line layout as slot 1, so a shorter
-        ' file throws part-way through the label updates.
+        ' file is refused with a message before the label updates.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 106" Then
             If System.IO.File.Exists("Radio Stations/RadioStream106.msf") Then
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream106.msf", System.Text.Encoding.UTF8)
                 Dim rt106 As New RichTextBox
                 rt106.Text = streamText
+                If rt106.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt106.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt106.Lines(0).ToString
                 Label12.Text = rt106.Lines(1).ToString
                 Label17.Text = rt106.Lines(2).ToString
@@ -1959,6 +2065,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream107.msf", System.Text.Encoding.UTF8)
                 Dim rt107 As New RichTextBox
                 rt107.Text = streamText
+                If rt107.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt107.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt107.Lines(0).ToString
                 Label12.Text = rt107.Lines(1).ToString
                 Label17.Text = rt107.Lines(2).ToString
@@ -1977,6 +2084,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream108.msf", System.Text.Encoding.UTF8)
                 Dim rt108 As New RichTextBox
                 rt108.Text = streamText
+                If rt108.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt108.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt108.Lines(0).ToString
                 Label12.Text = rt108.Lines(1).ToString
                 Label17.Text = rt108.Lines(2).ToString
@@ -1995,6 +2103,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream109.msf", System.Text.Encoding.UTF8)
                 Dim rt109 As New RichTextBox
                 rt109.Text = streamText
+                If rt109.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt109.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt109.Lines(0).ToString
                 Label12.Text = rt109.Lines(1).ToString
                 Label17.Text = rt109.Lines(2).ToString
@@ -2013,6 +2122,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream110.msf", System.Text.Encoding.UTF8)
                 Dim rt110 As New RichTextBox
                 rt110.Text = streamText
+                If rt110.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt110.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt110.Lines(0).ToString
                 Label12.Text = rt110.Lines(1).ToString
                 Label17.Text = rt110.Lines(2).ToString
@@ -2025,12 +2135,13 @@ Partial Public Class MainForm
             End If
         End If
         ' Slot 111 reads RadioStream111.msf with the same nine-line layout as slot 1, so a shorter
-        ' file throws part-way through the label updates.
+        ' file is refused with a message before the label updates.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 111" Then
             If System.IO.File.Exists("Radio Stations/RadioStream111.msf") Then
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream111.msf", System.Text.Encoding.UTF8)
                 Dim rt111 As New RichTextBox
                 rt111.Text = streamText
+                If rt111.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt111.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt111.Lines(0).ToString
                 Label12.Text = rt111.Lines(1).ToString
                 Label17.Text = rt111.Lines(2).ToString
@@ -2049,6 +2160,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream112.msf", System.Text.Encoding.UTF8)
                 Dim rt112 As New RichTextBox
                 rt112.Text = streamText
+                If rt112.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt112.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt112.Lines(0).ToString
                 Label12.Text = rt112.Lines(1).ToString
                 Label17.Text = rt112.Lines(2).ToString
@@ -2067,6 +2179,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream113.msf", System.Text.Encoding.UTF8)
                 Dim rt113 As New RichTextBox
                 rt113.Text = streamText
+                If rt113.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt113.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt113.Lines(0).ToString
                 Label12.Text = rt113.Lines(1).ToString
                 Label17.Text = rt113.Lines(2).ToString
@@ -2085,6 +2198,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream114.msf", System.Text.Encoding.UTF8)
                 Dim rt114 As New RichTextBox
                 rt114.Text = streamText
+                If rt114.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt114.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt114.Lines(0).ToString
                 Label12.Text = rt114.Lines(1).ToString
                 Label17.Text = rt114.Lines(2).ToString
@@ -2103,6 +2217,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream115.msf", System.Text.Encoding.UTF8)
                 Dim rt115 As New RichTextBox
                 rt115.Text = streamText
+                If rt115.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt115.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt115.Lines(0).ToString
                 Label12.Text = rt115.Lines(1).ToString
                 Label17.Text = rt115.Lines(2).ToString
@@ -2115,12 +2230,13 @@ Partial Public Class MainForm
             End If
         End If
         ' Slot 116 reads RadioStream116.msf with the same nine-line layout as slot 1, so a shorter
-        ' file throws part-way through the label updates.
+        ' file is refused with a message before the label updates.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 116" Then
             If System.IO.File.Exists("Radio Stations/RadioStream116.msf") Then
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream116.msf", System.Text.Encoding.UTF8)
                 Dim rt116 As New RichTextBox
                 rt116.Text = streamText
+                If rt116.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt116.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt116.Lines(0).ToString
                 Label12.Text = rt116.Lines(1).ToString
                 Label17.Text = rt116.Lines(2).ToString
@@ -2139,6 +2255,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream117.msf", System.Text.Encoding.UTF8)
                 Dim rt117 As New RichTextBox
                 rt117.Text = streamText
+                If rt117.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt117.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt117.Lines(0).ToString
                 Label12.Text = rt117.Lines(1).ToString
                 Label17.Text = rt117.Lines(2).ToString
@@ -2157,6 +2274,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream118.msf", System.Text.Encoding.UTF8)
                 Dim rt118 As New RichTextBox
                 rt118.Text = streamText
+                If rt118.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt118.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt118.Lines(0).ToString
                 Label12.Text = rt118.Lines(1).ToString
                 Label17.Text = rt118.Lines(2).ToString
@@ -2175,6 +2293,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream119.msf", System.Text.Encoding.UTF8)
                 Dim rt119 As New RichTextBox
                 rt119.Text = streamText
+                If rt119.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt119.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt119.Lines(0).ToString
                 Label12.Text = rt119.Lines(1).ToString
                 Label17.Text = rt119.Lines(2).ToString
@@ -2193,6 +2312,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream120.msf", System.Text.Encoding.UTF8)
                 Dim rt120 As New RichTextBox
                 rt120.Text = streamText
+                If rt120.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt120.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt120.Lines(0).ToString
                 Label12.Text = rt120.Lines(1).ToString
                 Label17.Text = rt120.Lines(2).ToString
@@ -2205,12 +2325,13 @@ Partial Public Class MainForm
             End If
         End If
         ' Slot 121 reads RadioStream121.msf with the same nine-line layout as slot 1, so a shorter
-        ' file throws part-way through the label updates.
+        ' file is refused with a message before the label updates.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 121" Then
             If System.IO.File.Exists("Radio Stations/RadioStream121.msf") Then
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream121.msf", System.Text.Encoding.UTF8)
                 Dim rt121 As New RichTextBox
                 rt121.Text = streamText
+                If rt121.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt121.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt121.Lines(0).ToString
                 Label12.Text = rt121.Lines(1).ToString
                 Label17.Text = rt121.Lines(2).ToString
@@ -2229,6 +2350,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream122.msf", System.Text.Encoding.UTF8)
                 Dim rt122 As New RichTextBox
                 rt122.Text = streamText
+                If rt122.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt122.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt122.Lines(0).ToString
                 Label12.Text = rt122.Lines(1).ToString
                 Label17.Text = rt122.Lines(2).ToString
@@ -2247,6 +2369,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream123.msf", System.Text.Encoding.UTF8)
                 Dim rt123 As New RichTextBox
                 rt123.Text = streamText
+                If rt123.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt123.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt123.Lines(0).ToString
                 Label12.Text = rt123.Lines(1).ToString
                 Label17.Text = rt123.Lines(2).ToString
@@ -2265,6 +2388,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream124.msf", System.Text.Encoding.UTF8)
                 Dim rt124 As New RichTextBox
                 rt124.Text = streamText
+                If rt124.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt124.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt124.Lines(0).ToString
                 Label12.Text = rt124.Lines(1).ToString
                 Label17.Text = rt124.Lines(2).ToString
@@ -2283,6 +2407,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream125.msf", System.Text.Encoding.UTF8)
                 Dim rt125 As New RichTextBox
                 rt125.Text = streamText
+                If rt125.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt125.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt125.Lines(0).ToString
                 Label12.Text = rt125.Lines(1).ToString
                 Label17.Text = rt125.Lines(2).ToString
@@ -2295,12 +2420,13 @@ Partial Public Class MainForm
             End If
         End If
         ' Slot 126 reads RadioStream126.msf with the same nine-line layout as slot 1, so a shorter
-        ' file throws part-way through the label updates.
+        ' file is refused with a message before the label updates.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 126" Then
             If System.IO.File.Exists("Radio Stations/RadioStream126.msf") Then
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream126.msf", System.Text.Encoding.UTF8)
                 Dim rt126 As New RichTextBox
                 rt126.Text = streamText
+                If rt126.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt126.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt126.Lines(0).ToString
                 Label12.Text = rt126.Lines(1).ToString
                 Label17.Text = rt126.Lines(2).ToString
@@ -2319,6 +2445,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream127.msf", System.Text.Encoding.UTF8)
                 Dim rt127 As New RichTextBox
                 rt127.Text = streamText
+                If rt127.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt127.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt127.Lines(0).ToString
                 Label12.Text = rt127.Lines(1).ToString
                 Label17.Text = rt127.Lines(2).ToString
@@ -2337,6 +2464,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream128.msf", System.Text.Encoding.UTF8)
                 Dim rt128 As New RichTextBox
                 rt128.Text = streamText
+                If rt128.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt128.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt128.Lines(0).ToString
                 Label12.Text = rt128.Lines(1).ToString
                 Label17.Text = rt128.Lines(2).ToString
@@ -2355,6 +2483,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream129.msf", System.Text.Encoding.UTF8)
                 Dim rt129 As New RichTextBox
                 rt129.Text = streamText
+                If rt129.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt129.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt129.Lines(0).ToString
                 Label12.Text = rt129.Lines(1).ToString
                 Label17.Text = rt129.Lines(2).ToString
@@ -2373,6 +2502,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream130.msf", System.Text.Encoding.UTF8)
                 Dim rt130 As New RichTextBox
                 rt130.Text = streamText
+                If rt130.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt130.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt130.Lines(0).ToString
                 Label12.Text = rt130.Lines(1).ToString
                 Label17.Text = rt130.Lines(2).ToString
@@ -2385,12 +2515,13 @@ Partial Public Class MainForm
             End If
         End If
         ' Slot 131 reads RadioStream131.msf with the same nine-line layout as slot 1, so a shorter
-        ' file throws part-way through the label updates.
+        ' file is refused with a message before the label updates.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 131" Then
             If System.IO.File.Exists("Radio Stations/RadioStream131.msf") Then
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream131.msf", System.Text.Encoding.UTF8)
                 Dim rt131 As New RichTextBox
                 rt131.Text = streamText
+                If rt131.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt131.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt131.Lines(0).ToString
                 Label12.Text = rt131.Lines(1).ToString
                 Label17.Text = rt131.Lines(2).ToString
@@ -2409,6 +2540,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream132.msf", System.Text.Encoding.UTF8)
                 Dim rt132 As New RichTextBox
                 rt132.Text = streamText
+                If rt132.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt132.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt132.Lines(0).ToString
                 Label12.Text = rt132.Lines(1).ToString
                 Label17.Text = rt132.Lines(2).ToString
@@ -2427,6 +2559,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream133.msf", System.Text.Encoding.UTF8)
                 Dim rt133 As New RichTextBox
                 rt133.Text = streamText
+                If rt133.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt133.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt133.Lines(0).ToString
                 Label12.Text = rt133.Lines(1).ToString
                 Label17.Text = rt133.Lines(2).ToString
@@ -2445,6 +2578,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream134.msf", System.Text.Encoding.UTF8)
                 Dim rt134 As New RichTextBox
                 rt134.Text = streamText
+                If rt134.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt134.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt134.Lines(0).ToString
                 Label12.Text = rt134.Lines(1).ToString
                 Label17.Text = rt134.Lines(2).ToString
@@ -2463,6 +2597,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream135.msf", System.Text.Encoding.UTF8)
                 Dim rt135 As New RichTextBox
                 rt135.Text = streamText
+                If rt135.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt135.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt135.Lines(0).ToString
                 Label12.Text = rt135.Lines(1).ToString
                 Label17.Text = rt135.Lines(2).ToString
@@ -2475,12 +2610,13 @@ Partial Public Class MainForm
             End If
         End If
         ' Slot 136 reads RadioStream136.msf with the same nine-line layout as slot 1, so a shorter
-        ' file throws part-way through the label updates.
+        ' file is refused with a message before the label updates.
         If RichTextBox1.Lines(8).ToString = "FavoriteStation7 == 136" Then
             If System.IO.File.Exists("Radio Stations/RadioStream136.msf") Then
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream136.msf", System.Text.Encoding.UTF8)
                 Dim rt136 As New RichTextBox
                 rt136.Text = streamText
+                If rt136.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt136.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt136.Lines(0).ToString
                 Label12.Text = rt136.Lines(1).ToString
                 Label17.Text = rt136.Lines(2).ToString
@@ -2499,6 +2635,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream137.msf", System.Text.Encoding.UTF8)
                 Dim rt137 As New RichTextBox
                 rt137.Text = streamText
+                If rt137.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt137.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt137.Lines(0).ToString
                 Label12.Text = rt137.Lines(1).ToString
                 Label17.Text = rt137.Lines(2).ToString
@@ -2517,6 +2654,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream138.msf", System.Text.Encoding.UTF8)
                 Dim rt138 As New RichTextBox
                 rt138.Text = streamText
+                If rt138.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If rt138.Lines(0).ToString = "" Then Label2.Text = "QuameRix Compatible Stream File" Else Label2.Text = rt138.Lines(0).ToString
                 Label12.Text = rt138.Lines(1).ToString
                 Label17.Text = rt138.Lines(2).ToString

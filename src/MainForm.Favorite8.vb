@@ -35,7 +35,8 @@ Partial Public Class MainForm
                 streamBox.Text = streamText
                 ' An empty first line falls back to a fixed caption instead of a blank name. A
                 ' first line of spaces is not empty and is shown as it is. A completely empty file
-                ' gives an empty Lines array, so Lines(0) throws here before any label changes.
+                ' gives an empty Lines array, so the check refuses it before any label changes.
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -49,7 +50,7 @@ Partial Public Class MainForm
                 Label21.Text = streamBox.Lines(6).ToString
 
                 ' The address comes from the ninth line, and it is used only after every label has
-                ' been set. A file that is too short therefore fails before the player is
+                ' been set. A too-short file is refused before the labels, so the player is not
                 ' redirected. WebBrowser.Navigate returns before the stream has loaded, so the
                 ' next line runs at once.
                 decoder.WebBrowser1.Navigate(streamBox.Lines(8).ToString)
@@ -67,6 +68,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream2.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -84,13 +86,14 @@ Partial Public Class MainForm
             End If
         End If
         ' Slot text "FavoriteStation8 == 3" loads Radio Stations\RadioStream3.msf. A file with
-        ' fewer than nine lines throws partway through this block, leaving the earlier labels
+        ' fewer than nine lines is refused with a message, and none of the labels is
         ' updated.
         If RichTextBox1.Lines(9).ToString = "FavoriteStation8 == 3" Then
             If System.IO.File.Exists("Radio Stations/RadioStream3.msf") = True Then
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream3.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -114,6 +117,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream4.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -137,6 +141,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream5.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -160,6 +165,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream6.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -177,13 +183,14 @@ Partial Public Class MainForm
             End If
         End If
         ' Slot text "FavoriteStation8 == 7" loads Radio Stations\RadioStream7.msf. A file with
-        ' fewer than nine lines throws partway through this block, leaving the earlier labels
+        ' fewer than nine lines is refused with a message, and none of the labels is
         ' updated.
         If RichTextBox1.Lines(9).ToString = "FavoriteStation8 == 7" Then
             If System.IO.File.Exists("Radio Stations/RadioStream7.msf") = True Then
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream7.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -207,6 +214,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream8.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -230,6 +238,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream9.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -254,6 +263,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream10.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -278,6 +288,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream11.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -301,6 +312,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream12.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -324,6 +336,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream13.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -347,6 +360,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream14.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -364,13 +378,14 @@ Partial Public Class MainForm
             End If
         End If
         ' Slot text "FavoriteStation8 == 15" loads Radio Stations\RadioStream15.msf. A file with
-        ' fewer than nine lines throws partway through this block, leaving the earlier labels
+        ' fewer than nine lines is refused with a message, and none of the labels is
         ' updated.
         If RichTextBox1.Lines(9).ToString = "FavoriteStation8 == 15" Then
             If System.IO.File.Exists("Radio Stations/RadioStream15.msf") = True Then
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream15.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -394,6 +409,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream16.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -417,6 +433,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream17.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -440,6 +457,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream18.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -457,13 +475,14 @@ Partial Public Class MainForm
             End If
         End If
         ' Slot text "FavoriteStation8 == 19" loads Radio Stations\RadioStream19.msf. A file with
-        ' fewer than nine lines throws partway through this block, leaving the earlier labels
+        ' fewer than nine lines is refused with a message, and none of the labels is
         ' updated.
         If RichTextBox1.Lines(9).ToString = "FavoriteStation8 == 19" Then
             If System.IO.File.Exists("Radio Stations/RadioStream19.msf") = True Then
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream19.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -487,6 +506,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream20.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -510,6 +530,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream21.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -533,6 +554,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream22.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -550,13 +572,14 @@ Partial Public Class MainForm
             End If
         End If
         ' Slot text "FavoriteStation8 == 23" loads Radio Stations\RadioStream23.msf. A file with
-        ' fewer than nine lines throws partway through this block, leaving the earlier labels
+        ' fewer than nine lines is refused with a message, and none of the labels is
         ' updated.
         If RichTextBox1.Lines(9).ToString = "FavoriteStation8 == 23" Then
             If System.IO.File.Exists("Radio Stations/RadioStream23.msf") = True Then
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream23.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -580,6 +603,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream24.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -603,6 +627,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream25.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -626,6 +651,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream26.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -643,13 +669,14 @@ Partial Public Class MainForm
             End If
         End If
         ' Slot text "FavoriteStation8 == 27" loads Radio Stations\RadioStream27.msf. A file with
-        ' fewer than nine lines throws partway through this block, leaving the earlier labels
+        ' fewer than nine lines is refused with a message, and none of the labels is
         ' updated.
         If RichTextBox1.Lines(9).ToString = "FavoriteStation8 == 27" Then
             If System.IO.File.Exists("Radio Stations/RadioStream27.msf") = True Then
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream27.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -673,6 +700,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream28.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -696,6 +724,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream29.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -719,6 +748,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream30.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -736,13 +766,14 @@ Partial Public Class MainForm
             End If
         End If
         ' Slot text "FavoriteStation8 == 31" loads Radio Stations\RadioStream31.msf. A file with
-        ' fewer than nine lines throws partway through this block, leaving the earlier labels
+        ' fewer than nine lines is refused with a message, and none of the labels is
         ' updated.
         If RichTextBox1.Lines(9).ToString = "FavoriteStation8 == 31" Then
             If System.IO.File.Exists("Radio Stations/RadioStream31.msf") = True Then
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream31.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -766,6 +797,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream32.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -789,6 +821,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream33.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -812,6 +845,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream34.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -829,13 +863,14 @@ Partial Public Class MainForm
             End If
         End If
         ' Slot text "FavoriteStation8 == 35" loads Radio Stations\RadioStream35.msf. A file with
-        ' fewer than nine lines throws partway through this block, leaving the earlier labels
+        ' fewer than nine lines is refused with a message, and none of the labels is
         ' updated.
         If RichTextBox1.Lines(9).ToString = "FavoriteStation8 == 35" Then
             If System.IO.File.Exists("Radio Stations/RadioStream35.msf") = True Then
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream35.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -859,6 +894,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream36.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -882,6 +918,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream37.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -905,6 +942,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream38.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -922,13 +960,14 @@ Partial Public Class MainForm
             End If
         End If
         ' Slot text "FavoriteStation8 == 39" loads Radio Stations\RadioStream39.msf. A file with
-        ' fewer than nine lines throws partway through this block, leaving the earlier labels
+        ' fewer than nine lines is refused with a message, and none of the labels is
         ' updated.
         If RichTextBox1.Lines(9).ToString = "FavoriteStation8 == 39" Then
             If System.IO.File.Exists("Radio Stations/RadioStream39.msf") = True Then
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream39.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -952,6 +991,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream40.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -975,6 +1015,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream41.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -998,6 +1039,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream42.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1015,13 +1057,14 @@ Partial Public Class MainForm
             End If
         End If
         ' Slot text "FavoriteStation8 == 43" loads Radio Stations\RadioStream43.msf. A file with
-        ' fewer than nine lines throws partway through this block, leaving the earlier labels
+        ' fewer than nine lines is refused with a message, and none of the labels is
         ' updated.
         If RichTextBox1.Lines(9).ToString = "FavoriteStation8 == 43" Then
             If System.IO.File.Exists("Radio Stations/RadioStream43.msf") = True Then
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream43.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1045,6 +1088,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream44.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1068,6 +1112,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream45.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1091,6 +1136,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream46.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1108,13 +1154,14 @@ Partial Public Class MainForm
             End If
         End If
         ' Slot text "FavoriteStation8 == 47" loads Radio Stations\RadioStream47.msf. A file with
-        ' fewer than nine lines throws partway through this block, leaving the earlier labels
+        ' fewer than nine lines is refused with a message, and none of the labels is
         ' updated.
         If RichTextBox1.Lines(9).ToString = "FavoriteStation8 == 47" Then
             If System.IO.File.Exists("Radio Stations/RadioStream47.msf") = True Then
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream47.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1138,6 +1185,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream48.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1161,6 +1209,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream49.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1184,6 +1233,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream50.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1201,13 +1251,14 @@ Partial Public Class MainForm
             End If
         End If
         ' Slot text "FavoriteStation8 == 51" loads Radio Stations\RadioStream51.msf. A file with
-        ' fewer than nine lines throws partway through this block, leaving the earlier labels
+        ' fewer than nine lines is refused with a message, and none of the labels is
         ' updated.
         If RichTextBox1.Lines(9).ToString = "FavoriteStation8 == 51" Then
             If System.IO.File.Exists("Radio Stations/RadioStream51.msf") = True Then
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream51.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1231,6 +1282,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream52.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1254,6 +1306,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream53.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1277,6 +1330,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream54.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1294,13 +1348,14 @@ Partial Public Class MainForm
             End If
         End If
         ' Slot text "FavoriteStation8 == 55" loads Radio Stations\RadioStream55.msf. A file with
-        ' fewer than nine lines throws partway through this block, leaving the earlier labels
+        ' fewer than nine lines is refused with a message, and none of the labels is
         ' updated.
         If RichTextBox1.Lines(9).ToString = "FavoriteStation8 == 55" Then
             If System.IO.File.Exists("Radio Stations/RadioStream55.msf") = True Then
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream55.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1324,6 +1379,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream56.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1347,6 +1403,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream57.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1370,6 +1427,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream58.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1387,13 +1445,14 @@ Partial Public Class MainForm
             End If
         End If
         ' Slot text "FavoriteStation8 == 59" loads Radio Stations\RadioStream59.msf. A file with
-        ' fewer than nine lines throws partway through this block, leaving the earlier labels
+        ' fewer than nine lines is refused with a message, and none of the labels is
         ' updated.
         If RichTextBox1.Lines(9).ToString = "FavoriteStation8 == 59" Then
             If System.IO.File.Exists("Radio Stations/RadioStream59.msf") = True Then
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream59.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1417,6 +1476,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream60.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1440,6 +1500,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream61.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1463,6 +1524,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream62.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1480,13 +1542,14 @@ Partial Public Class MainForm
             End If
         End If
         ' Slot text "FavoriteStation8 == 63" loads Radio Stations\RadioStream63.msf. A file with
-        ' fewer than nine lines throws partway through this block, leaving the earlier labels
+        ' fewer than nine lines is refused with a message, and none of the labels is
         ' updated.
         If RichTextBox1.Lines(9).ToString = "FavoriteStation8 == 63" Then
             If System.IO.File.Exists("Radio Stations/RadioStream63.msf") = True Then
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream63.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1510,6 +1573,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream64.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1533,6 +1597,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream65.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1556,6 +1621,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream66.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1573,13 +1639,14 @@ Partial Public Class MainForm
             End If
         End If
         ' Slot text "FavoriteStation8 == 67" loads Radio Stations\RadioStream67.msf. A file with
-        ' fewer than nine lines throws partway through this block, leaving the earlier labels
+        ' fewer than nine lines is refused with a message, and none of the labels is
         ' updated.
         If RichTextBox1.Lines(9).ToString = "FavoriteStation8 == 67" Then
             If System.IO.File.Exists("Radio Stations/RadioStream67.msf") = True Then
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream67.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1603,6 +1670,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream68.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1626,6 +1694,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream69.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1649,6 +1718,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream70.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1666,13 +1736,14 @@ Partial Public Class MainForm
             End If
         End If
         ' Slot text "FavoriteStation8 == 71" loads Radio Stations\RadioStream71.msf. A file with
-        ' fewer than nine lines throws partway through this block, leaving the earlier labels
+        ' fewer than nine lines is refused with a message, and none of the labels is
         ' updated.
         If RichTextBox1.Lines(9).ToString = "FavoriteStation8 == 71" Then
             If System.IO.File.Exists("Radio Stations/RadioStream71.msf") = True Then
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream71.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1696,6 +1767,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream72.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1719,6 +1791,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream73.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1742,6 +1815,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream74.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1759,13 +1833,14 @@ Partial Public Class MainForm
             End If
         End If
         ' Slot text "FavoriteStation8 == 75" loads Radio Stations\RadioStream75.msf. A file with
-        ' fewer than nine lines throws partway through this block, leaving the earlier labels
+        ' fewer than nine lines is refused with a message, and none of the labels is
         ' updated.
         If RichTextBox1.Lines(9).ToString = "FavoriteStation8 == 75" Then
             If System.IO.File.Exists("Radio Stations/RadioStream75.msf") = True Then
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream75.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1789,6 +1864,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream76.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1812,6 +1888,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream77.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1835,6 +1912,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream78.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1852,13 +1930,14 @@ Partial Public Class MainForm
             End If
         End If
         ' Slot text "FavoriteStation8 == 79" loads Radio Stations\RadioStream79.msf. A file with
-        ' fewer than nine lines throws partway through this block, leaving the earlier labels
+        ' fewer than nine lines is refused with a message, and none of the labels is
         ' updated.
         If RichTextBox1.Lines(9).ToString = "FavoriteStation8 == 79" Then
             If System.IO.File.Exists("Radio Stations/RadioStream79.msf") = True Then
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream79.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1882,6 +1961,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream80.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1905,6 +1985,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream81.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1928,6 +2009,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream82.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1945,13 +2027,14 @@ Partial Public Class MainForm
             End If
         End If
         ' Slot text "FavoriteStation8 == 83" loads Radio Stations\RadioStream83.msf. A file with
-        ' fewer than nine lines throws partway through this block, leaving the earlier labels
+        ' fewer than nine lines is refused with a message, and none of the labels is
         ' updated.
         If RichTextBox1.Lines(9).ToString = "FavoriteStation8 == 83" Then
             If System.IO.File.Exists("Radio Stations/RadioStream83.msf") = True Then
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream83.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1975,6 +2058,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream84.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1998,6 +2082,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream85.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2021,6 +2106,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream86.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2038,13 +2124,14 @@ Partial Public Class MainForm
             End If
         End If
         ' Slot text "FavoriteStation8 == 87" loads Radio Stations\RadioStream87.msf. A file with
-        ' fewer than nine lines throws partway through this block, leaving the earlier labels
+        ' fewer than nine lines is refused with a message, and none of the labels is
         ' updated.
         If RichTextBox1.Lines(9).ToString = "FavoriteStation8 == 87" Then
             If System.IO.File.Exists("Radio Stations/RadioStream87.msf") = True Then
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream87.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2068,6 +2155,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream88.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2091,6 +2179,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream89.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2114,6 +2203,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream90.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2131,13 +2221,14 @@ Partial Public Class MainForm
             End If
         End If
         ' Slot text "FavoriteStation8 == 91" loads Radio Stations\RadioStream91.msf. A file with
-        ' fewer than nine lines throws partway through this block, leaving the earlier labels
+        ' fewer than nine lines is refused with a message, and none of the labels is
         ' updated.
         If RichTextBox1.Lines(9).ToString = "FavoriteStation8 == 91" Then
             If System.IO.File.Exists("Radio Stations/RadioStream91.msf") = True Then
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream91.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2161,6 +2252,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream92.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2184,6 +2276,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream93.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2207,6 +2300,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream94.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2224,13 +2318,14 @@ Partial Public Class MainForm
             End If
         End If
         ' Slot text "FavoriteStation8 == 95" loads Radio Stations\RadioStream95.msf. A file with
-        ' fewer than nine lines throws partway through this block, leaving the earlier labels
+        ' fewer than nine lines is refused with a message, and none of the labels is
         ' updated.
         If RichTextBox1.Lines(9).ToString = "FavoriteStation8 == 95" Then
             If System.IO.File.Exists("Radio Stations/RadioStream95.msf") = True Then
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream95.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2254,6 +2349,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream96.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2277,6 +2373,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream97.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2300,6 +2397,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream98.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2317,13 +2415,14 @@ Partial Public Class MainForm
             End If
         End If
         ' Slot text "FavoriteStation8 == 99" loads Radio Stations\RadioStream99.msf. A file with
-        ' fewer than nine lines throws partway through this block, leaving the earlier labels
+        ' fewer than nine lines is refused with a message, and none of the labels is
         ' updated.
         If RichTextBox1.Lines(9).ToString = "FavoriteStation8 == 99" Then
             If System.IO.File.Exists("Radio Stations/RadioStream99.msf") = True Then
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream99.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2347,6 +2446,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream100.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2370,6 +2470,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream101.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2393,6 +2494,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream102.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2410,13 +2512,14 @@ Partial Public Class MainForm
             End If
         End If
         ' Slot text "FavoriteStation8 == 103" loads Radio Stations\RadioStream103.msf. A file with
-        ' fewer than nine lines throws partway through this block, leaving the earlier labels
+        ' fewer than nine lines is refused with a message, and none of the labels is
         ' updated.
         If RichTextBox1.Lines(9).ToString = "FavoriteStation8 == 103" Then
             If System.IO.File.Exists("Radio Stations/RadioStream103.msf") = True Then
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream103.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2440,6 +2543,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream104.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2463,6 +2567,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream105.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2486,6 +2591,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream106.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2503,13 +2609,14 @@ Partial Public Class MainForm
             End If
         End If
         ' Slot text "FavoriteStation8 == 107" loads Radio Stations\RadioStream107.msf. A file with
-        ' fewer than nine lines throws partway through this block, leaving the earlier labels
+        ' fewer than nine lines is refused with a message, and none of the labels is
         ' updated.
         If RichTextBox1.Lines(9).ToString = "FavoriteStation8 == 107" Then
             If System.IO.File.Exists("Radio Stations/RadioStream107.msf") = True Then
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream107.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2533,6 +2640,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream108.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2556,6 +2664,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream109.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2579,6 +2688,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream110.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2596,13 +2706,14 @@ Partial Public Class MainForm
             End If
         End If
         ' Slot text "FavoriteStation8 == 111" loads Radio Stations\RadioStream111.msf. A file with
-        ' fewer than nine lines throws partway through this block, leaving the earlier labels
+        ' fewer than nine lines is refused with a message, and none of the labels is
         ' updated.
         If RichTextBox1.Lines(9).ToString = "FavoriteStation8 == 111" Then
             If System.IO.File.Exists("Radio Stations/RadioStream111.msf") = True Then
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream111.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2626,6 +2737,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream112.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2649,6 +2761,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream113.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2672,6 +2785,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream114.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2689,13 +2803,14 @@ Partial Public Class MainForm
             End If
         End If
         ' Slot text "FavoriteStation8 == 115" loads Radio Stations\RadioStream115.msf. A file with
-        ' fewer than nine lines throws partway through this block, leaving the earlier labels
+        ' fewer than nine lines is refused with a message, and none of the labels is
         ' updated.
         If RichTextBox1.Lines(9).ToString = "FavoriteStation8 == 115" Then
             If System.IO.File.Exists("Radio Stations/RadioStream115.msf") = True Then
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream115.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2719,6 +2834,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream116.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2742,6 +2858,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream117.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2765,6 +2882,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream118.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2782,13 +2900,14 @@ Partial Public Class MainForm
             End If
         End If
         ' Slot text "FavoriteStation8 == 119" loads Radio Stations\RadioStream119.msf. A file with
-        ' fewer than nine lines throws partway through this block, leaving the earlier labels
+        ' fewer than nine lines is refused with a message, and none of the labels is
         ' updated.
         If RichTextBox1.Lines(9).ToString = "FavoriteStation8 == 119" Then
             If System.IO.File.Exists("Radio Stations/RadioStream119.msf") = True Then
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream119.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2812,6 +2931,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream120.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2835,6 +2955,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream121.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2858,6 +2979,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream122.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2875,13 +2997,14 @@ Partial Public Class MainForm
             End If
         End If
         ' Slot text "FavoriteStation8 == 123" loads Radio Stations\RadioStream123.msf. A file with
-        ' fewer than nine lines throws partway through this block, leaving the earlier labels
+        ' fewer than nine lines is refused with a message, and none of the labels is
         ' updated.
         If RichTextBox1.Lines(9).ToString = "FavoriteStation8 == 123" Then
             If System.IO.File.Exists("Radio Stations/RadioStream123.msf") = True Then
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream123.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2905,6 +3028,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream124.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2928,6 +3052,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream125.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2951,6 +3076,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream126.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2968,13 +3094,14 @@ Partial Public Class MainForm
             End If
         End If
         ' Slot text "FavoriteStation8 == 127" loads Radio Stations\RadioStream127.msf. A file with
-        ' fewer than nine lines throws partway through this block, leaving the earlier labels
+        ' fewer than nine lines is refused with a message, and none of the labels is
         ' updated.
         If RichTextBox1.Lines(9).ToString = "FavoriteStation8 == 127" Then
             If System.IO.File.Exists("Radio Stations/RadioStream127.msf") = True Then
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream127.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2998,6 +3125,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream128.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -3021,6 +3149,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream129.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -3044,6 +3173,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream130.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -3061,13 +3191,14 @@ Partial Public Class MainForm
             End If
         End If
         ' Slot text "FavoriteStation8 == 131" loads Radio Stations\RadioStream131.msf. A file with
-        ' fewer than nine lines throws partway through this block, leaving the earlier labels
+        ' fewer than nine lines is refused with a message, and none of the labels is
         ' updated.
         If RichTextBox1.Lines(9).ToString = "FavoriteStation8 == 131" Then
             If System.IO.File.Exists("Radio Stations/RadioStream131.msf") = True Then
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream131.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -3091,6 +3222,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream132.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -3114,6 +3246,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream133.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -3137,6 +3270,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream134.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -3154,13 +3288,14 @@ Partial Public Class MainForm
             End If
         End If
         ' Slot text "FavoriteStation8 == 135" loads Radio Stations\RadioStream135.msf. A file with
-        ' fewer than nine lines throws partway through this block, leaving the earlier labels
+        ' fewer than nine lines is refused with a message, and none of the labels is
         ' updated.
         If RichTextBox1.Lines(9).ToString = "FavoriteStation8 == 135" Then
             If System.IO.File.Exists("Radio Stations/RadioStream135.msf") = True Then
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream135.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -3184,6 +3319,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream136.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -3207,6 +3343,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream137.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -3231,6 +3368,7 @@ Partial Public Class MainForm
                 Dim streamText As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream138.msf", System.Text.Encoding.UTF8)
                 Dim streamBox As New RichTextBox
                 streamBox.Text = streamText
+                If streamBox.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If streamBox.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else

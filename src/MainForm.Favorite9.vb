@@ -39,8 +39,9 @@ Partial Public Class MainForm
                 Dim tx1 As RichTextBox = New RichTextBox()
                 tx1.Text = realfile1
                 ' An empty first line shows the fixed title instead. A file with no text at
-                ' all gives an empty Lines array, so Lines(0) throws here rather than falling
+                ' all gives an empty Lines array and is refused by the check, rather than falling
                 ' back to the default title.
+                If tx1.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx1.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -53,8 +54,8 @@ Partial Public Class MainForm
                 Label7.Text = tx1.Lines(5).ToString
                 Label21.Text = tx1.Lines(6).ToString
                 ' Index 7 is never read; the stream address must be the ninth line, index 8.
-                ' For example, a file of exactly eight lines with no final line break throws
-                ' here after all labels were updated. The same eight lines followed by a line
+                ' For example, a file of exactly eight lines with no final line break is refused
+                ' before any label is updated. The same eight lines followed by a line
                 ' break give an empty ninth entry, and that empty string is what gets passed
                 ' to Navigate.
                 decoder.WebBrowser1.Navigate(tx1.Lines(8).ToString)
@@ -74,6 +75,7 @@ Partial Public Class MainForm
                 Dim realfile2 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream2.msf", System.Text.Encoding.UTF8)
                 Dim tx2 As RichTextBox = New RichTextBox()
                 tx2.Text = realfile2
+                If tx2.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx2.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -98,6 +100,7 @@ Partial Public Class MainForm
                 Dim realfile3 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream3.msf", System.Text.Encoding.UTF8)
                 Dim tx3 As RichTextBox = New RichTextBox()
                 tx3.Text = realfile3
+                If tx3.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx3.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -122,6 +125,7 @@ Partial Public Class MainForm
                 Dim realfile4 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream4.msf", System.Text.Encoding.UTF8)
                 Dim tx4 As RichTextBox = New RichTextBox()
                 tx4.Text = realfile4
+                If tx4.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx4.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -146,6 +150,7 @@ Partial Public Class MainForm
                 Dim realfile5 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream5.msf", System.Text.Encoding.UTF8)
                 Dim tx5 As RichTextBox = New RichTextBox()
                 tx5.Text = realfile5
+                If tx5.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx5.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -170,6 +175,7 @@ Partial Public Class MainForm
                 Dim realfile6 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream6.msf", System.Text.Encoding.UTF8)
                 Dim tx6 As RichTextBox = New RichTextBox()
                 tx6.Text = realfile6
+                If tx6.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx6.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -194,6 +200,7 @@ Partial Public Class MainForm
                 Dim realfile7 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream7.msf", System.Text.Encoding.UTF8)
                 Dim tx7 As RichTextBox = New RichTextBox()
                 tx7.Text = realfile7
+                If tx7.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx7.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -218,6 +225,7 @@ Partial Public Class MainForm
                 Dim realfile8 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream8.msf", System.Text.Encoding.UTF8)
                 Dim tx8 As RichTextBox = New RichTextBox()
                 tx8.Text = realfile8
+                If tx8.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx8.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -242,6 +250,7 @@ Partial Public Class MainForm
                 Dim realfile9 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream9.msf", System.Text.Encoding.UTF8)
                 Dim tx9 As RichTextBox = New RichTextBox()
                 tx9.Text = realfile9
+                If tx9.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx9.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -266,6 +275,7 @@ Partial Public Class MainForm
                 Dim realfile10 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream10.msf", System.Text.Encoding.UTF8)
                 Dim tx10 As RichTextBox = New RichTextBox()
                 tx10.Text = realfile10
+                If tx10.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx10.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -290,6 +300,7 @@ Partial Public Class MainForm
                 Dim realfile11 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream11.msf", System.Text.Encoding.UTF8)
                 Dim tx11 As RichTextBox = New RichTextBox()
                 tx11.Text = realfile11
+                If tx11.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx11.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -314,6 +325,7 @@ Partial Public Class MainForm
                 Dim realfile12 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream12.msf", System.Text.Encoding.UTF8)
                 Dim tx12 As RichTextBox = New RichTextBox()
                 tx12.Text = realfile12
+                If tx12.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx12.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -339,6 +351,7 @@ Partial Public Class MainForm
                 Dim realfile13 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream13.msf", System.Text.Encoding.UTF8)
                 Dim tx13 As RichTextBox = New RichTextBox()
                 tx13.Text = realfile13
+                If tx13.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx13.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -363,6 +376,7 @@ Partial Public Class MainForm
                 Dim realfile14 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream14.msf", System.Text.Encoding.UTF8)
                 Dim tx14 As RichTextBox = New RichTextBox()
                 tx14.Text = realfile14
+                If tx14.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx14.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -387,6 +401,7 @@ Partial Public Class MainForm
                 Dim realfile15 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream15.msf", System.Text.Encoding.UTF8)
                 Dim tx15 As RichTextBox = New RichTextBox()
                 tx15.Text = realfile15
+                If tx15.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx15.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -411,6 +426,7 @@ Partial Public Class MainForm
                 Dim realfile16 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream16.msf", System.Text.Encoding.UTF8)
                 Dim tx16 As RichTextBox = New RichTextBox()
                 tx16.Text = realfile16
+                If tx16.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx16.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -436,6 +452,7 @@ Partial Public Class MainForm
                 Dim realfile17 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream17.msf", System.Text.Encoding.UTF8)
                 Dim tx17 As RichTextBox = New RichTextBox()
                 tx17.Text = realfile17
+                If tx17.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx17.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -460,6 +477,7 @@ Partial Public Class MainForm
                 Dim realfile18 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream18.msf", System.Text.Encoding.UTF8)
                 Dim tx18 As RichTextBox = New RichTextBox()
                 tx18.Text = realfile18
+                If tx18.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx18.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -484,6 +502,7 @@ Partial Public Class MainForm
                 Dim realfile19 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream19.msf", System.Text.Encoding.UTF8)
                 Dim tx19 As RichTextBox = New RichTextBox()
                 tx19.Text = realfile19
+                If tx19.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx19.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -508,6 +527,7 @@ Partial Public Class MainForm
                 Dim realfile20 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream20.msf", System.Text.Encoding.UTF8)
                 Dim tx20 As RichTextBox = New RichTextBox()
                 tx20.Text = realfile20
+                If tx20.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx20.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -533,6 +553,7 @@ Partial Public Class MainForm
                 Dim realfile21 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream21.msf", System.Text.Encoding.UTF8)
                 Dim tx21 As RichTextBox = New RichTextBox()
                 tx21.Text = realfile21
+                If tx21.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx21.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -557,6 +578,7 @@ Partial Public Class MainForm
                 Dim realfile22 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream22.msf", System.Text.Encoding.UTF8)
                 Dim tx22 As RichTextBox = New RichTextBox()
                 tx22.Text = realfile22
+                If tx22.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx22.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -581,6 +603,7 @@ Partial Public Class MainForm
                 Dim realfile23 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream23.msf", System.Text.Encoding.UTF8)
                 Dim tx23 As RichTextBox = New RichTextBox()
                 tx23.Text = realfile23
+                If tx23.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx23.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -605,6 +628,7 @@ Partial Public Class MainForm
                 Dim realfile24 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream24.msf", System.Text.Encoding.UTF8)
                 Dim tx24 As RichTextBox = New RichTextBox()
                 tx24.Text = realfile24
+                If tx24.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx24.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -630,6 +654,7 @@ Partial Public Class MainForm
                 Dim realfile25 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream25.msf", System.Text.Encoding.UTF8)
                 Dim tx25 As RichTextBox = New RichTextBox()
                 tx25.Text = realfile25
+                If tx25.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx25.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -654,6 +679,7 @@ Partial Public Class MainForm
                 Dim realfile26 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream26.msf", System.Text.Encoding.UTF8)
                 Dim tx26 As RichTextBox = New RichTextBox()
                 tx26.Text = realfile26
+                If tx26.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx26.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -678,6 +704,7 @@ Partial Public Class MainForm
                 Dim realfile27 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream27.msf", System.Text.Encoding.UTF8)
                 Dim tx27 As RichTextBox = New RichTextBox()
                 tx27.Text = realfile27
+                If tx27.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx27.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -702,6 +729,7 @@ Partial Public Class MainForm
                 Dim realfile28 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream28.msf", System.Text.Encoding.UTF8)
                 Dim tx28 As RichTextBox = New RichTextBox()
                 tx28.Text = realfile28
+                If tx28.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx28.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -727,6 +755,7 @@ Partial Public Class MainForm
                 Dim realfile29 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream29.msf", System.Text.Encoding.UTF8)
                 Dim tx29 As RichTextBox = New RichTextBox()
                 tx29.Text = realfile29
+                If tx29.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx29.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -751,6 +780,7 @@ Partial Public Class MainForm
                 Dim realfile30 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream30.msf", System.Text.Encoding.UTF8)
                 Dim tx30 As RichTextBox = New RichTextBox()
                 tx30.Text = realfile30
+                If tx30.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx30.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -775,6 +805,7 @@ Partial Public Class MainForm
                 Dim realfile31 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream31.msf", System.Text.Encoding.UTF8)
                 Dim tx31 As RichTextBox = New RichTextBox()
                 tx31.Text = realfile31
+                If tx31.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx31.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -799,6 +830,7 @@ Partial Public Class MainForm
                 Dim realfile32 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream32.msf", System.Text.Encoding.UTF8)
                 Dim tx32 As RichTextBox = New RichTextBox()
                 tx32.Text = realfile32
+                If tx32.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx32.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -824,6 +856,7 @@ Partial Public Class MainForm
                 Dim realfile33 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream33.msf", System.Text.Encoding.UTF8)
                 Dim tx33 As RichTextBox = New RichTextBox()
                 tx33.Text = realfile33
+                If tx33.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx33.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -848,6 +881,7 @@ Partial Public Class MainForm
                 Dim realfile34 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream34.msf", System.Text.Encoding.UTF8)
                 Dim tx34 As RichTextBox = New RichTextBox()
                 tx34.Text = realfile34
+                If tx34.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx34.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -872,6 +906,7 @@ Partial Public Class MainForm
                 Dim realfile35 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream35.msf", System.Text.Encoding.UTF8)
                 Dim tx35 As RichTextBox = New RichTextBox()
                 tx35.Text = realfile35
+                If tx35.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx35.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -896,6 +931,7 @@ Partial Public Class MainForm
                 Dim realfile36 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream36.msf", System.Text.Encoding.UTF8)
                 Dim tx36 As RichTextBox = New RichTextBox()
                 tx36.Text = realfile36
+                If tx36.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx36.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -921,6 +957,7 @@ Partial Public Class MainForm
                 Dim realfile37 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream37.msf", System.Text.Encoding.UTF8)
                 Dim tx37 As RichTextBox = New RichTextBox()
                 tx37.Text = realfile37
+                If tx37.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx37.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -945,6 +982,7 @@ Partial Public Class MainForm
                 Dim realfile38 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream38.msf", System.Text.Encoding.UTF8)
                 Dim tx38 As RichTextBox = New RichTextBox()
                 tx38.Text = realfile38
+                If tx38.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx38.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -969,6 +1007,7 @@ Partial Public Class MainForm
                 Dim realfile39 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream39.msf", System.Text.Encoding.UTF8)
                 Dim tx39 As RichTextBox = New RichTextBox()
                 tx39.Text = realfile39
+                If tx39.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx39.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -993,6 +1032,7 @@ Partial Public Class MainForm
                 Dim realfile40 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream40.msf", System.Text.Encoding.UTF8)
                 Dim tx40 As RichTextBox = New RichTextBox()
                 tx40.Text = realfile40
+                If tx40.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx40.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1018,6 +1058,7 @@ Partial Public Class MainForm
                 Dim realfile41 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream41.msf", System.Text.Encoding.UTF8)
                 Dim tx41 As RichTextBox = New RichTextBox()
                 tx41.Text = realfile41
+                If tx41.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx41.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1042,6 +1083,7 @@ Partial Public Class MainForm
                 Dim realfile42 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream42.msf", System.Text.Encoding.UTF8)
                 Dim tx42 As RichTextBox = New RichTextBox()
                 tx42.Text = realfile42
+                If tx42.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx42.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1066,6 +1108,7 @@ Partial Public Class MainForm
                 Dim realfile43 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream43.msf", System.Text.Encoding.UTF8)
                 Dim tx43 As RichTextBox = New RichTextBox()
                 tx43.Text = realfile43
+                If tx43.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx43.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1090,6 +1133,7 @@ Partial Public Class MainForm
                 Dim realfile44 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream44.msf", System.Text.Encoding.UTF8)
                 Dim tx44 As RichTextBox = New RichTextBox()
                 tx44.Text = realfile44
+                If tx44.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx44.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1115,6 +1159,7 @@ Partial Public Class MainForm
                 Dim realfile45 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream45.msf", System.Text.Encoding.UTF8)
                 Dim tx45 As RichTextBox = New RichTextBox()
                 tx45.Text = realfile45
+                If tx45.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx45.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1139,6 +1184,7 @@ Partial Public Class MainForm
                 Dim realfile46 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream46.msf", System.Text.Encoding.UTF8)
                 Dim tx46 As RichTextBox = New RichTextBox()
                 tx46.Text = realfile46
+                If tx46.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx46.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1163,6 +1209,7 @@ Partial Public Class MainForm
                 Dim realfile47 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream47.msf", System.Text.Encoding.UTF8)
                 Dim tx47 As RichTextBox = New RichTextBox()
                 tx47.Text = realfile47
+                If tx47.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx47.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1187,6 +1234,7 @@ Partial Public Class MainForm
                 Dim realfile48 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream48.msf", System.Text.Encoding.UTF8)
                 Dim tx48 As RichTextBox = New RichTextBox()
                 tx48.Text = realfile48
+                If tx48.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx48.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1212,6 +1260,7 @@ Partial Public Class MainForm
                 Dim realfile49 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream49.msf", System.Text.Encoding.UTF8)
                 Dim tx49 As RichTextBox = New RichTextBox()
                 tx49.Text = realfile49
+                If tx49.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx49.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1236,6 +1285,7 @@ Partial Public Class MainForm
                 Dim realfile50 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream50.msf", System.Text.Encoding.UTF8)
                 Dim tx50 As RichTextBox = New RichTextBox()
                 tx50.Text = realfile50
+                If tx50.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx50.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1260,6 +1310,7 @@ Partial Public Class MainForm
                 Dim realfile51 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream51.msf", System.Text.Encoding.UTF8)
                 Dim tx51 As RichTextBox = New RichTextBox()
                 tx51.Text = realfile51
+                If tx51.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx51.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1284,6 +1335,7 @@ Partial Public Class MainForm
                 Dim realfile52 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream52.msf", System.Text.Encoding.UTF8)
                 Dim tx52 As RichTextBox = New RichTextBox()
                 tx52.Text = realfile52
+                If tx52.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx52.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1309,6 +1361,7 @@ Partial Public Class MainForm
                 Dim realfile53 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream53.msf", System.Text.Encoding.UTF8)
                 Dim tx53 As RichTextBox = New RichTextBox()
                 tx53.Text = realfile53
+                If tx53.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx53.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1333,6 +1386,7 @@ Partial Public Class MainForm
                 Dim realfile54 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream54.msf", System.Text.Encoding.UTF8)
                 Dim tx54 As RichTextBox = New RichTextBox()
                 tx54.Text = realfile54
+                If tx54.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx54.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1357,6 +1411,7 @@ Partial Public Class MainForm
                 Dim realfile55 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream55.msf", System.Text.Encoding.UTF8)
                 Dim tx55 As RichTextBox = New RichTextBox()
                 tx55.Text = realfile55
+                If tx55.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx55.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1381,6 +1436,7 @@ Partial Public Class MainForm
                 Dim realfile56 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream56.msf", System.Text.Encoding.UTF8)
                 Dim tx56 As RichTextBox = New RichTextBox()
                 tx56.Text = realfile56
+                If tx56.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx56.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1406,6 +1462,7 @@ Partial Public Class MainForm
                 Dim realfile57 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream57.msf", System.Text.Encoding.UTF8)
                 Dim tx57 As RichTextBox = New RichTextBox()
                 tx57.Text = realfile57
+                If tx57.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx57.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1430,6 +1487,7 @@ Partial Public Class MainForm
                 Dim realfile58 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream58.msf", System.Text.Encoding.UTF8)
                 Dim tx58 As RichTextBox = New RichTextBox()
                 tx58.Text = realfile58
+                If tx58.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx58.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1454,6 +1512,7 @@ Partial Public Class MainForm
                 Dim realfile59 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream59.msf", System.Text.Encoding.UTF8)
                 Dim tx59 As RichTextBox = New RichTextBox()
                 tx59.Text = realfile59
+                If tx59.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx59.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1478,6 +1537,7 @@ Partial Public Class MainForm
                 Dim realfile60 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream60.msf", System.Text.Encoding.UTF8)
                 Dim tx60 As RichTextBox = New RichTextBox()
                 tx60.Text = realfile60
+                If tx60.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx60.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1503,6 +1563,7 @@ Partial Public Class MainForm
                 Dim realfile61 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream61.msf", System.Text.Encoding.UTF8)
                 Dim tx61 As RichTextBox = New RichTextBox()
                 tx61.Text = realfile61
+                If tx61.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx61.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1527,6 +1588,7 @@ Partial Public Class MainForm
                 Dim realfile62 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream62.msf", System.Text.Encoding.UTF8)
                 Dim tx62 As RichTextBox = New RichTextBox()
                 tx62.Text = realfile62
+                If tx62.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx62.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1551,6 +1613,7 @@ Partial Public Class MainForm
                 Dim realfile63 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream63.msf", System.Text.Encoding.UTF8)
                 Dim tx63 As RichTextBox = New RichTextBox()
                 tx63.Text = realfile63
+                If tx63.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx63.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1575,6 +1638,7 @@ Partial Public Class MainForm
                 Dim realfile64 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream64.msf", System.Text.Encoding.UTF8)
                 Dim tx64 As RichTextBox = New RichTextBox()
                 tx64.Text = realfile64
+                If tx64.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx64.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1600,6 +1664,7 @@ Partial Public Class MainForm
                 Dim realfile65 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream65.msf", System.Text.Encoding.UTF8)
                 Dim tx65 As RichTextBox = New RichTextBox()
                 tx65.Text = realfile65
+                If tx65.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx65.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1624,6 +1689,7 @@ Partial Public Class MainForm
                 Dim realfile66 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream66.msf", System.Text.Encoding.UTF8)
                 Dim tx66 As RichTextBox = New RichTextBox()
                 tx66.Text = realfile66
+                If tx66.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx66.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1648,6 +1714,7 @@ Partial Public Class MainForm
                 Dim realfile67 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream67.msf", System.Text.Encoding.UTF8)
                 Dim tx67 As RichTextBox = New RichTextBox()
                 tx67.Text = realfile67
+                If tx67.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx67.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1672,6 +1739,7 @@ Partial Public Class MainForm
                 Dim realfile68 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream68.msf", System.Text.Encoding.UTF8)
                 Dim tx68 As RichTextBox = New RichTextBox()
                 tx68.Text = realfile68
+                If tx68.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx68.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1697,6 +1765,7 @@ Partial Public Class MainForm
                 Dim realfile69 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream69.msf", System.Text.Encoding.UTF8)
                 Dim tx69 As RichTextBox = New RichTextBox()
                 tx69.Text = realfile69
+                If tx69.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx69.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1721,6 +1790,7 @@ Partial Public Class MainForm
                 Dim realfile70 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream70.msf", System.Text.Encoding.UTF8)
                 Dim tx70 As RichTextBox = New RichTextBox()
                 tx70.Text = realfile70
+                If tx70.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx70.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1745,6 +1815,7 @@ Partial Public Class MainForm
                 Dim realfile71 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream71.msf", System.Text.Encoding.UTF8)
                 Dim tx71 As RichTextBox = New RichTextBox()
                 tx71.Text = realfile71
+                If tx71.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx71.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1769,6 +1840,7 @@ Partial Public Class MainForm
                 Dim realfile72 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream72.msf", System.Text.Encoding.UTF8)
                 Dim tx72 As RichTextBox = New RichTextBox()
                 tx72.Text = realfile72
+                If tx72.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx72.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1794,6 +1866,7 @@ Partial Public Class MainForm
                 Dim realfile73 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream73.msf", System.Text.Encoding.UTF8)
                 Dim tx73 As RichTextBox = New RichTextBox()
                 tx73.Text = realfile73
+                If tx73.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx73.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1818,6 +1891,7 @@ Partial Public Class MainForm
                 Dim realfile74 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream74.msf", System.Text.Encoding.UTF8)
                 Dim tx74 As RichTextBox = New RichTextBox()
                 tx74.Text = realfile74
+                If tx74.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx74.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1842,6 +1916,7 @@ Partial Public Class MainForm
                 Dim realfile75 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream75.msf", System.Text.Encoding.UTF8)
                 Dim tx75 As RichTextBox = New RichTextBox()
                 tx75.Text = realfile75
+                If tx75.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx75.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1866,6 +1941,7 @@ Partial Public Class MainForm
                 Dim realfile76 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream76.msf", System.Text.Encoding.UTF8)
                 Dim tx76 As RichTextBox = New RichTextBox()
                 tx76.Text = realfile76
+                If tx76.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx76.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1891,6 +1967,7 @@ Partial Public Class MainForm
                 Dim realfile77 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream77.msf", System.Text.Encoding.UTF8)
                 Dim tx77 As RichTextBox = New RichTextBox()
                 tx77.Text = realfile77
+                If tx77.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx77.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1915,6 +1992,7 @@ Partial Public Class MainForm
                 Dim realfile78 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream78.msf", System.Text.Encoding.UTF8)
                 Dim tx78 As RichTextBox = New RichTextBox()
                 tx78.Text = realfile78
+                If tx78.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx78.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1939,6 +2017,7 @@ Partial Public Class MainForm
                 Dim realfile79 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream79.msf", System.Text.Encoding.UTF8)
                 Dim tx79 As RichTextBox = New RichTextBox()
                 tx79.Text = realfile79
+                If tx79.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx79.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1963,6 +2042,7 @@ Partial Public Class MainForm
                 Dim realfile80 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream80.msf", System.Text.Encoding.UTF8)
                 Dim tx80 As RichTextBox = New RichTextBox()
                 tx80.Text = realfile80
+                If tx80.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx80.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -1988,6 +2068,7 @@ Partial Public Class MainForm
                 Dim realfile81 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream81.msf", System.Text.Encoding.UTF8)
                 Dim tx81 As RichTextBox = New RichTextBox()
                 tx81.Text = realfile81
+                If tx81.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx81.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2012,6 +2093,7 @@ Partial Public Class MainForm
                 Dim realfile82 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream82.msf", System.Text.Encoding.UTF8)
                 Dim tx82 As RichTextBox = New RichTextBox()
                 tx82.Text = realfile82
+                If tx82.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx82.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2036,6 +2118,7 @@ Partial Public Class MainForm
                 Dim realfile83 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream83.msf", System.Text.Encoding.UTF8)
                 Dim tx83 As RichTextBox = New RichTextBox()
                 tx83.Text = realfile83
+                If tx83.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx83.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2060,6 +2143,7 @@ Partial Public Class MainForm
                 Dim realfile84 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream84.msf", System.Text.Encoding.UTF8)
                 Dim tx84 As RichTextBox = New RichTextBox()
                 tx84.Text = realfile84
+                If tx84.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx84.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2085,6 +2169,7 @@ Partial Public Class MainForm
                 Dim realfile85 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream85.msf", System.Text.Encoding.UTF8)
                 Dim tx85 As RichTextBox = New RichTextBox()
                 tx85.Text = realfile85
+                If tx85.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx85.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2109,6 +2194,7 @@ Partial Public Class MainForm
                 Dim realfile86 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream86.msf", System.Text.Encoding.UTF8)
                 Dim tx86 As RichTextBox = New RichTextBox()
                 tx86.Text = realfile86
+                If tx86.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx86.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2133,6 +2219,7 @@ Partial Public Class MainForm
                 Dim realfile87 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream87.msf", System.Text.Encoding.UTF8)
                 Dim tx87 As RichTextBox = New RichTextBox()
                 tx87.Text = realfile87
+                If tx87.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx87.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2157,6 +2244,7 @@ Partial Public Class MainForm
                 Dim realfile88 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream88.msf", System.Text.Encoding.UTF8)
                 Dim tx88 As RichTextBox = New RichTextBox()
                 tx88.Text = realfile88
+                If tx88.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx88.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2182,6 +2270,7 @@ Partial Public Class MainForm
                 Dim realfile89 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream89.msf", System.Text.Encoding.UTF8)
                 Dim tx89 As RichTextBox = New RichTextBox()
                 tx89.Text = realfile89
+                If tx89.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx89.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2206,6 +2295,7 @@ Partial Public Class MainForm
                 Dim realfile90 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream90.msf", System.Text.Encoding.UTF8)
                 Dim tx90 As RichTextBox = New RichTextBox()
                 tx90.Text = realfile90
+                If tx90.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx90.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2230,6 +2320,7 @@ Partial Public Class MainForm
                 Dim realfile91 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream91.msf", System.Text.Encoding.UTF8)
                 Dim tx91 As RichTextBox = New RichTextBox()
                 tx91.Text = realfile91
+                If tx91.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx91.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2254,6 +2345,7 @@ Partial Public Class MainForm
                 Dim realfile92 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream92.msf", System.Text.Encoding.UTF8)
                 Dim tx92 As RichTextBox = New RichTextBox()
                 tx92.Text = realfile92
+                If tx92.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx92.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2279,6 +2371,7 @@ Partial Public Class MainForm
                 Dim realfile93 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream93.msf", System.Text.Encoding.UTF8)
                 Dim tx93 As RichTextBox = New RichTextBox()
                 tx93.Text = realfile93
+                If tx93.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx93.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2303,6 +2396,7 @@ Partial Public Class MainForm
                 Dim realfile94 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream94.msf", System.Text.Encoding.UTF8)
                 Dim tx94 As RichTextBox = New RichTextBox()
                 tx94.Text = realfile94
+                If tx94.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx94.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2327,6 +2421,7 @@ Partial Public Class MainForm
                 Dim realfile95 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream95.msf", System.Text.Encoding.UTF8)
                 Dim tx95 As RichTextBox = New RichTextBox()
                 tx95.Text = realfile95
+                If tx95.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx95.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2351,6 +2446,7 @@ Partial Public Class MainForm
                 Dim realfile96 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream96.msf", System.Text.Encoding.UTF8)
                 Dim tx96 As RichTextBox = New RichTextBox()
                 tx96.Text = realfile96
+                If tx96.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx96.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2376,6 +2472,7 @@ Partial Public Class MainForm
                 Dim realfile97 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream97.msf", System.Text.Encoding.UTF8)
                 Dim tx97 As RichTextBox = New RichTextBox()
                 tx97.Text = realfile97
+                If tx97.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx97.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2400,6 +2497,7 @@ Partial Public Class MainForm
                 Dim realfile98 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream98.msf", System.Text.Encoding.UTF8)
                 Dim tx98 As RichTextBox = New RichTextBox()
                 tx98.Text = realfile98
+                If tx98.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx98.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2424,6 +2522,7 @@ Partial Public Class MainForm
                 Dim realfile99 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream99.msf", System.Text.Encoding.UTF8)
                 Dim tx99 As RichTextBox = New RichTextBox()
                 tx99.Text = realfile99
+                If tx99.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx99.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2448,6 +2547,7 @@ Partial Public Class MainForm
                 Dim realfile100 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream100.msf", System.Text.Encoding.UTF8)
                 Dim tx100 As RichTextBox = New RichTextBox()
                 tx100.Text = realfile100
+                If tx100.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx100.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2473,6 +2573,7 @@ Partial Public Class MainForm
                 Dim realfile101 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream101.msf", System.Text.Encoding.UTF8)
                 Dim tx101 As RichTextBox = New RichTextBox()
                 tx101.Text = realfile101
+                If tx101.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx101.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2497,6 +2598,7 @@ Partial Public Class MainForm
                 Dim realfile102 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream102.msf", System.Text.Encoding.UTF8)
                 Dim tx102 As RichTextBox = New RichTextBox()
                 tx102.Text = realfile102
+                If tx102.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx102.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2521,6 +2623,7 @@ Partial Public Class MainForm
                 Dim realfile103 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream103.msf", System.Text.Encoding.UTF8)
                 Dim tx103 As RichTextBox = New RichTextBox()
                 tx103.Text = realfile103
+                If tx103.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx103.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2545,6 +2648,7 @@ Partial Public Class MainForm
                 Dim realfile104 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream104.msf", System.Text.Encoding.UTF8)
                 Dim tx104 As RichTextBox = New RichTextBox()
                 tx104.Text = realfile104
+                If tx104.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx104.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2570,6 +2674,7 @@ Partial Public Class MainForm
                 Dim realfile105 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream105.msf", System.Text.Encoding.UTF8)
                 Dim tx105 As RichTextBox = New RichTextBox()
                 tx105.Text = realfile105
+                If tx105.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx105.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2594,6 +2699,7 @@ Partial Public Class MainForm
                 Dim realfile106 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream106.msf", System.Text.Encoding.UTF8)
                 Dim tx106 As RichTextBox = New RichTextBox()
                 tx106.Text = realfile106
+                If tx106.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx106.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2618,6 +2724,7 @@ Partial Public Class MainForm
                 Dim realfile107 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream107.msf", System.Text.Encoding.UTF8)
                 Dim tx107 As RichTextBox = New RichTextBox()
                 tx107.Text = realfile107
+                If tx107.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx107.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2642,6 +2749,7 @@ Partial Public Class MainForm
                 Dim realfile108 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream108.msf", System.Text.Encoding.UTF8)
                 Dim tx108 As RichTextBox = New RichTextBox()
                 tx108.Text = realfile108
+                If tx108.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx108.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2667,6 +2775,7 @@ Partial Public Class MainForm
                 Dim realfile109 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream109.msf", System.Text.Encoding.UTF8)
                 Dim tx109 As RichTextBox = New RichTextBox()
                 tx109.Text = realfile109
+                If tx109.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx109.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2691,6 +2800,7 @@ Partial Public Class MainForm
                 Dim realfile110 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream110.msf", System.Text.Encoding.UTF8)
                 Dim tx110 As RichTextBox = New RichTextBox()
                 tx110.Text = realfile110
+                If tx110.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx110.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2715,6 +2825,7 @@ Partial Public Class MainForm
                 Dim realfile111 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream111.msf", System.Text.Encoding.UTF8)
                 Dim tx111 As RichTextBox = New RichTextBox()
                 tx111.Text = realfile111
+                If tx111.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx111.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2739,6 +2850,7 @@ Partial Public Class MainForm
                 Dim realfile112 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream112.msf", System.Text.Encoding.UTF8)
                 Dim tx112 As RichTextBox = New RichTextBox()
                 tx112.Text = realfile112
+                If tx112.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx112.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2764,6 +2876,7 @@ Partial Public Class MainForm
                 Dim realfile113 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream113.msf", System.Text.Encoding.UTF8)
                 Dim tx113 As RichTextBox = New RichTextBox()
                 tx113.Text = realfile113
+                If tx113.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx113.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2788,6 +2901,7 @@ Partial Public Class MainForm
                 Dim realfile114 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream114.msf", System.Text.Encoding.UTF8)
                 Dim tx114 As RichTextBox = New RichTextBox()
                 tx114.Text = realfile114
+                If tx114.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx114.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2812,6 +2926,7 @@ Partial Public Class MainForm
                 Dim realfile115 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream115.msf", System.Text.Encoding.UTF8)
                 Dim tx115 As RichTextBox = New RichTextBox()
                 tx115.Text = realfile115
+                If tx115.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx115.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2836,6 +2951,7 @@ Partial Public Class MainForm
                 Dim realfile116 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream116.msf", System.Text.Encoding.UTF8)
                 Dim tx116 As RichTextBox = New RichTextBox()
                 tx116.Text = realfile116
+                If tx116.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx116.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2861,6 +2977,7 @@ Partial Public Class MainForm
                 Dim realfile117 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream117.msf", System.Text.Encoding.UTF8)
                 Dim tx117 As RichTextBox = New RichTextBox()
                 tx117.Text = realfile117
+                If tx117.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx117.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2885,6 +3002,7 @@ Partial Public Class MainForm
                 Dim realfile118 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream118.msf", System.Text.Encoding.UTF8)
                 Dim tx118 As RichTextBox = New RichTextBox()
                 tx118.Text = realfile118
+                If tx118.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx118.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2909,6 +3027,7 @@ Partial Public Class MainForm
                 Dim realfile119 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream119.msf", System.Text.Encoding.UTF8)
                 Dim tx119 As RichTextBox = New RichTextBox()
                 tx119.Text = realfile119
+                If tx119.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx119.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2933,6 +3052,7 @@ Partial Public Class MainForm
                 Dim realfile120 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream120.msf", System.Text.Encoding.UTF8)
                 Dim tx120 As RichTextBox = New RichTextBox()
                 tx120.Text = realfile120
+                If tx120.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx120.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2958,6 +3078,7 @@ Partial Public Class MainForm
                 Dim realfile121 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream121.msf", System.Text.Encoding.UTF8)
                 Dim tx121 As RichTextBox = New RichTextBox()
                 tx121.Text = realfile121
+                If tx121.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx121.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -2982,6 +3103,7 @@ Partial Public Class MainForm
                 Dim realfile122 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream122.msf", System.Text.Encoding.UTF8)
                 Dim tx122 As RichTextBox = New RichTextBox()
                 tx122.Text = realfile122
+                If tx122.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx122.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -3006,6 +3128,7 @@ Partial Public Class MainForm
                 Dim realfile123 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream123.msf", System.Text.Encoding.UTF8)
                 Dim tx123 As RichTextBox = New RichTextBox()
                 tx123.Text = realfile123
+                If tx123.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx123.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -3030,6 +3153,7 @@ Partial Public Class MainForm
                 Dim realfile124 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream124.msf", System.Text.Encoding.UTF8)
                 Dim tx124 As RichTextBox = New RichTextBox()
                 tx124.Text = realfile124
+                If tx124.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx124.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -3055,6 +3179,7 @@ Partial Public Class MainForm
                 Dim realfile125 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream125.msf", System.Text.Encoding.UTF8)
                 Dim tx125 As RichTextBox = New RichTextBox()
                 tx125.Text = realfile125
+                If tx125.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx125.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -3079,6 +3204,7 @@ Partial Public Class MainForm
                 Dim realfile126 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream126.msf", System.Text.Encoding.UTF8)
                 Dim tx126 As RichTextBox = New RichTextBox()
                 tx126.Text = realfile126
+                If tx126.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx126.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -3103,6 +3229,7 @@ Partial Public Class MainForm
                 Dim realfile127 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream127.msf", System.Text.Encoding.UTF8)
                 Dim tx127 As RichTextBox = New RichTextBox()
                 tx127.Text = realfile127
+                If tx127.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx127.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -3127,6 +3254,7 @@ Partial Public Class MainForm
                 Dim realfile128 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream128.msf", System.Text.Encoding.UTF8)
                 Dim tx128 As RichTextBox = New RichTextBox()
                 tx128.Text = realfile128
+                If tx128.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx128.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -3152,6 +3280,7 @@ Partial Public Class MainForm
                 Dim realfile129 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream129.msf", System.Text.Encoding.UTF8)
                 Dim tx129 As RichTextBox = New RichTextBox()
                 tx129.Text = realfile129
+                If tx129.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx129.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -3176,6 +3305,7 @@ Partial Public Class MainForm
                 Dim realfile130 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream130.msf", System.Text.Encoding.UTF8)
                 Dim tx130 As RichTextBox = New RichTextBox()
                 tx130.Text = realfile130
+                If tx130.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx130.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -3200,6 +3330,7 @@ Partial Public Class MainForm
                 Dim realfile131 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream131.msf", System.Text.Encoding.UTF8)
                 Dim tx131 As RichTextBox = New RichTextBox()
                 tx131.Text = realfile131
+                If tx131.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx131.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -3224,6 +3355,7 @@ Partial Public Class MainForm
                 Dim realfile132 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream132.msf", System.Text.Encoding.UTF8)
                 Dim tx132 As RichTextBox = New RichTextBox()
                 tx132.Text = realfile132
+                If tx132.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx132.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -3249,6 +3381,7 @@ Partial Public Class MainForm
                 Dim realfile133 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream133.msf", System.Text.Encoding.UTF8)
                 Dim tx133 As RichTextBox = New RichTextBox()
                 tx133.Text = realfile133
+                If tx133.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx133.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -3273,6 +3406,7 @@ Partial Public Class MainForm
                 Dim realfile134 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream134.msf", System.Text.Encoding.UTF8)
                 Dim tx134 As RichTextBox = New RichTextBox()
                 tx134.Text = realfile134
+                If tx134.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx134.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -3297,6 +3431,7 @@ Partial Public Class MainForm
                 Dim realfile135 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream135.msf", System.Text.Encoding.UTF8)
                 Dim tx135 As RichTextBox = New RichTextBox()
                 tx135.Text = realfile135
+                If tx135.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx135.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -3321,6 +3456,7 @@ Partial Public Class MainForm
                 Dim realfile136 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream136.msf", System.Text.Encoding.UTF8)
                 Dim tx136 As RichTextBox = New RichTextBox()
                 tx136.Text = realfile136
+                If tx136.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx136.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -3346,6 +3482,7 @@ Partial Public Class MainForm
                 Dim realfile137 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream137.msf", System.Text.Encoding.UTF8)
                 Dim tx137 As RichTextBox = New RichTextBox()
                 tx137.Text = realfile137
+                If tx137.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx137.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else
@@ -3370,6 +3507,7 @@ Partial Public Class MainForm
                 Dim realfile138 As String = My.Computer.FileSystem.ReadAllText("Radio Stations\RadioStream138.msf", System.Text.Encoding.UTF8)
                 Dim tx138 As RichTextBox = New RichTextBox()
                 tx138.Text = realfile138
+                If tx138.Lines.Length < 9 Then MsgBox("Invalid stream file") : Exit Sub
                 If tx138.Lines(0).ToString = "" Then
                     Label2.Text = "QuameRix Compatible Stream File"
                 Else

@@ -39,6 +39,22 @@ Public Class PlayTests
         Ui.Run(Sub() f.Button10.PerformClick())
         Assert.Equal(before, Ui.Get(Function() Labels(f)))
         Assert.Equal(address, Program.Address())
+        ' A station file that ends before the address line is refused by every preset.
+        Dim shortFile = Path.Combine(Folder, "Radio Stations", "RadioStream100.msf")
+        IO.File.WriteAllText(shortFile, "Radio Z" & vbLf & "99.20 MHz")
+        Try
+            For k = 1 To 9
+                lines(k + 1) = "FavoriteStation" & k & " == 100"
+            Next
+            WriteConfig(lines)
+            For Each preset In {f.Button10, f.Button11, f.Button12, f.Button15, f.Button16, f.Button17, f.Button5, f.Button19, f.Button18}
+                Assert.Equal({"MessageBoxForm"}, Ui.Run(Sub() preset.PerformClick()))
+                Assert.Equal(before, Ui.Get(Function() Labels(f)))
+            Next
+            Assert.Equal(address, Program.Address())
+        Finally
+            IO.File.Delete(shortFile)
+        End Try
     End Sub
 
     <Fact>
