@@ -5,12 +5,7 @@ Module AssociateExtensionForm
 
             MainForm.RichTextBox2.Text = (My.Computer.FileSystem.ReadAllText(My.Application.CommandLineArgs.Item(0)))
 
-            If MainForm.RichTextBox2.Lines.Length < 9 Then
-                MsgBox("Invalid stream file")
-                Exit Sub
-            End If
-
-            If MainForm.RichTextBox2.Lines(8).ToString = "" Then
+            If MainForm.RichTextBox2.Lines.Length < 9 OrElse MainForm.RichTextBox2.Lines(8).ToString = "" Then
                 MsgBox("Invalid stream file")
                 Exit Sub
             End If

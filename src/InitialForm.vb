@@ -113,11 +113,7 @@ Partial Public Class InitialForm
                 ' The stream file must have at least nine lines, the ninth not empty. Otherwise the
                 ' message is shown and nothing else runs, before any label on MainForm changes.
                 ' Index 8 holds the address passed to Navigate below, and index 7 is never read.
-                If RadioStream.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream.Lines(8).ToString = "" Then
+                If RadioStream.Lines.Length < 9 OrElse RadioStream.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -152,11 +148,7 @@ Partial Public Class InitialForm
 
                 ' This has the same nine-line minimum as station 1: if RadioStream2.msf is
                 ' shorter, it is refused here.
-                If RadioStream1.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream1.Lines(8).ToString = "" Then
+                If RadioStream1.Lines.Length < 9 OrElse RadioStream1.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -179,11 +171,7 @@ Partial Public Class InitialForm
                 Dim RadioStream2 As New RichTextBox
                 RadioStream2.Text = File.ReadAllText("Radio Stations\RadioStream3.msf")
 
-                If RadioStream2.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream2.Lines(8).ToString = "" Then
+                If RadioStream2.Lines.Length < 9 OrElse RadioStream2.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -207,11 +195,7 @@ Partial Public Class InitialForm
                 Dim RadioStream3 As New RichTextBox
                 RadioStream3.Text = File.ReadAllText("Radio Stations\RadioStream4.msf")
 
-                If RadioStream3.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream3.Lines(8).ToString = "" Then
+                If RadioStream3.Lines.Length < 9 OrElse RadioStream3.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -236,11 +220,7 @@ Partial Public Class InitialForm
                 Dim RadioStream4 As New RichTextBox
                 RadioStream4.Text = File.ReadAllText("Radio Stations\RadioStream5.msf")
 
-                If RadioStream4.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream4.Lines(8).ToString = "" Then
+                If RadioStream4.Lines.Length < 9 OrElse RadioStream4.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -264,11 +244,7 @@ Partial Public Class InitialForm
                 Dim RadioStream5 As New RichTextBox
                 RadioStream5.Text = File.ReadAllText("Radio Stations\RadioStream6.msf")
 
-                If RadioStream5.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream5.Lines(8).ToString = "" Then
+                If RadioStream5.Lines.Length < 9 OrElse RadioStream5.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -292,11 +268,7 @@ Partial Public Class InitialForm
                 Dim RadioStream6 As New RichTextBox
                 RadioStream6.Text = File.ReadAllText("Radio Stations\RadioStream7.msf")
 
-                If RadioStream6.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream6.Lines(8).ToString = "" Then
+                If RadioStream6.Lines.Length < 9 OrElse RadioStream6.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -320,11 +292,7 @@ Partial Public Class InitialForm
                 Dim RadioStream7 As New RichTextBox
                 RadioStream7.Text = File.ReadAllText("Radio Stations\RadioStream8.msf")
 
-                If RadioStream7.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream7.Lines(8).ToString = "" Then
+                If RadioStream7.Lines.Length < 9 OrElse RadioStream7.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -349,11 +317,7 @@ Partial Public Class InitialForm
                 Dim RadioStream8 As New RichTextBox
                 RadioStream8.Text = File.ReadAllText("Radio Stations\RadioStream9.msf")
 
-                If RadioStream8.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream8.Lines(8).ToString = "" Then
+                If RadioStream8.Lines.Length < 9 OrElse RadioStream8.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -376,11 +340,7 @@ Partial Public Class InitialForm
                 Dim RadioStream9 As New RichTextBox
                 RadioStream9.Text = File.ReadAllText("Radio Stations\RadioStream10.msf")
 
-                If RadioStream9.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream9.Lines(8).ToString = "" Then
+                If RadioStream9.Lines.Length < 9 OrElse RadioStream9.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -406,11 +366,7 @@ Partial Public Class InitialForm
                 Dim RadioStream10 As New RichTextBox
                 RadioStream10.Text = File.ReadAllText("Radio Stations\RadioStream11.msf")
 
-                If RadioStream10.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream10.Lines(8).ToString = "" Then
+                If RadioStream10.Lines.Length < 9 OrElse RadioStream10.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -434,11 +390,7 @@ Partial Public Class InitialForm
                 Dim RadioStream11 As New RichTextBox
                 RadioStream11.Text = File.ReadAllText("Radio Stations\RadioStream12.msf")
 
-                If RadioStream11.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream11.Lines(8).ToString = "" Then
+                If RadioStream11.Lines.Length < 9 OrElse RadioStream11.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -462,11 +414,7 @@ Partial Public Class InitialForm
                 Dim RadioStream12 As New RichTextBox
                 RadioStream12.Text = File.ReadAllText("Radio Stations\RadioStream13.msf")
 
-                If RadioStream12.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream12.Lines(8).ToString = "" Then
+                If RadioStream12.Lines.Length < 9 OrElse RadioStream12.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -490,11 +438,7 @@ Partial Public Class InitialForm
                 Dim RadioStream13 As New RichTextBox
                 RadioStream13.Text = File.ReadAllText("Radio Stations\RadioStream14.msf")
 
-                If RadioStream13.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream13.Lines(8).ToString = "" Then
+                If RadioStream13.Lines.Length < 9 OrElse RadioStream13.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -518,11 +462,7 @@ Partial Public Class InitialForm
                 Dim RadioStream14 As New RichTextBox
                 RadioStream14.Text = File.ReadAllText("Radio Stations\RadioStream15.msf")
 
-                If RadioStream14.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream14.Lines(8).ToString = "" Then
+                If RadioStream14.Lines.Length < 9 OrElse RadioStream14.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -546,11 +486,7 @@ Partial Public Class InitialForm
                 Dim RadioStream15 As New RichTextBox
                 RadioStream15.Text = File.ReadAllText("Radio Stations\RadioStream16.msf")
 
-                If RadioStream15.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream15.Lines(8).ToString = "" Then
+                If RadioStream15.Lines.Length < 9 OrElse RadioStream15.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -574,11 +510,7 @@ Partial Public Class InitialForm
                 Dim RadioStream16 As New RichTextBox
                 RadioStream16.Text = File.ReadAllText("Radio Stations\RadioStream17.msf")
 
-                If RadioStream16.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream16.Lines(8).ToString = "" Then
+                If RadioStream16.Lines.Length < 9 OrElse RadioStream16.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -602,11 +534,7 @@ Partial Public Class InitialForm
                 Dim RadioStream17 As New RichTextBox
                 RadioStream17.Text = File.ReadAllText("Radio Stations\RadioStream18.msf")
 
-                If RadioStream17.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream17.Lines(8).ToString = "" Then
+                If RadioStream17.Lines.Length < 9 OrElse RadioStream17.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -630,11 +558,7 @@ Partial Public Class InitialForm
                 Dim RadioStream18 As New RichTextBox
                 RadioStream18.Text = File.ReadAllText("Radio Stations\RadioStream19.msf")
 
-                If RadioStream18.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream18.Lines(8).ToString = "" Then
+                If RadioStream18.Lines.Length < 9 OrElse RadioStream18.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -658,11 +582,7 @@ Partial Public Class InitialForm
                 Dim RadioStream19 As New RichTextBox
                 RadioStream19.Text = File.ReadAllText("Radio Stations\RadioStream20.msf")
 
-                If RadioStream19.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream19.Lines(8).ToString = "" Then
+                If RadioStream19.Lines.Length < 9 OrElse RadioStream19.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -686,11 +606,7 @@ Partial Public Class InitialForm
                 Dim RadioStream20 As New RichTextBox
                 RadioStream20.Text = File.ReadAllText("Radio Stations\RadioStream21.msf")
 
-                If RadioStream20.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream20.Lines(8).ToString = "" Then
+                If RadioStream20.Lines.Length < 9 OrElse RadioStream20.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -714,11 +630,7 @@ Partial Public Class InitialForm
                 Dim RadioStream21 As New RichTextBox
                 RadioStream21.Text = File.ReadAllText("Radio Stations\RadioStream22.msf")
 
-                If RadioStream21.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream21.Lines(8).ToString = "" Then
+                If RadioStream21.Lines.Length < 9 OrElse RadioStream21.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -742,11 +654,7 @@ Partial Public Class InitialForm
                 Dim RadioStream22 As New RichTextBox
                 RadioStream22.Text = File.ReadAllText("Radio Stations\RadioStream23.msf")
 
-                If RadioStream22.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream22.Lines(8).ToString = "" Then
+                If RadioStream22.Lines.Length < 9 OrElse RadioStream22.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -770,11 +678,7 @@ Partial Public Class InitialForm
                 Dim RadioStream23 As New RichTextBox
                 RadioStream23.Text = File.ReadAllText("Radio Stations\RadioStream24.msf")
 
-                If RadioStream23.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream23.Lines(8).ToString = "" Then
+                If RadioStream23.Lines.Length < 9 OrElse RadioStream23.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -798,11 +702,7 @@ Partial Public Class InitialForm
                 Dim RadioStream24 As New RichTextBox
                 RadioStream24.Text = File.ReadAllText("Radio Stations\RadioStream25.msf")
 
-                If RadioStream24.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream24.Lines(8).ToString = "" Then
+                If RadioStream24.Lines.Length < 9 OrElse RadioStream24.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -826,11 +726,7 @@ Partial Public Class InitialForm
                 Dim RadioStream25 As New RichTextBox
                 RadioStream25.Text = File.ReadAllText("Radio Stations\RadioStream26.msf")
 
-                If RadioStream25.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream25.Lines(8).ToString = "" Then
+                If RadioStream25.Lines.Length < 9 OrElse RadioStream25.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -854,11 +750,7 @@ Partial Public Class InitialForm
                 Dim RadioStream26 As New RichTextBox
                 RadioStream26.Text = File.ReadAllText("Radio Stations\RadioStream27.msf")
 
-                If RadioStream26.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream26.Lines(8).ToString = "" Then
+                If RadioStream26.Lines.Length < 9 OrElse RadioStream26.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -882,11 +774,7 @@ Partial Public Class InitialForm
                 Dim RadioStream27 As New RichTextBox
                 RadioStream27.Text = File.ReadAllText("Radio Stations\RadioStream28.msf")
 
-                If RadioStream27.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream27.Lines(8).ToString = "" Then
+                If RadioStream27.Lines.Length < 9 OrElse RadioStream27.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -910,11 +798,7 @@ Partial Public Class InitialForm
                 Dim RadioStream28 As New RichTextBox
                 RadioStream28.Text = File.ReadAllText("Radio Stations\RadioStream29.msf")
 
-                If RadioStream28.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream28.Lines(8).ToString = "" Then
+                If RadioStream28.Lines.Length < 9 OrElse RadioStream28.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -938,11 +822,7 @@ Partial Public Class InitialForm
                 Dim RadioStream29 As New RichTextBox
                 RadioStream29.Text = File.ReadAllText("Radio Stations\RadioStream30.msf")
 
-                If RadioStream29.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream29.Lines(8).ToString = "" Then
+                If RadioStream29.Lines.Length < 9 OrElse RadioStream29.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -966,11 +846,7 @@ Partial Public Class InitialForm
                 Dim RadioStream30 As New RichTextBox
                 RadioStream30.Text = File.ReadAllText("Radio Stations\RadioStream31.msf")
 
-                If RadioStream30.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream30.Lines(8).ToString = "" Then
+                If RadioStream30.Lines.Length < 9 OrElse RadioStream30.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -994,11 +870,7 @@ Partial Public Class InitialForm
                 Dim RadioStream31 As New RichTextBox
                 RadioStream31.Text = File.ReadAllText("Radio Stations\RadioStream32.msf")
 
-                If RadioStream31.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream31.Lines(8).ToString = "" Then
+                If RadioStream31.Lines.Length < 9 OrElse RadioStream31.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -1022,11 +894,7 @@ Partial Public Class InitialForm
                 Dim RadioStream32 As New RichTextBox
                 RadioStream32.Text = File.ReadAllText("Radio Stations\RadioStream33.msf")
 
-                If RadioStream32.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream32.Lines(8).ToString = "" Then
+                If RadioStream32.Lines.Length < 9 OrElse RadioStream32.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -1050,11 +918,7 @@ Partial Public Class InitialForm
                 Dim RadioStream33 As New RichTextBox
                 RadioStream33.Text = File.ReadAllText("Radio Stations\RadioStream34.msf")
 
-                If RadioStream33.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream33.Lines(8).ToString = "" Then
+                If RadioStream33.Lines.Length < 9 OrElse RadioStream33.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -1078,11 +942,7 @@ Partial Public Class InitialForm
                 Dim RadioStream34 As New RichTextBox
                 RadioStream34.Text = File.ReadAllText("Radio Stations\RadioStream35.msf")
 
-                If RadioStream34.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream34.Lines(8).ToString = "" Then
+                If RadioStream34.Lines.Length < 9 OrElse RadioStream34.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -1106,11 +966,7 @@ Partial Public Class InitialForm
                 Dim RadioStream35 As New RichTextBox
                 RadioStream35.Text = File.ReadAllText("Radio Stations\RadioStream36.msf")
 
-                If RadioStream35.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream35.Lines(8).ToString = "" Then
+                If RadioStream35.Lines.Length < 9 OrElse RadioStream35.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -1134,11 +990,7 @@ Partial Public Class InitialForm
                 Dim RadioStream36 As New RichTextBox
                 RadioStream36.Text = File.ReadAllText("Radio Stations\RadioStream37.msf")
 
-                If RadioStream36.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream36.Lines(8).ToString = "" Then
+                If RadioStream36.Lines.Length < 9 OrElse RadioStream36.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -1162,11 +1014,7 @@ Partial Public Class InitialForm
                 Dim RadioStream37 As New RichTextBox
                 RadioStream37.Text = File.ReadAllText("Radio Stations\RadioStream38.msf")
 
-                If RadioStream37.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream37.Lines(8).ToString = "" Then
+                If RadioStream37.Lines.Length < 9 OrElse RadioStream37.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -1190,11 +1038,7 @@ Partial Public Class InitialForm
                 Dim RadioStream38 As New RichTextBox
                 RadioStream38.Text = File.ReadAllText("Radio Stations\RadioStream39.msf")
 
-                If RadioStream38.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream38.Lines(8).ToString = "" Then
+                If RadioStream38.Lines.Length < 9 OrElse RadioStream38.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -1218,11 +1062,7 @@ Partial Public Class InitialForm
                 Dim RadioStream39 As New RichTextBox
                 RadioStream39.Text = File.ReadAllText("Radio Stations\RadioStream40.msf")
 
-                If RadioStream39.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream39.Lines(8).ToString = "" Then
+                If RadioStream39.Lines.Length < 9 OrElse RadioStream39.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -1246,11 +1086,7 @@ Partial Public Class InitialForm
                 Dim RadioStream40 As New RichTextBox
                 RadioStream40.Text = File.ReadAllText("Radio Stations\RadioStream41.msf")
 
-                If RadioStream40.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream40.Lines(8).ToString = "" Then
+                If RadioStream40.Lines.Length < 9 OrElse RadioStream40.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -1274,11 +1110,7 @@ Partial Public Class InitialForm
                 Dim RadioStream41 As New RichTextBox
                 RadioStream41.Text = File.ReadAllText("Radio Stations\RadioStream42.msf")
 
-                If RadioStream41.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream41.Lines(8).ToString = "" Then
+                If RadioStream41.Lines.Length < 9 OrElse RadioStream41.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -1302,11 +1134,7 @@ Partial Public Class InitialForm
                 Dim RadioStream42 As New RichTextBox
                 RadioStream42.Text = File.ReadAllText("Radio Stations\RadioStream43.msf")
 
-                If RadioStream42.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream42.Lines(8).ToString = "" Then
+                If RadioStream42.Lines.Length < 9 OrElse RadioStream42.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -1330,11 +1158,7 @@ Partial Public Class InitialForm
                 Dim RadioStream43 As New RichTextBox
                 RadioStream43.Text = File.ReadAllText("Radio Stations\RadioStream44.msf")
 
-                If RadioStream43.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream43.Lines(8).ToString = "" Then
+                If RadioStream43.Lines.Length < 9 OrElse RadioStream43.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -1358,11 +1182,7 @@ Partial Public Class InitialForm
                 Dim RadioStream44 As New RichTextBox
                 RadioStream44.Text = File.ReadAllText("Radio Stations\RadioStream45.msf")
 
-                If RadioStream44.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream44.Lines(8).ToString = "" Then
+                If RadioStream44.Lines.Length < 9 OrElse RadioStream44.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -1386,11 +1206,7 @@ Partial Public Class InitialForm
                 Dim RadioStream45 As New RichTextBox
                 RadioStream45.Text = File.ReadAllText("Radio Stations\RadioStream46.msf")
 
-                If RadioStream45.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream45.Lines(8).ToString = "" Then
+                If RadioStream45.Lines.Length < 9 OrElse RadioStream45.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -1414,11 +1230,7 @@ Partial Public Class InitialForm
                 Dim RadioStream46 As New RichTextBox
                 RadioStream46.Text = File.ReadAllText("Radio Stations\RadioStream47.msf")
 
-                If RadioStream46.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream46.Lines(8).ToString = "" Then
+                If RadioStream46.Lines.Length < 9 OrElse RadioStream46.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -1442,11 +1254,7 @@ Partial Public Class InitialForm
                 Dim RadioStream47 As New RichTextBox
                 RadioStream47.Text = File.ReadAllText("Radio Stations\RadioStream48.msf")
 
-                If RadioStream47.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream47.Lines(8).ToString = "" Then
+                If RadioStream47.Lines.Length < 9 OrElse RadioStream47.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -1470,11 +1278,7 @@ Partial Public Class InitialForm
                 Dim RadioStream48 As New RichTextBox
                 RadioStream48.Text = File.ReadAllText("Radio Stations\RadioStream49.msf")
 
-                If RadioStream48.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream48.Lines(8).ToString = "" Then
+                If RadioStream48.Lines.Length < 9 OrElse RadioStream48.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -1498,11 +1302,7 @@ Partial Public Class InitialForm
                 Dim RadioStream49 As New RichTextBox
                 RadioStream49.Text = File.ReadAllText("Radio Stations\RadioStream50.msf")
 
-                If RadioStream49.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream49.Lines(8).ToString = "" Then
+                If RadioStream49.Lines.Length < 9 OrElse RadioStream49.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -1526,11 +1326,7 @@ Partial Public Class InitialForm
                 Dim RadioStream50 As New RichTextBox
                 RadioStream50.Text = File.ReadAllText("Radio Stations\RadioStream51.msf")
 
-                If RadioStream50.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream50.Lines(8).ToString = "" Then
+                If RadioStream50.Lines.Length < 9 OrElse RadioStream50.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -1554,11 +1350,7 @@ Partial Public Class InitialForm
                 Dim RadioStream51 As New RichTextBox
                 RadioStream51.Text = File.ReadAllText("Radio Stations\RadioStream52.msf")
 
-                If RadioStream51.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream51.Lines(8).ToString = "" Then
+                If RadioStream51.Lines.Length < 9 OrElse RadioStream51.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -1582,11 +1374,7 @@ Partial Public Class InitialForm
                 Dim RadioStream52 As New RichTextBox
                 RadioStream52.Text = File.ReadAllText("Radio Stations\RadioStream53.msf")
 
-                If RadioStream52.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream52.Lines(8).ToString = "" Then
+                If RadioStream52.Lines.Length < 9 OrElse RadioStream52.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -1610,11 +1398,7 @@ Partial Public Class InitialForm
                 Dim RadioStream53 As New RichTextBox
                 RadioStream53.Text = File.ReadAllText("Radio Stations\RadioStream54.msf")
 
-                If RadioStream53.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream53.Lines(8).ToString = "" Then
+                If RadioStream53.Lines.Length < 9 OrElse RadioStream53.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -1638,11 +1422,7 @@ Partial Public Class InitialForm
                 Dim RadioStream54 As New RichTextBox
                 RadioStream54.Text = File.ReadAllText("Radio Stations\RadioStream55.msf")
 
-                If RadioStream54.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream54.Lines(8).ToString = "" Then
+                If RadioStream54.Lines.Length < 9 OrElse RadioStream54.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -1666,11 +1446,7 @@ Partial Public Class InitialForm
                 Dim RadioStream55 As New RichTextBox
                 RadioStream55.Text = File.ReadAllText("Radio Stations\RadioStream56.msf")
 
-                If RadioStream55.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream55.Lines(8).ToString = "" Then
+                If RadioStream55.Lines.Length < 9 OrElse RadioStream55.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -1694,11 +1470,7 @@ Partial Public Class InitialForm
                 Dim RadioStream56 As New RichTextBox
                 RadioStream56.Text = File.ReadAllText("Radio Stations\RadioStream57.msf")
 
-                If RadioStream56.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream56.Lines(8).ToString = "" Then
+                If RadioStream56.Lines.Length < 9 OrElse RadioStream56.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -1722,11 +1494,7 @@ Partial Public Class InitialForm
                 Dim RadioStream57 As New RichTextBox
                 RadioStream57.Text = File.ReadAllText("Radio Stations\RadioStream58.msf")
 
-                If RadioStream57.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream57.Lines(8).ToString = "" Then
+                If RadioStream57.Lines.Length < 9 OrElse RadioStream57.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -1750,11 +1518,7 @@ Partial Public Class InitialForm
                 Dim RadioStream58 As New RichTextBox
                 RadioStream58.Text = File.ReadAllText("Radio Stations\RadioStream59.msf")
 
-                If RadioStream58.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream58.Lines(8).ToString = "" Then
+                If RadioStream58.Lines.Length < 9 OrElse RadioStream58.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -1778,11 +1542,7 @@ Partial Public Class InitialForm
                 Dim RadioStream59 As New RichTextBox
                 RadioStream59.Text = File.ReadAllText("Radio Stations\RadioStream60.msf")
 
-                If RadioStream59.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream59.Lines(8).ToString = "" Then
+                If RadioStream59.Lines.Length < 9 OrElse RadioStream59.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -1806,11 +1566,7 @@ Partial Public Class InitialForm
                 Dim RadioStream60 As New RichTextBox
                 RadioStream60.Text = File.ReadAllText("Radio Stations\RadioStream61.msf")
 
-                If RadioStream60.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream60.Lines(8).ToString = "" Then
+                If RadioStream60.Lines.Length < 9 OrElse RadioStream60.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -1834,11 +1590,7 @@ Partial Public Class InitialForm
                 Dim RadioStream61 As New RichTextBox
                 RadioStream61.Text = File.ReadAllText("Radio Stations\RadioStream62.msf")
 
-                If RadioStream61.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream61.Lines(8).ToString = "" Then
+                If RadioStream61.Lines.Length < 9 OrElse RadioStream61.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -1862,11 +1614,7 @@ Partial Public Class InitialForm
                 Dim RadioStream62 As New RichTextBox
                 RadioStream62.Text = File.ReadAllText("Radio Stations\RadioStream63.msf")
 
-                If RadioStream62.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream62.Lines(8).ToString = "" Then
+                If RadioStream62.Lines.Length < 9 OrElse RadioStream62.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -1890,11 +1638,7 @@ Partial Public Class InitialForm
                 Dim RadioStream63 As New RichTextBox
                 RadioStream63.Text = File.ReadAllText("Radio Stations\RadioStream64.msf")
 
-                If RadioStream63.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream63.Lines(8).ToString = "" Then
+                If RadioStream63.Lines.Length < 9 OrElse RadioStream63.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -1918,11 +1662,7 @@ Partial Public Class InitialForm
                 Dim RadioStream64 As New RichTextBox
                 RadioStream64.Text = File.ReadAllText("Radio Stations\RadioStream65.msf")
 
-                If RadioStream64.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream64.Lines(8).ToString = "" Then
+                If RadioStream64.Lines.Length < 9 OrElse RadioStream64.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -1946,11 +1686,7 @@ Partial Public Class InitialForm
                 Dim RadioStream65 As New RichTextBox
                 RadioStream65.Text = File.ReadAllText("Radio Stations\RadioStream66.msf")
 
-                If RadioStream65.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream65.Lines(8).ToString = "" Then
+                If RadioStream65.Lines.Length < 9 OrElse RadioStream65.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -1974,11 +1710,7 @@ Partial Public Class InitialForm
                 Dim RadioStream66 As New RichTextBox
                 RadioStream66.Text = File.ReadAllText("Radio Stations\RadioStream67.msf")
 
-                If RadioStream66.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream66.Lines(8).ToString = "" Then
+                If RadioStream66.Lines.Length < 9 OrElse RadioStream66.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -2002,11 +1734,7 @@ Partial Public Class InitialForm
                 Dim RadioStream67 As New RichTextBox
                 RadioStream67.Text = File.ReadAllText("Radio Stations\RadioStream68.msf")
 
-                If RadioStream67.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream67.Lines(8).ToString = "" Then
+                If RadioStream67.Lines.Length < 9 OrElse RadioStream67.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -2030,11 +1758,7 @@ Partial Public Class InitialForm
                 Dim RadioStream68 As New RichTextBox
                 RadioStream68.Text = File.ReadAllText("Radio Stations\RadioStream69.msf")
 
-                If RadioStream68.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream68.Lines(8).ToString = "" Then
+                If RadioStream68.Lines.Length < 9 OrElse RadioStream68.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -2058,11 +1782,7 @@ Partial Public Class InitialForm
                 Dim RadioStream69 As New RichTextBox
                 RadioStream69.Text = File.ReadAllText("Radio Stations\RadioStream70.msf")
 
-                If RadioStream69.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream69.Lines(8).ToString = "" Then
+                If RadioStream69.Lines.Length < 9 OrElse RadioStream69.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -2086,11 +1806,7 @@ Partial Public Class InitialForm
                 Dim RadioStream70 As New RichTextBox
                 RadioStream70.Text = File.ReadAllText("Radio Stations\RadioStream71.msf")
 
-                If RadioStream70.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream70.Lines(8).ToString = "" Then
+                If RadioStream70.Lines.Length < 9 OrElse RadioStream70.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -2114,11 +1830,7 @@ Partial Public Class InitialForm
                 Dim RadioStream71 As New RichTextBox
                 RadioStream71.Text = File.ReadAllText("Radio Stations\RadioStream72.msf")
 
-                If RadioStream71.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream71.Lines(8).ToString = "" Then
+                If RadioStream71.Lines.Length < 9 OrElse RadioStream71.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -2142,11 +1854,7 @@ Partial Public Class InitialForm
                 Dim RadioStream72 As New RichTextBox
                 RadioStream72.Text = File.ReadAllText("Radio Stations\RadioStream73.msf")
 
-                If RadioStream72.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream72.Lines(8).ToString = "" Then
+                If RadioStream72.Lines.Length < 9 OrElse RadioStream72.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -2170,11 +1878,7 @@ Partial Public Class InitialForm
                 Dim RadioStream73 As New RichTextBox
                 RadioStream73.Text = File.ReadAllText("Radio Stations\RadioStream74.msf")
 
-                If RadioStream73.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream73.Lines(8).ToString = "" Then
+                If RadioStream73.Lines.Length < 9 OrElse RadioStream73.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -2198,11 +1902,7 @@ Partial Public Class InitialForm
                 Dim RadioStream74 As New RichTextBox
                 RadioStream74.Text = File.ReadAllText("Radio Stations\RadioStream75.msf")
 
-                If RadioStream74.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream74.Lines(8).ToString = "" Then
+                If RadioStream74.Lines.Length < 9 OrElse RadioStream74.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -2226,11 +1926,7 @@ Partial Public Class InitialForm
                 Dim RadioStream75 As New RichTextBox
                 RadioStream75.Text = File.ReadAllText("Radio Stations\RadioStream76.msf")
 
-                If RadioStream75.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream75.Lines(8).ToString = "" Then
+                If RadioStream75.Lines.Length < 9 OrElse RadioStream75.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -2254,11 +1950,7 @@ Partial Public Class InitialForm
                 Dim RadioStream76 As New RichTextBox
                 RadioStream76.Text = File.ReadAllText("Radio Stations\RadioStream77.msf")
 
-                If RadioStream76.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream76.Lines(8).ToString = "" Then
+                If RadioStream76.Lines.Length < 9 OrElse RadioStream76.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -2282,11 +1974,7 @@ Partial Public Class InitialForm
                 Dim RadioStream77 As New RichTextBox
                 RadioStream77.Text = File.ReadAllText("Radio Stations\RadioStream78.msf")
 
-                If RadioStream77.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream77.Lines(8).ToString = "" Then
+                If RadioStream77.Lines.Length < 9 OrElse RadioStream77.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -2310,11 +1998,7 @@ Partial Public Class InitialForm
                 Dim RadioStream78 As New RichTextBox
                 RadioStream78.Text = File.ReadAllText("Radio Stations\RadioStream79.msf")
 
-                If RadioStream78.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream78.Lines(8).ToString = "" Then
+                If RadioStream78.Lines.Length < 9 OrElse RadioStream78.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -2338,11 +2022,7 @@ Partial Public Class InitialForm
                 Dim RadioStream79 As New RichTextBox
                 RadioStream79.Text = File.ReadAllText("Radio Stations\RadioStream80.msf")
 
-                If RadioStream79.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream79.Lines(8).ToString = "" Then
+                If RadioStream79.Lines.Length < 9 OrElse RadioStream79.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -2366,11 +2046,7 @@ Partial Public Class InitialForm
                 Dim RadioStream80 As New RichTextBox
                 RadioStream80.Text = File.ReadAllText("Radio Stations\RadioStream81.msf")
 
-                If RadioStream80.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream80.Lines(8).ToString = "" Then
+                If RadioStream80.Lines.Length < 9 OrElse RadioStream80.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -2394,11 +2070,7 @@ Partial Public Class InitialForm
                 Dim RadioStream81 As New RichTextBox
                 RadioStream81.Text = File.ReadAllText("Radio Stations\RadioStream82.msf")
 
-                If RadioStream81.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream81.Lines(8).ToString = "" Then
+                If RadioStream81.Lines.Length < 9 OrElse RadioStream81.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -2422,11 +2094,7 @@ Partial Public Class InitialForm
                 Dim RadioStream82 As New RichTextBox
                 RadioStream82.Text = File.ReadAllText("Radio Stations\RadioStream83.msf")
 
-                If RadioStream82.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream82.Lines(8).ToString = "" Then
+                If RadioStream82.Lines.Length < 9 OrElse RadioStream82.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -2450,11 +2118,7 @@ Partial Public Class InitialForm
                 Dim RadioStream83 As New RichTextBox
                 RadioStream83.Text = File.ReadAllText("Radio Stations\RadioStream84.msf")
 
-                If RadioStream83.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream83.Lines(8).ToString = "" Then
+                If RadioStream83.Lines.Length < 9 OrElse RadioStream83.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -2478,11 +2142,7 @@ Partial Public Class InitialForm
                 Dim RadioStream84 As New RichTextBox
                 RadioStream84.Text = File.ReadAllText("Radio Stations\RadioStream85.msf")
 
-                If RadioStream84.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream84.Lines(8).ToString = "" Then
+                If RadioStream84.Lines.Length < 9 OrElse RadioStream84.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -2506,11 +2166,7 @@ Partial Public Class InitialForm
                 Dim RadioStream85 As New RichTextBox
                 RadioStream85.Text = File.ReadAllText("Radio Stations\RadioStream86.msf")
 
-                If RadioStream85.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream85.Lines(8).ToString = "" Then
+                If RadioStream85.Lines.Length < 9 OrElse RadioStream85.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -2534,11 +2190,7 @@ Partial Public Class InitialForm
                 Dim RadioStream86 As New RichTextBox
                 RadioStream86.Text = File.ReadAllText("Radio Stations\RadioStream87.msf")
 
-                If RadioStream86.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream86.Lines(8).ToString = "" Then
+                If RadioStream86.Lines.Length < 9 OrElse RadioStream86.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -2562,11 +2214,7 @@ Partial Public Class InitialForm
                 Dim RadioStream87 As New RichTextBox
                 RadioStream87.Text = File.ReadAllText("Radio Stations\RadioStream88.msf")
 
-                If RadioStream87.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream87.Lines(8).ToString = "" Then
+                If RadioStream87.Lines.Length < 9 OrElse RadioStream87.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -2590,11 +2238,7 @@ Partial Public Class InitialForm
                 Dim RadioStream88 As New RichTextBox
                 RadioStream88.Text = File.ReadAllText("Radio Stations\RadioStream89.msf")
 
-                If RadioStream88.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream88.Lines(8).ToString = "" Then
+                If RadioStream88.Lines.Length < 9 OrElse RadioStream88.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -2618,11 +2262,7 @@ Partial Public Class InitialForm
                 Dim RadioStream89 As New RichTextBox
                 RadioStream89.Text = File.ReadAllText("Radio Stations\RadioStream90.msf")
 
-                If RadioStream89.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream89.Lines(8).ToString = "" Then
+                If RadioStream89.Lines.Length < 9 OrElse RadioStream89.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -2646,11 +2286,7 @@ Partial Public Class InitialForm
                 Dim RadioStream90 As New RichTextBox
                 RadioStream90.Text = File.ReadAllText("Radio Stations\RadioStream91.msf")
 
-                If RadioStream90.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream90.Lines(8).ToString = "" Then
+                If RadioStream90.Lines.Length < 9 OrElse RadioStream90.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -2674,11 +2310,7 @@ Partial Public Class InitialForm
                 Dim RadioStream91 As New RichTextBox
                 RadioStream91.Text = File.ReadAllText("Radio Stations\RadioStream92.msf")
 
-                If RadioStream91.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream91.Lines(8).ToString = "" Then
+                If RadioStream91.Lines.Length < 9 OrElse RadioStream91.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -2702,11 +2334,7 @@ Partial Public Class InitialForm
                 Dim RadioStream92 As New RichTextBox
                 RadioStream92.Text = File.ReadAllText("Radio Stations\RadioStream93.msf")
 
-                If RadioStream92.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream92.Lines(8).ToString = "" Then
+                If RadioStream92.Lines.Length < 9 OrElse RadioStream92.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -2730,11 +2358,7 @@ Partial Public Class InitialForm
                 Dim RadioStream93 As New RichTextBox
                 RadioStream93.Text = File.ReadAllText("Radio Stations\RadioStream94.msf")
 
-                If RadioStream93.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream93.Lines(8).ToString = "" Then
+                If RadioStream93.Lines.Length < 9 OrElse RadioStream93.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -2758,11 +2382,7 @@ Partial Public Class InitialForm
                 Dim RadioStream94 As New RichTextBox
                 RadioStream94.Text = File.ReadAllText("Radio Stations\RadioStream95.msf")
 
-                If RadioStream94.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream94.Lines(8).ToString = "" Then
+                If RadioStream94.Lines.Length < 9 OrElse RadioStream94.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -2786,11 +2406,7 @@ Partial Public Class InitialForm
                 Dim RadioStream95 As New RichTextBox
                 RadioStream95.Text = File.ReadAllText("Radio Stations\RadioStream96.msf")
 
-                If RadioStream95.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream95.Lines(8).ToString = "" Then
+                If RadioStream95.Lines.Length < 9 OrElse RadioStream95.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -2814,11 +2430,7 @@ Partial Public Class InitialForm
                 Dim RadioStream96 As New RichTextBox
                 RadioStream96.Text = File.ReadAllText("Radio Stations\RadioStream97.msf")
 
-                If RadioStream96.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream96.Lines(8).ToString = "" Then
+                If RadioStream96.Lines.Length < 9 OrElse RadioStream96.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -2842,11 +2454,7 @@ Partial Public Class InitialForm
                 Dim RadioStream97 As New RichTextBox
                 RadioStream97.Text = File.ReadAllText("Radio Stations\RadioStream98.msf")
 
-                If RadioStream97.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream97.Lines(8).ToString = "" Then
+                If RadioStream97.Lines.Length < 9 OrElse RadioStream97.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -2871,11 +2479,7 @@ Partial Public Class InitialForm
                 Dim RadioStream98 As New RichTextBox
                 RadioStream98.Text = File.ReadAllText("Radio Stations\RadioStream99.msf")
 
-                If RadioStream98.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream98.Lines(8).ToString = "" Then
+                If RadioStream98.Lines.Length < 9 OrElse RadioStream98.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -2898,11 +2502,7 @@ Partial Public Class InitialForm
                 Dim RadioStream99 As New RichTextBox
                 RadioStream99.Text = File.ReadAllText("Radio Stations\RadioStream100.msf")
 
-                If RadioStream99.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream99.Lines(8).ToString = "" Then
+                If RadioStream99.Lines.Length < 9 OrElse RadioStream99.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -2926,11 +2526,7 @@ Partial Public Class InitialForm
                 Dim RadioStream100 As New RichTextBox
                 RadioStream100.Text = File.ReadAllText("Radio Stations\RadioStream101.msf")
 
-                If RadioStream100.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream100.Lines(8).ToString = "" Then
+                If RadioStream100.Lines.Length < 9 OrElse RadioStream100.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -2954,11 +2550,7 @@ Partial Public Class InitialForm
                 Dim RadioStream101 As New RichTextBox
                 RadioStream101.Text = File.ReadAllText("Radio Stations\RadioStream102.msf")
 
-                If RadioStream101.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream101.Lines(8).ToString = "" Then
+                If RadioStream101.Lines.Length < 9 OrElse RadioStream101.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -2982,11 +2574,7 @@ Partial Public Class InitialForm
                 Dim RadioStream102 As New RichTextBox
                 RadioStream102.Text = File.ReadAllText("Radio Stations\RadioStream103.msf")
 
-                If RadioStream102.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream102.Lines(8).ToString = "" Then
+                If RadioStream102.Lines.Length < 9 OrElse RadioStream102.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -3010,11 +2598,7 @@ Partial Public Class InitialForm
                 Dim RadioStream103 As New RichTextBox
                 RadioStream103.Text = File.ReadAllText("Radio Stations\RadioStream104.msf")
 
-                If RadioStream103.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream103.Lines(8).ToString = "" Then
+                If RadioStream103.Lines.Length < 9 OrElse RadioStream103.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -3038,11 +2622,7 @@ Partial Public Class InitialForm
                 Dim RadioStream104 As New RichTextBox
                 RadioStream104.Text = File.ReadAllText("Radio Stations\RadioStream105.msf")
 
-                If RadioStream104.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream104.Lines(8).ToString = "" Then
+                If RadioStream104.Lines.Length < 9 OrElse RadioStream104.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -3066,11 +2646,7 @@ Partial Public Class InitialForm
                 Dim RadioStream105 As New RichTextBox
                 RadioStream105.Text = File.ReadAllText("Radio Stations\RadioStream106.msf")
 
-                If RadioStream105.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream105.Lines(8).ToString = "" Then
+                If RadioStream105.Lines.Length < 9 OrElse RadioStream105.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -3094,11 +2670,7 @@ Partial Public Class InitialForm
                 Dim RadioStream106 As New RichTextBox
                 RadioStream106.Text = File.ReadAllText("Radio Stations\RadioStream107.msf")
 
-                If RadioStream106.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream106.Lines(8).ToString = "" Then
+                If RadioStream106.Lines.Length < 9 OrElse RadioStream106.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -3122,11 +2694,7 @@ Partial Public Class InitialForm
                 Dim RadioStream107 As New RichTextBox
                 RadioStream107.Text = File.ReadAllText("Radio Stations\RadioStream108.msf")
 
-                If RadioStream107.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream107.Lines(8).ToString = "" Then
+                If RadioStream107.Lines.Length < 9 OrElse RadioStream107.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -3150,11 +2718,7 @@ Partial Public Class InitialForm
                 Dim RadioStream108 As New RichTextBox
                 RadioStream108.Text = File.ReadAllText("Radio Stations\RadioStream109.msf")
 
-                If RadioStream108.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream108.Lines(8).ToString = "" Then
+                If RadioStream108.Lines.Length < 9 OrElse RadioStream108.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -3178,11 +2742,7 @@ Partial Public Class InitialForm
                 Dim RadioStream109 As New RichTextBox
                 RadioStream109.Text = File.ReadAllText("Radio Stations\RadioStream110.msf")
 
-                If RadioStream109.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream109.Lines(8).ToString = "" Then
+                If RadioStream109.Lines.Length < 9 OrElse RadioStream109.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -3206,11 +2766,7 @@ Partial Public Class InitialForm
                 Dim RadioStream110 As New RichTextBox
                 RadioStream110.Text = File.ReadAllText("Radio Stations\RadioStream111.msf")
 
-                If RadioStream110.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream110.Lines(8).ToString = "" Then
+                If RadioStream110.Lines.Length < 9 OrElse RadioStream110.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -3234,11 +2790,7 @@ Partial Public Class InitialForm
                 Dim RadioStream111 As New RichTextBox
                 RadioStream111.Text = File.ReadAllText("Radio Stations\RadioStream112.msf")
 
-                If RadioStream111.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream111.Lines(8).ToString = "" Then
+                If RadioStream111.Lines.Length < 9 OrElse RadioStream111.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -3262,11 +2814,7 @@ Partial Public Class InitialForm
                 Dim RadioStream112 As New RichTextBox
                 RadioStream112.Text = File.ReadAllText("Radio Stations\RadioStream113.msf")
 
-                If RadioStream112.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream112.Lines(8).ToString = "" Then
+                If RadioStream112.Lines.Length < 9 OrElse RadioStream112.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -3290,11 +2838,7 @@ Partial Public Class InitialForm
                 Dim RadioStream113 As New RichTextBox
                 RadioStream113.Text = File.ReadAllText("Radio Stations\RadioStream114.msf")
 
-                If RadioStream113.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream113.Lines(8).ToString = "" Then
+                If RadioStream113.Lines.Length < 9 OrElse RadioStream113.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -3318,11 +2862,7 @@ Partial Public Class InitialForm
                 Dim RadioStream114 As New RichTextBox
                 RadioStream114.Text = File.ReadAllText("Radio Stations\RadioStream115.msf")
 
-                If RadioStream114.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream114.Lines(8).ToString = "" Then
+                If RadioStream114.Lines.Length < 9 OrElse RadioStream114.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -3346,11 +2886,7 @@ Partial Public Class InitialForm
                 Dim RadioStream115 As New RichTextBox
                 RadioStream115.Text = File.ReadAllText("Radio Stations\RadioStream116.msf")
 
-                If RadioStream115.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream115.Lines(8).ToString = "" Then
+                If RadioStream115.Lines.Length < 9 OrElse RadioStream115.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -3374,11 +2910,7 @@ Partial Public Class InitialForm
                 Dim RadioStream116 As New RichTextBox
                 RadioStream116.Text = File.ReadAllText("Radio Stations\RadioStream117.msf")
 
-                If RadioStream116.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream116.Lines(8).ToString = "" Then
+                If RadioStream116.Lines.Length < 9 OrElse RadioStream116.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -3402,11 +2934,7 @@ Partial Public Class InitialForm
                 Dim RadioStream117 As New RichTextBox
                 RadioStream117.Text = File.ReadAllText("Radio Stations\RadioStream118.msf")
 
-                If RadioStream117.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream117.Lines(8).ToString = "" Then
+                If RadioStream117.Lines.Length < 9 OrElse RadioStream117.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -3430,11 +2958,7 @@ Partial Public Class InitialForm
                 Dim RadioStream118 As New RichTextBox
                 RadioStream118.Text = File.ReadAllText("Radio Stations\RadioStream119.msf")
 
-                If RadioStream118.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream118.Lines(8).ToString = "" Then
+                If RadioStream118.Lines.Length < 9 OrElse RadioStream118.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -3458,11 +2982,7 @@ Partial Public Class InitialForm
                 Dim RadioStream119 As New RichTextBox
                 RadioStream119.Text = File.ReadAllText("Radio Stations\RadioStream120.msf")
 
-                If RadioStream119.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream119.Lines(8).ToString = "" Then
+                If RadioStream119.Lines.Length < 9 OrElse RadioStream119.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -3486,11 +3006,7 @@ Partial Public Class InitialForm
                 Dim RadioStream120 As New RichTextBox
                 RadioStream120.Text = File.ReadAllText("Radio Stations\RadioStream121.msf")
 
-                If RadioStream120.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream120.Lines(8).ToString = "" Then
+                If RadioStream120.Lines.Length < 9 OrElse RadioStream120.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -3514,11 +3030,7 @@ Partial Public Class InitialForm
                 Dim RadioStream121 As New RichTextBox
                 RadioStream121.Text = File.ReadAllText("Radio Stations\RadioStream122.msf")
 
-                If RadioStream121.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream121.Lines(8).ToString = "" Then
+                If RadioStream121.Lines.Length < 9 OrElse RadioStream121.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -3542,11 +3054,7 @@ Partial Public Class InitialForm
                 Dim RadioStream122 As New RichTextBox
                 RadioStream122.Text = File.ReadAllText("Radio Stations\RadioStream123.msf")
 
-                If RadioStream122.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream122.Lines(8).ToString = "" Then
+                If RadioStream122.Lines.Length < 9 OrElse RadioStream122.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -3570,11 +3078,7 @@ Partial Public Class InitialForm
                 Dim RadioStream123 As New RichTextBox
                 RadioStream123.Text = File.ReadAllText("Radio Stations\RadioStream124.msf")
 
-                If RadioStream123.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream123.Lines(8).ToString = "" Then
+                If RadioStream123.Lines.Length < 9 OrElse RadioStream123.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -3598,11 +3102,7 @@ Partial Public Class InitialForm
                 Dim RadioStream124 As New RichTextBox
                 RadioStream124.Text = File.ReadAllText("Radio Stations\RadioStream125.msf")
 
-                If RadioStream124.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream124.Lines(8).ToString = "" Then
+                If RadioStream124.Lines.Length < 9 OrElse RadioStream124.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -3626,11 +3126,7 @@ Partial Public Class InitialForm
                 Dim RadioStream125 As New RichTextBox
                 RadioStream125.Text = File.ReadAllText("Radio Stations\RadioStream126.msf")
 
-                If RadioStream125.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream125.Lines(8).ToString = "" Then
+                If RadioStream125.Lines.Length < 9 OrElse RadioStream125.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -3654,11 +3150,7 @@ Partial Public Class InitialForm
                 Dim RadioStream126 As New RichTextBox
                 RadioStream126.Text = File.ReadAllText("Radio Stations\RadioStream127.msf")
 
-                If RadioStream126.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream126.Lines(8).ToString = "" Then
+                If RadioStream126.Lines.Length < 9 OrElse RadioStream126.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -3682,11 +3174,7 @@ Partial Public Class InitialForm
                 Dim RadioStream127 As New RichTextBox
                 RadioStream127.Text = File.ReadAllText("Radio Stations\RadioStream128.msf")
 
-                If RadioStream127.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream127.Lines(8).ToString = "" Then
+                If RadioStream127.Lines.Length < 9 OrElse RadioStream127.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -3710,11 +3198,7 @@ Partial Public Class InitialForm
                 Dim RadioStream128 As New RichTextBox
                 RadioStream128.Text = File.ReadAllText("Radio Stations\RadioStream129.msf")
 
-                If RadioStream128.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream128.Lines(8).ToString = "" Then
+                If RadioStream128.Lines.Length < 9 OrElse RadioStream128.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -3738,11 +3222,7 @@ Partial Public Class InitialForm
                 Dim RadioStream129 As New RichTextBox
                 RadioStream129.Text = File.ReadAllText("Radio Stations\RadioStream130.msf")
 
-                If RadioStream129.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream129.Lines(8).ToString = "" Then
+                If RadioStream129.Lines.Length < 9 OrElse RadioStream129.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -3766,11 +3246,7 @@ Partial Public Class InitialForm
                 Dim RadioStream130 As New RichTextBox
                 RadioStream130.Text = File.ReadAllText("Radio Stations\RadioStream131.msf")
 
-                If RadioStream130.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream130.Lines(8).ToString = "" Then
+                If RadioStream130.Lines.Length < 9 OrElse RadioStream130.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -3794,11 +3270,7 @@ Partial Public Class InitialForm
                 Dim RadioStream131 As New RichTextBox
                 RadioStream131.Text = File.ReadAllText("Radio Stations\RadioStream132.msf")
 
-                If RadioStream131.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream131.Lines(8).ToString = "" Then
+                If RadioStream131.Lines.Length < 9 OrElse RadioStream131.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -3822,11 +3294,7 @@ Partial Public Class InitialForm
                 Dim RadioStream132 As New RichTextBox
                 RadioStream132.Text = File.ReadAllText("Radio Stations\RadioStream133.msf")
 
-                If RadioStream132.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream132.Lines(8).ToString = "" Then
+                If RadioStream132.Lines.Length < 9 OrElse RadioStream132.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -3850,11 +3318,7 @@ Partial Public Class InitialForm
                 Dim RadioStream133 As New RichTextBox
                 RadioStream133.Text = File.ReadAllText("Radio Stations\RadioStream134.msf")
 
-                If RadioStream133.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream133.Lines(8).ToString = "" Then
+                If RadioStream133.Lines.Length < 9 OrElse RadioStream133.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -3878,11 +3342,7 @@ Partial Public Class InitialForm
                 Dim RadioStream134 As New RichTextBox
                 RadioStream134.Text = File.ReadAllText("Radio Stations\RadioStream135.msf")
 
-                If RadioStream134.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream134.Lines(8).ToString = "" Then
+                If RadioStream134.Lines.Length < 9 OrElse RadioStream134.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -3906,11 +3366,7 @@ Partial Public Class InitialForm
                 Dim RadioStream135 As New RichTextBox
                 RadioStream135.Text = File.ReadAllText("Radio Stations\RadioStream136.msf")
 
-                If RadioStream135.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream135.Lines(8).ToString = "" Then
+                If RadioStream135.Lines.Length < 9 OrElse RadioStream135.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -3934,11 +3390,7 @@ Partial Public Class InitialForm
                 Dim RadioStream136 As New RichTextBox
                 RadioStream136.Text = File.ReadAllText("Radio Stations\RadioStream137.msf")
 
-                If RadioStream136.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream136.Lines(8).ToString = "" Then
+                If RadioStream136.Lines.Length < 9 OrElse RadioStream136.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If
@@ -3961,11 +3413,7 @@ Partial Public Class InitialForm
                 Dim RadioStream137 As New RichTextBox
                 RadioStream137.Text = File.ReadAllText("Radio Stations\RadioStream138.msf")
 
-                If RadioStream137.Lines.Length < 9 Then
-                    MsgBox("Invalid stream file")
-                    Exit Sub
-                End If
-                If RadioStream137.Lines(8).ToString = "" Then
+                If RadioStream137.Lines.Length < 9 OrElse RadioStream137.Lines(8).ToString = "" Then
                     MsgBox("Invalid stream file")
                     Exit Sub
                 End If

@@ -423,11 +423,7 @@ Partial Public Class MainForm
             Reader = New StreamReader(StreamFile)
             RichTextBox2.Text = Reader.ReadToEnd
             Reader.Close()
-            If RichTextBox2.Lines.Length < 9 Then
-                MsgBox("Invalid stream file")
-                Exit Sub
-            End If
-            If RichTextBox2.Lines(8).ToString = "" Then
+            If RichTextBox2.Lines.Length < 9 OrElse RichTextBox2.Lines(8).ToString = "" Then
                 MsgBox("Invalid stream file")
                 Exit Sub
             End If
@@ -507,11 +503,7 @@ Partial Public Class MainForm
             Reader = New StreamReader(StreamFile)
             RichTextBox2.Text = Reader.ReadToEnd
             Reader.Close()
-            If RichTextBox2.Lines.Length < 9 Then
-                MsgBox("Invalid stream file")
-                Exit Sub
-            End If
-            If RichTextBox2.Lines(8).ToString = "" Then
+            If RichTextBox2.Lines.Length < 9 OrElse RichTextBox2.Lines(8).ToString = "" Then
                 MsgBox("Invalid stream file")
                 Exit Sub
             End If
